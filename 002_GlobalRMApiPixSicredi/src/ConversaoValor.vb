@@ -1,0 +1,94 @@
+Public Module ConversaoValor
+
+    ''' <summary>
+    ''' Shared result slot: each call overwrites it, and when no length branch matches, the previous
+    ''' value stays.
+    ''' </summary>
+    Public ValorCorreto As String
+
+    Public Sub GerarConversoesValores(ByVal Valort As String)
+        Dim ValorString As Double
+        Dim ValorString2 As Double
+
+        ' Implicit String to Double conversion follows the current culture and throws on text that
+        ' is not a number.
+        ValorString = Valort
+        ''''''''''GARANTE QUE É DECIMAL
+        ValorString2 = ValorString.ToString.Replace(",", ".")
+
+        ''''''''''''SE FOR INTEIRO COLOCA CASAS DECIMAIS
+        ValorString2 = ValorString * 1000
+
+        ' N0 inserts culture group separators, so the length counts them. For example, 12.5
+        ' becomes 12500, which formats as "12.500" under a dot-grouping culture (length 6), and
+        ' Left 5 gives "12.50".
+        Dim TextoPerimetro = String.Format("{0:N0}", ValorString2)
+
+        If TextoPerimetro.ToString.Length = 10 Then ''''BILIÃO R$
+            ValorCorreto = ValorString.ToString.Replace(",", ".")
+        End If
+        If TextoPerimetro.ToString.Length = 9 Then ''MILHÃO
+            ValorCorreto = ValorString.ToString.Replace(",", ".")
+        End If
+
+        If TextoPerimetro.ToString.Length = 8 Then ''''CENTENA DE MILHÃO
+            ValorCorreto = Left(TextoPerimetro.ToString, 7)
+        End If
+        If TextoPerimetro.ToString.Length = 7 Then ''''DEZENA DE MILHÃO
+            ValorCorreto = Left(TextoPerimetro.ToString, 6)
+        End If
+        If TextoPerimetro.ToString.Length = 6 Then ''''MILHAR
+            ValorCorreto = Left(TextoPerimetro.ToString, 5)
+        End If
+        If TextoPerimetro.ToString.Length = 5 Then ''''CENTENA
+            ValorCorreto = Left(TextoPerimetro.ToString, 4)
+        End If
+        If TextoPerimetro.ToString.Length = 4 Then ''''DEZENA
+            ValorCorreto = Left(TextoPerimetro.ToString, 3)
+        End If
+        ' From here down the scaled value is below 1000, so the input was under 1 and passes
+        ' through with a dot decimal.
+        If TextoPerimetro.ToString.Length = 3 Then ''''UNIDADE
+            ValorCorreto = ValorString.ToString.Replace(",", ".")
+        End If
+
+        If TextoPerimetro.ToString.Length = 2 Then
+            ValorCorreto = ValorString.ToString.Replace(",", ".")
+        End If
+
+        If TextoPerimetro.ToString.Length = 1 Then
+            ValorCorreto = ValorString.ToString.Replace(",", ".")
+        End If
+    End Sub
+    Public Sub GerarConversoesValoresSimplesGPT(ByVal Valort As String)
+        ' Converter a string em número Double
+        Dim ValorString As Double
+        ValorString = Valort
+
+        ' Garantir que o valor seja tratado como decimal, substituindo vírgula por ponto
+        Dim ValorString2 As Double
+        ValorString2 = ValorString.ToString.Replace(",", ".")
+
+        ' Multiplicar para garantir precisão decimal
+        ValorString2 = ValorString2 * 1000
+
+        ' Converter para inteiro para remover todas as casas decimais
+        ValorString2 = Math.Floor(ValorString2)
+
+        ' Verificar o tamanho da string gerada
+        Dim TextoPerimetro As String
+        ' Plain ToString has no group separators, so the length counts digits only.
+        TextoPerimetro = ValorString2.ToString
+
+        ' Verificar o tamanho da string e definir o comportamento com base nele
+        If TextoPerimetro.Length >= 3 Then
+            ValorCorreto = ValorString.ToString.Replace(",", ".")
+        Else
+            ' Drops the last digit: 0.05 gives 50, then "5". An input of 0 gives "0", then an
+            ' empty string.
+            ValorCorreto = Left(TextoPerimetro, TextoPerimetro.Length - 1)
+        End If
+    End Sub
+
+
+End Module

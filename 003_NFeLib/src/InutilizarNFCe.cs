@@ -1,0 +1,10 @@
+namespace NFeLib
+{
+    public class InutilizarNFCe
+    {
+        public InutilizarNFCe()
+        {
+
+        }
+    }
+}

@@ -1,0 +1,4 @@
+Partial Class CaixaPDV
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class FrmConfigNFe
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class InformaValorFechamento
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,81 @@
+Option Strict On
+Option Explicit On
+
+Partial Class PDV
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TrocoVendaLabel As Label
+    Friend WithEvents ServicosVendaLabel As Label
+    Friend WithEvents ContratoFichaVendaLabel As Label
+    Friend WithEvents AtendentesVendaLabel As Label
+    Friend WithEvents TributosVendaLabel As Label
+    Friend WithEvents DescPercentualVendaLabel As Label
+    Friend WithEvents VolumesVendaLabel As Label
+    Friend WithEvents CaixaVendaLabel As Label
+    Friend WithEvents UsuarioVendaLabel As Label
+    Friend WithEvents ParcelasVendasLabel As Label
+    Friend WithEvents FormasPagVendaLabel As Label
+    Friend WithEvents ImpostosVendaLabel As Label
+    Friend WithEvents ImagemCliVendaLabel As Label
+    Friend WithEvents PercComissaoVendaLabel As Label
+    Friend WithEvents ValorComissaoVendaLabel As Label
+    Friend WithEvents TipoDePrazoVendaLabel As Label
+    Friend WithEvents ID_ChaveNFeVendaLabel As Label
+    Friend WithEvents IndPagtoNFeVendaLabel As Label
+    Friend WithEvents ModNFeVendaLabel As Label
+    Friend WithEvents SerieNFeVendaLabel As Label
+    Friend WithEvents NumNFeVendaLabel As Label
+    Friend WithEvents TipoAmbNFeVendaLabel As Label
+    Friend WithEvents ControleCaixa1VendaLabel As Label
+    Friend WithEvents PedidoVendaLabel As Label
+    Friend WithEvents ImageQrCodeNFCeVendaLabel As Label
+    Friend WithEvents SeriePlacaVendaLabel As Label
+    Friend WithEvents EquipamentoVeiculoVendaLabel As Label
+    Friend WithEvents BloqueadaVendaLabel As Label
+    Friend WithEvents NProtNFeVendaLabel As Label
+    Friend WithEvents HoraFimVendaLabel As Label
+    Friend WithEvents ValorFormaPagVendaLabel As Label
+    Friend WithEvents PercFormaPagVendaLabel As Label
+    Friend WithEvents DocDescFormaPagVendaLabel As Label
+    Friend WithEvents CodMunCliVendaLabel As Label
+    Friend WithEvents ProdutoLabel As Label
+    Friend WithEvents CodigoBarrasProdLabel As Label
+    Friend WithEvents ProdutoProdLabel As Label
+    Friend WithEvents UNProdLabel As Label
+    Friend WithEvents QuantidadeProdLabel As Label
+    Friend WithEvents PrecoUntProdLabel As Label
+    Friend WithEvents PrecoTotalProdLabel As Label
+    Friend WithEvents VendedorProdLabel As Label
+    Friend WithEvents MarcaProdLabel As Label
+    Friend WithEvents CorProdLabel As Label
+    Friend WithEvents DescontoProdLabel As Label
+    Friend WithEvents TamanhoProdLabel As Label
+    Friend WithEvents PesoProdLabel As Label
+    Friend WithEvents LocalizacaoProdLabel As Label
+    Friend WithEvents QuantVarejoProdLabel As Label
+    Friend WithEvents QuantDepositoProdLabel As Label
+    Friend WithEvents DataProdLabel As Label
+    Friend WithEvents DescPercentualItemProdLabel As Label
+    Friend WithEvents TipoDeQuantidadeProdLabel As Label
+    Friend WithEvents CasasDecimaisProdLabel As Label
+    Friend WithEvents AliquotaProdLabel As Label
+    Friend WithEvents TributosProdLabel As Label
+    Friend WithEvents ImpostosProdLabel As Label
+    Friend WithEvents CaixaProdLabel As Label
+    Friend WithEvents FormaPagProdLabel As Label
+    Friend WithEvents UsuarioProdLabel As Label
+    Friend WithEvents TipoPrazoProdLabel As Label
+    Friend WithEvents StatusProdLabel As Label
+    Friend WithEvents DataCancelProdLabel As Label
+    Friend WithEvents TipoVendaProdLabel As Label
+    Friend WithEvents NItemProdLabel As Label
+    Friend WithEvents CodCliProdLabel As Label
+    Friend WithEvents PreSaldoProdLabel As Label
+    Friend WithEvents QtdAtualEstoqueProdLabel As Label
+    Friend WithEvents VolumesVendaProdLabel As Label
+    Friend WithEvents PedidoVendaProdutoLabel As Label
+    Friend WithEvents ControleProdutoLabel As Label
+    Friend WithEvents ValorLiquidoProdLabel As Label
+    Friend WithEvents CustoMedioEstoqueProdLabel As Label
+    Friend WithEvents MargemMediaLucroEstoqueProdLabel As Label
+End Class

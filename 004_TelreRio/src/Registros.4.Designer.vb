@@ -1,0 +1,53 @@
+Partial Class Registros
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataPag As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As DataGridViewTextBoxColumn
+    Friend WithEvents Button13 As Button
+    Friend WithEvents Label11 As Label
+    Friend WithEvents LabelFiscalEmite As Label
+    Friend WithEvents LabelNormalEmite As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents LabelTotalEmite As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents DownloadXmlNFCeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MetroComboBox1USUARIO As MetroFramework.Controls.MetroComboBox
+    Friend WithEvents TABUSUARIOSBindingSource As BindingSource
+    Friend WithEvents TAB_USUARIOSTableAdapter As _OBSATODataSetTableAdapters.TAB_USUARIOSTableAdapter
+    Friend WithEvents RecarregaVendaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DataGridViewTextBoxColumn23 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn24 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn56 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn58 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn32 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn33 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn34 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn35 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn36 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn37 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn57 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn59 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn60 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn47 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn51 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn52 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn53 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn54 As DataGridViewTextBoxColumn
+    Friend WithEvents PercComissaoVenda As DataGridViewTextBoxColumn
+    Friend WithEvents ValorComissaoVenda As DataGridViewTextBoxColumn
+    Friend WithEvents SerieNFeVenda As DataGridViewTextBoxColumn
+    Friend WithEvents NumNFeVenda As DataGridViewTextBoxColumn
+    Friend WithEvents TipoAmbNFeVenda As DataGridViewTextBoxColumn
+    Friend WithEvents ModNFeVenda As DataGridViewTextBoxColumn
+    Friend WithEvents ID_ChaveNFeVenda As DataGridViewTextBoxColumn
+    Friend WithEvents nProtNFeVenda As DataGridViewTextBoxColumn
+    Friend WithEvents SelecVenda As DataGridViewTextBoxColumn
+    Friend WithEvents TentativaCupomVenda As DataGridViewTextBoxColumn
+    Friend WithEvents CEPVenda As DataGridViewTextBoxColumn
+    Friend WithEvents XmlVenda As DataGridViewTextBoxColumn
+    Friend WithEvents VencimentosSegVenda As DataGridViewTextBoxColumn
+    Friend WithEvents cnpjvenda As DataGridViewTextBoxColumn
+End Class

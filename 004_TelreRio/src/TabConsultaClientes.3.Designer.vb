@@ -1,0 +1,4 @@
+Partial Class TabConsultaClientes
+    Inherits System.Windows.Forms.Form
+
+End Class

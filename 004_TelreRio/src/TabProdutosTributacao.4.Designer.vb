@@ -1,0 +1,4 @@
+Partial Class TabProdutosTributacao
+    Inherits System.Windows.Forms.Form
+
+End Class

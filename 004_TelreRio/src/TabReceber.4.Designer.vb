@@ -1,0 +1,4 @@
+Partial Class TabReceber
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,35 @@
+Public Class TabTributacao
+    Private Sub TabTributacao_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' Validate pushes the focused box's text into the row before EndEdit commits it.
+        Me.Validate()
+        Me.TAB_ESTOQUEBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me._OBSATODataSet)
+    End Sub
+
+    Private Sub TabTributacao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+
+            Me.TAB_ESTOQUETableAdapter.FillCodigo(Me._OBSATODataSet.TAB_ESTOQUE,
+                                                      PDV.CodigoBarrasProdTextBox.Text)
+
+        Catch ex As Exception
+
+
+        End Try
+
+
+    End Sub
+    Private Sub SalvarEstoque()
+        Me.Validate()
+        Me.TAB_ESTOQUEBindingSource.EndEdit()
+        Me.TAB_ESTOQUETableAdapter.Update(Me._OBSATODataSet.TAB_ESTOQUE)
+
+    End Sub
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        SalvarEstoque()
+        ' Close also runs FormClosing, which saves again; Update already accepted the rows, so
+        ' nothing repeats.
+        Me.Close()
+
+    End Sub
+End Class
