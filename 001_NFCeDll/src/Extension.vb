@@ -11,9 +11,9 @@ Public Module Extension
     ''' </summary>
     <Extension()>
     Function LimparPostosTracosBarras(strTexto As String) As String
-        strTexto = Regex.Replace(strTexto, ".", "01")
+        strTexto = Regex.Replace(strTexto, "\.", "01")
         strTexto = Regex.Replace(strTexto, "-", "01")
-        strTexto = Regex.Replace(strTexto, "/", "01")
+        Return Regex.Replace(strTexto, "/", "01")
     End Function
 
     ''' <summary>
@@ -53,8 +53,8 @@ Public Module Extension
     ''' </summary>
     <Extension()>
     Function SubstituiPontoPorVirgula(strTexto As String) As String
-        strTexto = Regex.Replace(strTexto, ".", ",")
-        Return Regex.Replace(strTexto, "[,%'*]", "")
+        strTexto = Regex.Replace(strTexto, "\.", ",")
+        Return Regex.Replace(strTexto, "[%'*]", "")
     End Function
 
     ''' <summary>

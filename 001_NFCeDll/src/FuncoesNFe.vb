@@ -10,7 +10,7 @@ Public Class FuncoesNFe
     Public Shared ptBR As New Globalization.CultureInfo("pt-BR")
 
 #Region "Métodos Que Serializam as classes para a criação do XML"
-    Public Shared Function Serializar(ByVal objectToSerialize As Object, Optional ByVal strUrl As String = Nothing) As XmlDocument
+    Public Shared Function Serializar(Of T)(ByVal objectToSerialize As T, Optional ByVal strUrl As String = Nothing) As XmlDocument
         Dim namespaces As New XmlSerializerNamespaces()
 
         If strUrl Is Nothing Then
@@ -175,7 +175,7 @@ Public Class FuncoesNFe
 
         loteWriter.AppendFormat("<idLote>{0}</idLote>", numLote.ToString("000000000000000"))
 
-        loteWriter.AppendFormat(xmlEventos.OuterXml)
+        loteWriter.Append(xmlEventos.DocumentElement.OuterXml)
 
         loteWriter.Append("</envEvento>")
 

@@ -30,9 +30,9 @@ Public Class ValidaXML
             settings.ValidationType = ValidationType.Schema
             settings.Schemas.Add("http://www.portalfiscal.inf.br/nfe", pathSchema)
 
-            Dim objvalidador As XmlReader = XmlReader.Create(reader, settings)
-
             AddHandler settings.ValidationEventHandler, AddressOf ValidationCallBack
+
+            Dim objvalidador As XmlReader = XmlReader.Create(reader, settings)
             Try
                 While (objvalidador.Read())
                 End While
@@ -53,7 +53,7 @@ Public Class ValidaXML
     End Function
 
     Private Shared Sub ValidationCallBack(sender As Object, e As ValidationEventArgs)
-        erro = e.Exception.Message
+        erro &= e.Exception.Message
         erro = erro & "Linha " & e.Exception.LineNumber
     End Sub
 End Class

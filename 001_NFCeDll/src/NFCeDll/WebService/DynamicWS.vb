@@ -242,6 +242,9 @@ Public Class DynamicWS
         Catch net As System.Web.Services.Protocols.SoapException
             Me.msgErros = net.Message
             Return Nothing
+        Catch tie As TargetInvocationException When TypeOf tie.InnerException Is System.Web.Services.Protocols.SoapException
+            Me.msgErros = tie.InnerException.Message
+            Return Nothing
         End Try
 
     End Function

@@ -1,0 +1,19 @@
+Public Class XmlNFeTests
+
+    <Fact>
+    Public Sub GerarNFe_MontaChaveComDigitoVerificador()
+        Dim ide As New ide With {.cUF = "15", .mod = "65", .serie = "1", .nNF = "123", .cNF = "42", .tpEmis = "1", .tpAmb = "2", .finNFe = "1"}
+        Dim nfe = XmlNFe.GerarNFe(ide, Nothing, New emit With {.CNPJ = ConfigDat.CNPJ}, Nothing, New List(Of det) From {New det With {.nItem = "1"}},
+                                  New total, New transp, New List(Of pag), New infAdic)
+
+        Dim chave = "15" & Date.Now.ToString("yyMM") & ConfigDat.CNPJ & "65" & "001" & "000000123" & "1" & "00000042"
+        ' Check digit of the layout: weights 2..9 from the right, 0 when the rest is 0 or 1.
+        Dim soma = 0
+        For i = 0 To 42
+            soma += CInt(chave(42 - i).ToString()) * (2 + i Mod 8)
+        Next
+        Dim dv = If(soma Mod 11 < 2, 0, 11 - soma Mod 11)
+        Assert.Equal("NFe" & chave & dv, nfe.infNFe.Id)
+        Assert.Equal(dv.ToString(), nfe.infNFe.ide.cDV)
+    End Sub
+End Class
