@@ -4,7 +4,6 @@ Partial Public Class _OBSATODataSet
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub TAB_VENDA_PRODUTOSRowChangeEventHandler(ByVal sender As Object, ByVal e As TAB_VENDA_PRODUTOSRowChangeEvent)
     
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Partial Class TAB_CAIXA1RowChangeEvent
         Inherits Global.System.EventArgs
         
