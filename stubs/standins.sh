@@ -1,3 +1,4 @@
 # Sourced by test.sh and start.sh: starts each stand-in of stubs/ on 127.0.0.1 (see README).
 bash stubs/certs.sh > "$RUN/certs.log" 2>&1 || { cat "$RUN/certs.log"; exit 1; }
 start sefaz 5080 dotnet stubs/SefazServer/bin/Debug/SefazServer.dll 5080
+start tds 1433 dotnet stubs/TdsServer/bin/Debug/TdsServer.dll "$RUN/obsato.db" 004_TelreRio/db/_ObsaTo.sql
