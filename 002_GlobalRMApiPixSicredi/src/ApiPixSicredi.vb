@@ -35,6 +35,10 @@ Public Module ApiPixSicredi
     Public CodRespostaRec As String
     Public CobrancaStatica As CobrancaStatica
     Public Valor As String
+    ''' <summary>
+    ''' Endereço base da API PIX; o programa pode apontá-lo para outro servidor.
+    ''' </summary>
+    Public UrlBaseSicredi As String = "https://api-pix.sicredi.com.br"
 
     ''' <summary>
     ''' No network call is made here. The amount comes from ConversaoValor.ValorCorreto, and the QR
@@ -61,7 +65,7 @@ Public Module ApiPixSicredi
     ''' only the exception path shows a message box.
     ''' </summary>
     Public Async Function AcessarToken(clientId As String, clientSecret As String, cert As X509Certificate2) As Task(Of String)
-        Dim url As String = "https://api-pix.sicredi.com.br/oauth/token"
+        Dim url As String = UrlBaseSicredi & "/oauth/token"
 
 
         Try
@@ -141,7 +145,7 @@ Public Module ApiPixSicredi
                 client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("application/json"))
 
                 ' Definir URL e corpo da requisição
-                Dim url As String = "https://api-pix.sicredi.com.br/api/v2/cob"
+                Dim url As String = UrlBaseSicredi & "/api/v2/cob"
                 Dim requestBody As New Dictionary(Of String, Object) From {
             {"calendario", New Dictionary(Of String, Object) From {
                 {"expiracao", 86401}
@@ -207,7 +211,7 @@ Public Module ApiPixSicredi
         Using client As New HttpClient(handler)
             ' The trailing slash makes the txid append to the path; without it, the relative URI
             ' would replace the cob segment.
-            client.BaseAddress = New Uri("https://api-pix.sicredi.com.br/api/v2/cob/")
+            client.BaseAddress = New Uri(UrlBaseSicredi & "/api/v2/cob/")
             client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue("Bearer", TokenRec)
 
             ' Envia a requisição GET
@@ -237,7 +241,7 @@ Public Module ApiPixSicredi
         handler.ClientCertificates.Add(Cert)
 
         Using client As New HttpClient(handler)
-            client.BaseAddress = New Uri("https://api-pix.sicredi.com.br/api/v2/cob/")
+            client.BaseAddress = New Uri(UrlBaseSicredi & "/api/v2/cob/")
             client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue("Bearer", TokenRec)
 
 
@@ -253,7 +257,7 @@ Public Module ApiPixSicredi
 
             ' An absolute URI overrides BaseAddress. The range covers whole UTC days, from
             ' 00:00:00Z on the start date to 23:59:59Z on the end date.
-            Dim query As String = $"https://api-pix.sicredi.com.br/api/v2/cob?inicio={formattedStartDate}T00:00:00Z&fim={formattedEndDate}T23:59:59Z"
+            Dim query As String = $"{UrlBaseSicredi}/api/v2/cob?inicio={formattedStartDate}T00:00:00Z&fim={formattedEndDate}T23:59:59Z"
 
             Dim response As HttpResponseMessage = Await client.GetAsync(query)
 
@@ -297,7 +301,7 @@ Public Module ApiPixSicredi
                     ' Single quotes are doubled for the filter expression, so O'Neil becomes
                     ' O''Neil. The filter only affects DefaultView; the rows of dt1 still hold
                     ' every status.
-                    dtx.DefaultView.RowFilter = "Status = '" & Replace(statusf, "'", "''") & "'"
+                    dtx.DefaultView.RowFilter = If(statusf = "TODOS", "", "Status = '" & Replace(statusf, "'", "''") & "'")
 
                     dt1 = dtx
                 Next
@@ -314,7 +318,7 @@ Public Module ApiPixSicredi
 
         Using client As New HttpClient(handler)
             ' With no trailing slash, GetAsync("") resolves to this exact address.
-            client.BaseAddress = New Uri("https://api-pix.sicredi.com.br/api/v2/webhook/00000000000000")
+            client.BaseAddress = New Uri(UrlBaseSicredi & "/api/v2/webhook/00000000000000")
             client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue("Bearer", TokenRec)
 
             Dim response As HttpResponseMessage = Await client.GetAsync("")

@@ -66,6 +66,7 @@ Module CobrancaExtention
     ''' <summary>
     ''' Converte a resposta da API para seu payload correspondente.
     ''' </summary>
+    <System.Runtime.CompilerServices.Extension()>
     Function ToPayload(ByVal cobranca As CobrancaStatica,
                        ByVal txId As String,
                        ByVal merchant As Merchant) As PayloadStatico
