@@ -14,7 +14,7 @@ pids=()
 start() { # name port command...
   local name=$1 port=$2; shift 2
   "$@" > "$RUN/$name.log" 2>&1 &
-  pids+=($!)
+  pids+=($!); disown
   for _ in $(seq 1 100); do (echo > /dev/tcp/127.0.0.1/$port) 2>/dev/null && return 0; sleep 0.2; done
   echo "stand-in $name did not start"; cat "$RUN/$name.log"; return 1
 }
@@ -24,11 +24,11 @@ source stubs/standins.sh
 RUNNER=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 mapfile -t dlls < <(find 00*_*/tests/bin -name '*.Tests.dll' | sort)
 out="$RUN/tests.log"
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "${dlls[@]}" -parallel none -noshadow 2>&1 | tee "$out"
-total=$(grep -oP '^\s+\S+\s+Total: \K[0-9]+' "$out" | paste -sd+ | bc)
-bad=$(grep -oP '^\s+\S+\s+Total: .*?Errors: \K[0-9]+(?=, Failed: )' "$out" | paste -sd+ | bc)
-failed=$(grep -oP '^\s+\S+\s+Total: .*?Failed: \K[0-9]+' "$out" | paste -sd+ | bc)
-skipped=$(grep -oP '^\s+\S+\s+Total: .*?Skipped: \K[0-9]+' "$out" | paste -sd+ | bc)
+timeout 3000 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "${dlls[@]}" -parallel none -noshadow 2>&1 | tee "$out"
+total=$(grep -oP '^\s+\S+\s+Total:\s+\K[0-9]+' "$out" | paste -sd+ | bc)
+bad=$(grep -oP '^\s+\S+\s+Total:.*?Errors:\s+\K[0-9]+' "$out" | paste -sd+ | bc)
+failed=$(grep -oP '^\s+\S+\s+Total:.*?Failed:\s+\K[0-9]+' "$out" | paste -sd+ | bc)
+skipped=$(grep -oP '^\s+\S+\s+Total:.*?Skipped:\s+\K[0-9]+' "$out" | paste -sd+ | bc)
 total=${total:-0}; failed=$(( ${failed:-0} + ${bad:-0} )); skipped=${skipped:-0}
 echo "$(( total - failed - skipped )) passed, $failed failed"
 [ "$total" -gt 0 ] && [ "$failed" -eq 0 ]
