@@ -1,4 +1,4 @@
-using NFeLib.ClassesIndSinc.Structs;
+using static NFeLib.ClassesIndSinc.Structs;
 using NFeLib.NFE.BaseNF.Servicos.DistribuicaoDFeIndSinc;
 using NFeLib.NFE.BaseNF.Servicos.DownloadNFeIndSinc;
 using NFeLib.NFE.UtilsIndSinc;
@@ -79,7 +79,7 @@ namespace NFeLib
                     consChNFe = new consChNFe { chNFe = _parametros.ChaveNFe }
                 };
 
-                XmlDocument dados = Funcoes.Serializar(envDistDFeInt);
+                XmlDocument dados = Funcoes1.Serializar1(envDistDFeInt);
 
                 XmlNamespaceManager nSpace = new XmlNamespaceManager(dados.NameTable);  //Add ao Namespace
                 nSpace.AddNamespace("n", "http://www.portalfiscal.inf.br/nfe");
@@ -121,13 +121,13 @@ namespace NFeLib
                     try
                     {
                         // Each docZip value is a gzip-compressed XML document.
-                        doc.LoadXml(Funcoes.DecompressGZip(item.Value));
+                        doc.LoadXml(Funcoes1.DecompressGZip(item.Value));
                     }
                     catch
                     {
                         // If the text fails to parse, every ampersand is stripped and parsing is
                         // retried. A failure here goes to the outer catch.
-                        string xmlTmp = Funcoes.DecompressGZip(item.Value).Replace("&", "");
+                        string xmlTmp = Funcoes1.DecompressGZip(item.Value).Replace("&", "");
                         doc.LoadXml(xmlTmp);
                     }
                     // The root attributes, including the namespace declaration, are dropped before

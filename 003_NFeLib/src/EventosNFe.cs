@@ -1,10 +1,10 @@
 using Microsoft.VisualBasic.ApplicationServices;
-using NFeLib.ClassesIndSinc.Structs;
+using static NFeLib.ClassesIndSinc.Structs;
 using NFeLib.NFE.BaseNF.Servicos;
 using NFeLib.NFE.BaseNF.Servicos.RecepcaoEventoIndSinc;
 using NFeLib.NFE.UtilsIndSinc;
 using NFeLib.NFE.WebServicesIndSinc;
-using NFeLib.NFeLib.NFE.ProcessosIndSinc;
+using NFeLib.NFE.ProcessosIndSinc;
 using System;
 using System.Security.Cryptography.X509Certificates;
 using System.Xml;
@@ -77,13 +77,13 @@ namespace NFeLib
             {
                 var envEvento = new evento();
 
-                envEvento = Funcoes.GerarEventoNFe(_parametroEvento);
+                envEvento = Funcoes1.GerarEventoNFe(_parametroEvento);
 
                 //xml cancelamento
                 envEvento.infEvento.detEvento.nProt = _parametroEvento.NumProtAutNFe;
                 envEvento.infEvento.detEvento.xJust = _parametroEvento.MotivoCancNFe;
 
-                XmlDocument dadosEnv = Funcoes.Serialize(envEvento);
+                XmlDocument dadosEnv = Funcoes1.Serialize1(envEvento);
                 // Only the infEvento element is signed. This must happen after every field is set,
                 // or the signature will not match the content.
                 XmlDocument docXMLAssinado = CertificadoDigital.Assinar(dadosEnv, "infEvento", _certificateDigit);
@@ -107,7 +107,7 @@ namespace NFeLib
             try
             {
                 var envEvento = new evento();
-                envEvento = Funcoes.GerarEventoNFe(_parametroEvento);
+                envEvento = Funcoes1.GerarEventoNFe(_parametroEvento);
 
                 //xml CCe
                 envEvento.infEvento.detEvento.xCorrecao = _parametroEvento.TextoCorrecaoCCe;
@@ -115,7 +115,7 @@ namespace NFeLib
                 // accepts a fixed value, so even small wording changes can make the event fail
                 // validation.
                 envEvento.infEvento.detEvento.xCondUso = "A Carta de Correção é disciplinada pelo § 1º-A do art. 7º do Convênio S/N, de 15 de dezembro de 1970 e pode ser utilizada para regularização de erro ocorrido na emissão de documento fiscal, desde que o erro não esteja relacionado com: I - as variáveis que determinam o valor do imposto tais como: base de cálculo, alíquota, diferença de preço, quantidade, valor da operação ou da prestação; II - a correção de dados cadastrais que implique mudança do remetente ou do destinatário; III - a data de emissão ou de saída.";
-                XmlDocument dadosEnv = Funcoes.Serialize(envEvento);
+                XmlDocument dadosEnv = Funcoes1.Serialize1(envEvento);
                 XmlDocument docXMLAssinado = CertificadoDigital.Assinar(dadosEnv, "infEvento", _certificateDigit);
 
                 var erroValidacao = ValidaXML.ValidarXML(docXMLAssinado, Application.Info.DirectoryPath + "\\CCe\\CCe_v1.00.xsd");
@@ -160,9 +160,9 @@ namespace NFeLib
             // The description has to be set on the parameters before GerarEventoNFe builds the
             // event from them.
             _parametroEvento.DescricaoEvento = nomeEvento;
-            envEvento = Funcoes.GerarEventoNFe(_parametroEvento);
+            envEvento = Funcoes1.GerarEventoNFe(_parametroEvento);
 
-            XmlDocument dadosEnv = Funcoes.Serialize(envEvento);
+            XmlDocument dadosEnv = Funcoes1.Serialize1(envEvento);
             XmlDocument docXMLAssinado = CertificadoDigital.Assinar(dadosEnv, "infEvento", _certificateDigit);
 
             EnviarSefaz(docXMLAssinado);
@@ -176,7 +176,7 @@ namespace NFeLib
         {
             try
             {
-                var dadosEventoNFe = Funcoes.GerarLoteEventoNFe(xmlAssinado, 1, _parametroEvento.VersaoDados);
+                var dadosEventoNFe = Funcoes1.GerarLoteEventoNFe(xmlAssinado, 1, _parametroEvento.VersaoDados);
 
                 var cfgServico = ConfigWsUrls.ConfigServico("1", _parametroEvento.UF, _parametroEvento.TipoAmbiente, "55", TipoServico.RecepcaoEvento);
 
@@ -216,12 +216,12 @@ namespace NFeLib
             var envEvento = new procEventoNFe();
             envEvento.versao = versao;
 
-            XmlDocument doc = Funcoes.Serialize(envEvento);
+            XmlDocument doc = Funcoes1.Serialize1(envEvento);
             if (xmlEventoAssinado.FirstChild is XmlDeclaration)
                 xmlEventoAssinado.RemoveChild(xmlEventoAssinado.FirstChild);
 
             doc.DocumentElement.AppendChild(doc.ImportNode(xmlEventoAssinado.FirstChild, true));
-            XmlDocument retEvento = Funcoes.Serialize(retEventoNFe);
+            XmlDocument retEvento = Funcoes1.Serialize1(retEventoNFe);
             if (retEvento.FirstChild is XmlDeclaration)
                 retEvento.RemoveChild(retEvento.FirstChild);
 

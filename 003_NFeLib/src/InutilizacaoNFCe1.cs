@@ -4,7 +4,7 @@ using System.Text;
 using NFeLib.NFE.UtilsIndSinc;
 using NFeLib.NFE.ProcessosIndSinc;
 using NFeLib.NFE.BaseNF.Servicos.InutilizacaoIndSinc;
-using NFeLib.ClassesIndSinc.Structs;
+using static NFeLib.ClassesIndSinc.Structs;
 using System.Security.Cryptography.X509Certificates;
 using System.Xml;
 using System.Windows.Forms;

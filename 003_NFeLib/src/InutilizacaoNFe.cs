@@ -1,5 +1,5 @@
 using Microsoft.VisualBasic.ApplicationServices;
-using NFeLib.ClassesIndSinc.Structs;
+using static NFeLib.ClassesIndSinc.Structs;
 using NFeLib.NFE.BaseNF.Servicos;
 using NFeLib.NFE.BaseNF.Servicos.InutilizacaoIndSinc;
 using NFeLib.NFE.UtilsIndSinc;
@@ -92,7 +92,7 @@ namespace NFeLib
                 _envInutNFe.infInut.nNFFin = _parametrosInutNFe.NumNFFin;
                 _envInutNFe.infInut.xJust = _parametrosInutNFe.Justificativa;
 
-                XmlDocument dados = Funcoes.Serialize(_envInutNFe);
+                XmlDocument dados = Funcoes1.Serialize1(_envInutNFe);
                 // Only infInut is signed, so its Id must already be final.
                 XmlDocument docAssinado = CertificadoDigital.Assinar(dados, "infInut", _certificateDigit);
 
@@ -118,12 +118,12 @@ namespace NFeLib
                         // built from the signed request and the reply with its namespaces removed.
                         if (_retInutilizacaoNFe.infInut.cStat == 102)
                         {
-                            string xmlTemp = Funcoes.RemoveNamespaces(RetorNFeTmp.OuterXml);
+                            string xmlTemp = Funcoes1.RemoveNamespaces(RetorNFeTmp.OuterXml);
                             XmlDocument RetInfInut = new XmlDocument();
                             RetInfInut.LoadXml(xmlTemp);
 
                             _xmlProcInut = new XmlDocument();
-                            _xmlProcInut = Funcoes.GeraXmlInutNFeProc(_parametrosInutNFe.VersaoDados, docAssinado, RetInfInut);
+                            _xmlProcInut = Funcoes1.GeraXmlInutNFeProc(_parametrosInutNFe.VersaoDados, docAssinado, RetInfInut);
                         }
                         else
                         {

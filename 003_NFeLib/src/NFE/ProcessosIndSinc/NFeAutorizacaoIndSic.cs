@@ -45,7 +45,7 @@ namespace NFeLib.NFE.ProcessosIndSinc
 				enviNFe.idLote = "000000000000001";
 				enviNFe.indSinc  = _indSinc;
 
-				System.Xml.XmlDocument xmlLoteNFe = NFeLib.NFE.UtilsIndSinc.FunctionNFe.Serializar(enviNFe);
+				System.Xml.XmlDocument xmlLoteNFe = NFeLib.Funcoes1.Serializar1(enviNFe);
 
 				if (XmlDocAssinado.FirstChild is System.Xml.XmlDeclaration) {
 					XmlDocAssinado.RemoveChild(XmlDocAssinado.FirstChild);
@@ -94,11 +94,11 @@ namespace NFeLib.NFE.ProcessosIndSinc
 				//+++ Processa o resultado do XML de retorno
 				NFeLib.NFE.BaseNF.ProtocoloIndSinc.protNFe protNFe = RetornoSefaz.protNFe;
 				protNFe.infProt.Id = "ID" + protNFe.infProt.nProt;
-				System.Xml.XmlDocument xmlProtNFe = NFeLib.NFE.UtilsIndSinc.FunctionNFe.Serializar(protNFe);
+				System.Xml.XmlDocument xmlProtNFe = NFeLib.Funcoes1.Serializar1(protNFe);
 				
 				//+++ Monta a NFe processada
 				System.Xml.XmlDocument xmlNFeProcessada = new System.Xml.XmlDocument();
-				xmlNFeProcessada = NFeLib.NFE.UtilsIndSinc.FunctionNFe.GeraXmlNFeProc(ConfigServico.Versao, XmlDocAssinado, xmlProtNFe);
+				xmlNFeProcessada = NFeLib.Funcoes1.GeraXmlNFeProc(ConfigServico.Versao, XmlDocAssinado, xmlProtNFe);
 				
 				XmlNFeProcessada = xmlNFeProcessada;
 			}

@@ -47,7 +47,7 @@ namespace NFeLib.NFE.ProcessosIndSinc
                 consCad.versao = ConfigServico.Versao;
                 consCad.infCons = infCons;
 
-                System.Xml.XmlDocument xmlDoc = FunctionNFe.Serializar(consCad);
+                System.Xml.XmlDocument xmlDoc = Funcoes1.Serializar1(consCad);
 
                 //+++ Envia para SEFAZ
                 IWebService objWs;

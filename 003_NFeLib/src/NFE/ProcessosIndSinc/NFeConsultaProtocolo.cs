@@ -34,7 +34,7 @@ namespace NFeLib.NFE.ProcessosIndSinc
 			consSitNFe.xServ = "CONSULTAR";
 			consSitNFe.chNFe = _chaveNFe;
 
-			System.Xml.XmlDocument xmlDoc = FunctionNFe.Serializar(consSitNFe);
+			System.Xml.XmlDocument xmlDoc = Funcoes1.Serializar1(consSitNFe);
 
 			//+++ Envia para SEFAZ
 			IWebService objWs;

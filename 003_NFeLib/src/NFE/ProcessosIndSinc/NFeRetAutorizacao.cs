@@ -26,7 +26,7 @@ namespace NFeLib.NFE.ProcessosIndSinc
             consReciNFe.tpAmb = ConfigServico.TipoAmbiente;
             consReciNFe.versao = ConfigServico.Versao;
 
-            System.Xml.XmlDocument xmlDoc = FunctionNFe.Serializar(consReciNFe);
+            System.Xml.XmlDocument xmlDoc = Funcoes1.Serializar1(consReciNFe);
 
             //+++ Envia para SEFAZ
             IWebService objWs;

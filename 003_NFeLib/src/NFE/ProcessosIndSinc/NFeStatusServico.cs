@@ -23,7 +23,7 @@ namespace NFeLib.NFE.ProcessosIndSinc
             consStatServ.cUF = ConfigServico.CodigoUf;
             consStatServ.xServ = "STATUS";
 
-            System.Xml.XmlDocument xmlDoc = FunctionNFe.Serializar(consStatServ);
+            System.Xml.XmlDocument xmlDoc = Funcoes1.Serializar1(consStatServ);
 
             //+++ Envia para SEFAZ
             IWebService objWs;

@@ -7,6 +7,7 @@ namespace NFeLib.NFE.UtilsIndSinc
         NfeStatusServico = 2,
         RecepcaoEvento = 3,
         NFeAutorizacao = 4,
+        Autorizacao = NFeAutorizacao,
         NFeRetAutorizacao = 5,
         NfeConsultaCadastro = 6,
         NFeDistribuicaoDFe = 7,

@@ -133,7 +133,7 @@ namespace NFeLib.NFE.WebServicesIndSinc
                 xmlRetornoExtraido = ExtractNodesXmlSoap(xmlRetorno, Activator.CreateInstance<T>().GetType().Name);
                 XmlRetornoSefaz = xmlRetornoExtraido;
                 if (deserializar)
-                    retorno = FunctionNFe.DeserializarNFe<T>(xmlRetornoExtraido.OuterXml);
+                    retorno = Funcoes1.DeserializarNFe1<T>(xmlRetornoExtraido.OuterXml);
                 else
                     retorno = (T)(object)xmlRetornoExtraido;
             }

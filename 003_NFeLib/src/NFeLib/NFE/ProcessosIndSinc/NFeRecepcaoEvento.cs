@@ -4,7 +4,7 @@ using NFeLib.NFE.ProcessosIndSinc;
 using NFeLib.NFE.UtilsIndSinc;
 using NFeLib.NFE.WebServicesIndSinc;
 
-namespace NFeLib.NFeLib.NFE.ProcessosIndSinc
+namespace NFeLib.NFE.ProcessosIndSinc
 {
     /// <summary>
     /// Sends an event to the event reception service and keeps the processed event only when SEFAZ
@@ -53,7 +53,7 @@ namespace NFeLib.NFeLib.NFE.ProcessosIndSinc
             // A single signed event is wrapped in a batch with id 1. When refLoteXml is true, the
             // caller must already supply a complete batch document.
             if (!_loteXml)
-                xmlDoc = FunctionNFe.GerarLoteEventoNFe(_xmlDocAssinado, 1,ConfigServico.Versao);
+                xmlDoc = Funcoes1.GerarLoteEventoNFe(_xmlDocAssinado, 1,ConfigServico.Versao);
             else
             {
                 xmlDoc = _xmlDocAssinado;

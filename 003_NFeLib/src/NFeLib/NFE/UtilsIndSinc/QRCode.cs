@@ -5,7 +5,7 @@ using System.Text;
 using System.Xml;
 using System.Diagnostics;
 using System.Security.Cryptography;
-namespace NFeLib.NFeLib.NFE.UtilsIndSinc
+namespace NFeLib.NFE.UtilsIndSinc
 {
     /// <summary>
     /// Classe usada para montar em uma string o QRCode de uma Xml

@@ -1,6 +1,6 @@
 using System.ComponentModel;
 
-namespace NFeLib.NFeLib.NFE.UtilsIndSinc
+namespace NFeLib.NFE.UtilsIndSinc
 {
 	public enum TipoUrlConsultaPublica
 	{

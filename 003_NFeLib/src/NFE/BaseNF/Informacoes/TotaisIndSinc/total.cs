@@ -1,4 +1,3 @@
-using NFe.UTIL.Tributos;
 
 namespace NFeLib.NFE.BaseNF.Informacoes.TotaisIndSinc
 {
