@@ -4,7 +4,7 @@
 set -u
 cd "$(dirname "$0")"
 ROOT=$PWD
-export MONO_IOMAP=all
+export MONO_IOMAP=all LANG=pt_BR.UTF-8
 RUN=${TELRERIO_RUN:-/tmp/telrerio-run}
 rm -rf "$RUN"; mkdir -p "$RUN"
 

@@ -49,7 +49,7 @@ Module AutorizacaoNFe
         FrmImpressao.ProgressBar1.Value = 88
         FrmImpressao.Label6.Text = FrmImpressao.ProgressBar1.Value & "%"
         FrmImpressao.Refresh()
-        Dim cfg As ConfigWsUrls = ConfigWsUrls.ConfigServico("1", "PA", "1", "65", UtilsIndSinc.TipoServico.Autorizacao)
+        Dim cfg As ConfigWsUrls = ConfigWsUrls.ConfigServico("1", "PA", "1", "65", UtilsIndSinc.TipoServico.NFeAutorizacao)
 
         FrmImpressao.TextBoxRetorno.Text += "---------------------Configuração ok-----------------------92%-----------"
         FrmImpressao.ProgressBar1.Value = 92
@@ -161,11 +161,10 @@ Module AutorizacaoNFe
                 Dim MesPasta As String = PDV.CnpjEmitenteTextBox.Text + "\Xml\4 - Enviados\" & "Mês " & mes
                 Dim MesPasta2 As String = PDV.CnpjEmitenteTextBox.Text + "\Xml\5 - Autorizadas\" & "Mês " & mes
 
-                ' XmlDocument.Save does not create folders. If the month folder is missing, the
-                ' outer Catch shows the error and the sale is not recorded.
+                CriarPastasEmpresa(PDV.CnpjEmitenteTextBox.Text)
                 Xmlprocess.Save(MesPasta + "\" + "NFe" + aut.RetornoSefaz.protNFe.infProt.chNFe + ".Xml")
 
-                RetornoProtocoloXMLvb.SalvarXml(Xmlprocess, MesPasta2, "TORROVEX_NFC-e_N°" + FrmImpressao.TextBoxNumNFCe.Text + "__" + aut.RetornoSefaz.protNFe.infProt.chNFe + ".Xml")
+                RetornoProtocoloXMLvb.SalvarXml(Xmlprocess, MesPasta2, "RM_PDV_NFC-e_N°" + FrmImpressao.TextBoxNumNFCe.Text + "__" + aut.RetornoSefaz.protNFe.infProt.chNFe + ".Xml")
                 frmProcess.Refresh()
                 frmProcess.ProgressBar1.Value = 96
                 frmProcess.Label1.Text = frmProcess.ProgressBar1.Value & "%"
@@ -223,5 +222,18 @@ Module AutorizacaoNFe
             MessageBox.Show(exx.Message & " Erro do retorno 100")
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' Cria, quando faltam, as pastas de XML e PDF da empresa (pastaEmpresa: "&lt;CNPJ&gt;", relativa
+    ''' à pasta atual, ou o caminho completo), com as pastas do mês atual ("Mês MM-yyyy").
+    ''' </summary>
+    Public Sub CriarPastasEmpresa(ByVal pastaEmpresa As String)
+        Dim mes As String = "Mês " & Date.Now.ToString("MM") & "-" & Date.Now.ToString("yyyy")
+        For Each pasta As String In {"Xml\1 - Gerados", "Xml\2 - Gerados e Assinados", "Xml\3 - Gerados Assinados e Validados",
+                "Xml\4 - Enviados\" & mes, "Xml\5 - Autorizadas\" & mes, "Xml\5 - Autorizadas\NFe\" & mes, "Xml\6 - Rejeitadas\" & mes,
+                "PDF\NFe\" & mes, "Pdf"}
+            IO.Directory.CreateDirectory(pastaEmpresa & "\" & pasta)
+        Next
     End Sub
 End Module

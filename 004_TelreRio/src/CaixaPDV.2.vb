@@ -119,7 +119,7 @@ Partial Public Class CaixaPDV
         Me.TAB_VENDA_PAGAMENTOSTableAdapter.Update(Me._OBSATODataSet.TAB_VENDA_PAGAMENTOS)
 
     End Sub
-    Private Sub CaixaPDV_Load(sender As Object, e As EventArgs)
+    Private Sub CaixaPDV_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The level is text compared with a number, so a non-numeric level throws. Lower levels
         ' only lose sight of the checkboxes; the saved filter values below still apply to them.
         If PDV.NivelTextBox.Text < 3 Then

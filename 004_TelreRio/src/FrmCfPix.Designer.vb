@@ -57,6 +57,7 @@ Partial Class FrmCfPix
         Me.LabelvtotalPix = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
+        Me.Button1 = New System.Windows.Forms.Button()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -100,7 +101,6 @@ Partial Class FrmCfPix
         Me.ButtonBuscarCobranca.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.ButtonBuscarCobranca.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.ButtonBuscarCobranca.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonBuscarCobranca.Enabled = False
         Me.ButtonBuscarCobranca.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButtonBuscarCobranca.ForeColor = System.Drawing.Color.White
         Me.ButtonBuscarCobranca.Location = New System.Drawing.Point(408, 147)
@@ -446,6 +446,20 @@ Partial Class FrmCfPix
         Me.Label10.TabIndex = 33
         Me.Label10.Text = "Data Final"
         '
+        'Button1
+        '
+        Me.Button1.BackColor = System.Drawing.SystemColors.MenuHighlight
+        Me.Button1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button1.ForeColor = System.Drawing.Color.White
+        Me.Button1.Location = New System.Drawing.Point(275, 205)
+        Me.Button1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(194, 47)
+        Me.Button1.TabIndex = 34
+        Me.Button1.Text = "Webhook"
+        Me.Button1.UseVisualStyleBackColor = False
+        '
         'FrmCfPix
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 18.0!)
@@ -453,6 +467,7 @@ Partial Class FrmCfPix
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(1008, 692)
         Me.ControlBox = False
+        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.LabelvtotalPix)
@@ -533,4 +548,5 @@ Partial Class FrmCfPix
     Friend WithEvents Button1Config As Button
     Friend WithEvents Label9 As Label
     Friend WithEvents Label10 As Label
+    Friend WithEvents Button1 As Button
 End Class

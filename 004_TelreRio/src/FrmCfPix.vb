@@ -11,30 +11,34 @@ Imports System.Data.SqlClient
 Public Class FrmCfPix
     Dim cert1 As New X509Certificate2
     ''' <summary>
-    ''' Field initializers run once when the form is built, so later changes to these settings or to
-    ''' the PDV text are not seen until the form is recreated.
+    ''' Field initializers run once when the form is built; the credentials are read again after
+    ''' Config closes.
     ''' </summary>
     Dim client_id1 = My.Settings.PixClienteIdCredencOAuth
     Dim client_secret1 = My.Settings.PixClienteSecret
     Dim ChavePix1 As String = PDV.ResponsEmitenteTextBox.Text
 
-    Private Sub ButtonToken_Click(sender As Object, e As EventArgs) Handles ButtonToken.Click
+    Private Async Sub ButtonToken_Click(sender As Object, e As EventArgs) Handles ButtonToken.Click
         ' The certificate is reloaded from settings on every click, so a changed path or password
         ' takes effect immediately.
         cert1 = New X509Certificate2(My.Settings.PixCaminhoCerficadoPfx, My.Settings.PixSenhaCertificadoPfx)
-        AcessarToken(client_id1, client_secret1, cert1)
+        ' A refused request gives Nothing, so the old token is not kept.
+        TokenRec = Await AcessarToken(client_id1, client_secret1, cert1)
+        If TokenRec = "" Then
+            MessageBox.Show("Erro ao acessar token!", "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         Timer1.Enabled = True
         Timer1.Start()
     End Sub
 
     Private Sub ButtonCriarCobranca_Click(sender As Object, e As EventArgs) Handles ButtonCriarCobranca.Click
-        cert1 = New X509Certificate2(My.Settings.PixCaminhoCerficadoPfx, My.Settings.SenhaCertificado)
+        cert1 = New X509Certificate2(My.Settings.PixCaminhoCerficadoPfx, My.Settings.PixSenhaCertificadoPfx)
 
     End Sub
 
-    Private Sub ButtonBuscarCobranca_Click(sender As Object, e As EventArgs) Handles ButtonBuscarCobranca.Click
-        cert1 = New X509Certificate2(My.Settings.PixCaminhoCerficadoPfx, My.Settings.SenhaCertificado)
-        ConsultaCobrancaPix(TxtIdRec, cert1)
+    Private Async Sub ButtonBuscarCobranca_Click(sender As Object, e As EventArgs) Handles ButtonBuscarCobranca.Click
+        cert1 = New X509Certificate2(My.Settings.PixCaminhoCerficadoPfx, My.Settings.PixSenhaCertificadoPfx)
+        Await ConsultaCobrancaPix(TxtIdRec, cert1)
         ' An empty status counts as a failed query.
         If StatusRec = "" Then
             MessageBox.Show("Erro ao consultar cobrança!", "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -52,9 +56,9 @@ Public Class FrmCfPix
 
     End Sub
 
-    Private Sub ButtonListarCobrancasPix_Click(sender As Object, e As EventArgs) Handles ButtonListarCobrancasPix.Click
-        cert1 = New X509Certificate2(My.Settings.PixCaminhoCerficadoPfx, My.Settings.SenhaCertificado)
-        ListarCobrancasPix(DateTimePicker1.Text, DateTimePicker2.Text, cert1, ComboBox1.Text)
+    Private Async Sub ButtonListarCobrancasPix_Click(sender As Object, e As EventArgs) Handles ButtonListarCobrancasPix.Click
+        cert1 = New X509Certificate2(My.Settings.PixCaminhoCerficadoPfx, My.Settings.PixSenhaCertificadoPfx)
+        Await ListarCobrancasPix(DateTimePicker1.Text, DateTimePicker2.Text, cert1, ComboBox1.Text)
         DataGridView1.DataSource = dt1
 
         ' Inicializa a variável total
@@ -102,6 +106,7 @@ Public Class FrmCfPix
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        UrlBaseSicredi = My.Settings.PixUrlBaseSicredi
         TextBoxToken.Text = My.Settings.TokenPix
         TextBox1Status.Text = My.Settings.StatusPix
         TextBoxTxtId.Text = My.Settings.TxIdPix
@@ -119,15 +124,17 @@ Public Class FrmCfPix
     Private Sub Button1Config_Click(sender As Object, e As EventArgs) Handles Button1Config.Click
         Config.ShowDialog()
         Config.Close()
+        client_id1 = My.Settings.PixClienteIdCredencOAuth
+        client_secret1 = My.Settings.PixClienteSecret
     End Sub
 
     Private Sub Button1Sair_Click(sender As Object, e As EventArgs) Handles Button1Sair.Click
         Me.Close()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
-        cert1 = New X509Certificate2(My.Settings.PixCaminhoCerficadoPfx, My.Settings.SenhaCertificado)
-        ObterInformacoesWebhookPix(cert1)
+    Private Async Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        cert1 = New X509Certificate2(My.Settings.PixCaminhoCerficadoPfx, My.Settings.PixSenhaCertificadoPfx)
+        Await ObterInformacoesWebhookPix(cert1)
         MessageBox.Show(DadosRec)
     End Sub
 End Class

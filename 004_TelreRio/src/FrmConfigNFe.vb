@@ -5,7 +5,7 @@ Partial Public Class FrmConfigNFe
     ''' Copies each saved setting into its control so the form opens showing the stored
     ''' configuration.
     ''' </summary>
-    Private Sub FrmConfigNFe_Load(sender As Object, e As EventArgs)
+    Private Sub FrmConfigNFe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
         CheckBox1Diversos.Checked = My.Settings.HabilitaDiversos
@@ -178,19 +178,19 @@ Partial Public Class FrmConfigNFe
         Me.Close()
     End Sub
 
-    Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SairToolStripMenuItem.Click
         Me.Close()
 
     End Sub
 
-    Private Sub SalvarConfiguraçãoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SalvarConfiguraçãoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalvarConfiguraçãoToolStripMenuItem1.Click
 
         SalvarConfiguração()
 
     End Sub
 
 
-    Private Sub FrmConfigNFe_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub FrmConfigNFe_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
 
         If e.KeyCode = Keys.Escape Then
 
@@ -207,7 +207,7 @@ Partial Public Class FrmConfigNFe
 
     End Sub
 
-    Private Sub ComboBoxAmbiente_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBoxAmbiente_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxAmbiente.SelectedIndexChanged
 
     End Sub
 

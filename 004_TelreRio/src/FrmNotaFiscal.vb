@@ -171,20 +171,20 @@ Public Class FrmNotaFiscal
                 det.nItem = .TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(0).Value
                 det.prod = New prod With
                 {
-                    .cProd = .TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(1).Value,
+                    .cProd = PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(1).Value,
                     .cEAN = "SEM GTIN",
-                    .xProd = .TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(2).Value.ToString.Trim.LimparTexto,
-                    .NCM = If(.NCMSHEstoqueTextBox.Text.Length = 7, "0" & .NCMSHEstoqueTextBox.Text, .NCMSHEstoqueTextBox.Text),
+                    .xProd = PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(2).Value.ToString.Trim.LimparTexto,
+                    .NCM = If(PDV.NCMSHEstoqueTextBox.Text.Length = 7, "0" & PDV.NCMSHEstoqueTextBox.Text, PDV.NCMSHEstoqueTextBox.Text),
                     .CEST = "0000000",
-                    .CFOP = If(.UFVendaTextBox.Text <> .UFEmitenteTextBox.Text, "6403", .CFOPSaidaPdEstoqueTextBox.Text),
-                    .uCom = .TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(3).Value.ToString.Replace(" ", ""),
-                    .qCom = .TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(4).Value.ToString.ToDecimal,
-                    .vUnCom = .TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(5).Value.ToString.ToDecimal,
-                    .vProd = $"{.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(7).Value.ToString.ToDecimal:N2}",
+                    .CFOP = If(PDV.UFVendaTextBox.Text <> PDV.UFEmitenteTextBox.Text, "6403", PDV.CFOPSaidaPdEstoqueTextBox.Text),
+                    .uCom = PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(3).Value.ToString.Replace(" ", ""),
+                    .qCom = PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(4).Value.ToString.ToDecimal,
+                    .vUnCom = PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(5).Value.ToString.ToDecimal,
+                    .vProd = $"{PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(7).Value.ToString.ToDecimal:N2}",
                     .cEANTrib = "SEM GTIN",
-                    .uTrib = .TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(3).Value.ToString.Replace(" ", ""),
-                    .qTrib = .TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(4).Value.ToString.ToDecimal,
-                    .vUnTrib = .TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(5).Value.ToString.ToDecimal,
+                    .uTrib = PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(3).Value.ToString.Replace(" ", ""),
+                    .qTrib = PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(4).Value.ToString.ToDecimal,
+                    .vUnTrib = PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(5).Value.ToString.ToDecimal,
                     .vFrete = $"{"0":N2}",
                     .vSeg = $"{"0":N2}",
                     .vDesc = $"{ValorDesconto:N2}",
@@ -198,7 +198,7 @@ Public Class FrmNotaFiscal
                 If .SituacaoTrbEstoqueTextBox.Text = "102" Then
                     det.imposto = New imposto With
                         {
-                            .vTotTrib = $"{.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
+                            .vTotTrib = $"{PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
                             .ICMS = New ICMS With {.ICMSSN102 = New ICMSSN102 With {.CSOSN = "102", .orig = "0"}},
                             .PIS = New PIS With {.PISAliq = New PISAliq With {.CST = "01", .vBC = CDec("0"), .pPIS = CDec("0"), .vPIS = CDec("0")}},
                             .COFINS = New COFINS With {.COFINSNT = New COFINSNT With {.CST = "04"}}
@@ -208,7 +208,7 @@ Public Class FrmNotaFiscal
                 If .SituacaoTrbEstoqueTextBox.Text = "101" Then
 
                     det.imposto = New imposto With
-                        {.vTotTrib = $"{.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
+                        {.vTotTrib = $"{PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
                             .ICMS = New ICMS With {.ICMSSN101 = New ICMSSN101 With {.CSOSN = "101", .orig = "0"}},
                             .IPI = New IPI With
                                 {
@@ -216,18 +216,18 @@ Public Class FrmNotaFiscal
                                     .clEnq = "99",
                                     .IPITrib = New IPITrib With
                                     {
-                                        .CST = .SituacaoTrbEstoqueTextBox.Text,
+                                        .CST = PDV.SituacaoTrbEstoqueTextBox.Text,
                                         .vBC = $"{"0":N2}",
                                         .pIPI = "0",
                                         .vIPI = $"{"0":N2}"
                                     }
                                 },
-                            .PIS = New PIS With {.PISOutr = New PISOutr With {.CST = .SituacaoTrbEstoqueTextBox.Text,
+                            .PIS = New PIS With {.PISOutr = New PISOutr With {.CST = PDV.SituacaoTrbEstoqueTextBox.Text,
                                 .vBC = CDec("0"),
                                 .pPIS = CDec("0"),
                                 .vPIS = CDec("0")
                             }},
-                            .COFINS = New COFINS With {.COFINSOutr = New COFINSOutr With {.CST = .SituacaoTrbConfinsEstoqueTextBox.Text,
+                            .COFINS = New COFINS With {.COFINSOutr = New COFINSOutr With {.CST = PDV.SituacaoTrbConfinsEstoqueTextBox.Text,
                                     .vBC = CDec("0"),
                                     .pCOFINS = CDec("0"),
                                     .vCOFINS = CDec("0")
@@ -238,7 +238,7 @@ Public Class FrmNotaFiscal
 
                 If .SituacaoTrbEstoqueTextBox.Text = "500" Then
                     det.imposto = New imposto With
-                        {.vTotTrib = $"{.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
+                        {.vTotTrib = $"{PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
                          .ICMS = New ICMS With {.ICMSSN500 = New ICMSSN500 With {.CSOSN = "500", .orig = "0"}},
                          .PIS = New PIS With {.PISAliq = New PISAliq With {.CST = "01", .vBC = CDec("0"), .pPIS = CDec("0"), .vPIS = CDec("0")}},
                          .COFINS = New COFINS With {.COFINSNT = New COFINSNT With {.CST = "04"}}
@@ -247,7 +247,7 @@ Public Class FrmNotaFiscal
 
                 If .SituacaoTrbEstoqueTextBox.Text = "900" Then
                     det.imposto = New imposto With
-                        {.vTotTrib = $"{.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
+                        {.vTotTrib = $"{PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
                         .ICMS = New ICMS With {.ICMSSN900 = New ICMSSN900 With {.CSOSN = "900", .orig = "0"}},
                             .IPI = New IPI With
                                 {
@@ -255,18 +255,18 @@ Public Class FrmNotaFiscal
                                     .clEnq = "99",
                                     .IPITrib = New IPITrib With
                                                {
-                                                   .CST = .SituacaoTrbEstoqueTextBox.Text,
+                                                   .CST = PDV.SituacaoTrbEstoqueTextBox.Text,
                                                    .vBC = $"{"0":N2}",
                                                    .pIPI = "0",
                                                    .vIPI = $"{"0":N2}"
                                                }
                     },
-                        .PIS = New PIS With {.PISOutr = New PISOutr With {.CST = .SituacaoTrbPIsEstoqueTextBox.Text,
+                        .PIS = New PIS With {.PISOutr = New PISOutr With {.CST = PDV.SituacaoTrbPIsEstoqueTextBox.Text,
                                              .pPIS = CDec("0"),
                                              .vBC = $"{"0":N2}",
                                              .vPIS = $"{"0":N2}"
                                              }},
-                        .COFINS = New COFINS With {.COFINSOutr = New COFINSOutr With {.CST = .SituacaoItemEstoqueTextBox.Text,
+                        .COFINS = New COFINS With {.COFINSOutr = New COFINSOutr With {.CST = PDV.SituacaoItemEstoqueTextBox.Text,
                                                    .pCOFINS = CDec("0"),
                                                    .vBC = CDec("0")}}
                                              }
@@ -274,7 +274,7 @@ Public Class FrmNotaFiscal
 
                 If .SituacaoTrbEstoqueTextBox.Text = "60" Then
                     det.imposto = New imposto With
-                        {.vTotTrib = $"{.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
+                        {.vTotTrib = $"{PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
                             .ICMS = New ICMS With {.ICMS60 = New ICMS60 With {.CST = "60", .orig = "0"}},
                             .PIS = New PIS With {.PISAliq = New PISAliq With {.CST = "01", .vBC = CDec("0"), .pPIS = CDec("0"), .vPIS = CDec("0")}},
                             .COFINS = New COFINS With {.COFINSNT = New COFINSNT With {.CST = "04"}}
@@ -286,7 +286,7 @@ Public Class FrmNotaFiscal
                 ' PISAliq and COFINSAliq carrying only CST "01".
                 If .SituacaoTrbEstoqueTextBox.Text = "60" Then
                     det.imposto = New imposto With
-                        {.vTotTrib = $"{.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
+                        {.vTotTrib = $"{PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
                             .ICMS = New ICMS With {.ICMS60 = New ICMS60 With {.CST = "60", .orig = "0"}},
                             .PIS = New PIS With {.PISAliq = New PISAliq With {.CST = "01"}},
                             .COFINS = New COFINS With {.COFINSAliq = New COFINSAliq With {.CST = "01"}}
@@ -296,7 +296,7 @@ Public Class FrmNotaFiscal
 
                 If .SituacaoTrbEstoqueTextBox.Text = "0" Then
                     det.imposto = New imposto With
-                        {.vTotTrib = $"{.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
+                        {.vTotTrib = $"{PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
                             .ICMS = New ICMS With {.ICMS00 = New ICMS00 With
                                 {
                                     .CST = "00",
@@ -328,7 +328,7 @@ Public Class FrmNotaFiscal
 
                 If .SituacaoTrbEstoqueTextBox.Text = "90" Then
                     det.imposto = New imposto With
-                        {.vTotTrib = $"{.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
+                        {.vTotTrib = $"{PDV.TAB_VENDA_PRODUTOSDataGridView.Rows(i).Cells(23).Value.ToString.ToDecimal:N2}",
                             .ICMS = New ICMS With
                                 {
                                     .ICMS90 = New ICMS90 With
@@ -414,7 +414,7 @@ Public Class FrmNotaFiscal
         End If
         Lista_pag.Add(pag)
 
-        Dim NFe As NFe = NFeLib.NotaFiscal.XmlNFe.GerarNFe(ide, NFref, emit, dest,
+        Dim NFe As NFe = Global.XmlNFe.GerarNFe(ide, NFref, emit, dest,
          Lista_det, total, transp, Lista_pag, infAdic)
         ' Gerando XML da NFe
         frmproc.LabelProcess.Text = "Criando Xml"
@@ -422,9 +422,9 @@ Public Class FrmNotaFiscal
         frmproc.Label1.Text = frmproc.ProgressBar1.Value & "%"
         Dim xmlNFe As New XmlDocument
         xmlNFe = FuncoesNFe.Serializar(NFe, Nothing)
-        ' XmlDocument.Save does not create folders. "<CNPJ>\Xml\1 - Gerados" and the other step
-        ' folders below must already exist under the current directory. At this point the key box
+        ' The step folders under "<CNPJ>\Xml" are created when missing. At this point the key box
         ' still holds the sale's previous value; it is replaced only after a response.
+        CriarPastasEmpresa(PDV.CnpjEmitenteTextBox.Text)
         xmlNFe.Save(PDV.CnpjEmitenteTextBox.Text & "\Xml\1 - Gerados\" & PDV.ID_ChaveNFeVendaTextBox.Text & "DranoTec.Xml")
         frmproc.Hide()
         ' Assinando o Xml da NFe

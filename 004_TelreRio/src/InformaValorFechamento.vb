@@ -110,7 +110,7 @@ Partial Public Class InformaValorFechamento
         ' UpdateAll saves every changed table in the dataset, not just TAB_FORMA_PAG_REC.
         Me.TableAdapterManager.UpdateAll(Me._OBSATODataSet)
     End Sub
-    Private Sub InformaValorFechamento_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub InformaValorFechamento_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         LabelStatuscaixa.Text = My.Settings.StatusCaixa
 
         ' With shift change enabled and the register still open, the start date moves back one
@@ -150,7 +150,7 @@ Partial Public Class InformaValorFechamento
     End Sub
 
 
-    Private Sub InformaValorFechamento_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub InformaValorFechamento_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If

@@ -408,7 +408,7 @@ Partial Public Class PDV
     ''' <summary>
     ''' The pending flag is true only when the sale is in progress and holds at least one product.
     ''' </summary>
-    Private Sub PDV_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub PDV_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' salva o status da atual venda como em andamento para mostrar no form carregar pedido na sessão pendentes
         If StatusVendaOrcPreVendaTextBox.Text = "EM ANDAMENTO" And ProdutoProdTextBox.Text <> "" Then
             My.Settings.VendaPendente = True

@@ -68,4 +68,7 @@ Partial Class PDV
     Friend WithEvents DataGridViewTextBoxColumn22 As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn23 As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn24 As DataGridViewTextBoxColumn
+    Friend WithEvents QtdAtualEstoqueProd As DataGridViewTextBoxColumn
+    Friend WithEvents VolumesVendaProd As DataGridViewTextBoxColumn
+    Friend WithEvents CasasDecimaisProd As DataGridViewTextBoxColumn
 End Class

@@ -153,8 +153,8 @@ Partial Public Class PDV
                 ' The text is converted to a number for the comparison, so a non-numeric level
                 ' raises an exception that the Catch below absorbs.
                 If NivelTextBox.Text < 3 Then
-                    TelreRio_Form1.btnEnviarMensagem.PerformClick()
-                    TelreRio_Form1.btnEnviarMensagem.Text = "Mandar Mensagem"
+                    FrmClienteRemoto.btnEnviarMensagem.PerformClick()
+                    FrmClienteRemoto.btnEnviarMensagem.Text = "Mandar Mensagem"
                     PararTransmissao()
                 End If
             Else
@@ -201,7 +201,7 @@ Partial Public Class PDV
         PrintDocument40ColDet.PrintController = New System.Drawing.Printing.StandardPrintController
         PrintDocumentNFCe.Print()
 
-        TAB_RECEBERTableAdapter.FillPedidoVenda(OBSATODataSet.TAB_RECEBER, CInt("0"))
+        TAB_RECEBERTableAdapter.FillPedidoVenda(_OBSATODataSet.TAB_RECEBER, CInt("0"))
 
     End Sub
     Public Sub Imprime40ImpMod()
@@ -250,7 +250,7 @@ Partial Public Class PDV
 
         PrintPreviewDialogImpMod.ShowDialog()
 
-        TAB_RECEBERTableAdapter.FillPedidoVenda(OBSATODataSet.TAB_RECEBER, CInt("0"))
+        TAB_RECEBERTableAdapter.FillPedidoVenda(_OBSATODataSet.TAB_RECEBER, CInt("0"))
 
     End Sub
     Public Sub TamanhoPapelNaoFiscal1()
@@ -293,7 +293,7 @@ Partial Public Class PDV
         End Try
 
     End Sub
-    Private Sub TAB_VENDA_PRODUTOSDataGridView_SelectionChanged(sender As Object, e As EventArgs)
+    Private Sub TAB_VENDA_PRODUTOSDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles TAB_VENDA_PRODUTOSDataGridView.SelectionChanged
         ' Builds the label from the bound text boxes, which show the current row's code, name and
         ' price.
         LabelNomeItem.Text = CodigoBarrasProdTextBox.Text + "  " + ProdutoProdTextBox.Text + "  " + PrecoUntProdTextBox.Text
@@ -317,9 +317,9 @@ Partial Public Class PDV
         ' Key code 13 is Enter. The product is looked up by code first and by name only when the
         ' code lookup leaves ProdutoEstoqueTextBox empty.
         If e.KeyCode = 13 Then
-            TAB_ESTOQUETableAdapter.FillCodigo(OBSATODataSet.TAB_ESTOQUE, ProdutoTextBox.Text)
+            TAB_ESTOQUETableAdapter.FillCodigo(_OBSATODataSet.TAB_ESTOQUE, ProdutoTextBox.Text)
             If ProdutoEstoqueTextBox.Text = "" Then
-                TAB_ESTOQUETableAdapter.FillnOME(OBSATODataSet.TAB_ESTOQUE, ProdutoTextBox.Text)
+                TAB_ESTOQUETableAdapter.FillnOME(_OBSATODataSet.TAB_ESTOQUE, ProdutoTextBox.Text)
             End If
             ProdutoTextBox.Text = ProdutoEstoqueTextBox.Text
             ' The retail price is offered as the default unit price and selected so that typing
@@ -379,7 +379,7 @@ Partial Public Class PDV
 
     Private Sub ContasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ContasToolStripMenuItem.Click
         ' CInt throws when PedidoVendaTextBox is empty or not a whole number.
-        TAB_RECEBERTableAdapter.FillPedidoVenda(OBSATODataSet.TAB_RECEBER, CInt(Me.PedidoVendaTextBox.Text))
+        TAB_RECEBERTableAdapter.FillPedidoVenda(_OBSATODataSet.TAB_RECEBER, CInt(Me.PedidoVendaTextBox.Text))
     End Sub
 
     Private Sub BtnCancelarVenda_Click(sender As Object, e As EventArgs) Handles BtnCancelarVenda.Click

@@ -673,10 +673,9 @@ Partial Public Class PDV
     End Sub
 
     ''' <summary>
-    ''' There is no Handles clause, so this only runs if it is attached to the grid elsewhere.
     ''' Errors return focus to the product field without a message.
     ''' </summary>
-    Private Sub TAB_VENDA_PRODUTOSDataGridView_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub TAB_VENDA_PRODUTOSDataGridView_KeyDown(sender As Object, e As KeyEventArgs) Handles TAB_VENDA_PRODUTOSDataGridView.KeyDown
         Try
             If e.KeyCode = Keys.Enter Then
                 Call RECALCULATOTAISPDV()

@@ -8,7 +8,7 @@ Imports Microsoft.VisualBasic.FileIO
 Partial Public Class PDV
     Inherits System.Windows.Forms.Form
 
-    Private Sub TAB_VENDA_PRODUTOSDataGridView_GotFocus(sender As Object, e As EventArgs)
+    Private Sub TAB_VENDA_PRODUTOSDataGridView_GotFocus(sender As Object, e As EventArgs) Handles TAB_VENDA_PRODUTOSDataGridView.GotFocus
         ' With the "AVANÇADA" reader, focus returns to the product box with its text selected, so
         ' the next scan replaces it.
         If My.Settings.TipoLeitora = "AVANÇADA" Then
@@ -40,12 +40,12 @@ Partial Public Class PDV
         PrintPreviewDialogImpMod.ShowDialog()
     End Sub
 
-    Private Sub TAB_VENDA_PRODUTOSDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TAB_VENDA_PRODUTOSDataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TAB_VENDA_PRODUTOSDataGridView.MouseDoubleClick
         ' Double-clicking makes the whole grid editable, not just one cell.
         TAB_VENDA_PRODUTOSDataGridView.ReadOnly = False
     End Sub
 
-    Private Sub TAB_VENDA_PRODUTOSDataGridView_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub TAB_VENDA_PRODUTOSDataGridView_KeyUp(sender As Object, e As KeyEventArgs) Handles TAB_VENDA_PRODUTOSDataGridView.KeyUp
         If e.KeyCode = Keys.Home Then
             ' Home unlocks editing the same way a double-click does.
             TAB_VENDA_PRODUTOSDataGridView.ReadOnly = False

@@ -204,6 +204,7 @@ Partial Public Class Registros
                     Try
                         ' Any error in FiltrarVendanOTA is reported as no sale selected, together
                         ' with its message, and the progress form is closed.
+                        AtualizaCertificado()
                         FiltrarVendanOTA()
                     Catch ex As Exception
                         TabProcessamento.Close()
@@ -307,14 +308,14 @@ Partial Public Class Registros
             Select Case item
 
                 Case vbYes
-                    configServico = ConfigServWeb.ConfigServico(PDV.UFEmitenteTextBox.Text, modoEmissao, "65", TipoServico.CancelarNf)
+                    configServico = ConfigServWeb.ConfigServico(PDV.UFEmitenteTextBox.Text, modoEmissao, "65", TipoServico.RecepcaoEvento)
 
                 Case Else
-                    configServico = ConfigServWeb.ConfigServico(PDV.UFEmitenteTextBox.Text, modoEmissao2, "65", TipoServico.CancelarNf)
+                    configServico = ConfigServWeb.ConfigServico(PDV.UFEmitenteTextBox.Text, modoEmissao2, "65", TipoServico.RecepcaoEvento)
 
             End Select
 
-            Dim recepcao As New NFe.Service.NFeRecepcaoEvento
+            Dim recepcao As New NFeRecepcaoEvento
 
             recepcao.CertDigital = certificado
 
@@ -322,7 +323,7 @@ Partial Public Class Registros
             recepcao.CancelamentoNFe("1", chaveNfe, cnpjemitente, protocolo, justificativa)
             recepcao.EnviarSefaz()
 
-            Dim rec As NFe.Classes.Servicos.RecepcaoEvento.retEnvEvento = recepcao.RetornoSefaz
+            Dim rec As retEnvEvento = recepcao.RetornoSefaz
             If rec IsNot Nothing Then
                 If rec.retEvento.Count > 0 Then
                     ' SEFAZ status 135 means the cancellation event was registered. Only then is

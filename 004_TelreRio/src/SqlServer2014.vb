@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Imports NFeLib.Danfe
+Imports NFeLib.Danfes
 
 Public Class SqlServer2014
 
@@ -29,6 +29,7 @@ Public Class SqlServer2014
         Catch err As SqlException
 
         End Try
+        conn.Close()
 
     End Sub
 
@@ -52,6 +53,7 @@ Public Class SqlServer2014
         Catch err As SqlException
 
         End Try
+        conn.Close()
 
     End Sub
     Private Sub ExecuteSQLStmtbAIXA(ByVal sql As String)
@@ -73,6 +75,7 @@ Public Class SqlServer2014
         Catch err As SqlException
             MessageBox.Show(err.Message.ToString)
         End Try
+        conn.Close()
 
     End Sub
     Private Sub ExecuteSQLStmtFechamentoAbertura(ByVal sql As String)
@@ -94,6 +97,7 @@ Public Class SqlServer2014
         Catch err As SqlException
             MessageBox.Show(err.Message.ToString)
         End Try
+        conn.Close()
 
     End Sub
     Public Sub BuscarUltimoCupomPorSerie()

@@ -18,7 +18,7 @@ Partial Public Class TabConsultaClientes
 
     End Sub
 
-    Private Sub TabConsultaClientes_Load(sender As Object, e As EventArgs)
+    Private Sub TabConsultaClientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TextBox1.Focus()
 
     End Sub

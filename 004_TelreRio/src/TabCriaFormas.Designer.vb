@@ -41,11 +41,16 @@ Partial Class TabCriaFormas
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ARQUIVOToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SAIRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TAB_FORMA_PAG_RECBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
+        Me.TAB_FORMA_PAG_RECBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
         DescricaoFormaPagLabel = New System.Windows.Forms.Label()
         CType(Me._OBSATODataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TAB_FORMA_PAG_RECBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TAB_FORMA_PAG_RECDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MenuStrip1.SuspendLayout()
+        CType(Me.TAB_FORMA_PAG_RECBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TAB_FORMA_PAG_RECBindingNavigator.SuspendLayout()
         Me.SuspendLayout()
         '
         'DescricaoFormaPagLabel
@@ -226,6 +231,38 @@ Partial Class TabCriaFormas
         Me.SAIRToolStripMenuItem.Size = New System.Drawing.Size(98, 22)
         Me.SAIRToolStripMenuItem.Text = "SAIR"
         '
+        'TAB_FORMA_PAG_RECBindingNavigator
+        '
+        Me.TAB_FORMA_PAG_RECBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.TAB_FORMA_PAG_RECBindingNavigator.BindingSource = Me.TAB_FORMA_PAG_RECBindingSource
+        Me.TAB_FORMA_PAG_RECBindingNavigator.CountItem = Nothing
+        Me.TAB_FORMA_PAG_RECBindingNavigator.DeleteItem = Nothing
+        Me.TAB_FORMA_PAG_RECBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorAddNewItem, Me.TAB_FORMA_PAG_RECBindingNavigatorSaveItem})
+        Me.TAB_FORMA_PAG_RECBindingNavigator.Location = New System.Drawing.Point(0, 24)
+        Me.TAB_FORMA_PAG_RECBindingNavigator.MoveFirstItem = Nothing
+        Me.TAB_FORMA_PAG_RECBindingNavigator.MoveLastItem = Nothing
+        Me.TAB_FORMA_PAG_RECBindingNavigator.MoveNextItem = Nothing
+        Me.TAB_FORMA_PAG_RECBindingNavigator.MovePreviousItem = Nothing
+        Me.TAB_FORMA_PAG_RECBindingNavigator.Name = "TAB_FORMA_PAG_RECBindingNavigator"
+        Me.TAB_FORMA_PAG_RECBindingNavigator.PositionItem = Nothing
+        Me.TAB_FORMA_PAG_RECBindingNavigator.Size = New System.Drawing.Size(690, 25)
+        Me.TAB_FORMA_PAG_RECBindingNavigator.TabIndex = 14
+        Me.TAB_FORMA_PAG_RECBindingNavigator.Text = "BindingNavigator1"
+        '
+        'BindingNavigatorAddNewItem
+        '
+        Me.BindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.BindingNavigatorAddNewItem.Name = "BindingNavigatorAddNewItem"
+        Me.BindingNavigatorAddNewItem.Size = New System.Drawing.Size(40, 22)
+        Me.BindingNavigatorAddNewItem.Text = "Novo"
+        '
+        'TAB_FORMA_PAG_RECBindingNavigatorSaveItem
+        '
+        Me.TAB_FORMA_PAG_RECBindingNavigatorSaveItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.TAB_FORMA_PAG_RECBindingNavigatorSaveItem.Name = "TAB_FORMA_PAG_RECBindingNavigatorSaveItem"
+        Me.TAB_FORMA_PAG_RECBindingNavigatorSaveItem.Size = New System.Drawing.Size(42, 22)
+        Me.TAB_FORMA_PAG_RECBindingNavigatorSaveItem.Text = "Salvar"
+        '
         'TabCriaFormas
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(12.0!, 29.0!)
@@ -240,6 +277,7 @@ Partial Class TabCriaFormas
         Me.Controls.Add(Me.TAB_FORMA_PAG_RECDataGridView)
         Me.Controls.Add(DescricaoFormaPagLabel)
         Me.Controls.Add(Me.DescricaoFormaPagTextBox)
+        Me.Controls.Add(Me.TAB_FORMA_PAG_RECBindingNavigator)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Font = New System.Drawing.Font("Arial Narrow", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ForeColor = System.Drawing.Color.DimGray
@@ -254,6 +292,9 @@ Partial Class TabCriaFormas
         CType(Me.TAB_FORMA_PAG_RECDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
+        CType(Me.TAB_FORMA_PAG_RECBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TAB_FORMA_PAG_RECBindingNavigator.ResumeLayout(False)
+        Me.TAB_FORMA_PAG_RECBindingNavigator.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -275,4 +316,7 @@ Partial Class TabCriaFormas
     Friend WithEvents DataGridViewCheckBoxColumn1 As DataGridViewCheckBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents TAB_FORMA_PAG_RECBindingNavigator As BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As ToolStripButton
+    Friend WithEvents TAB_FORMA_PAG_RECBindingNavigatorSaveItem As ToolStripButton
 End Class

@@ -1,5 +1,8 @@
 Public Class TabCriaFormas
-    Private Sub TAB_FORMA_PAG_RECBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
+    Private Sub TAB_FORMA_PAG_RECBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles TAB_FORMA_PAG_RECBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.TAB_FORMA_PAG_RECBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me._OBSATODataSet)
     End Sub
 
     Private Sub TabCriaFormas_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -54,8 +54,9 @@ Public Class TabDanfeNFe
 			Dim Bytes As Byte() = ReportViewer1.LocalReport.Render(
 				"PDF", "", Nothing, Nothing, Nothing, Nothing, Nothing)
 
-			' FileMode.Create overwrites a PDF with the same key. The month folder is not created
-			' here, so a missing one ends in the Catch message.
+			' FileMode.Create overwrites a PDF with the same key. The month folder is created when
+			' missing.
+			Directory.CreateDirectory(Pasta)
 			Using Stream As FileStream = New FileStream(
 			Pasta &
 			"\" &

@@ -12,7 +12,7 @@ Partial Public Class TabProdutosTributacao
         Me.TableAdapterManager.UpdateAll(Me._OBSATODataSet)
     End Sub
 
-    Private Sub TabProdutosTributacao_Load(sender As Object, e As EventArgs)
+    Private Sub TabProdutosTributacao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.TAB_PRODUTOS_SUBSTTableAdapter.Fill(Me._OBSATODataSet.TAB_PRODUTOS_SUBST)
 
 

@@ -15,7 +15,7 @@ Partial Public Class TabReceber
     ''' The advanced-search checkbox starts from the saved user setting, so the previous session's
     ''' choice carries over.
     ''' </summary>
-    Private Sub TabReceber_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub TabReceber_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.TAB_HAVER_RECTableAdapter.Fill(Me._OBSATODataSet.TAB_HAVER_REC)
         TAB_CLIENTEDataGridView.SendToBack()
         TextBox1.Focus()

@@ -1413,6 +1413,18 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://api-pix.sicredi.com.br")>  _
+        Public Property PixUrlBaseSicredi() As String
+            Get
+                Return CType(Me("PixUrlBaseSicredi"),String)
+            End Get
+            Set
+                Me("PixUrlBaseSicredi") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
         Public Property TokenPix() As String
             Get

@@ -1,0 +1,197 @@
+Imports System.Configuration
+Imports System.Globalization
+Imports System.Threading
+Imports [Global].RM.Api.Pix.Sicredi
+
+' FrmCfPix (button PIX of InformaValorFechamento, menu Encerrar Caixa), Config (menu Pix > Sicredi)
+' and FrmConfigPixBB (menu Pix > Banco do Brasil) in TelreRio started from its entry point (helpers of
+' TillTests.vb), against the PIX stand-in at App.config's PixUrlBaseSicredi (stubs/PixServer,
+' credentials telrerio / segredo-pix) with the certificate of stubs/certs.sh. The program runs in
+' pt-BR, as the PIX list expects.
+Public Class PixTests
+    Implements IDisposable
+
+    Const ClienteId As String = "telrerio"
+    Const ClienteSecret As String = "segredo-pix"
+    Private ReadOnly cultura As CultureInfo = CultureInfo.CurrentCulture
+    Private ReadOnly login As Form, programa As Thread, pdv As Form
+
+    Sub New()
+        CultureInfo.DefaultThreadCurrentCulture = New CultureInfo("pt-BR")
+        CultureInfo.CurrentCulture = CultureInfo.DefaultThreadCurrentCulture
+        pdv = Abrir(login, programa, "PIX1")
+        Assert.NotNull(pdv)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Fechar(login, programa)
+        CultureInfo.DefaultThreadCurrentCulture = Nothing
+        CultureInfo.CurrentCulture = cultura
+    End Sub
+
+    ' Under the test runner My.Settings reads neither section of App.config, and each Reload of the
+    ' program (PDV's start, Config's Salvar, FrmCfPix's timer) goes back to the defaults: App.config's
+    ' connection string and PIX address are made the defaults.
+    Shared Sub New()
+        Padrao("_OBSATOConnectionString", ConfigurationManager.ConnectionStrings("TelreRio.My.MySettings._OBSATOConnectionString").ConnectionString)
+        Dim usuario = CType(ConfigurationManager.GetSection("userSettings/TelreRio.My.MySettings"), ClientSettingsSection)
+        Padrao("PixUrlBaseSicredi", usuario.Settings.Get("PixUrlBaseSicredi").Value.ValueXml.InnerText)
+    End Sub
+
+    Private Shared Sub Padrao(nome As String, valor As String)
+        Ajustes().Properties(nome).DefaultValue = valor
+        Ajustes()(nome) = valor
+    End Sub
+
+    Private Shared Function Ate(condicao As Func(Of Boolean)) As Boolean
+        Dim fim = DateTime.Now.AddSeconds(30)
+        Do Until condicao()
+            If DateTime.Now > fim Then Return False
+            Thread.Sleep(200)
+        Loop
+        Return True
+    End Function
+
+    ' Fills Config (client id, the secret given, the test certificate), saves and leaves.
+    Private Shared Sub Salvar(cfg As Form, segredo As String)
+        cfg.Invoke(Sub()
+                       Controle(Of TextBox)(cfg, "TextBox2").Text = ClienteId
+                       Controle(Of TextBox)(cfg, "TextBox3").Text = segredo
+                       Controle(Of TextBox)(cfg, "TextBox4").Text = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(PixTests).Assembly.Location), "Certificado.pfx")
+                       Controle(Of TextBox)(cfg, "TextBox5").Text = "1234"
+                       Controle(Of Button)(cfg, "ButtonSalvar").PerformClick()
+                       Controle(Of Button)(cfg, "Button1Sair").PerformClick()
+                   End Sub)
+        Assert.True(Ate(Function() cfg.IsDisposed OrElse Not CBool(cfg.Invoke(Function() cfg.Visible))))
+    End Sub
+
+    ' Menu Pix > Sicredi (Config), then Encerrar Caixa > PIX (FrmCfPix), as the operator goes.
+    Private Function AbrirPix() As Form
+        Menu(pdv, "SicrediToolStripMenuItem")
+        Salvar(Janela(Function(f) TypeOf f Is Config), ClienteSecret)
+        Menu(pdv, "EncerrarCaixaToolStripMenuItem")
+        Dim fechamento = Janela(Function(f) TypeOf f Is InformaValorFechamento)
+        fechamento.BeginInvoke(Sub() Controle(Of Button)(fechamento, "Button10").PerformClick())
+        Dim pix = Janela(Function(f) TypeOf f Is FrmCfPix)
+        Assert.NotNull(pix)
+        Return pix
+    End Function
+
+    Private Shared Sub Botao(pix As Form, nome As String)
+        pix.BeginInvoke(Sub() Controle(Of Button)(pix, nome).PerformClick())
+    End Sub
+
+    Private Shared Sub ObterToken(pix As Form)
+        TokenRec = Nothing
+        Botao(pix, "ButtonToken")
+        Assert.True(Ate(Function() Not String.IsNullOrEmpty(TokenRec)))
+    End Sub
+
+    ' A charge as the sale makes it: 002 leaves its txid in TxtIdRec.
+    Private Shared Async Function Cobranca(valor As String) As Task
+        ConversaoValor.GerarConversoesValores(valor)
+        Await CriarCobrancaPix("12345678000199")
+    End Function
+
+    <Fact>
+    Public Sub AcessaToken_MostraEGuardaOToken()
+        Dim pix = AbrirPix()
+        ObterToken(pix)
+        Assert.True(Ate(Function() CStr(pix.Invoke(Function() Controle(Of TextBox)(pix, "TextBoxToken").Text)) = TokenRec))
+        Assert.Equal(TokenRec, CStr(Ajustes()("TokenPix")))
+    End Sub
+
+    <Fact>
+    Public Async Function ConsultaCobranca_MostraOStatusDoBanco() As Task
+        Dim pix = AbrirPix()
+        ObterToken(pix)
+        Await Cobranca("12,34")
+        StatusRec = Nothing
+        Botao(pix, "ButtonBuscarCobranca")
+        Dim caixa = Mensagem()
+        Assert.Equal("Sucesso na consulta de cobrança ATIVA", TextoDaMensagem(caixa))
+        caixa.Invoke(Sub() caixa.Close())
+    End Function
+
+    <Fact>
+    Public Async Function ListarPix_MostraAsCobrancasDoPeriodoESeuTotal() As Task
+        Dim pix = AbrirPix()
+        ObterToken(pix)
+        Await Cobranca("43,21")
+        dt1 = Nothing
+        pix.Invoke(Sub()
+                       Controle(Of DateTimePicker)(pix, "DateTimePicker1").Value = Today.AddDays(-1)
+                       Controle(Of DateTimePicker)(pix, "DateTimePicker2").Value = Today.AddDays(1)
+                       Controle(Of ComboBox)(pix, "ComboBox1").Text = "TODOS"
+                       Controle(Of Button)(pix, "ButtonListarCobrancasPix").PerformClick()
+                   End Sub)
+        Dim grade = Controle(Of DataGridView)(pix, "DataGridView1")
+        Assert.True(Ate(Function() CInt(pix.Invoke(Function() grade.Rows.Count)) > 0))
+        pix.Invoke(Sub()
+                       Dim linhas = grade.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
+                       Assert.Contains(linhas, Function(r) CStr(r.Cells("Valor").Value) = "43.21" AndAlso CStr(r.Cells("Status").Value) = "ATIVA")
+                       Dim total = linhas.Sum(Function(r) Double.Parse(CStr(r.Cells("Valor").Value), CultureInfo.InvariantCulture))
+                       Assert.Equal(FormatNumber(total), Controle(Of Label)(pix, "LabelvtotalPix").Text)
+                   End Sub)
+    End Function
+
+    <Fact>
+    Public Sub Webhook_MostraOWebhookDaChave()
+        Dim pix = AbrirPix()
+        ObterToken(pix)
+        Dim url = "https://loja.exemplo/pix/" & Marca()
+        ' The key's webhook, set at the bank (the program only reads it).
+        Using cliente As New Net.WebClient()
+            cliente.Headers("Authorization") = "Bearer " & TokenRec
+            cliente.Headers("Content-Type") = "application/json"
+            cliente.UploadString(CStr(Ajustes()("PixUrlBaseSicredi")) & "/api/v2/webhook/00000000000000", "PUT", "{""webhookUrl"":""" & url & """}")
+        End Using
+        Botao(pix, "Button1")
+        Dim caixa = Mensagem()
+        Assert.StartsWith("Webhook Pix: ", TextoDaMensagem(caixa))
+        Assert.Contains(url, TextoDaMensagem(caixa))
+        caixa.Invoke(Sub() caixa.Close())
+    End Sub
+
+    <Fact>
+    Public Sub SegredoErrado_MostraAFalhaDoToken()
+        Dim pix = AbrirPix()
+        Try
+            ' A wrong secret saved from FrmCfPix's own Config button is the one the next request uses.
+            Botao(pix, "Button1Config")
+            Salvar(Janela(Function(f) TypeOf f Is Config), "errado")
+            TokenRec = "anterior"
+            Botao(pix, "ButtonToken")
+            Dim caixa = Mensagem()
+            Assert.Equal("Erro ao acessar token!", TextoDaMensagem(caixa))
+            Assert.True(String.IsNullOrEmpty(TokenRec))
+            caixa.Invoke(Sub() caixa.Close())
+        Finally
+            Ajustes()("PixClienteSecret") = ClienteSecret
+            Ajustes().Save()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ConfigPixBB_SalvaOBancoEAChave()
+        Dim antes = {Ajustes()("BancoBrasilPix"), Ajustes()("BancoSicrediPix"), Ajustes()("PixDevAplicationKey")}
+        Dim chave = "bb-" & Marca()
+        Menu(pdv, "BancoDoBrasilToolStripMenuItem")
+        Dim bb = Janela(Function(f) TypeOf f Is FrmConfigPixBB)
+        Try
+            bb.Invoke(Sub()
+                          Controle(Of CheckBox)(bb, "CheckBoxBancoBrasil").Checked = True
+                          Controle(Of TextBox)(bb, "TxtDevAplicationKey").Text = chave
+                          Controle(Of Button)(bb, "ButtonSalvar").PerformClick()
+                      End Sub)
+            Assert.True(CBool(Ajustes()("BancoBrasilPix")))
+            Assert.False(CBool(Ajustes()("BancoSicrediPix")))
+            Assert.Equal(chave, CStr(Ajustes()("PixDevAplicationKey")))
+        Finally
+            Ajustes()("BancoBrasilPix") = antes(0)
+            Ajustes()("BancoSicrediPix") = antes(1)
+            Ajustes()("PixDevAplicationKey") = antes(2)
+            Ajustes().Save()
+        End Try
+    End Sub
+End Class

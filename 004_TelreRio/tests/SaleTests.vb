@@ -1,0 +1,262 @@
+Imports System.Configuration
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+
+' The sale at PDV, driven from the program's start (Login) through PDV's own buttons and keys.
+' Needs the SQL Server stand-in on 127.0.0.1:1433, a display (xvfb-run) and CUPS with the cups-pdf
+' printer as default (the receipt lands in ~/PDF).
+Public Class SaleTests
+
+    ' Under the xunit runner Mono's settings provider reads the runner's config: the program's
+    ' connection setting is given the value of the same entry of App.config.
+    Shared Sub New()
+        CType(Configuracao(), ApplicationSettingsBase)("_OBSATOConnectionString") = Conexao().ConnectionString
+    End Sub
+
+    Private Shared Function Configuracao() As Object
+        Return GetType(Login).Assembly.GetType("TelreRio.My.MySettings").GetProperty("Default", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+    End Function
+
+    Private Shared Function Conexao() As SqlConnection
+        Return New SqlConnection(ConfigurationManager.ConnectionStrings("TelreRio.My.MySettings._OBSATOConnectionString").ConnectionString)
+    End Function
+
+    Private Shared Function Sql(texto As String, ParamArray valores() As Object) As Object
+        Using cn = Conexao(), cmd As New SqlCommand(texto, cn)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub Produto(codigo As String, nome As String, preco As Decimal, saldo As Decimal)
+        Sql("INSERT INTO TAB_ESTOQUE (CodigoBarrasEstoque, ProdutoEstoque, UnidadeEstoque, PrVendaVarejo1Estoque, PrCustoEstoque, SaldoQtdEstoque) VALUES (@p0, @p1, 'UN', @p2, @p3, @p4)", codigo, nome, preco, preco / 2, saldo)
+    End Sub
+
+    Private Shared Function Saldo(codigo As String) As Decimal
+        Return CDec(Sql("SELECT SaldoQtdEstoque FROM TAB_ESTOQUE WHERE CodigoBarrasEstoque = @p0", codigo))
+    End Function
+
+    ' Logs a new level-3 user in and returns the Login and PDV windows.
+    Private Shared Function AbrirPDV(ByRef login As Form) As Form
+        ' A sale left pending by an earlier test would be offered first (RecuperarVenda).
+        CType(Configuracao(), ApplicationSettingsBase)("VendaPendente") = False
+        Dim senha = "s" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Sql("INSERT INTO TAB_USUARIOS (Nivel, Usuario, Senha) VALUES (3, 'CAIXA', @p0)", senha)
+        Dim t As New Thread(Sub() GetType(Login).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
+        t.SetApartmentState(ApartmentState.STA)
+        t.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        t.CurrentUICulture = t.CurrentCulture
+        t.IsBackground = True
+        t.Start()
+        login = Janela(Function(f) TypeOf f Is Login)
+        Entrar(login, senha)
+        Return Janela(Function(f) TypeOf f Is PDV)
+    End Function
+
+    Private Shared Sub Entrar(login As Form, senha As String)
+        login.BeginInvoke(Sub()
+                         login.Controls.Find("MaskedTextBox1", True)(0).Text = senha
+                         CType(login.Controls.Find("Button1", True)(0), Button).PerformClick()
+                     End Sub)
+    End Sub
+
+    Private Shared Function Janela(aceita As Func(Of Form, Boolean), Optional segundos As Integer = 20) As Form
+        Dim fim = DateTime.Now.AddSeconds(segundos)
+        Do
+            Try
+                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso aceita(x))
+                If f IsNot Nothing Then Return f
+            Catch ex As InvalidOperationException
+            End Try
+            Thread.Sleep(200)
+        Loop While DateTime.Now < fim
+        Return Nothing
+    End Function
+
+    ' Under Mono, MessageBox.Show is a modal form of its own: its text, for the test to read.
+    Private Shared Function Texto(mensagem As Form) As String
+        Return CStr(mensagem.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(mensagem))
+    End Function
+
+    ' Runs a test with a time limit (a dialog left open fails it instead of blocking the run), then
+    ' closes every window the program left open.
+    Private Shared Sub ComLimite(teste As Action)
+        Dim erro As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    teste()
+                                Catch ex As Exception
+                                    erro = ex
+                                End Try
+                            End Sub)
+        t.IsBackground = True
+        t.Start()
+        Dim abertas = Function() String.Join("; ", Application.OpenForms.Cast(Of Form)().Select(Function(f) If(f.GetType().Name = "MessageBoxForm", f.Text & ": " & Texto(f), f.GetType().Name)))
+        If Not t.Join(50000) Then erro = New TimeoutException("the test did not end in 50 s; open: " & abertas())
+        For Each f In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
+            Try
+                f.Invoke(Sub() f.Close())
+            Catch ex As Exception
+            End Try
+        Next
+        If erro IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(erro).Throw()
+    End Sub
+
+    Private Shared Function Campo(f As Form, nome As String) As Control
+        Return f.Controls.Find(nome, True)(0)
+    End Function
+
+    ' Runs acao on the form's thread without waiting (a modal dialog it opens keeps it busy).
+    Private Shared Sub Fazer(f As Form, acao As Action)
+        f.BeginInvoke(acao)
+    End Sub
+
+    ' Types text into PDV's product box and presses Enter there.
+    Private Shared Sub Digitar(pdv As Form, texto As String, Optional quantidade As String = "1")
+        Fazer(pdv, Sub()
+                       Campo(pdv, "QuantidadeTextBox").Text = quantidade
+                       Dim caixa = Campo(pdv, "ProdutoTextBox")
+                       caixa.Text = texto
+                       GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(caixa, New Object() {New KeyEventArgs(Keys.Enter)})
+                   End Sub)
+    End Sub
+
+    Private Shared Sub Clicar(f As Form, botao As String)
+        Fazer(f, Sub() CType(Campo(f, botao), Button).PerformClick())
+    End Sub
+
+    Private Shared Sub Esperar(pdv As Form, condicao As Func(Of Boolean))
+        Dim fim = DateTime.Now.AddSeconds(20)
+        Do Until CBool(pdv.Invoke(condicao))
+            Assert.True(DateTime.Now < fim, "PDV did not get there in time")
+            Thread.Sleep(200)
+        Loop
+    End Sub
+
+    Private Shared Function Itens(pdv As Form) As Integer
+        Return CType(Campo(pdv, "TAB_VENDA_PRODUTOSDataGridView"), DataGridView).RowCount
+    End Function
+
+    <Fact>
+    Public Sub Venda_DoisItensDescontosDuasFormas_GravaTudoBaixaEstoqueEImprime()
+        ComLimite(Sub()
+                  Dim id = Guid.NewGuid().ToString("N").Substring(0, 8)
+                  Produto("A" & id, "ALFA " & id, 10D, 50D)
+                  Produto("B" & id, "BETA " & id, 5D, 20D)
+                  Produto("C" & id, "GAMA " & id, 3D, 9D)
+                  Sql("INSERT INTO TAB_FORMA_PAG_REC (DescricaoFormaPag, GerarConta) VALUES ('DINHEIRO', 0), ('CREDIARIO ' + @p0, 1)", id)
+                  Dim pdfs = Directory.GetFiles(Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")).Length
+                  Dim login As Form = Nothing
+                  Dim pdv = AbrirPDV(login)
+                  pdv.Invoke(Sub() CType(Campo(pdv, "CheckBoxNaoImprimirVenda"), CheckBox).Checked = False)
+
+                  ' Two items by code and by name, a third by code that is then cancelled (F9, authorised).
+                  Digitar(pdv, "A" & id, "2")
+                  Esperar(pdv, Function() Itens(pdv) = 1)
+                  Digitar(pdv, "BETA " & id)
+                  Esperar(pdv, Function() Itens(pdv) = 2)
+                  Digitar(pdv, "C" & id)
+                  Esperar(pdv, Function() Itens(pdv) = 3)
+                  Dim pedido = CInt(pdv.Invoke(Function() Campo(pdv, "PedidoVendaTextBox").Text))
+                  Clicar(pdv, "BtnCancelarItem")
+                  Dim autoriza = Janela(Function(f) TypeOf f Is LoginAutorizavb)
+                  Dim senha = CStr(Sql("SELECT Senha FROM TAB_USUARIOS WHERE ControleUsuario = (SELECT MAX(ControleUsuario) FROM TAB_USUARIOS)"))
+                  Entrar(autoriza, senha)
+                  Esperar(pdv, Function() Itens(pdv) = 2)
+
+                  ' 10% off the sale (22,50), then 1,00 off BETA: 25,00 - 2,00 - 1,00 = 22,00.
+                  Clicar(pdv, "Button1")
+                  Dim descVenda = Janela(Function(f) TypeOf f Is TabDescVenda)
+                  Fazer(descVenda, Sub()
+                                       Campo(descVenda, "TextBoxDescPercentual").Text = "10"
+                                       CType(Campo(descVenda, "ButtonOk"), Button).PerformClick()
+                                   End Sub)
+                  Esperar(pdv, Function() Campo(pdv, "TotalComDescVendaTextBox").Text = "22,50")
+                  pdv.Invoke(Sub() CType(pdv.Controls.Find("TAB_VENDA_PRODUTOSDataGridView", True)(0), DataGridView).CurrentCell = CType(Campo(pdv, "TAB_VENDA_PRODUTOSDataGridView"), DataGridView).Rows(1).Cells(1))
+                  Clicar(pdv, "ButtonDescItem")
+                  Dim descItem = Janela(Function(f) TypeOf f Is TabDescItem)
+                  Fazer(descItem, Sub()
+                                      Campo(descItem, "TextBoxDescValor").Text = "1"
+                                      CType(Campo(descItem, "ButtonOk"), Button).PerformClick()
+                                  End Sub)
+                  Esperar(pdv, Function() Campo(pdv, "TotalComDescVendaTextBox").Text = "22,00")
+
+                  ' F10, à vista: 10,00 in cash and the rest on a form that makes a receivable.
+                  Clicar(pdv, "BtnFinalizar")
+                  Dim concluir = Janela(Function(f) TypeOf f Is JConcluirVenda)
+                  Clicar(concluir, "BtnAvista")
+                  Dim pagamento = Janela(Function(f) TypeOf f Is TabFinalizaVendaPDV)
+                  pagamento.Invoke(Sub()
+                                       Campo(pagamento, "ComboBoxFormaPag").Text = "DINHEIRO"
+                                       Campo(pagamento, "TextBoxValorPago").Text = "10"
+                                       CType(Campo(pagamento, "ButtonLancar"), Button).PerformClick()
+                                   End Sub)
+                  Fazer(pagamento, Sub()
+                                       Campo(pagamento, "ComboBoxFormaPag").Text = "CREDIARIO " & id
+                                       CType(Campo(pagamento, "ButtonLancar"), Button).PerformClick()
+                                   End Sub)
+                  Esperar(pdv, Function() Campo(pdv, "StatusVendaOrcPreVendaTextBox").Text = "CONCLUIDA")
+
+                  Assert.Equal("CONCLUIDA", Sql("SELECT StatusVendaOrcPreVenda FROM TAB_VENDA WHERE PedidoVenda = @p0", pedido))
+                  Assert.Equal(22D, CDec(Sql("SELECT TotalComDescVenda FROM TAB_VENDA WHERE PedidoVenda = @p0", pedido)))
+                  Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
+                  Assert.Equal(1D, CDec(Sql("SELECT DescontoProd FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0 AND CodigoBarrasProd = @p1", pedido, "B" & id)))
+                  Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM TAB_VENDA_PAGAMENTOS WHERE PedidoVendaPag = @p0", pedido)))
+                  Assert.Equal(12D, CDec(Sql("SELECT SUM(ValorReceber) FROM TAB_RECEBER WHERE PedidoVendaReceber = @p0", pedido)))
+                  Assert.Equal(48D, Saldo("A" & id))
+                  Assert.Equal(19D, Saldo("B" & id))
+                  Assert.Equal(9D, Saldo("C" & id))
+                  Dim fim = DateTime.Now.AddSeconds(20)
+                  Do While Directory.GetFiles(Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")).Length = pdfs AndAlso DateTime.Now < fim
+                      Thread.Sleep(500)
+                  Loop
+                  Assert.True(Directory.GetFiles(Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")).Length > pdfs, "no receipt printed")
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Produto_CodigoDesconhecido_RecusaComMensagem()
+        ComLimite(Sub()
+                  Dim login As Form = Nothing
+                  Dim pdv = AbrirPDV(login)
+                  Digitar(pdv, "NAOEXISTE" & Guid.NewGuid().ToString("N"))
+                  Dim mensagem = Janela(Function(f) f.Text = "Mensagem!")
+                  Assert.True(mensagem IsNot Nothing, String.Join("; ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & "/" & f.Text & If(f.GetType().Name = "MessageBoxForm", ": " & Texto(f), ""))))
+                  mensagem.Invoke(Sub() mensagem.Close())
+                  Assert.Equal(0, CInt(pdv.Invoke(Function() Itens(pdv))))
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Sair_ComVendaEmAndamento_FicaPendenteERecupera()
+        ComLimite(Sub()
+                  Dim id = Guid.NewGuid().ToString("N").Substring(0, 8)
+                  Produto("P" & id, "PENDENTE " & id, 4D, 10D)
+                  Dim login As Form = Nothing
+                  Dim pdv = AbrirPDV(login)
+                  Digitar(pdv, "P" & id)
+                  Esperar(pdv, Function() Itens(pdv) = 1)
+                  Dim pedido = CStr(pdv.Invoke(Function() Campo(pdv, "PedidoVendaTextBox").Text))
+                  Clicar(pdv, "BtnSair")
+                  Assert.Null(Janela(Function(f) TypeOf f Is PDV, 5))
+                  Assert.Equal("EM ANDAMENTO", Sql("SELECT StatusVendaOrcPreVenda FROM TAB_VENDA WHERE PedidoVenda = @p0", CInt(pedido)))
+
+                  ' Logging in again offers the pending sale, which comes back with its item.
+                  Dim senha = CStr(Sql("SELECT Senha FROM TAB_USUARIOS WHERE ControleUsuario = (SELECT MAX(ControleUsuario) FROM TAB_USUARIOS)"))
+                  Fazer(login, Sub()
+                                   login.Controls.Find("MaskedTextBox1", True)(0).Text = senha
+                                   CType(login.Controls.Find("Button1", True)(0), Button).PerformClick()
+                               End Sub)
+                  Dim recuperar = Janela(Function(f) TypeOf f Is RecuperarVenda)
+                  Assert.NotNull(recuperar)
+                  Clicar(recuperar, "ButtonRecuperar")
+                  pdv = Janela(Function(f) TypeOf f Is PDV)
+                  Esperar(pdv, Function() Campo(pdv, "PedidoVendaTextBox").Text = pedido AndAlso Itens(pdv) = 1)
+                  End Sub)
+    End Sub
+End Class

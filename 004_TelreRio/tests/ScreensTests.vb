@@ -1,0 +1,366 @@
+Imports System.Configuration
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+
+' The other screens of PDV's menus, each opened from the program's start (Login, then PDV) as its
+' menu does and driven through its own buttons. Needs the SQL Server stand-in on 127.0.0.1:1433, the
+' remote-message stand-in on 127.0.0.1:8081 (keeping what it gets in $TELRERIO_RUN/remote) and a
+' display (xvfb-run).
+Public Class ScreensTests
+
+    ' Mono's settings provider reads no class library's config under the xunit runner: the
+    ' program's settings are given the values of App.config (the database, the remote server).
+    Shared Sub New()
+        Dim ajustes = Configuracao()
+        ajustes("_OBSATOConnectionString") = Conexao().ConnectionString
+        Dim usuario = Xml.Linq.XDocument.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile).Root.Element("userSettings").Element("TelreRio.My.MySettings")
+        For Each nome In {"ServidorIP", "Porta"}
+            ajustes(nome) = usuario.Elements("setting").Single(Function(x) x.Attribute("name").Value = nome).Element("value").Value
+        Next
+    End Sub
+
+    Private Shared Function Configuracao() As ApplicationSettingsBase
+        Return CType(GetType(Login).Assembly.GetType("TelreRio.My.MySettings").GetProperty("Default", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ApplicationSettingsBase)
+    End Function
+
+    Private Shared Function Conexao() As SqlConnection
+        Return New SqlConnection(ConfigurationManager.ConnectionStrings("TelreRio.My.MySettings._OBSATOConnectionString").ConnectionString)
+    End Function
+
+    Private Shared Function Sql(texto As String, ParamArray valores() As Object) As Object
+        Using cn = Conexao(), cmd As New SqlCommand(texto, cn)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Marca() As String
+        Return Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+    End Function
+
+    Private Shared Sub Produto(codigo As String, nome As String, preco As Decimal, saldo As Decimal)
+        Sql("INSERT INTO TAB_ESTOQUE (CodigoBarrasEstoque, ProdutoEstoque, UnidadeEstoque, PrVendaVarejo1Estoque, PrCustoEstoque, SaldoQtdEstoque) VALUES (@p0, @p1, 'UN', @p2, @p3, @p4)", codigo, nome, preco, preco / 2, saldo)
+    End Sub
+
+    Private Shared Function Janela(aceita As Func(Of Form, Boolean), Optional segundos As Integer = 60) As Form
+        Dim fim = DateTime.Now.AddSeconds(segundos)
+        Do
+            Try
+                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso aceita(x))
+                If f IsNot Nothing Then Return f
+            Catch ex As InvalidOperationException
+            End Try
+            Thread.Sleep(200)
+        Loop While DateTime.Now < fim
+        Return Nothing
+    End Function
+
+    Private Shared Function Achar(Of T As Control)(f As Form, nome As String) As T
+        Return CType(f.Controls.Find(nome, True)(0), T)
+    End Function
+
+    ' Starts the program, logs a new user of the level in and returns the PDV window.
+    Private Function AbrirPDV(Optional nivel As Integer = 3) As Form
+        Configuracao()("VendaPendente") = False
+        Dim senha = "s" & Marca()
+        Sql("INSERT INTO TAB_USUARIOS (Nivel, Usuario, Senha) VALUES (@p0, 'OPERADOR', @p1)", nivel, senha)
+        programa = New Thread(Sub()
+                                  AddHandler Application.ThreadException, Sub(o, ev) erro &= ev.Exception.ToString()
+                                  Try
+                                      GetType(Login).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}})
+                                  Catch ex As Exception
+                                      erro &= ex.ToString()
+                                  End Try
+                              End Sub)
+        programa.SetApartmentState(ApartmentState.STA)
+        programa.IsBackground = True
+        programa.Start()
+        login = Janela(Function(f) TypeOf f Is Login)
+        login.BeginInvoke(Sub()
+                              login.Controls.Find("MaskedTextBox1", True)(0).Text = senha
+                              CType(login.Controls.Find("Button1", True)(0), Button).PerformClick()
+                          End Sub)
+        Dim pdv = Janela(Function(f) TypeOf f Is PDV)
+        Assert.True(pdv IsNot Nothing, "DIAG " & CStr(login.Invoke(Function() login.Controls.Find("MaskedTextBox1", True)(0).Text & "|" & login.Controls.Find("SenhaMaskedTextBox", True)(0).Text)) & programa.IsAlive & " " & erro & " " & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.Text & "/" & x.Visible & "/" & String.Join(",", x.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(x)))))))
+        Return pdv
+    End Function
+
+    Private login As Form
+    Private Shared erro As String = ""
+    Private programa As Thread
+
+    Private Sub Encerrar()
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot login).Reverse().ToList()
+            If Not f.IsDisposed Then f.Invoke(Sub() f.Close())
+        Next
+        login.Invoke(Sub() login.Close())
+        Assert.True(programa.Join(30000), "the program did not end when Login closed")
+    End Sub
+
+    ' Clicks a PDV menu item (its dialog blocks the click, so it is posted) and returns the dialog.
+    Private Shared Function AbrirPeloMenu(Of T As Form)(pdv As Form, item As String) As T
+        pdv.BeginInvoke(Sub() Achar(Of MenuStrip)(pdv, "MenuStrip1").Items.Find(item, True)(0).PerformClick())
+        Dim f = Janela(Function(x) TypeOf x Is T)
+        Assert.NotNull(f)
+        Return CType(f, T)
+    End Function
+
+    Private Shared Sub Clicar(f As Form, botao As String)
+        f.BeginInvoke(Sub() CType(f.Controls.Find(botao, True)(0), Button).PerformClick())
+    End Sub
+
+    ' Types into a box as the user does: it becomes the active control, so the screen's own
+    ' Validate writes it into its record.
+    Private Shared Sub Digitar(f As Form, caixa As String, texto As String)
+        f.Invoke(Sub()
+                     Dim c = f.Controls.Find(caixa, True)(0)
+                     f.ActiveControl = c
+                     c.Text = texto
+                 End Sub)
+    End Sub
+
+    ' Answers a MessageBox of this caption with the button of that result.
+    Private Shared Sub Responder(titulo As String, resposta As DialogResult)
+        Dim caixa = Janela(Function(f) f.Text = titulo)
+        Assert.NotNull(caixa)
+        caixa.Invoke(Sub()
+                         Dim botao = caixa.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = resposta)
+                         If botao IsNot Nothing Then botao.PerformClick() Else caixa.Close()
+                     End Sub)
+    End Sub
+
+    ' Enters an item at PDV: its code in the product box, then Enter.
+    Private Shared Sub LancarItem(pdv As Form, codigo As String)
+        Dim itens = CInt(pdv.Invoke(Function() Achar(Of DataGridView)(pdv, "TAB_VENDA_PRODUTOSDataGridView").RowCount))
+        pdv.BeginInvoke(Sub()
+                            Dim caixa = Achar(Of TextBox)(pdv, "ProdutoTextBox")
+                            caixa.Text = codigo
+                            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(caixa, New Object() {New KeyEventArgs(Keys.Enter)})
+                        End Sub)
+        Esperar(Function() CInt(pdv.Invoke(Function() Achar(Of DataGridView)(pdv, "TAB_VENDA_PRODUTOSDataGridView").RowCount)) > itens)
+    End Sub
+
+    Private Shared Sub Esperar(condicao As Func(Of Boolean), Optional segundos As Integer = 30)
+        Dim fim = DateTime.Now.AddSeconds(segundos)
+        Do Until condicao()
+            Assert.True(DateTime.Now < fim, "not reached in time")
+            Thread.Sleep(200)
+        Loop
+    End Sub
+
+    <Fact>
+    Public Sub Clientes_CadastraNovoEAchaNaConsulta()
+        Dim nome = "CLIENTE " & Marca()
+        Sql("INSERT INTO TAB_CLIENTE (CodigoCliente, NomeCliente) VALUES ('1', 'CONSUMIDOR')")
+        Dim pdv = AbrirPDV()
+        Try
+            Dim cadastro = AbrirPeloMenu(Of TabClientes)(pdv, "CadClienteToolStripMenuItem")
+            Clicar(cadastro, "ButtonNovo")
+            Digitar(cadastro, "NomeClienteTextBox", nome)
+            Clicar(cadastro, "ButtonSAlvar")
+            Esperar(Function() CInt(Sql("SELECT COUNT(*) FROM TAB_CLIENTE WHERE NomeCliente = @p0", nome)) = 1)
+            Clicar(cadastro, "ButtonCancel")
+            Assert.Null(Janela(Function(f) f Is cadastro, 5))
+
+            Dim consulta = AbrirPeloMenu(Of TabConsultaClientes)(pdv, "ClientesToolStripMenuItem")
+            Digitar(consulta, "TextBox1", nome)
+            Clicar(consulta, "Button1")
+            Esperar(Function() CInt(consulta.Invoke(Function() Achar(Of DataGridView)(consulta, "TAB_CLIENTEDataGridView").RowCount)) = 1)
+            Clicar(consulta, "Button2")
+            Assert.Null(Janela(Function(f) f Is consulta, 5))
+            pdv.Invoke(Sub() Assert.Equal(nome, Achar(Of TextBox)(pdv, "NomeCliVendaTextBox").Text))
+        Finally
+            Encerrar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AlteracaoEstoque_MudaSaldoEPrecoNaGrade()
+        Dim codigo = "E" & Marca()
+        Produto(codigo, "ESTOQUE " & codigo, 10D, 5D)
+        Dim pdv = AbrirPDV()
+        Try
+            Dim tela = AbrirPeloMenu(Of AlteracaoEstoqueSimples)(pdv, "AlteraçãoRápidaEstoqueToolStripMenuItem")
+            Digitar(tela, "TextBox1", codigo)
+            Clicar(tela, "Button1")
+            Dim grade = Achar(Of DataGridView)(tela, "TAB_ESTOQUEDataGridView")
+            Esperar(Function() CInt(tela.Invoke(Function() grade.RowCount)) = 1)
+            tela.Invoke(Sub()
+                            grade.Rows(0).Cells("SaldoQtdEstoque").Value = 42D
+                            grade.Rows(0).Cells("PrVendaVarejo1Estoque").Value = 12.5D
+                        End Sub)
+            Clicar(tela, "Button2")
+            Responder("Mensagem!", DialogResult.Yes)
+            Assert.Null(Janela(Function(f) f Is tela, 10))
+            Assert.Equal(42D, CDec(Sql("SELECT SaldoQtdEstoque FROM TAB_ESTOQUE WHERE CodigoBarrasEstoque = @p0", codigo)))
+            Assert.Equal(12.5D, CDec(Sql("SELECT PrVendaVarejo1Estoque FROM TAB_ESTOQUE WHERE CodigoBarrasEstoque = @p0", codigo)))
+        Finally
+            Encerrar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Tributacao_GravaNCMDoItemDaVenda()
+        Dim codigo = "T" & Marca()
+        Produto(codigo, "TRIBUTADO " & codigo, 3D, 10D)
+        Dim pdv = AbrirPDV()
+        Try
+            LancarItem(pdv, codigo)
+            Dim tela = AbrirPeloMenu(Of TabTributacao)(pdv, "TributaçãoToolStripMenuItem")
+            Digitar(tela, "NCMSHEstoqueTextBox", "21069090")
+            Clicar(tela, "Button1")
+            Assert.Null(Janela(Function(f) f Is tela, 10))
+            Assert.Equal("21069090", CStr(Sql("SELECT NCMSHEstoque FROM TAB_ESTOQUE WHERE CodigoBarrasEstoque = @p0", codigo)))
+        Finally
+            Encerrar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FormasDePagamento_NovaFormaGravadaESelecionada()
+        Dim forma = "CHEQUE " & Marca()
+        Dim pdv = AbrirPDV()
+        Try
+            Dim tela = AbrirPeloMenu(Of TabCriaFormas)(pdv, "CriaçãoEFormasDePagamentoToolStripMenuItem")
+            tela.Invoke(Sub() CType(tela.Controls.Find("TAB_FORMA_PAG_RECBindingNavigator", True)(0), ToolStrip).Items("BindingNavigatorAddNewItem").PerformClick())
+            Digitar(tela, "DescricaoFormaPagTextBox", forma)
+            Clicar(tela, "Button1")
+            Esperar(Function() CInt(Sql("SELECT COUNT(*) FROM TAB_FORMA_PAG_REC WHERE DescricaoFormaPag = @p0", forma)) = 1)
+            tela.Invoke(Sub() Achar(Of TextBox)(tela, "TextBox1").Text = forma)
+            Clicar(tela, "Button2")
+            Assert.Null(Janela(Function(f) f Is tela, 10))
+            pdv.Invoke(Sub() Assert.Equal(forma, Achar(Of Button)(pdv, "ButtonFromaPag").Text))
+        Finally
+            Encerrar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NotaA4_MostraAVendaEOsItens()
+        Dim codigo = "A" & Marca()
+        Produto(codigo, "NOTA A4 " & codigo, 7D, 10D)
+        Dim pdv = AbrirPDV()
+        Try
+            LancarItem(pdv, codigo)
+            Dim pedido = CStr(pdv.Invoke(Function() Achar(Of TextBox)(pdv, "PedidoVendaTextBox").Text))
+            Dim nota = AbrirPeloMenu(Of NotaVendaA4)(pdv, "VisualizaImpressao80A4ToolStripMenuItem")
+            Dim texto = CStr(nota.Invoke(Function() Achar(Of Control)(nota, "ReportViewer1").Controls(0).Text))
+            Assert.Contains("TelreRio.NotaA4Reporte.rdlc", texto)
+            Assert.Contains("NOTA A4 " & codigo, texto)
+            Assert.Contains(pedido, texto.Substring(texto.IndexOf("[Venda]")))
+        Finally
+            Encerrar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ContasAPagar_LancaEListaPeloFornecedor()
+        Dim fornecedor = "FORNECEDOR " & Marca()
+        Dim pdv = AbrirPDV()
+        Try
+            Dim tela = AbrirPeloMenu(Of TabPagar)(pdv, "PAGARToolStripMenuItem")
+            Clicar(tela, "ButtonNovo")
+            Dim grade = Achar(Of DataGridView)(tela, "TAB_PAGARDataGridView")
+            tela.Invoke(Sub()
+                            Dim linha = grade.CurrentRow
+                            linha.Cells("FornEmpresaPagarColumn").Value = fornecedor
+                            linha.Cells("NumeroDocPagarColumn").Value = "NF 123"
+                            linha.Cells("VencimentoPagarColumn").Value = Date.Today.AddDays(30)
+                            linha.Cells("ValorPagarColumn").Value = 250D
+                        End Sub)
+            Clicar(tela, "ButtonSalvar")
+            Esperar(Function() CInt(Sql("SELECT COUNT(*) FROM TAB_PAGAR WHERE FornEmpresaPagar = @p0", fornecedor)) = 1)
+            Assert.Equal(250D, CDec(Sql("SELECT ValorPagar FROM TAB_PAGAR WHERE FornEmpresaPagar = @p0", fornecedor)))
+
+            Digitar(tela, "TextBox1", fornecedor)
+            Clicar(tela, "ButtonPesquisar")
+            Esperar(Function() CInt(tela.Invoke(Function() grade.RowCount)) = 1)
+            tela.Invoke(Sub() Assert.Equal("NF 123", grade.Rows(0).Cells("NumeroDocPagarColumn").Value))
+        Finally
+            Encerrar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ContasAPagar_NivelAbaixoDe3NaoAbre()
+        Dim pdv = AbrirPDV(2)
+        Try
+            pdv.BeginInvoke(Sub() Achar(Of MenuStrip)(pdv, "MenuStrip1").Items.Find("PAGARToolStripMenuItem", True)(0).PerformClick())
+            Dim aviso = Janela(Function(f) f.GetType().Name = "MessageBoxForm", 20)
+            Assert.NotNull(aviso)
+            Assert.Null(Janela(Function(f) TypeOf f Is TabPagar, 2))
+            aviso.Invoke(Sub() aviso.Close())
+        Finally
+            Encerrar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ItensMaisVendidos_SomaPorProdutoNaOrdemDaQuantidade()
+        Dim m = Marca()
+        For Each item In {("X" & m, "POUCO " & m, 2D), ("Y" & m, "MUITO " & m, 3D), ("Y" & m, "MUITO " & m, 4D)}
+            Sql("INSERT INTO TAB_VENDA_PRODUTOS (CodigoBarrasProd, ProdutoProd, QuantidadeProd, PrecoTotalProd, DataProd) VALUES (@p0, @p1, @p2, @p3, @p4)", item.Item1, item.Item2, item.Item3, item.Item3 * 10D, Date.Today)
+        Next
+        Dim pdv = AbrirPDV()
+        Try
+            Dim tela = AbrirPeloMenu(Of TabItensVendidos)(pdv, "ItensMaisVendidosToolStripMenuItem")
+            Digitar(tela, "TextBox1", m)
+            Clicar(tela, "Button1")
+            Dim grade = Achar(Of DataGridView)(tela, "DataGridView1")
+            Esperar(Function() CInt(tela.Invoke(Function() grade.RowCount)) = 2)
+            tela.Invoke(Sub()
+                            Assert.Equal("MUITO " & m, grade.Rows(0).Cells("Produto").Value)
+                            Assert.Equal(7D, CDec(grade.Rows(0).Cells("Quantidade").Value))
+                            Assert.Equal(70D, CDec(grade.Rows(0).Cells("Total").Value))
+                            Assert.Equal("POUCO " & m, grade.Rows(1).Cells("Produto").Value)
+                        End Sub)
+        Finally
+            Encerrar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Etiquetas_DeDoisProdutosNoRelatorio()
+        Dim m = Marca()
+        Produto("P" & m, "PRIMEIRO " & m, 1.5D, 1D)
+        Produto("S" & m, "SEGUNDO " & m, 2.5D, 1D)
+        Dim pdv = AbrirPDV()
+        Try
+            Dim tela = AbrirPeloMenu(Of EtiquetasReport)(pdv, "EtiquetasToolStripMenuItem")
+            For Each codigo In {"P" & m, "S" & m}
+                Digitar(tela, "TextBox1", codigo)
+                tela.Invoke(Sub() Achar(Of Button)(tela, "Button1").PerformClick())
+            Next
+            Dim texto = CStr(tela.Invoke(Function() Achar(Of Control)(tela, "ReportViewer1").Controls(0).Text))
+            Assert.Contains("PRIMEIRO " & m, texto)
+            Assert.Contains("SEGUNDO " & m, texto)
+        Finally
+            Encerrar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Remoto_MandaMensagemETelaAoServidor()
+        Dim pasta = Path.Combine(If(Environment.GetEnvironmentVariable("TELRERIO_RUN"), "/tmp/telrerio-run"), "remote")
+        Dim mensagens = Path.Combine(pasta, "mensagens.txt")
+        Dim telas = If(Directory.Exists(pasta), Directory.GetFiles(pasta, "tela-*").Length, 0)
+        Dim texto = "EXCLUIR VENDA " & Marca()
+        Dim pdv = AbrirPDV()
+        Try
+            pdv.BeginInvoke(Sub() Achar(Of MenuStrip)(pdv, "MenuStrip1").Items.Find("RemotoToolStripMenuItem", True)(0).PerformClick())
+            Dim remoto = Janela(Function(f) TypeOf f Is FrmClienteRemoto)
+            Assert.NotNull(remoto)
+            remoto.Invoke(Sub() Achar(Of TextBox)(remoto, "TextBoxMensagem").Text = texto)
+            Clicar(remoto, "btnEnviarMensagem")
+            Esperar(Function() File.Exists(mensagens) AndAlso File.ReadAllText(mensagens).Contains(texto))
+            Esperar(Function() Directory.GetFiles(pasta, "tela-*.jpg").Length > telas)
+        Finally
+            Encerrar()
+        End Try
+    End Sub
+End Class
