@@ -3,22 +3,12 @@
 # runs every test assembly under Mono (Windows Forms under xvfb-run) and prints "N passed, N failed".
 set -u
 cd "$(dirname "$0")"
-ROOT=$PWD
 export MONO_IOMAP=all LANG=pt_BR.UTF-8
 RUN=${TELRERIO_RUN:-/tmp/telrerio-run}
 rm -rf "$RUN"; mkdir -p "$RUN"
 
 dotnet build TelreRio.slnx -nologo -v q -clp:ErrorsOnly || { echo "0 passed, 1 failed"; exit 1; }
 
-pids=()
-start() { # name port command...
-  local name=$1 port=$2; shift 2
-  "$@" > "$RUN/$name.log" 2>&1 &
-  pids+=($!); disown
-  for _ in $(seq 1 100); do (echo > /dev/tcp/127.0.0.1/$port) 2>/dev/null && return 0; sleep 0.2; done
-  echo "stand-in $name did not start"; cat "$RUN/$name.log"; return 1
-}
-trap 'kill ${pids[@]+"${pids[@]}"} 2>/dev/null' EXIT
 source stubs/standins.sh
 
 RUNNER=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe

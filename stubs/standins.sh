@@ -1,4 +1,14 @@
-# Sourced by test.sh and start.sh: starts each stand-in of stubs/ on 127.0.0.1 (see README).
+# Sourced by test.sh and start.sh (with RUN set to a work folder): starts each stand-in of stubs/ on 127.0.0.1
+# and stops them when the script ends (see README).
+pids=()
+start() { # name port command...
+  local name=$1 port=$2; shift 2
+  "$@" > "$RUN/$name.log" 2>&1 &
+  pids+=($!); disown
+  for _ in $(seq 1 100); do (echo > /dev/tcp/127.0.0.1/$port) 2>/dev/null && return 0; sleep 0.2; done
+  echo "stand-in $name did not start"; cat "$RUN/$name.log"; return 1
+}
+trap 'kill ${pids[@]+"${pids[@]}"} 2>/dev/null' EXIT
 bash stubs/certs.sh > "$RUN/certs.log" 2>&1 || { cat "$RUN/certs.log"; exit 1; }
 start sefaz 5080 dotnet stubs/SefazServer/bin/Debug/SefazServer.dll 5080
 start tds 1433 dotnet stubs/TdsServer/bin/Debug/TdsServer.dll "$RUN/obsato.db" 004_TelreRio/db/_ObsaTo.sql

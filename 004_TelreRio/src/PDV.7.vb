@@ -56,7 +56,7 @@ Partial Public Class PDV
             Me.TAB_VENDABindingSource.EndEdit()
             Me.TAB_VENDATableAdapter.Update(Me._OBSATODataSet.TAB_VENDA)
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "Gravar Venda")
+            MessageBox.Show(ex.ToString(), "Gravar Venda")
         End Try
     End Sub
 

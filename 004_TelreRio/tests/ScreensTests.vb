@@ -86,7 +86,14 @@ Public Class ScreensTests
                               CType(login.Controls.Find("Button1", True)(0), Button).PerformClick()
                           End Sub)
         Dim pdv = Janela(Function(f) TypeOf f Is PDV)
-        Assert.True(pdv IsNot Nothing, "DIAG " & CStr(login.Invoke(Function() login.Controls.Find("MaskedTextBox1", True)(0).Text & "|" & login.Controls.Find("SenhaMaskedTextBox", True)(0).Text)) & programa.IsAlive & " " & erro & " " & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.Text & "/" & x.Visible & "/" & String.Join(",", x.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(x)))))))
+        Assert.True(pdv IsNot Nothing, "DIAG " & CStr(login.Invoke(Function()
+                                                                    Try
+                                                                        Dim p As New PDV() : p.Show()
+                                                                        Return "shown"
+                                                                    Catch ex As Exception
+                                                                        Return ex.ToString()
+                                                                    End Try
+                                                                End Function)) & CStr(login.Invoke(Function() login.Controls.Find("MaskedTextBox1", True)(0).Text & "|" & login.Controls.Find("SenhaMaskedTextBox", True)(0).Text)) & programa.IsAlive & " " & erro & " " & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.Text & "/" & x.Visible & "/" & String.Join(",", x.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(x)))))))
         Return pdv
     End Function
 
