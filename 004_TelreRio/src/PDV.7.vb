@@ -8,8 +8,18 @@ Partial Public Class PDV
     Private Sub PDV_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' O Mono não segue a relação TAB_VENDA_TAB_VENDA_PRODUTOS a partir de TAB_VENDABindingSource;
         ' os itens ligam-se à tabela, que só guarda os do pedido aberto.
-        TAB_VENDA_PRODUTOSBindingSource.DataSource = Me._OBSATODataSet
-        TAB_VENDA_PRODUTOSBindingSource.DataMember = "TAB_VENDA_PRODUTOS"
+        TAB_VENDA_PRODUTOSBindingSource.DataMember = ""
+        TAB_VENDA_PRODUTOSBindingSource.DataSource = Me._OBSATODataSet.TAB_VENDA_PRODUTOS
+        RefazLigacoesItens(Me)
+        For Each Grade As DataGridView In {TAB_VENDA_PRODUTOSDataGridView, TAB_VENDA_PRODUTOSDataGridView1}
+            Grade.DataSource = Nothing
+            Grade.DataSource = TAB_VENDA_PRODUTOSBindingSource
+        Next
+        ' Mono: uma imagem nula (DBNull) numa PictureBox ligada interrompe a atualização das demais
+        ' caixas da mesma fonte; uma imagem vazia faz as vezes do nulo.
+        For Each Foto As PictureBox In {FotoProdutoEstoquePictureBox, ImagemCliVendaPictureBox, ImageQrCodeNFCeVendaPictureBox, LogoEmpresaPictureBox}
+            Foto.DataBindings("Image").NullValue = New Bitmap(1, 1)
+        Next
         Me.TAB_EMPRESATableAdapter.Fill(Me._OBSATODataSet.TAB_EMPRESA)
         Me.TAB_CAIXA1TableAdapter.FillDataComputador(Me._OBSATODataSet.TAB_CAIXA1, CDate(Date.Now.ToString("dd/MM/yyyy")), CDate(Date.Now.ToString("dd/MM/yyyy")), My.Computer.Name)
 
@@ -32,13 +42,45 @@ Partial Public Class PDV
     End Sub
 
     ''' <summary>
-    ''' Leva aos registros o texto das caixas preenchidas pelo código antes do EndEdit (o EndEdit
-    ''' do Mono não as lê).
+    ''' Mono: as caixas ligadas aos itens antes da troca da fonte ficam presas à fonte antiga e são
+    ''' ligadas de novo aos mesmos campos.
+    ''' </summary>
+    Private Sub RefazLigacoesItens(Pai As Control)
+        For Each Caixa As Control In Pai.Controls
+            For Each Ligacao As Binding In Caixa.DataBindings.Cast(Of Binding).ToList()
+                If Ligacao.DataSource Is TAB_VENDA_PRODUTOSBindingSource Then
+                    Caixa.DataBindings.Remove(Ligacao)
+                    Ligacao = New Binding(Ligacao.PropertyName, TAB_VENDA_PRODUTOSBindingSource, Ligacao.BindingMemberInfo.BindingField, True)
+                    Caixa.DataBindings.Add(Ligacao)
+                End If
+            Next
+            RefazLigacoesItens(Caixa)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono: leva aos registros o texto das caixas preenchidas pelo código antes do EndEdit (o
+    ''' EndEdit do Mono não as lê). As imagens, que o PDV não edita, e as caixas vazias (que o Mono
+    ''' gravaria como data ou número zero) ficam como estão.
     ''' </summary>
     Private Sub GravarCampos(Fonte As BindingSource)
         For Each Campo As Binding In Fonte.CurrencyManager.Bindings
+            If TypeOf Campo.Control Is PictureBox Then Continue For
+            If Campo.PropertyName = "Text" AndAlso Campo.Control.Text = "" Then Continue For
             Try
                 Campo.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono: mostra nas caixas os valores que o banco deu ao registro gravado (o número do pedido).
+    ''' </summary>
+    Private Sub LerCampos(Fonte As BindingSource)
+        For Each Campo As Binding In Fonte.CurrencyManager.Bindings
+            Try
+                Campo.ReadValue()
             Catch ex As Exception
             End Try
         Next
@@ -55,8 +97,9 @@ Partial Public Class PDV
             GravarCampos(Me.TAB_VENDABindingSource)
             Me.TAB_VENDABindingSource.EndEdit()
             Me.TAB_VENDATableAdapter.Update(Me._OBSATODataSet.TAB_VENDA)
+            LerCampos(Me.TAB_VENDABindingSource)
         Catch ex As Exception
-            MessageBox.Show(ex.ToString(), "Gravar Venda")
+            MessageBox.Show(ex.Message, "Gravar Venda")
         End Try
     End Sub
 
@@ -66,6 +109,7 @@ Partial Public Class PDV
             GravarCampos(Me.TAB_VENDA_PRODUTOSBindingSource)
             Me.TAB_VENDA_PRODUTOSBindingSource.EndEdit()
             Me.TAB_VENDA_PRODUTOSTableAdapter.Update(Me._OBSATODataSet.TAB_VENDA_PRODUTOS)
+            LerCampos(Me.TAB_VENDA_PRODUTOSBindingSource)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Salvar Itens")
         End Try
@@ -77,6 +121,7 @@ Partial Public Class PDV
             GravarCampos(Me.TAB_RECEBERBindingSource)
             Me.TAB_RECEBERBindingSource.EndEdit()
             Me.TAB_RECEBERTableAdapter.Update(Me._OBSATODataSet.TAB_RECEBER)
+            LerCampos(Me.TAB_RECEBERBindingSource)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Salvar Receber")
         End Try

@@ -20,8 +20,12 @@ Public Class FiscalTests
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         If File.Exists("Config.dat") Then File.Delete("Config.dat")
         DAL.ExecuteNonQuery(DAL.ObjectCommand(File.ReadAllText("Config.sql")))
-        Dim cs = ConfigurationManager.ConnectionStrings("TelreRio.My.MySettings._OBSATOConnectionString")
-        If cs IsNot Nothing Then Configuracao()("_OBSATOConnectionString") = cs.ConnectionString
+        ' Under the xunit runner Mono reads the connection string only from connectionStrings, and the
+        ' program's My.Settings.Reload brings back the default: it is set again after each load.
+        Dim cs = ConfigurationManager.ConnectionStrings("TelreRio.My.MySettings._OBSATOConnectionString").ConnectionString
+        Dim cfg = Configuracao()
+        cfg("_OBSATOConnectionString") = cs
+        AddHandler cfg.SettingsLoaded, Sub() cfg("_OBSATOConnectionString") = cs
     End Sub
 
     Private Shared Function Configuracao() As ApplicationSettingsBase
@@ -92,13 +96,17 @@ Public Class FiscalTests
             End Try
             Thread.Sleep(200)
         Loop While DateTime.Now < fim
+        Try : Console.WriteLine("DEBUG open: " & String.Join(" | ", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Text & ":" & x.Visible & ":" & String.Join(",", x.Controls.Cast(Of Control)().Select(Function(c) c.Text).Take(5))))) : Catch : End Try
         Return Nothing
     End Function
 
     Private Shared Function Esperar(condicao As Func(Of Boolean), Optional segundos As Integer = 60) As Boolean
         Dim fim = DateTime.Now.AddSeconds(segundos)
         Do Until condicao()
-            If DateTime.Now > fim Then Return False
+            If DateTime.Now > fim Then
+                Try : Console.WriteLine("DEBUG open: " & String.Join(" | ", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Text & ":" & x.Visible & ":" & String.Join(",", x.Controls.Cast(Of Control)().Select(Function(c) c.Text).Take(9))))) : Catch : End Try
+                Return False
+            End If
             Thread.Sleep(300)
         Loop
         Return True
@@ -117,6 +125,7 @@ Public Class FiscalTests
         Dim senha = "s" & Guid.NewGuid().ToString("N").Substring(0, 8)
         usuario = "FISCAL" & senha.Substring(1, 4).ToUpper()
         Sql("INSERT INTO TAB_USUARIOS (Nivel, Usuario, Senha) VALUES (3, @p0, @p1)", usuario, senha)
+        Configuracao()("VendaPendente") = False
         programa = New Thread(Sub() GetType(Login).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
         programa.SetApartmentState(ApartmentState.STA)
         programa.IsBackground = True
@@ -136,7 +145,13 @@ Public Class FiscalTests
     Private Shared Function NoRegistros(pdv As Form, pedido As Integer, botao As String) As Form
         Dim reg = Janela(Function(f) TypeOf f Is Registros, 1)
         If reg Is Nothing Then
-            pdv.BeginInvoke(Sub() Achar(Of MenuStrip)(pdv, "MenuStrip1").Items.Find("RegistrosToolStripMenuItem", True)(0).PerformClick())
+            pdv.BeginInvoke(Sub()
+                                Try
+                                    Achar(Of Button)(pdv, "BtnConsulVendas").PerformClick()
+                                Catch ex As Exception
+                                    Console.WriteLine("DEBUG " & ex.ToString())
+                                End Try
+                            End Sub)
             reg = Janela(Function(f) TypeOf f Is Registros)
         End If
         Assert.NotNull(reg)
@@ -159,6 +174,7 @@ Public Class FiscalTests
     End Function
 
     Private Shared Sub Encerrar(login As Form, programa As Thread)
+        Console.WriteLine("DEBUG encerrar: " & String.Join(" | ", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Visible)))
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot login).Reverse().ToList()
             If Not f.IsDisposed Then f.Invoke(Sub() f.Close())
         Next

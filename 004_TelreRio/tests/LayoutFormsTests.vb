@@ -68,7 +68,9 @@ Public Class LayoutFormsTests
     Private Shared Function AbrirPeloMenu(Of T As Form)(pdv As Form, item As String) As T
         pdv.BeginInvoke(Sub() Achar(Of MenuStrip)(pdv, "MenuStrip1").Items.Find(item, True)(0).PerformClick())
         Dim f = Janela(Function(x) TypeOf x Is T)
+        If f Is Nothing Then Console.WriteLine("DIAG " & String.Join(" | ", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Text & ":" & x.Visible & ":" & CStr(If(x.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(x), "")))))
         Assert.NotNull(f)
+        f.Invoke(Sub() Application.DoEvents())
         Return CType(f, T)
     End Function
 
@@ -119,7 +121,11 @@ Public Class LayoutFormsTests
             Dim aviso = Janela(Function(f) f.Text = "Mensagem")
             Assert.NotNull(aviso)
             aviso.Invoke(Sub() aviso.Close())
-            Assert.Null(Janela(Function(f) f Is tela, 5))
+            Dim fim = DateTime.Now.AddSeconds(10)
+            Do While Application.OpenForms.Cast(Of Form)().Contains(tela) AndAlso DateTime.Now < fim
+                Thread.Sleep(200)
+            Loop
+            Assert.DoesNotContain(tela, Application.OpenForms.Cast(Of Form)())
 
             ' Saved, reloaded from the settings file, and shown again when the screen reopens.
             Assert.Equal(novo, CStr(cfg("AmbienteNFCe")))

@@ -62,7 +62,7 @@ Public Class PixTests
                        Controle(Of Button)(cfg, "ButtonSalvar").PerformClick()
                        Controle(Of Button)(cfg, "Button1Sair").PerformClick()
                    End Sub)
-        Assert.True(Ate(Function() cfg.IsDisposed OrElse Not CBool(cfg.Invoke(Function() cfg.Visible))))
+        Assert.True(Ate(Function() Janela(Function(f) TypeOf f Is Config, 0) Is Nothing))
     End Sub
 
     ' Menu Pix > Sicredi (Config), then Encerrar Caixa > PIX (FrmCfPix), as the operator goes.
@@ -75,6 +75,13 @@ Public Class PixTests
         Dim pix = Janela(Function(f) TypeOf f Is FrmCfPix)
         Assert.NotNull(pix)
         Return pix
+    End Function
+
+    ' The message box of the text given (the program may show others of its own meanwhile).
+    Private Shared Function Aviso(aceita As Func(Of String, Boolean)) As Form
+        Dim f = Janela(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso aceita(TextoDaMensagem(x)), 30)
+        Assert.NotNull(f)
+        Return f
     End Function
 
     Private Shared Sub Botao(pix As Form, nome As String)
@@ -108,7 +115,7 @@ Public Class PixTests
         Await Cobranca("12,34")
         StatusRec = Nothing
         Botao(pix, "ButtonBuscarCobranca")
-        Dim caixa = Mensagem()
+        Dim caixa = Aviso(Function(t) t.Contains("consulta"))
         Assert.Equal("Sucesso na consulta de cobrança ATIVA", TextoDaMensagem(caixa))
         caixa.Invoke(Sub() caixa.Close())
     End Function
@@ -147,7 +154,7 @@ Public Class PixTests
             cliente.UploadString(CStr(Ajustes()("PixUrlBaseSicredi")) & "/api/v2/webhook/00000000000000", "PUT", "{""webhookUrl"":""" & url & """}")
         End Using
         Botao(pix, "Button1")
-        Dim caixa = Mensagem()
+        Dim caixa = Aviso(Function(t) t.StartsWith("Webhook Pix") OrElse t.StartsWith("Erro"))
         Assert.StartsWith("Webhook Pix: ", TextoDaMensagem(caixa))
         Assert.Contains(url, TextoDaMensagem(caixa))
         caixa.Invoke(Sub() caixa.Close())
@@ -162,7 +169,7 @@ Public Class PixTests
             Salvar(Janela(Function(f) TypeOf f Is Config), "errado")
             TokenRec = "anterior"
             Botao(pix, "ButtonToken")
-            Dim caixa = Mensagem()
+            Dim caixa = Aviso(Function(t) t.Contains("token"))
             Assert.Equal("Erro ao acessar token!", TextoDaMensagem(caixa))
             Assert.True(String.IsNullOrEmpty(TokenRec))
             caixa.Invoke(Sub() caixa.Close())

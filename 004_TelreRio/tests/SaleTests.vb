@@ -9,10 +9,13 @@ Imports System.Threading
 ' printer as default (the receipt lands in ~/PDF).
 Public Class SaleTests
 
-    ' Under the xunit runner Mono's settings provider reads the runner's config: the program's
-    ' connection setting is given the value of the same entry of App.config.
+    ' Under the xunit runner Mono's settings provider reads the runner's config, and each Reload of
+    ' the program (PDV's check boxes) goes back to the defaults: App.config's connection string is
+    ' made the default.
     Shared Sub New()
-        CType(Configuracao(), ApplicationSettingsBase)("_OBSATOConnectionString") = Conexao().ConnectionString
+        Dim ajustes = CType(Configuracao(), ApplicationSettingsBase)
+        ajustes.Properties("_OBSATOConnectionString").DefaultValue = Conexao().ConnectionString
+        ajustes("_OBSATOConnectionString") = Conexao().ConnectionString
     End Sub
 
     Private Shared Function Configuracao() As Object
@@ -83,6 +86,11 @@ Public Class SaleTests
         Return CStr(mensagem.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(mensagem))
     End Function
 
+    ' The open windows, with the text of the message boxes.
+    Private Shared Function Abertas() As String
+        Return String.Join("; ", Application.OpenForms.Cast(Of Form)().Select(Function(f) If(f.GetType().Name = "MessageBoxForm", f.Text & ": " & Texto(f), f.GetType().Name)))
+    End Function
+
     ' Runs a test with a time limit (a dialog left open fails it instead of blocking the run), then
     ' closes every window the program left open.
     Private Shared Sub ComLimite(teste As Action)
@@ -96,8 +104,7 @@ Public Class SaleTests
                             End Sub)
         t.IsBackground = True
         t.Start()
-        Dim abertas = Function() String.Join("; ", Application.OpenForms.Cast(Of Form)().Select(Function(f) If(f.GetType().Name = "MessageBoxForm", f.Text & ": " & Texto(f), f.GetType().Name)))
-        If Not t.Join(50000) Then erro = New TimeoutException("the test did not end in 50 s; open: " & abertas())
+        If Not t.Join(50000) Then erro = New TimeoutException("the test did not end in 50 s; open: " & Abertas())
         For Each f In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
             Try
                 f.Invoke(Sub() f.Close())
@@ -133,7 +140,7 @@ Public Class SaleTests
     Private Shared Sub Esperar(pdv As Form, condicao As Func(Of Boolean))
         Dim fim = DateTime.Now.AddSeconds(20)
         Do Until CBool(pdv.Invoke(condicao))
-            Assert.True(DateTime.Now < fim, "PDV did not get there in time")
+            Assert.True(DateTime.Now < fim, "PDV did not get there in time; open: " & Abertas())
             Thread.Sleep(200)
         Loop
     End Sub
@@ -226,7 +233,8 @@ Public Class SaleTests
                   Dim pdv = AbrirPDV(login)
                   Digitar(pdv, "NAOEXISTE" & Guid.NewGuid().ToString("N"))
                   Dim mensagem = Janela(Function(f) f.Text = "Mensagem!")
-                  Assert.True(mensagem IsNot Nothing, String.Join("; ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & "/" & f.Text & If(f.GetType().Name = "MessageBoxForm", ": " & Texto(f), ""))))
+                  Assert.NotNull(mensagem)
+                  Assert.Equal("Produto não cadastrado!", Texto(mensagem))
                   mensagem.Invoke(Sub() mensagem.Close())
                   Assert.Equal(0, CInt(pdv.Invoke(Function() Itens(pdv))))
                   End Sub)

@@ -78,6 +78,7 @@ Public Class ScreensTests
                                   End Try
                               End Sub)
         programa.SetApartmentState(ApartmentState.STA)
+        programa.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         programa.IsBackground = True
         programa.Start()
         login = Janela(Function(f) TypeOf f Is Login)
@@ -113,7 +114,7 @@ Public Class ScreensTests
     Private Shared Function AbrirPeloMenu(Of T As Form)(pdv As Form, item As String) As T
         pdv.BeginInvoke(Sub() Achar(Of MenuStrip)(pdv, "MenuStrip1").Items.Find(item, True)(0).PerformClick())
         Dim f = Janela(Function(x) TypeOf x Is T)
-        Assert.NotNull(f)
+        Assert.True(f IsNot Nothing, "DIAG " & erro & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.Text & "/" & x.Visible & "/" & String.Join(",", x.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(x)))))))
         Return CType(f, T)
     End Function
 

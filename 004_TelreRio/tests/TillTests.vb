@@ -9,13 +9,16 @@ Imports System.Threading
 Friend Module ProgramaCaixa
 
     Sub New()
-        ' As in DataSetTests: under the xunit runner the setting takes App.config's connection string.
+        ' As in DataSetTests: under the xunit runner the setting takes App.config's connection string,
+        ' again each time the program reloads its settings (My.Settings.Reload).
         Dim cs = ConfigurationManager.ConnectionStrings("TelreRio.My.MySettings._OBSATOConnectionString")
-        If cs IsNot Nothing Then Ajustes()("_OBSATOConnectionString") = cs.ConnectionString
+        Dim ajuste = Ajustes()
+        ajuste("_OBSATOConnectionString") = cs.ConnectionString
+        AddHandler ajuste.SettingsLoaded, Sub() ajuste("_OBSATOConnectionString") = cs.ConnectionString
     End Sub
 
-    Function Ajustes() As SettingsBase
-        Return CType(GetType(Login).Assembly.GetType("TelreRio.My.MySettings").GetProperty("Default").GetValue(Nothing), SettingsBase)
+    Function Ajustes() As ApplicationSettingsBase
+        Return CType(GetType(Login).Assembly.GetType("TelreRio.My.MySettings").GetProperty("Default").GetValue(Nothing), ApplicationSettingsBase)
     End Function
 
     Function Marca() As String
@@ -35,6 +38,7 @@ Friend Module ProgramaCaixa
     ' Starts the program, logs a new user of level 3 in and returns its PDV window.
     Function Abrir(ByRef login As Form, ByRef programa As Thread, Optional usuario As String = "CAIXA1") As Form
         Dim senha = "s" & Marca()
+        Ajustes()("VendaPendente") = False
         Sql("INSERT INTO TAB_USUARIOS (Nivel, Usuario, Senha) VALUES (3, @p0, @p1)", usuario, senha)
         programa = New Thread(Sub() GetType(Login).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
         programa.SetApartmentState(ApartmentState.STA)
@@ -70,6 +74,9 @@ Friend Module ProgramaCaixa
             End Try
             Thread.Sleep(200)
         Loop While DateTime.Now < fim
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible)
+            Console.WriteLine("open: " & f.Text & If(f.GetType().Name = "MessageBoxForm", " - " & TextoDaMensagem(f), ""))
+        Next
         Return Nothing
     End Function
 
@@ -83,8 +90,7 @@ Friend Module ProgramaCaixa
     End Function
 
     Sub Responder(caixa As Form, resposta As DialogResult)
-        Dim botoes = CType(caixa.GetType().GetField("buttons", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(caixa), Button())
-        caixa.Invoke(Sub() botoes.First(Function(b) b IsNot Nothing AndAlso b.DialogResult = resposta).PerformClick())
+        caixa.Invoke(Sub() caixa.DialogResult = resposta)
     End Sub
 
     Function Controle(Of T As Control)(f As Form, nome As String) As T
