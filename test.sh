@@ -12,9 +12,17 @@ dotnet build TelreRio.slnx -nologo -v q -clp:ErrorsOnly || { echo "0 passed, 1 f
 source stubs/standins.sh
 
 RUNNER=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
-mapfile -t dlls < <(find 00*_*/tests/bin -name '*.Tests.dll' | sort)
 out="$RUN/tests.log"
-timeout 3000 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "${dlls[@]}" -parallel none -noshadow 2>&1 | tee "$out"
+runtests() { # dll [xunit options]: one runner under Xvfb; a run that hangs (10 minutes) or ends with no summary is an error
+  timeout 600 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "$@" -parallel none -noshadow > "$RUN/one.log" 2>&1
+  cat "$RUN/one.log" | tee -a "$out"
+  grep -q 'Total:' "$RUN/one.log" || echo "   $(basename "$1"):${3:-all}  Total: 1, Errors: 1, Failed: 0, Skipped: 0 (no summary)" | tee -a "$out"
+}
+for dll in $(find 00[123]_*/tests/bin -name '*.Tests.dll' | sort); do runtests "$dll"; done
+# The program's tests drive its windows: one runner a test class, so that a window left open fails only its class.
+for cls in $(grep -h -oP '^\s*Public Class \K\w+Tests\b' 004_TelreRio/tests/*.vb | sort); do
+  runtests 004_TelreRio/tests/bin/Debug/TelreRio.Tests.dll -class "TelreRio.Tests.$cls"
+done
 total=$(grep -oP '^\s+\S+\s+Total:\s+\K[0-9]+' "$out" | paste -sd+ | bc)
 bad=$(grep -oP '^\s+\S+\s+Total:.*?Errors:\s+\K[0-9]+' "$out" | paste -sd+ | bc)
 failed=$(grep -oP '^\s+\S+\s+Total:.*?Failed:\s+\K[0-9]+' "$out" | paste -sd+ | bc)
