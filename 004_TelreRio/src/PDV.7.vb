@@ -1,4 +1,4 @@
-Imports System.Drawing.Printing
+﻿Imports System.Drawing.Printing
 
 Partial Public Class PDV
     Inherits System.Windows.Forms.Form
@@ -10,7 +10,7 @@ Partial Public Class PDV
         ' os itens ligam-se à tabela, que só guarda os do pedido aberto.
         TAB_VENDA_PRODUTOSBindingSource.DataMember = ""
         TAB_VENDA_PRODUTOSBindingSource.DataSource = Me._OBSATODataSet.TAB_VENDA_PRODUTOS
-        RefazLigacoesItens(Me)
+        LigarCaixasMarcadas(Me)
         For Each Grade As DataGridView In {TAB_VENDA_PRODUTOSDataGridView, TAB_VENDA_PRODUTOSDataGridView1}
             Grade.DataSource = Nothing
             Grade.DataSource = TAB_VENDA_PRODUTOSBindingSource
@@ -56,6 +56,33 @@ Partial Public Class PDV
             Next
             RefazLigacoesItens(Caixa)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono: não converte colunas Boolean para a propriedade CheckState; as caixas de marcar ligam-se
+    ''' pela propriedade Checked.
+    ''' </summary>
+    Private Sub LigarCaixasMarcadas(Pai As Control)
+        For Each Caixa As Control In Pai.Controls
+            For Each Ligacao As Binding In Caixa.DataBindings.Cast(Of Binding).ToList()
+                If Ligacao.PropertyName = "CheckState" Then
+                    ' Tirada da coleção, a ligação continua na fonte: fica sem efeito.
+                    Ligacao.FormattingEnabled = True
+                    Ligacao.ControlUpdateMode = ControlUpdateMode.Never
+                    Caixa.DataBindings.Remove(Ligacao)
+                    Caixa.DataBindings.Add(New Binding("Checked", Ligacao.DataSource, Ligacao.BindingMemberInfo.BindingField, True, DataSourceUpdateMode.OnValidation, False))
+                End If
+            Next
+            LigarCaixasMarcadas(Caixa)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono: BindingSource.AddNew não torna corrente o registro incluído (o segundo item seria
+    ''' escrito no primeiro).
+    ''' </summary>
+    Private Sub Fonte_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles TAB_VENDA_PRODUTOSBindingSource.ListChanged, TAB_RECEBERBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then CType(sender, BindingSource).Position = e.NewIndex
     End Sub
 
     ''' <summary>
@@ -109,6 +136,10 @@ Partial Public Class PDV
             GravarCampos(Me.TAB_VENDA_PRODUTOSBindingSource)
             Me.TAB_VENDA_PRODUTOSBindingSource.EndEdit()
             Me.TAB_VENDA_PRODUTOSTableAdapter.Update(Me._OBSATODataSet.TAB_VENDA_PRODUTOS)
+            ' Mono: o item confirmado é anunciado de novo como incluído e a grade o mostraria duas vezes.
+            If TAB_VENDA_PRODUTOSDataGridView.RowCount <> TAB_VENDA_PRODUTOSBindingSource.Count Then
+                Me.TAB_VENDA_PRODUTOSBindingSource.ResetBindings(False)
+            End If
             LerCampos(Me.TAB_VENDA_PRODUTOSBindingSource)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Salvar Itens")
@@ -313,10 +344,13 @@ Partial Public Class PDV
             PanelBaixo.BackColor = My.Settings.CorFundoPanelVendaAndamento
             LabelStatusVenda1.ForeColor = My.Settings.CorFontePanelVendaAndamento
             BtnFinalizar.Enabled = True
+            BtnCancelarItem.Enabled = True
         Else
             PanelBaixo.BackColor = My.Settings.CorFundoPanelVendaConcluida
             LabelStatusVenda1.ForeColor = My.Settings.CorFontePanelVendaConcluida
             BtnNovaVenda.Enabled = True
+            BtnFinalizar.Enabled = False
+            BtnCancelarItem.Enabled = False
         End If
     End Sub
 
@@ -543,6 +577,14 @@ Partial Public Class PDV
         ProdutoTextBox.Focus()
     End Sub
 
+    ''' <summary>
+    ''' Mono: ShowDialog desabilita a janela dona (no Windows ela só fica bloqueada), e
+    ''' LoginAutorizavb lê PDV.Button1.Enabled para saber o que autorizar.
+    ''' </summary>
+    Private Sub PDV_EnabledChanged(sender As Object, e As EventArgs) Handles Me.EnabledChanged
+        If Not Enabled Then Enabled = True
+    End Sub
+
     Private Sub BtnFinalizar_Click(sender As Object, e As EventArgs) Handles BtnFinalizar.Click
         FINALIZARVENDA()
     End Sub
@@ -564,6 +606,14 @@ Partial Public Class PDV
 
     Private Sub BtnSair_Click(sender As Object, e As EventArgs) Handles BtnSair.Click
         Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Mono: ao fechar, valida todas as caixas ligadas (o .NET valida só a ativa), e uma caixa vazia de
+    ''' campo numérico do pedido cancelaria a saída.
+    ''' </summary>
+    Private Sub PDV_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = False
     End Sub
 
     Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SairToolStripMenuItem.Click

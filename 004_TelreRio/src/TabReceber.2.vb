@@ -2,6 +2,16 @@ Imports System.Drawing.Printing
 Partial Public Class TabReceber
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+        ' Mono's binding cannot show an empty date in a date picker nor a Boolean as a CheckState (it
+        ' throws while the form is shown, where .NET skips them); nothing here reads these hidden
+        ' fields, so they are left unbound.
+        For Each Campo As Control In {DtDeposito1ReceberDateTimePicker, DtDeposito2ReceberDateTimePicker, DtCompensaReceberDateTimePicker, DtDevolucao1ReceberDateTimePicker, DtDevolucao2ReceberDateTimePicker, QuitadaCheckBox, QuitadaCheckBox1}
+            Campo.DataBindings.Clear()
+        Next
+    End Sub
+
     ''' <summary>
     ''' A cell or field with no value counts as 0.
     ''' </summary>

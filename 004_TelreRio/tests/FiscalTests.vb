@@ -96,7 +96,6 @@ Public Class FiscalTests
             End Try
             Thread.Sleep(200)
         Loop While DateTime.Now < fim
-        Try : Console.WriteLine("DEBUG open: " & String.Join(" | ", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Text & ":" & x.Visible & ":" & String.Join(",", x.Controls.Cast(Of Control)().Select(Function(c) c.Text).Take(5))))) : Catch : End Try
         Return Nothing
     End Function
 
@@ -104,7 +103,7 @@ Public Class FiscalTests
         Dim fim = DateTime.Now.AddSeconds(segundos)
         Do Until condicao()
             If DateTime.Now > fim Then
-                Try : Console.WriteLine("DEBUG open: " & String.Join(" | ", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Text & ":" & x.Visible & ":" & String.Join(",", x.Controls.Cast(Of Control)().Select(Function(c) c.Text).Take(9))))) : Catch : End Try
+                Try : Console.WriteLine("DEBUG open: " & String.Join(" | ", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Text & ":" & x.Visible & ":" & String.Join(",", Todos(x).Select(Function(c) c.Text).Take(12))))) : Catch : End Try
                 Return False
             End If
             Thread.Sleep(300)
@@ -141,17 +140,11 @@ Public Class FiscalTests
         Return pdv
     End Function
 
-    ' Registros (F11) with the order selected in its list, then the button clicked.
+    ' Registros (F11, BtnConsulVendas) with the order selected in its list, then the button clicked.
     Private Shared Function NoRegistros(pdv As Form, pedido As Integer, botao As String) As Form
         Dim reg = Janela(Function(f) TypeOf f Is Registros, 1)
         If reg Is Nothing Then
-            pdv.BeginInvoke(Sub()
-                                Try
-                                    Achar(Of Button)(pdv, "BtnConsulVendas").PerformClick()
-                                Catch ex As Exception
-                                    Console.WriteLine("DEBUG " & ex.ToString())
-                                End Try
-                            End Sub)
+            pdv.BeginInvoke(Sub() Achar(Of Button)(pdv, "BtnConsulVendas").PerformClick())
             reg = Janela(Function(f) TypeOf f Is Registros)
         End If
         Assert.NotNull(reg)
@@ -173,10 +166,25 @@ Public Class FiscalTests
         Return envio
     End Function
 
+    Private Shared Function Todos(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Todos(x)))
+    End Function
+
+    ' Under Mono an empty text box bound to a NULL number fails validation and cancels the closing of
+    ' Registros (and any form listing such rows); the test closes its windows without validating.
     Private Shared Sub Encerrar(login As Form, programa As Thread)
-        Console.WriteLine("DEBUG encerrar: " & String.Join(" | ", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Visible)))
-        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot login).Reverse().ToList()
-            If Not f.IsDisposed Then f.Invoke(Sub() f.Close())
+        For tentativa = 1 To 10
+            Dim abertas = Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot login AndAlso Not x.IsDisposed AndAlso x.Visible).Reverse().ToList()
+            If abertas.Count = 0 Then Exit For
+            For Each f In abertas
+                f.Invoke(Sub()
+                             For Each c In Todos(f)
+                                 c.CausesValidation = False
+                             Next
+                             If f.Modal Then f.DialogResult = DialogResult.Cancel Else f.Close()
+                         End Sub)
+            Next
+            Thread.Sleep(500)
         Next
         login.Invoke(Sub() login.Close())
         programa.Join(30000)

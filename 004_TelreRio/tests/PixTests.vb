@@ -3,44 +3,57 @@ Imports System.Globalization
 Imports System.Threading
 Imports [Global].RM.Api.Pix.Sicredi
 
-' FrmCfPix (button PIX of InformaValorFechamento, menu Encerrar Caixa), Config (menu Pix > Sicredi)
-' and FrmConfigPixBB (menu Pix > Banco do Brasil) in TelreRio started from its entry point (helpers of
-' TillTests.vb), against the PIX stand-in at App.config's PixUrlBaseSicredi (stubs/PixServer,
-' credentials telrerio / segredo-pix) with the certificate of stubs/certs.sh. The program runs in
-' pt-BR, as the PIX list expects.
-Public Class PixTests
+' TelreRio started once from its entry point for these tests (helpers of TillTests.vb), in pt-BR as
+' the PIX list expects. Under the test runner My.Settings reads neither section of App.config, and each
+' Reload of the program (PDV's start, Config's Salvar, FrmCfPix's timer) goes back to the defaults:
+' App.config's connection string and PIX address are made the defaults.
+Public Class ProgramaPix
     Implements IDisposable
 
-    Const ClienteId As String = "telrerio"
-    Const ClienteSecret As String = "segredo-pix"
-    Private ReadOnly cultura As CultureInfo = CultureInfo.CurrentCulture
-    Private ReadOnly login As Form, programa As Thread, pdv As Form
+    Public ReadOnly login As Form, programa As Thread, pdv As Form
 
     Sub New()
         CultureInfo.DefaultThreadCurrentCulture = New CultureInfo("pt-BR")
-        CultureInfo.CurrentCulture = CultureInfo.DefaultThreadCurrentCulture
-        pdv = Abrir(login, programa, "PIX1")
-        Assert.NotNull(pdv)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Fechar(login, programa)
-        CultureInfo.DefaultThreadCurrentCulture = Nothing
-        CultureInfo.CurrentCulture = cultura
-    End Sub
-
-    ' Under the test runner My.Settings reads neither section of App.config, and each Reload of the
-    ' program (PDV's start, Config's Salvar, FrmCfPix's timer) goes back to the defaults: App.config's
-    ' connection string and PIX address are made the defaults.
-    Shared Sub New()
         Padrao("_OBSATOConnectionString", ConfigurationManager.ConnectionStrings("TelreRio.My.MySettings._OBSATOConnectionString").ConnectionString)
         Dim usuario = CType(ConfigurationManager.GetSection("userSettings/TelreRio.My.MySettings"), ClientSettingsSection)
         Padrao("PixUrlBaseSicredi", usuario.Settings.Get("PixUrlBaseSicredi").Value.ValueXml.InnerText)
+        pdv = Abrir(login, programa, "PIX1")
     End Sub
 
     Private Shared Sub Padrao(nome As String, valor As String)
         Ajustes().Properties(nome).DefaultValue = valor
         Ajustes()(nome) = valor
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Fechar(login, programa)
+        CultureInfo.DefaultThreadCurrentCulture = Nothing
+    End Sub
+End Class
+
+' FrmCfPix (button PIX of InformaValorFechamento, menu Encerrar Caixa), Config (menu Pix > Sicredi)
+' and FrmConfigPixBB (menu Pix > Banco do Brasil), against the PIX stand-in at PixUrlBaseSicredi
+' (stubs/PixServer, credentials telrerio / segredo-pix) with the certificate of stubs/certs.sh.
+Public Class PixTests
+    Implements IClassFixture(Of ProgramaPix), IDisposable
+
+    Const ClienteId As String = "telrerio"
+    Const ClienteSecret As String = "segredo-pix"
+    Private ReadOnly cultura As CultureInfo = CultureInfo.CurrentCulture
+    Private ReadOnly pdv As Form
+
+    Sub New(programa As ProgramaPix)
+        CultureInfo.CurrentCulture = New CultureInfo("pt-BR")
+        pdv = programa.pdv
+        Assert.NotNull(pdv)
+    End Sub
+
+    ' Closes what the test opened over the PDV.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) Not TypeOf x Is Login AndAlso Not TypeOf x Is PDV).Reverse().ToList()
+            If Not f.IsDisposed Then f.Invoke(Sub() f.Close())
+        Next
+        CultureInfo.CurrentCulture = cultura
     End Sub
 
     Private Shared Function Ate(condicao As Func(Of Boolean)) As Boolean

@@ -1,4 +1,4 @@
-Imports System.Configuration
+﻿Imports System.Configuration
 Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Reflection
@@ -68,8 +68,8 @@ Public Class SaleTests
                      End Sub)
     End Sub
 
-    Private Shared Function Janela(aceita As Func(Of Form, Boolean), Optional segundos As Integer = 20) As Form
-        Dim fim = DateTime.Now.AddSeconds(segundos)
+    Private Shared Function Janela(aceita As Func(Of Form, Boolean)) As Form
+        Dim fim = DateTime.Now.AddSeconds(20)
         Do
             Try
                 Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso aceita(x))
@@ -78,7 +78,7 @@ Public Class SaleTests
             End Try
             Thread.Sleep(200)
         Loop While DateTime.Now < fim
-        Return Nothing
+        Throw New TimeoutException("the window did not open; open: " & Abertas())
     End Function
 
     ' Under Mono, MessageBox.Show is a modal form of its own: its text, for the test to read.
@@ -140,7 +140,7 @@ Public Class SaleTests
     Private Shared Sub Esperar(pdv As Form, condicao As Func(Of Boolean))
         Dim fim = DateTime.Now.AddSeconds(20)
         Do Until CBool(pdv.Invoke(condicao))
-            Assert.True(DateTime.Now < fim, "PDV did not get there in time; open: " & Abertas())
+            Assert.True(DateTime.Now < fim, "PDV did not get there in time; open: " & Abertas() & "; items: " & CInt(pdv.Invoke(Function() Itens(pdv))) & "; total: " & CStr(pdv.Invoke(Function() Campo(pdv, "TotalComDescVendaTextBox").Text)))
             Thread.Sleep(200)
         Loop
     End Sub
@@ -233,7 +233,6 @@ Public Class SaleTests
                   Dim pdv = AbrirPDV(login)
                   Digitar(pdv, "NAOEXISTE" & Guid.NewGuid().ToString("N"))
                   Dim mensagem = Janela(Function(f) f.Text = "Mensagem!")
-                  Assert.NotNull(mensagem)
                   Assert.Equal("Produto não cadastrado!", Texto(mensagem))
                   mensagem.Invoke(Sub() mensagem.Close())
                   Assert.Equal(0, CInt(pdv.Invoke(Function() Itens(pdv))))
@@ -251,7 +250,11 @@ Public Class SaleTests
                   Esperar(pdv, Function() Itens(pdv) = 1)
                   Dim pedido = CStr(pdv.Invoke(Function() Campo(pdv, "PedidoVendaTextBox").Text))
                   Clicar(pdv, "BtnSair")
-                  Assert.Null(Janela(Function(f) TypeOf f Is PDV, 5))
+                  Dim fim = DateTime.Now.AddSeconds(10)
+                  Do While pdv.Visible AndAlso DateTime.Now < fim
+                      Thread.Sleep(200)
+                  Loop
+                  Assert.False(pdv.Visible, "PDV did not close; open: " & Abertas())
                   Assert.Equal("EM ANDAMENTO", Sql("SELECT StatusVendaOrcPreVenda FROM TAB_VENDA WHERE PedidoVenda = @p0", CInt(pedido)))
 
                   ' Logging in again offers the pending sale, which comes back with its item.
@@ -261,7 +264,6 @@ Public Class SaleTests
                                    CType(login.Controls.Find("Button1", True)(0), Button).PerformClick()
                                End Sub)
                   Dim recuperar = Janela(Function(f) TypeOf f Is RecuperarVenda)
-                  Assert.NotNull(recuperar)
                   Clicar(recuperar, "ButtonRecuperar")
                   pdv = Janela(Function(f) TypeOf f Is PDV)
                   Esperar(pdv, Function() Campo(pdv, "PedidoVendaTextBox").Text = pedido AndAlso Itens(pdv) = 1)

@@ -11,13 +11,15 @@ Imports System.Threading
 Public Class ScreensTests
 
     ' Mono's settings provider reads no class library's config under the xunit runner: the
-    ' program's settings are given the values of App.config (the database, the remote server).
+    ' program's settings (also after a Reload) get the values of App.config (database, remote server).
     Shared Sub New()
-        Dim ajustes = Configuracao()
-        ajustes("_OBSATOConnectionString") = Conexao().ConnectionString
         Dim usuario = Xml.Linq.XDocument.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile).Root.Element("userSettings").Element("TelreRio.My.MySettings")
-        For Each nome In {"ServidorIP", "Porta"}
-            ajustes(nome) = usuario.Elements("setting").Single(Function(x) x.Attribute("name").Value = nome).Element("value").Value
+        Dim valores = usuario.Elements("setting").ToDictionary(Function(x) x.Attribute("name").Value, Function(x) x.Element("value").Value)
+        valores("_OBSATOConnectionString") = Conexao().ConnectionString
+        Dim ajustes = Configuracao()
+        For Each nome In {"_OBSATOConnectionString", "ServidorIP", "Porta"}
+            ajustes.Properties(nome).DefaultValue = valores(nome)
+            ajustes(nome) = valores(nome)
         Next
     End Sub
 
@@ -69,14 +71,7 @@ Public Class ScreensTests
         Configuracao()("VendaPendente") = False
         Dim senha = "s" & Marca()
         Sql("INSERT INTO TAB_USUARIOS (Nivel, Usuario, Senha) VALUES (@p0, 'OPERADOR', @p1)", nivel, senha)
-        programa = New Thread(Sub()
-                                  AddHandler Application.ThreadException, Sub(o, ev) erro &= ev.Exception.ToString()
-                                  Try
-                                      GetType(Login).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}})
-                                  Catch ex As Exception
-                                      erro &= ex.ToString()
-                                  End Try
-                              End Sub)
+        programa = New Thread(Sub() GetType(Login).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
         programa.SetApartmentState(ApartmentState.STA)
         programa.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         programa.IsBackground = True
@@ -87,34 +82,43 @@ Public Class ScreensTests
                               CType(login.Controls.Find("Button1", True)(0), Button).PerformClick()
                           End Sub)
         Dim pdv = Janela(Function(f) TypeOf f Is PDV)
-        Assert.True(pdv IsNot Nothing, "DIAG " & CStr(login.Invoke(Function()
-                                                                    Try
-                                                                        Dim p As New PDV() : p.Show()
-                                                                        Return "shown"
-                                                                    Catch ex As Exception
-                                                                        Return ex.ToString()
-                                                                    End Try
-                                                                End Function)) & CStr(login.Invoke(Function() login.Controls.Find("MaskedTextBox1", True)(0).Text & "|" & login.Controls.Find("SenhaMaskedTextBox", True)(0).Text)) & programa.IsAlive & " " & erro & " " & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.Text & "/" & x.Visible & "/" & String.Join(",", x.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(x)))))))
+        Assert.NotNull(pdv)
         Return pdv
     End Function
 
     Private login As Form
-    Private Shared erro As String = ""
     Private programa As Thread
 
     Private Sub Encerrar()
-        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot login).Reverse().ToList()
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot login AndAlso x.Visible).Reverse().ToList()
             If Not f.IsDisposed Then f.Invoke(Sub() f.Close())
         Next
         login.Invoke(Sub() login.Close())
-        Assert.True(programa.Join(30000), "the program did not end when Login closed")
+        Dim fim = programa.Join(30000)
+        Assert.True(fim, If(fim, "", "DIAG " & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.Visible & "/" & x.Text & "/" & String.Join(",", x.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(x))))))))
     End Sub
 
-    ' Clicks a PDV menu item (its dialog blocks the click, so it is posted) and returns the dialog.
+    ' The menu item of that name, in the menus or their submenus (Mono's Items.Find looks at no submenu).
+    Private Shared Function ItemDoMenu(itens As ToolStripItemCollection, nome As String) As ToolStripItem
+        For Each item As ToolStripItem In itens
+            If item.Name = nome Then Return item
+            Dim menu = TryCast(item, ToolStripMenuItem)
+            Dim achado = If(menu Is Nothing, Nothing, ItemDoMenu(menu.DropDownItems, nome))
+            If achado IsNot Nothing Then Return achado
+        Next
+        Return Nothing
+    End Function
+
+    ' Clicks a PDV menu item (its dialog blocks the click, so it is posted).
+    Private Shared Sub ClicarNoMenu(pdv As Form, item As String)
+        pdv.BeginInvoke(Sub() ItemDoMenu(Achar(Of MenuStrip)(pdv, "MenuStrip1").Items, item).PerformClick())
+    End Sub
+
+    ' Clicks a PDV menu item and returns the dialog it opens.
     Private Shared Function AbrirPeloMenu(Of T As Form)(pdv As Form, item As String) As T
-        pdv.BeginInvoke(Sub() Achar(Of MenuStrip)(pdv, "MenuStrip1").Items.Find(item, True)(0).PerformClick())
+        ClicarNoMenu(pdv, item)
         Dim f = Janela(Function(x) TypeOf x Is T)
-        Assert.True(f IsNot Nothing, "DIAG " & erro & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.Text & "/" & x.Visible & "/" & String.Join(",", x.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(x)))))))
+        Assert.NotNull(f)
         Return CType(f, T)
     End Function
 
@@ -298,7 +302,7 @@ Public Class ScreensTests
     Public Sub ContasAPagar_NivelAbaixoDe3NaoAbre()
         Dim pdv = AbrirPDV(2)
         Try
-            pdv.BeginInvoke(Sub() Achar(Of MenuStrip)(pdv, "MenuStrip1").Items.Find("PAGARToolStripMenuItem", True)(0).PerformClick())
+            ClicarNoMenu(pdv, "PAGARToolStripMenuItem")
             Dim aviso = Janela(Function(f) f.GetType().Name = "MessageBoxForm", 20)
             Assert.NotNull(aviso)
             Assert.Null(Janela(Function(f) TypeOf f Is TabPagar, 2))
@@ -360,7 +364,7 @@ Public Class ScreensTests
         Dim texto = "EXCLUIR VENDA " & Marca()
         Dim pdv = AbrirPDV()
         Try
-            pdv.BeginInvoke(Sub() Achar(Of MenuStrip)(pdv, "MenuStrip1").Items.Find("RemotoToolStripMenuItem", True)(0).PerformClick())
+            ClicarNoMenu(pdv, "RemotoToolStripMenuItem")
             Dim remoto = Janela(Function(f) TypeOf f Is FrmClienteRemoto)
             Assert.NotNull(remoto)
             remoto.Invoke(Sub() Achar(Of TextBox)(remoto, "TextBoxMensagem").Text = texto)
@@ -370,5 +374,23 @@ Public Class ScreensTests
         Finally
             Encerrar()
         End Try
+    End Sub
+    Private Shared diag As String = ""
+    <Fact>
+    Public Sub DiagTmp()
+        Dim pdv = AbrirPDV(2)
+        diag = CStr(pdv.Invoke(Function() Achar(Of TextBox)(pdv, "NivelTextBox").Text & "|" & ItemDoMenu(Achar(Of MenuStrip)(pdv, "MenuStrip1").Items, "PAGARToolStripMenuItem").Enabled))
+        pdv.BeginInvoke(Sub()
+                            Try
+                                ItemDoMenu(Achar(Of MenuStrip)(pdv, "MenuStrip1").Items, "PAGARToolStripMenuItem").PerformClick()
+                                diag &= " clicked"
+                            Catch ex As Exception
+                                diag &= ex.ToString()
+                            End Try
+                        End Sub)
+        Thread.Sleep(5000)
+        diag &= String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.Visible))
+        Encerrar()
+        Assert.True(False, diag)
     End Sub
 End Class

@@ -56,11 +56,17 @@ Friend Module ProgramaCaixa
     End Function
 
     Sub Fechar(login As Form, programa As Thread)
+        ' The topmost window first, each one gone before the next (a modal one holds those below).
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot login).Reverse().ToList()
-            f.Invoke(Sub() f.Close())
+            f.Invoke(Sub() If f.Modal Then f.DialogResult = DialogResult.Cancel Else f.Close())
+            For i = 1 To 50
+                If Not f.Visible Then Exit For
+                Thread.Sleep(200)
+            Next
         Next
         login.Invoke(Sub() login.Close())
-        Assert.True(programa.Join(30000), "the program did not end when Login closed")
+        If Not programa.Join(30000) Then Janela(Function(f) False, 0)
+        Assert.False(programa.IsAlive, "the program did not end when Login closed")
     End Sub
 
     ' The first open window that matches, waiting up to the given seconds; Nothing when none shows.
