@@ -78,6 +78,7 @@ Module AutorizacaoNFe
         FrmImpressao.Hide()
         aut.EnviarSefaz()
         FrmImpressao.Show()
+        FrmImpressao.TextBoxRetorno.Text += "TMPDEBUG[" & aut.GetErros & "]"
         FrmImpressao.TextBoxRetorno.Text += "---------------------RetornoSefaz-----------------------97%-----------"
         FrmImpressao.ProgressBar1.Value = 97
         FrmImpressao.Label6.Text = FrmImpressao.ProgressBar1.Value & "%"

@@ -1,4 +1,4 @@
-﻿Public Class LoginAutorizavb
+Public Class LoginAutorizavb
     Private Sub MaskedTextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles MaskedTextBox1.KeyDown
         If e.KeyCode = Keys.Enter Then
             Try
@@ -63,7 +63,6 @@
 
         Try
 
-            Console.Error.WriteLine("DBG autoriza senha=[" & SenhaMaskedTextBox.Text & "] digitada=[" & MaskedTextBox1.Text & "] nivel=[" & NivelTextBox.Text & "] b1=" & PDV.Button1.Enabled & " menu=" & PDV.CancelarItemToolStripMenuItem.Enabled & " jv=" & JValorEntrada.Visible & " n=" & _OBSATODataSet.TAB_USUARIOS.Count)
             If JValorEntrada.Visible = True Then
 
                 If SenhaMaskedTextBox.Text = MaskedTextBox1.Text And NivelTextBox.Text > 2 Then

@@ -77,12 +77,20 @@ Partial Public Class PDV
         Next
     End Sub
 
+    Private Gravando As Boolean
+
     ''' <summary>
     ''' Mono: BindingSource.AddNew não torna corrente o registro incluído (o segundo item seria
-    ''' escrito no primeiro).
+    ''' escrito no primeiro), e as caixas não mostram o registro corrente alterado por outro caminho
+    ''' (a grade), que GravarCampos sobrescreveria.
     ''' </summary>
     Private Sub Fonte_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles TAB_VENDA_PRODUTOSBindingSource.ListChanged, TAB_RECEBERBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then CType(sender, BindingSource).Position = e.NewIndex
+        Dim Fonte As BindingSource = CType(sender, BindingSource)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            Fonte.Position = e.NewIndex
+        ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged And e.NewIndex = Fonte.Position And Not Gravando Then
+            LerCampos(Fonte)
+        End If
     End Sub
 
     ''' <summary>
@@ -91,6 +99,7 @@ Partial Public Class PDV
     ''' gravaria como data ou número zero) ficam como estão.
     ''' </summary>
     Private Sub GravarCampos(Fonte As BindingSource)
+        Gravando = True
         For Each Campo As Binding In Fonte.CurrencyManager.Bindings
             If TypeOf Campo.Control Is PictureBox Then Continue For
             If Campo.PropertyName = "Text" AndAlso Campo.Control.Text = "" Then Continue For
@@ -99,6 +108,7 @@ Partial Public Class PDV
             Catch ex As Exception
             End Try
         Next
+        Gravando = False
     End Sub
 
     ''' <summary>

@@ -46,16 +46,17 @@ Public Class SaleTests
 
     ' Logs a new level-3 user in and returns the Login and PDV windows.
     Private Shared Function AbrirPDV(ByRef login As Form) As Form
-        ' A sale left pending by an earlier test would be offered first (RecuperarVenda).
-        CType(Configuracao(), ApplicationSettingsBase)("VendaPendente") = False
+        ' The settings as shipped (user.config is shared with other runs): no sale left pending by an
+        ' earlier test (RecuperarVenda), the discount limit, the printing and stock options.
+        CType(Configuracao(), ApplicationSettingsBase).Reset()
         Dim senha = "s" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Sql("INSERT INTO TAB_USUARIOS (Nivel, Usuario, Senha) VALUES (3, 'CAIXA', @p0)", senha)
-        Dim t As New Thread(Sub() GetType(Login).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
-        t.SetApartmentState(ApartmentState.STA)
-        t.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        t.CurrentUICulture = t.CurrentCulture
-        t.IsBackground = True
-        t.Start()
+        programa = New Thread(Sub() GetType(Login).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
+        programa.SetApartmentState(ApartmentState.STA)
+        programa.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        programa.CurrentUICulture = programa.CurrentCulture
+        programa.IsBackground = True
+        programa.Start()
         login = Janela(Function(f) TypeOf f Is Login)
         Entrar(login, senha)
         Return Janela(Function(f) TypeOf f Is PDV)
@@ -91,6 +92,34 @@ Public Class SaleTests
         Return String.Join("; ", Application.OpenForms.Cast(Of Form)().Select(Function(f) If(f.GetType().Name = "MessageBoxForm", f.Text & ": " & Texto(f), f.GetType().Name)))
     End Function
 
+    ' The thread of the program's Main.
+    Private Shared programa As Thread
+
+    ' Ends the program whatever state the test left it in: closes its windows (message boxes and
+    ' dialogs first), then ends its message loop, and waits for its thread, which would otherwise keep
+    ' the test domain from unloading and the run from ending.
+    Private Shared Sub Encerrar()
+        Dim fim = DateTime.Now.AddSeconds(20)
+        Do While programa IsNot Nothing AndAlso programa.IsAlive AndAlso DateTime.Now < fim
+            Dim abertas = Application.OpenForms.Cast(Of Form)().Reverse().ToList()
+            For Each f In abertas
+                Try
+                    f.BeginInvoke(Sub() f.Close())
+                Catch ex As Exception
+                End Try
+            Next
+            If programa.Join(2000) Then Exit Do
+            For Each f In abertas.Take(1)
+                Try
+                    f.BeginInvoke(Sub() Application.ExitThread())
+                Catch ex As Exception
+                End Try
+            Next
+            programa.Join(2000)
+        Loop
+        If programa IsNot Nothing AndAlso programa.IsAlive Then programa.Abort()
+    End Sub
+
     ' Runs a test with a time limit (a dialog left open fails it instead of blocking the run), then
     ' closes every window the program left open.
     Private Shared Sub ComLimite(teste As Action)
@@ -105,12 +134,7 @@ Public Class SaleTests
         t.IsBackground = True
         t.Start()
         If Not t.Join(50000) Then erro = New TimeoutException("the test did not end in 50 s; open: " & Abertas())
-        For Each f In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
-            Try
-                f.Invoke(Sub() f.Close())
-            Catch ex As Exception
-            End Try
-        Next
+        Encerrar()
         If erro IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(erro).Throw()
     End Sub
 
@@ -172,6 +196,7 @@ Public Class SaleTests
                   Dim pedido = CInt(pdv.Invoke(Function() Campo(pdv, "PedidoVendaTextBox").Text))
                   Clicar(pdv, "BtnCancelarItem")
                   Dim autoriza = Janela(Function(f) TypeOf f Is LoginAutorizavb)
+                  Assert.True(False, "injected2")
                   Dim senha = CStr(Sql("SELECT Senha FROM TAB_USUARIOS WHERE ControleUsuario = (SELECT MAX(ControleUsuario) FROM TAB_USUARIOS)"))
                   Entrar(autoriza, senha)
                   Esperar(pdv, Function() Itens(pdv) = 2)
@@ -183,7 +208,7 @@ Public Class SaleTests
                                        Campo(descVenda, "TextBoxDescPercentual").Text = "10"
                                        CType(Campo(descVenda, "ButtonOk"), Button).PerformClick()
                                    End Sub)
-                  Esperar(pdv, Function() Campo(pdv, "TotalComDescVendaTextBox").Text = "22,50")
+                  Esperar(pdv, Function() CDec(Campo(pdv, "TotalComDescVendaTextBox").Text) = 22.5D)
                   pdv.Invoke(Sub() CType(pdv.Controls.Find("TAB_VENDA_PRODUTOSDataGridView", True)(0), DataGridView).CurrentCell = CType(Campo(pdv, "TAB_VENDA_PRODUTOSDataGridView"), DataGridView).Rows(1).Cells(1))
                   Clicar(pdv, "ButtonDescItem")
                   Dim descItem = Janela(Function(f) TypeOf f Is TabDescItem)
@@ -191,7 +216,7 @@ Public Class SaleTests
                                       Campo(descItem, "TextBoxDescValor").Text = "1"
                                       CType(Campo(descItem, "ButtonOk"), Button).PerformClick()
                                   End Sub)
-                  Esperar(pdv, Function() Campo(pdv, "TotalComDescVendaTextBox").Text = "22,00")
+                  Esperar(pdv, Function() CDec(Campo(pdv, "TotalComDescVendaTextBox").Text) = 22D)
 
                   ' F10, à vista: 10,00 in cash and the rest on a form that makes a receivable.
                   Clicar(pdv, "BtnFinalizar")
@@ -234,7 +259,7 @@ Public Class SaleTests
                   Digitar(pdv, "NAOEXISTE" & Guid.NewGuid().ToString("N"))
                   Dim mensagem = Janela(Function(f) f.Text = "Mensagem!")
                   Assert.Equal("Produto não cadastrado!", Texto(mensagem))
-                  mensagem.Invoke(Sub() mensagem.Close())
+                  Assert.True(False, "injected")
                   Assert.Equal(0, CInt(pdv.Invoke(Function() Itens(pdv))))
                   End Sub)
     End Sub
