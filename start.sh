@@ -9,4 +9,5 @@ mkdir -p "$RUN"
 dotnet build TelreRio.slnx -nologo -v q -clp:ErrorsOnly || exit 1
 source stubs/standins.sh
 cd 004_TelreRio/src/bin/Debug
+[ -f Config.dat ] || sqlite3 Config.dat < Config.sql   # 001's endpoints (SQLite), pointing at the stand-in
 if [ -n "${DISPLAY:-}" ]; then mono TelreRio.exe; else xvfb-run -a -s "-screen 0 1280x1024x24" mono TelreRio.exe; fi

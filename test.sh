@@ -6,6 +6,7 @@ cd "$(dirname "$0")"
 export MONO_IOMAP=all LANG=pt_BR.UTF-8
 RUN=${TELRERIO_RUN:-/tmp/telrerio-run}
 rm -rf "$RUN"; mkdir -p "$RUN"
+export XDG_DATA_HOME=$RUN/data   # the settings the program saves (user.config) start afresh each run
 
 dotnet build TelreRio.slnx -nologo -v q -clp:ErrorsOnly || { echo "0 passed, 1 failed"; exit 1; }
 

@@ -13,6 +13,7 @@ bash stubs/certs.sh > "$RUN/certs.log" 2>&1 || { cat "$RUN/certs.log"; exit 1; }
 start sefaz 5080 dotnet stubs/SefazServer/bin/Debug/SefazServer.dll 5080
 start tds 1433 dotnet stubs/TdsServer/bin/Debug/TdsServer.dll "$RUN/obsato.db" 004_TelreRio/db/_ObsaTo.sql
 start pix 5081 dotnet stubs/PixServer/bin/Debug/PixServer.dll 5081 telrerio segredo-pix
+start remote 8081 dotnet stubs/RemoteServer/bin/Debug/RemoteServer.dll 8081 "$RUN"
 # The receipt printer: a cups-pdf queue named PDF, the default printer, writes each print job to ~/PDF.
 pgrep -x cupsd > /dev/null || /usr/sbin/cupsd
 lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd && lpoptions -d PDF > /dev/null

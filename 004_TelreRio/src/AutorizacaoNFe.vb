@@ -50,6 +50,8 @@ Module AutorizacaoNFe
         FrmImpressao.Label6.Text = FrmImpressao.ProgressBar1.Value & "%"
         FrmImpressao.Refresh()
         Dim cfg As ConfigWsUrls = ConfigWsUrls.ConfigServico("1", "PA", "1", "65", UtilsIndSinc.TipoServico.NFeAutorizacao)
+        ' The NFC-e authorisation address is the one chosen in FrmConfigNFe (AutorizacaoNFCe).
+        cfg.Url = My.Settings.AutorizacaoNFCe
 
         FrmImpressao.TextBoxRetorno.Text += "---------------------Configuração ok-----------------------92%-----------"
         FrmImpressao.ProgressBar1.Value = 92
@@ -78,7 +80,6 @@ Module AutorizacaoNFe
         FrmImpressao.Hide()
         aut.EnviarSefaz()
         FrmImpressao.Show()
-        FrmImpressao.TextBoxRetorno.Text += "TMPDEBUG[" & aut.GetErros & "]"
         FrmImpressao.TextBoxRetorno.Text += "---------------------RetornoSefaz-----------------------97%-----------"
         FrmImpressao.ProgressBar1.Value = 97
         FrmImpressao.Label6.Text = FrmImpressao.ProgressBar1.Value & "%"

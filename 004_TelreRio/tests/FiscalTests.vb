@@ -20,12 +20,19 @@ Public Class FiscalTests
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         If File.Exists("Config.dat") Then File.Delete("Config.dat")
         DAL.ExecuteNonQuery(DAL.ObjectCommand(File.ReadAllText("Config.sql")))
-        ' Under the xunit runner Mono reads the connection string only from connectionStrings, and the
-        ' program's My.Settings.Reload brings back the default: it is set again after each load.
+        ' Under the xunit runner Mono reads only connectionStrings from the .config, and the program's
+        ' My.Settings.Reload brings back the defaults: the connection string and the stand-in's
+        ' addresses of App.config are set again after each load.
         Dim cs = ConfigurationManager.ConnectionStrings("TelreRio.My.MySettings._OBSATOConnectionString").ConnectionString
         Dim cfg = Configuracao()
-        cfg("_OBSATOConnectionString") = cs
-        AddHandler cfg.SettingsLoaded, Sub() cfg("_OBSATOConnectionString") = cs
+        Dim ajustar = Sub()
+                          cfg("_OBSATOConnectionString") = cs
+                          cfg("AutorizacaoNFCe") = "http://127.0.0.1:5080/ws/NFeAutorizacao4.asmx"
+                          cfg("AutorizaNotaFiscal") = "http://127.0.0.1:5080/ws/NFeAutorizacao4.asmx"
+                          cfg("RetAutorizaNotaFiscal") = "http://127.0.0.1:5080/ws/NFeRetAutorizacao4.asmx"
+                      End Sub
+        ajustar()
+        AddHandler cfg.SettingsLoaded, Sub() ajustar()
     End Sub
 
     Private Shared Function Configuracao() As ApplicationSettingsBase
@@ -102,10 +109,7 @@ Public Class FiscalTests
     Private Shared Function Esperar(condicao As Func(Of Boolean), Optional segundos As Integer = 60) As Boolean
         Dim fim = DateTime.Now.AddSeconds(segundos)
         Do Until condicao()
-            If DateTime.Now > fim Then
-                Try : Console.WriteLine("DEBUG open: " & String.Join(" | ", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Text & ":" & x.Visible & ":" & String.Join(",", Todos(x).Select(Function(c) c.Text).Take(12))))) : Catch : End Try
-                Return False
-            End If
+            If DateTime.Now > fim Then Return False
             Thread.Sleep(300)
         Loop
         Return True

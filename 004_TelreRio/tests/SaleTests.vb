@@ -48,7 +48,9 @@ Public Class SaleTests
     Private Shared Function AbrirPDV(ByRef login As Form) As Form
         ' The settings as shipped (user.config is shared with other runs): no sale left pending by an
         ' earlier test (RecuperarVenda), the discount limit, the printing and stock options.
-        CType(Configuracao(), ApplicationSettingsBase).Reset()
+        Dim ajustes = CType(Configuracao(), ApplicationSettingsBase)
+        ajustes.Reset()
+        ajustes.Save()
         Dim senha = "s" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Sql("INSERT INTO TAB_USUARIOS (Nivel, Usuario, Senha) VALUES (3, 'CAIXA', @p0)", senha)
         programa = New Thread(Sub() GetType(Login).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
@@ -196,7 +198,6 @@ Public Class SaleTests
                   Dim pedido = CInt(pdv.Invoke(Function() Campo(pdv, "PedidoVendaTextBox").Text))
                   Clicar(pdv, "BtnCancelarItem")
                   Dim autoriza = Janela(Function(f) TypeOf f Is LoginAutorizavb)
-                  Assert.True(False, "injected2")
                   Dim senha = CStr(Sql("SELECT Senha FROM TAB_USUARIOS WHERE ControleUsuario = (SELECT MAX(ControleUsuario) FROM TAB_USUARIOS)"))
                   Entrar(autoriza, senha)
                   Esperar(pdv, Function() Itens(pdv) = 2)
@@ -259,7 +260,7 @@ Public Class SaleTests
                   Digitar(pdv, "NAOEXISTE" & Guid.NewGuid().ToString("N"))
                   Dim mensagem = Janela(Function(f) f.Text = "Mensagem!")
                   Assert.Equal("Produto não cadastrado!", Texto(mensagem))
-                  Assert.True(False, "injected")
+                  mensagem.Invoke(Sub() mensagem.Close())
                   Assert.Equal(0, CInt(pdv.Invoke(Function() Itens(pdv))))
                   End Sub)
     End Sub

@@ -95,7 +95,7 @@ Public Class ScreensTests
         Next
         login.Invoke(Sub() login.Close())
         Dim fim = programa.Join(30000)
-        Assert.True(fim, If(fim, "", "DIAG " & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.GetHashCode() & "/" & x.Visible & "/" & x.Text & "/" & String.Join(",", x.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(x))))))))
+        Assert.True(fim, If(fim, "", "DIAG " & nota & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.GetHashCode() & "/" & x.Visible & "/" & x.Text & "/" & String.Join(",", x.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(x))))))))
     End Sub
 
     ' The menu item of that name, in the menus or their submenus (Mono's Items.Find looks at no submenu).
@@ -227,7 +227,7 @@ Public Class ScreensTests
             Digitar(tela, "NCMSHEstoqueTextBox", "21069090")
             Clicar(tela, "Button1")
             Assert.Null(Janela(Function(f) f Is tela, 10))
-            Console.WriteLine("TELA " & tela.GetHashCode() & " " & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.GetHashCode() & "/" & x.Visible)))
+            nota = ("TELA " & tela.GetHashCode() & " " & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.GetHashCode() & "/" & x.Visible)))
             Assert.Equal("21069090", CStr(Sql("SELECT NCMSHEstoque FROM TAB_ESTOQUE WHERE CodigoBarrasEstoque = @p0", codigo)))
         Finally
             Encerrar()
@@ -377,6 +377,7 @@ Public Class ScreensTests
         End Try
     End Sub
     Private Shared diag As String = ""
+    Private Shared nota As String = ""
     <Fact>
     Public Sub DiagTmp()
         Dim pdv = AbrirPDV(2)
