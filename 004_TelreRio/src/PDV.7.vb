@@ -11,10 +11,6 @@ Partial Public Class PDV
         TAB_VENDA_PRODUTOSBindingSource.DataMember = ""
         TAB_VENDA_PRODUTOSBindingSource.DataSource = Me._OBSATODataSet.TAB_VENDA_PRODUTOS
         LigarCaixasMarcadas(Me)
-        For Each Grade As DataGridView In {TAB_VENDA_PRODUTOSDataGridView, TAB_VENDA_PRODUTOSDataGridView1}
-            Grade.DataSource = Nothing
-            Grade.DataSource = TAB_VENDA_PRODUTOSBindingSource
-        Next
         ' Mono: uma imagem nula (DBNull) numa PictureBox ligada interrompe a atualização das demais
         ' caixas da mesma fonte; uma imagem vazia faz as vezes do nulo.
         For Each Foto As PictureBox In {FotoProdutoEstoquePictureBox, ImagemCliVendaPictureBox, ImageQrCodeNFCeVendaPictureBox, LogoEmpresaPictureBox}
@@ -39,23 +35,6 @@ Partial Public Class PDV
             Adicionar_NovaVenda()
         End If
         ProdutoTextBox.Focus()
-    End Sub
-
-    ''' <summary>
-    ''' Mono: as caixas ligadas aos itens antes da troca da fonte ficam presas à fonte antiga e são
-    ''' ligadas de novo aos mesmos campos.
-    ''' </summary>
-    Private Sub RefazLigacoesItens(Pai As Control)
-        For Each Caixa As Control In Pai.Controls
-            For Each Ligacao As Binding In Caixa.DataBindings.Cast(Of Binding).ToList()
-                If Ligacao.DataSource Is TAB_VENDA_PRODUTOSBindingSource Then
-                    Caixa.DataBindings.Remove(Ligacao)
-                    Ligacao = New Binding(Ligacao.PropertyName, TAB_VENDA_PRODUTOSBindingSource, Ligacao.BindingMemberInfo.BindingField, True)
-                    Caixa.DataBindings.Add(Ligacao)
-                End If
-            Next
-            RefazLigacoesItens(Caixa)
-        Next
     End Sub
 
     ''' <summary>

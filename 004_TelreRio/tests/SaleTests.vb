@@ -46,10 +46,16 @@ Public Class SaleTests
 
     ' Logs a new level-3 user in and returns the Login and PDV windows.
     Private Shared Function AbrirPDV(ByRef login As Form) As Form
-        ' The settings as shipped (user.config is shared with other runs): no sale left pending by an
-        ' earlier test (RecuperarVenda), the discount limit, the printing and stock options.
+        ' The settings the sale reads, as shipped (user.config is shared with other runs): no sale left
+        ' pending by an earlier test (RecuperarVenda), the discount limit, printing and stock options.
         Dim ajustes = CType(Configuracao(), ApplicationSettingsBase)
-        ajustes.Reset()
+        For Each nome In {"VendaPendente", "AbilitaAlteracaoQtdPreco", "AbilitaGaveta", "BaixaEstoquePeloSqlServer", "BloquearAtacado", "BloqueiaiTemSemEstoque", "Bloqueiaregistros", "CalcularPercVendaNosItens",
+                          "CorFontePanelVendaAndamento", "CorFontePanelVendaConcluida", "CorFundoPanelVendaAndamento", "CorFundoPanelVendaConcluida", "DescontoMaxVendedor", "DistanciaTextoY", "EspacoLinas",
+                          "FimDoc", "GravarVendasFim", "HabilitaDiversos", "ImpressaoGenerica", "LocalTextoCabecalho", "MelhoraPesquisaPDV", "ModoMercado", "NaoImprimirVenda", "NaoPerguntarAcumulaItemVenda",
+                          "PagamentoSelecionado", "PedirVendedorNaFinalizacao", "PrecoAtacado", "TaxaCartao", "TaxaCrediario", "TaxaOutros", "TemaPDV", "TemaPadrao", "TipodePedido", "UsuPDV", "VendaFiscal", "VenderControleEstPDV"}
+            Dim p = ajustes.Properties(nome)
+            ajustes(nome) = ComponentModel.TypeDescriptor.GetConverter(p.PropertyType).ConvertFromString(Nothing, Globalization.CultureInfo.InvariantCulture, CStr(p.DefaultValue))
+        Next
         ajustes.Save()
         Dim senha = "s" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Sql("INSERT INTO TAB_USUARIOS (Nivel, Usuario, Senha) VALUES (3, 'CAIXA', @p0)", senha)

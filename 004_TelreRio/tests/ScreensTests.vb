@@ -380,19 +380,20 @@ Public Class ScreensTests
     Private Shared nota As String = ""
     <Fact>
     Public Sub DiagTmp()
-        Dim pdv = AbrirPDV(2)
-        diag = CStr(pdv.Invoke(Function() Achar(Of TextBox)(pdv, "NivelTextBox").Text & "|" & ItemDoMenu(Achar(Of MenuStrip)(pdv, "MenuStrip1").Items, "PAGARToolStripMenuItem").Enabled))
-        pdv.BeginInvoke(Sub()
-                            Try
-                                ItemDoMenu(Achar(Of MenuStrip)(pdv, "MenuStrip1").Items, "PAGARToolStripMenuItem").PerformClick()
-                                diag &= " clicked"
-                            Catch ex As Exception
-                                diag &= ex.ToString()
-                            End Try
-                        End Sub)
-        Thread.Sleep(5000)
-        diag &= String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.Visible))
-        Encerrar()
+        Dim codigo = "T" & Marca()
+        Produto(codigo, "TRIBUTADO " & codigo, 3D, 10D)
+        Dim pdv = AbrirPDV()
+        LancarItem(pdv, codigo)
+        Dim tela = AbrirPeloMenu(Of TabTributacao)(pdv, "TributaçãoToolStripMenuItem")
+        Digitar(tela, "NCMSHEstoqueTextBox", "21069090")
+        diag = CStr(tela.Invoke(Function()
+                                    Try
+                                        Achar(Of Button)(tela, "Button1").PerformClick()
+                                        Return "ok"
+                                    Catch ex As Exception
+                                        Return ex.ToString()
+                                    End Try
+                                End Function))
         Assert.True(False, diag)
     End Sub
 End Class
