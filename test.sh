@@ -14,8 +14,15 @@ source stubs/standins.sh
 
 RUNNER=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 out="$RUN/tests.log"
-runtests() { # dll [xunit options]: one runner under Xvfb; a run that hangs (10 minutes) or ends with no summary is an error
-  timeout 600 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "$@" -parallel none -noshadow > "$RUN/one.log" 2>&1
+runtests() { # dll [xunit options]: one runner under Xvfb; a run that hangs (5 minutes) or ends with no summary is an error
+  timeout 300 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "$@" -parallel none -noshadow > "$RUN/one.log" 2>&1 &
+  local pid=$!
+  # A window thread the program leaves behind can keep Mono alive after the summary: stop it then.
+  while kill -0 $pid 2>/dev/null; do
+    grep -q 'Total:' "$RUN/one.log" && { sleep 3; pkill -P $pid; pkill -f "xunit.console.exe $1"; break; }
+    sleep 1
+  done
+  wait $pid 2>/dev/null
   cat "$RUN/one.log" | tee -a "$out"
   grep -q 'Total:' "$RUN/one.log" || echo "   $(basename "$1"):${3:-all}  Total: 1, Errors: 1, Failed: 0, Skipped: 0 (no summary)" | tee -a "$out"
 }

@@ -11,6 +11,10 @@ Partial Public Class PDV
         TAB_VENDA_PRODUTOSBindingSource.DataMember = ""
         TAB_VENDA_PRODUTOSBindingSource.DataSource = Me._OBSATODataSet.TAB_VENDA_PRODUTOS
         LigarCaixasMarcadas(Me)
+        For Each Grade As DataGridView In {TAB_VENDA_PRODUTOSDataGridView, TAB_VENDA_PRODUTOSDataGridView1}
+            Grade.DataSource = Nothing
+            Grade.DataSource = TAB_VENDA_PRODUTOSBindingSource
+        Next
         ' Mono: uma imagem nula (DBNull) numa PictureBox ligada interrompe a atualização das demais
         ' caixas da mesma fonte; uma imagem vazia faz as vezes do nulo.
         For Each Foto As PictureBox In {FotoProdutoEstoquePictureBox, ImagemCliVendaPictureBox, ImageQrCodeNFCeVendaPictureBox, LogoEmpresaPictureBox}

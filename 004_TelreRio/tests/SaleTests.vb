@@ -112,7 +112,11 @@ Public Class SaleTests
             Dim abertas = Application.OpenForms.Cast(Of Form)().Reverse().ToList()
             For Each f In abertas
                 Try
-                    f.BeginInvoke(Sub() f.Close())
+                    ' A question (Sim/Não) cannot be closed: it is answered with its last button.
+                    f.BeginInvoke(Sub()
+                                      Dim botao = f.Controls.OfType(Of Button)().LastOrDefault()
+                                      If f.GetType().Name = "MessageBoxForm" AndAlso botao IsNot Nothing Then botao.PerformClick() Else f.Close()
+                                  End Sub)
                 Catch ex As Exception
                 End Try
             Next

@@ -389,11 +389,13 @@ Public Class ScreensTests
         diag = CStr(tela.Invoke(Function()
                                     Try
                                         Achar(Of Button)(tela, "Button1").PerformClick()
-                                        Return "ok"
+                                        Return "ok vis=" & tela.Visible & " disp=" & tela.IsDisposed
                                     Catch ex As Exception
                                         Return ex.ToString()
                                     End Try
                                 End Function))
+        Thread.Sleep(3000)
+        diag &= " later vis=" & tela.Visible & " disp=" & tela.IsDisposed & " ncm=" & CStr(Sql("SELECT NCMSHEstoque FROM TAB_ESTOQUE WHERE CodigoBarrasEstoque = @p0", codigo))
         Assert.True(False, diag)
     End Sub
 End Class
