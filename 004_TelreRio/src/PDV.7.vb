@@ -11,6 +11,7 @@ Partial Public Class PDV
         TAB_VENDA_PRODUTOSBindingSource.DataMember = ""
         TAB_VENDA_PRODUTOSBindingSource.DataSource = Me._OBSATODataSet.TAB_VENDA_PRODUTOS
         LigarCaixasMarcadas(Me)
+        ' Mono: as grades só acompanham a fonte trocada quando ligadas de novo.
         For Each Grade As DataGridView In {TAB_VENDA_PRODUTOSDataGridView, TAB_VENDA_PRODUTOSDataGridView1}
             Grade.DataSource = Nothing
             Grade.DataSource = TAB_VENDA_PRODUTOSBindingSource

@@ -66,6 +66,7 @@ Public Class SaleTests
         programa.IsBackground = True
         programa.Start()
         login = Janela(Function(f) TypeOf f Is Login)
+        contexto = CType(login.Invoke(Function() SynchronizationContext.Current), SynchronizationContext)
         Entrar(login, senha)
         Return Janela(Function(f) TypeOf f Is PDV)
     End Function
@@ -100,8 +101,9 @@ Public Class SaleTests
         Return String.Join("; ", Application.OpenForms.Cast(Of Form)().Select(Function(f) If(f.GetType().Name = "MessageBoxForm", f.Text & ": " & Texto(f), f.GetType().Name)))
     End Function
 
-    ' The thread of the program's Main.
+    ' The thread of the program's Main, and its synchronization context.
     Private Shared programa As Thread
+    Private Shared contexto As SynchronizationContext
 
     ' Ends the program whatever state the test left it in: closes its windows (message boxes and
     ' dialogs first), then ends its message loop, and waits for its thread, which would otherwise keep
@@ -109,8 +111,8 @@ Public Class SaleTests
     Private Shared Sub Encerrar()
         Dim fim = DateTime.Now.AddSeconds(20)
         Do While programa IsNot Nothing AndAlso programa.IsAlive AndAlso DateTime.Now < fim
-            Dim abertas = Application.OpenForms.Cast(Of Form)().Reverse().ToList()
-            For Each f In abertas
+            Dim janelas = Application.OpenForms.Cast(Of Form)().Reverse().ToList()
+            For Each f In janelas
                 Try
                     ' A question (Sim/Não) cannot be closed: it is answered with its last button.
                     f.BeginInvoke(Sub()
@@ -121,12 +123,8 @@ Public Class SaleTests
                 End Try
             Next
             If programa.Join(2000) Then Exit Do
-            For Each f In abertas.Take(1)
-                Try
-                    f.BeginInvoke(Sub() Application.ExitThread())
-                Catch ex As Exception
-                End Try
-            Next
+            ' A dialog whose window is already gone keeps its loop: the program's thread is told to end.
+            contexto.Post(Sub(x) Application.ExitThread(), Nothing)
             programa.Join(2000)
         Loop
         If programa IsNot Nothing AndAlso programa.IsAlive Then programa.Abort()

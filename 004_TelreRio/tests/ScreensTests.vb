@@ -378,6 +378,15 @@ Public Class ScreensTests
     End Sub
     Private Shared diag As String = ""
     Private Shared nota As String = ""
+    <Runtime.InteropServices.DllImport("libX11")>
+    Private Shared Function XOpenDisplay(nome As IntPtr) As IntPtr
+    End Function
+    <Runtime.InteropServices.DllImport("libX11")>
+    Private Shared Function XSetInputFocus(display As IntPtr, janela As IntPtr, reverter As Integer, tempo As IntPtr) As Integer
+    End Function
+    <Runtime.InteropServices.DllImport("libX11")>
+    Private Shared Function XCloseDisplay(display As IntPtr) As Integer
+    End Function
     <Fact>
     Public Sub DiagTmp()
         Dim codigo = "T" & Marca()
@@ -385,17 +394,34 @@ Public Class ScreensTests
         Dim pdv = AbrirPDV()
         LancarItem(pdv, codigo)
         Dim tela = AbrirPeloMenu(Of TabTributacao)(pdv, "TributaçãoToolStripMenuItem")
-        Digitar(tela, "NCMSHEstoqueTextBox", "21069090")
-        diag = CStr(tela.Invoke(Function()
-                                    Try
-                                        Achar(Of Button)(tela, "Button1").PerformClick()
-                                        Return "ok vis=" & tela.Visible & " disp=" & tela.IsDisposed
-                                    Catch ex As Exception
-                                        Return ex.ToString()
-                                    End Try
-                                End Function))
-        Thread.Sleep(3000)
-        diag &= " later vis=" & tela.Visible & " disp=" & tela.IsDisposed & " ncm=" & CStr(Sql("SELECT NCMSHEstoque FROM TAB_ESTOQUE WHERE CodigoBarrasEstoque = @p0", codigo))
+        Dim janela = CType(tela.Invoke(Function() tela.Handle), IntPtr)
+        Dim display = XOpenDisplay(IntPtr.Zero)
+        XSetInputFocus(display, janela, 2, IntPtr.Zero)
+        XCloseDisplay(display)
+        Thread.Sleep(500)
+        tela.Invoke(Sub()
+                        Dim c = Achar(Of TextBox)(tela, "NCMSHEstoqueTextBox")
+                        diag &= "f0=" & Achar(Of TextBox)(tela, "OrigemTrbEstoqueTextBox").Focus()
+                    End Sub)
+        Thread.Sleep(300)
+        tela.Invoke(Sub()
+                        Dim c = Achar(Of TextBox)(tela, "NCMSHEstoqueTextBox")
+                        diag &= "f1=" & c.Focus()
+                    End Sub)
+        Thread.Sleep(300)
+        tela.Invoke(Sub()
+                        Dim c = Achar(Of TextBox)(tela, "NCMSHEstoqueTextBox")
+                        diag &= " focused=" & c.Focused & " act=" & If(tela.ActiveControl Is Nothing, "", tela.ActiveControl.Name)
+                        AddHandler c.Validating, Sub() diag &= " VALIDATING"
+                        c.Text = "21069090"
+                    End Sub)
+        Thread.Sleep(300)
+        tela.Invoke(Sub()
+                        diag &= " f2=" & Achar(Of TextBox)(tela, "OrigemTrbEstoqueTextBox").Focus()
+                    End Sub)
+        Thread.Sleep(300)
+        diag &= " row=" & CStr(tela.Invoke(Function() CType(tela.Controls.Find("TAB_ESTOQUEBindingSource", True).Length, Object)))
+        diag &= " val=" & CStr(tela.Invoke(Function() Achar(Of TextBox)(tela, "NCMSHEstoqueTextBox").DataBindings(0).BindingManagerBase.Current("NCMSHEstoque").ToString()))
         Assert.True(False, diag)
     End Sub
 End Class
