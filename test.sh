@@ -6,7 +6,7 @@ cd "$(dirname "$0")"
 export MONO_IOMAP=all LANG=pt_BR.UTF-8
 RUN=${TELRERIO_RUN:-/tmp/telrerio-run}
 rm -rf "$RUN"; mkdir -p "$RUN"
-export XDG_DATA_HOME=$RUN/data   # the settings the program saves (user.config) start afresh each run
+runs=0   # each runner gets its own folder for the settings the program saves (user.config)
 
 dotnet build TelreRio.slnx -nologo -v q -clp:ErrorsOnly || { echo "0 passed, 1 failed"; exit 1; }
 
@@ -15,7 +15,7 @@ source stubs/standins.sh
 RUNNER=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 out="$RUN/tests.log"
 runtests() { # dll [xunit options]: one runner under Xvfb; a run that hangs (5 minutes) or ends with no summary is an error
-  timeout 300 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "$@" -parallel none -noshadow > "$RUN/one.log" 2>&1 &
+  XDG_DATA_HOME=$RUN/data-$((++runs)) timeout 300 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "$@" -parallel none -noshadow > "$RUN/one.log" 2>&1 &
   local pid=$!
   # A window thread the program leaves behind can keep Mono alive after the summary: stop it then.
   while kill -0 $pid 2>/dev/null; do
