@@ -15,7 +15,8 @@ source stubs/standins.sh
 RUNNER=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 out="$RUN/tests.log"
 runtests() { # dll [xunit options]: one runner under Xvfb; a run that hangs (5 minutes) or ends with no summary is an error
-  XDG_DATA_HOME=$RUN/data-$((++runs)) timeout 300 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "$@" -parallel none -noshadow > "$RUN/one.log" 2>&1 &
+  runs=$((runs + 1))
+  XDG_DATA_HOME=$RUN/data-$runs timeout 300 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "$@" -parallel none -noshadow > "$RUN/one.log" 2>&1 &
   local pid=$!
   # A window thread the program leaves behind can keep Mono alive after the summary: stop it then.
   while kill -0 $pid 2>/dev/null; do
