@@ -15,15 +15,19 @@ source stubs/standins.sh
 RUNNER=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 out="$RUN/tests.log"
 runtests() { # dll [xunit options]: one runner under Xvfb; a run that hangs (5 minutes) or ends with no summary is an error
-  runs=$((runs + 1))
-  XDG_DATA_HOME=$RUN/data-$runs timeout 300 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "$@" -parallel none -noshadow > "$RUN/one.log" 2>&1 &
-  local pid=$!
-  # A window thread the program leaves behind can keep Mono alive after the summary: stop it then.
-  while kill -0 $pid 2>/dev/null; do
-    grep -q 'Total:' "$RUN/one.log" && { sleep 3; pkill -P $pid; pkill -f "xunit.console.exe $1"; break; }
-    sleep 1
+  for attempt in 1 2; do # Mono sometimes hangs unloading the tests' domain after they all finished: such a run goes again
+    runs=$((runs + 1)); local fin=0
+    XDG_DATA_HOME=$RUN/data-$runs timeout 300 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" "$@" -parallel none -noshadow > "$RUN/one.log" 2>&1 &
+    local pid=$!
+    # A window thread the program leaves behind can keep Mono alive after the summary: stop it then.
+    while kill -0 $pid 2>/dev/null; do
+      grep -q 'Total:' "$RUN/one.log" && { sleep 3; break; }
+      grep -q 'Finished:' "$RUN/one.log" && fin=$((fin + 1)) && [ $fin -gt 30 ] && break
+      sleep 1
+    done
+    pkill -P $pid; pkill -f "xunit.console.exe $1"; wait $pid 2>/dev/null
+    grep -q 'Total:' "$RUN/one.log" && break
   done
-  wait $pid 2>/dev/null
   cat "$RUN/one.log" | tee -a "$out"
   grep -q 'Total:' "$RUN/one.log" || echo "   $(basename "$1"):${3:-all}  Total: 1, Errors: 1, Failed: 0, Skipped: 0 (no summary)" | tee -a "$out"
 }
