@@ -6,7 +6,7 @@ Imports System.Threading
 
 ' The other screens of PDV's menus, each opened from the program's start (Login, then PDV) as its
 ' menu does and driven through its own buttons. Needs the SQL Server stand-in on 127.0.0.1:1433, the
-' remote-message stand-in on 127.0.0.1:8081 (keeping what it gets in $TELRERIO_RUN/remote) and a
+' remote-message stand-in on 127.0.0.1:8081 (keeping what it gets in $TELRERIO_RUN) and a
 ' display (xvfb-run).
 Public Class ScreensTests
 
@@ -239,17 +239,17 @@ Public Class ScreensTests
     End Sub
 
     <Fact(Skip:="issue 16 open: the screens' tests were being finished at the stop (a run could hang)")>
-    Public Sub Tributacao_GravaNCMDoItemDaVenda()
+    Public Sub Tributacao_GravaCFOPDoItemDaVenda()
         Dim codigo = "T" & Marca()
         Produto(codigo, "TRIBUTADO " & codigo, 3D, 10D)
         Dim pdv = AbrirPDV()
         Try
             LancarItem(pdv, codigo)
             Dim tela = AbrirPeloMenu(Of TabTributacao)(pdv, "TributaçãoToolStripMenuItem")
-            Digitar(tela, "NCMSHEstoqueTextBox", "21069090")
+            Digitar(tela, "CFOPSaidaPdEstoqueTextBox", "5405")
             Clicar(tela, "Button1")
             Fechada(tela)
-            Assert.Equal("21069090", CStr(Sql("SELECT NCMSHEstoque FROM TAB_ESTOQUE WHERE CodigoBarrasEstoque = @p0", codigo)))
+            Assert.Equal("5405", CStr(Sql("SELECT CFOPSaidaPdEstoque FROM TAB_ESTOQUE WHERE CodigoBarrasEstoque = @p0", codigo)))
         Finally
             Encerrar()
         End Try
@@ -380,7 +380,7 @@ Public Class ScreensTests
 
     <Fact(Skip:="issue 16 open: the screens' tests were being finished at the stop (a run could hang)")>
     Public Sub Remoto_MandaMensagemETelaAoServidor()
-        Dim pasta = Path.Combine(If(Environment.GetEnvironmentVariable("TELRERIO_RUN"), "/tmp/telrerio-run"), "remote")
+        Dim pasta = If(Environment.GetEnvironmentVariable("TELRERIO_RUN"), "/tmp/telrerio-run")
         Dim mensagens = Path.Combine(pasta, "mensagens.txt")
         Dim telas = If(Directory.Exists(pasta), Directory.GetFiles(pasta, "tela-*").Length, 0)
         Dim texto = "EXCLUIR VENDA " & Marca()
