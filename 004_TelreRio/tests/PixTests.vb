@@ -187,8 +187,9 @@ Public Class PixTests
             Assert.True(String.IsNullOrEmpty(TokenRec))
             caixa.Invoke(Sub() caixa.Close())
         Finally
-            Ajustes()("PixClienteSecret") = ClienteSecret
-            Ajustes().Save()
+            ' Back to the right secret the same way, so that the FrmCfPix the program keeps reads it too.
+            Botao(pix, "Button1Config")
+            Salvar(Janela(Function(f) TypeOf f Is Config), ClienteSecret)
         End Try
     End Sub
 

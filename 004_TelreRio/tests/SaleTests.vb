@@ -191,7 +191,7 @@ Public Class SaleTests
                   Produto("B" & id, "BETA " & id, 5D, 20D)
                   Produto("C" & id, "GAMA " & id, 3D, 9D)
                   Sql("INSERT INTO TAB_FORMA_PAG_REC (DescricaoFormaPag, GerarConta) VALUES ('DINHEIRO', 0), ('CREDIARIO ' + @p0, 1)", id)
-                  Dim pdfs = Directory.GetFiles(Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")).Length
+                  Dim pdfs = Directory.GetFiles(Directory.CreateDirectory(Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")).FullName).Length
                   Dim login As Form = Nothing
                   Dim pdv = AbrirPDV(login)
                   pdv.Invoke(Sub() CType(Campo(pdv, "CheckBoxNaoImprimirVenda"), CheckBox).Checked = False)
