@@ -120,6 +120,7 @@ Partial Public Class CaixaPDV
 
     End Sub
     Private Sub CaixaPDV_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        LigarNoMono(Me)
         ' The level is text compared with a number, so a non-numeric level throws. Lower levels
         ' only lose sight of the checkboxes; the saved filter values below still apply to them.
         If PDV.NivelTextBox.Text < 3 Then

@@ -90,6 +90,7 @@ Partial Public Class InformaValorFechamento
             PDV.Close()
 
             Login.Show()
+            VoltarAoLoginNoMono(Me, False)
         End If
     End Sub
 
@@ -111,6 +112,7 @@ Partial Public Class InformaValorFechamento
         Me.TableAdapterManager.UpdateAll(Me._OBSATODataSet)
     End Sub
     Private Sub InformaValorFechamento_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        LigarNoMono(Me)
         LabelStatuscaixa.Text = My.Settings.StatusCaixa
 
         ' With shift change enabled and the register still open, the start date moves back one

@@ -60,6 +60,7 @@ Public Class Sangria
     End Sub
 
     Private Sub Sangria_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        LigarNoMono(Me)
         ' Loads only the row for today's date and this machine's name. Both date bounds are the
         ' same dd/MM/yyyy string.
         TAB_CAIXA1TableAdapter.FillDataComputador(Me._OBSATODataSet.TAB_CAIXA1, Date.Now.ToString("dd/MM/yyyy"), Date.Now.ToString("dd/MM/yyyy"), My.Computer.Name)

@@ -17,6 +17,7 @@ Public Class Suprimento
             PDV.Close()
             Login.Show()
             Login.Button1.PerformClick()
+            VoltarAoLoginNoMono(Me, True)
         Else
 
             ' A different operator from the one on the open record gets a new record of their own
@@ -32,6 +33,7 @@ Public Class Suprimento
                 PDV.Close()
                 Login.Show()
                 Login.Button1.PerformClick()
+                VoltarAoLoginNoMono(Me, True)
             Else
                 ' Must run before SALVARCAIXA1 so the summed amount is what gets saved.
                 LancarSup()
@@ -64,6 +66,7 @@ Public Class Suprimento
     End Sub
 
     Private Sub Suprimento_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        LigarNoMono(Me)
         ' Both bounds are today's date with the time dropped, so only today's rows for this
         ' computer are loaded.
         Me.TAB_CAIXA1TableAdapter.FillDataDiariaComputador(Me._OBSATODataSet.TAB_CAIXA1, CDate(Date.Now.ToString("dd/MM/yyyy")), CDate(Date.Now.ToString("dd/MM/yyyy")), My.Computer.Name)

@@ -5,6 +5,8 @@ Public Class TabClientes
     ''' sale has no customer name.
     ''' </summary>
     Private Sub TabClientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono: the bindings do what .NET's do (LigarNoMono).
+        LigarNoMono(Me)
         If PDV.NomeCliVendaTextBox.Text <> "" Then
             CodigoClienteTextBox.Text = 0
             NomeClienteTextBox.Text = PDV.NomeCliVendaTextBox.Text

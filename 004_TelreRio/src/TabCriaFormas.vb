@@ -6,6 +6,8 @@ Public Class TabCriaFormas
     End Sub
 
     Private Sub TabCriaFormas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono: the bindings do what .NET's do (LigarNoMono).
+        LigarNoMono(Me)
         ' Filling can move the combo box and overwrite TextBox1, so the saved choice is loaded
         ' afterwards.
         Me.TAB_FORMA_PAG_RECTableAdapter.Fill(Me._OBSATODataSet.TAB_FORMA_PAG_REC)

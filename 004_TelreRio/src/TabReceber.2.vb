@@ -10,6 +10,9 @@ Partial Public Class TabReceber
         For Each Campo As Control In {DtDeposito1ReceberDateTimePicker, DtDeposito2ReceberDateTimePicker, DtCompensaReceberDateTimePicker, DtDevolucao1ReceberDateTimePicker, DtDevolucao2ReceberDateTimePicker, QuitadaCheckBox, QuitadaCheckBox1}
             Campo.DataBindings.Clear()
         Next
+        ' Mono: the end of InitializeComponent drops the relation of the haver list (it then lists the
+        ' receivables themselves); setting it again makes it the current receivable's haver rows.
+        TAB_HAVER_RECBindingSource.DataMember = "TAB_RECEBER_TAB_HAVER_REC"
     End Sub
 
     ''' <summary>

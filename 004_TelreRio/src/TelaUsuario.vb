@@ -2,11 +2,13 @@ Public Class TelaUsuario
     Private Sub SalvarCaixa1()
         Me.Validate()
         Me.TAB_USUARIOSBindingSource.EndEdit()
+        Me.TAB_CAIXA1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._OBSATODataSet)
     End Sub
 
 
     Private Sub TelaUsuario_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        LigarNoMono(Me)
         Me.TAB_CAIXA1TableAdapter.FillDataComputador(Me._OBSATODataSet.TAB_CAIXA1, CDate(Date.Now.ToString("dd/MM/yyyy")), CDate(Date.Now.ToString("dd/MM/yyyy")), My.Computer.Name)
         Me.TAB_USUARIOSTableAdapter.Fill(Me._OBSATODataSet.TAB_USUARIOS)
     End Sub

@@ -15,14 +15,17 @@ Public Class ReceivablesTests
         Return Sql("SELECT " & coluna & " FROM TAB_RECEBER WHERE ControleReceber = @p0", numero)
     End Function
 
-    ' Opens receivables from the menu and searches the customer by name (Enter in the search box).
+    ' Opens receivables from the menu and finds the customer as Pesquisa Avançada (on by default) does:
+    ' the name typed lists the customers (Enter), and Enter on that list shows its receivables.
     Private Shared Function Pesquisar(pdv As Form, cliente As String) As Form
+        Sql("INSERT INTO TAB_CLIENTE (NomeCliente) VALUES (@p0)", cliente)
         Menu(pdv, "TITULOSCONTASToolStripMenuItem")
         Dim tela = Janela(Function(f) TypeOf f Is TabReceber)
-        tela.Invoke(Sub()
-                        Controle(Of CheckBox)(tela, "CheckBox1").Checked = False
+        Fazer(tela, Sub()
+                        Assert.True(Controle(Of CheckBox)(tela, "CheckBox1").Checked)
                         Controle(Of TextBox)(tela, "TextBox1").Text = cliente
                         Tecla(Controle(Of TextBox)(tela, "TextBox1"), Keys.Enter)
+                        Tecla(Controle(Of DataGridView)(tela, "TAB_CLIENTEDataGridView"), Keys.Enter)
                     End Sub)
         Return tela
     End Function
@@ -33,137 +36,145 @@ Public Class ReceivablesTests
 
     ' Makes the row of the receivable current and presses Seleciona.
     Private Shared Sub Selecionar(tela As Form, numero As Integer)
-        tela.Invoke(Sub()
+        Fazer(tela, Sub()
                         Dim grade = Controle(Of DataGridView)(tela, "TAB_RECEBERDataGridView")
                         grade.CurrentCell = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(32).Value) = numero).Cells(1)
                         Controle(Of Button)(tela, "Button2").PerformClick()
                     End Sub)
     End Sub
 
-    <Fact(Skip:="work in progress: the program does not always end when the test closes it (Mono), and a run can hang")>
+    <Fact>
     Public Sub Pesquisa_MostraAsContasAbertasComAtrasoEJuros()
         Dim cliente = "CLIENTE " & Marca()
         Dim vencida = Conta(cliente, 100, -30), aVencer = Conta(cliente, 50, 10)
         Sql("UPDATE TAB_RECEBER SET StatusReceber = 'RECEBIDA' WHERE ControleReceber = @p0", Conta(cliente, 70, -5))
-        Ajustes()("TaxaCrediario") = "3"
+        Padrao("TaxaCrediario", "3")
         Dim login As Form = Nothing, programa As Thread = Nothing
         Dim pdv = Abrir(login, programa)
-        Dim tela = Pesquisar(pdv, cliente)
-
-        tela.Invoke(Sub()
-                        Assert.Equal(2, Linhas(tela).Count)
-                        Dim atrasada = Linhas(tela).Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(32).Value) = vencida)
-                        Assert.Equal(30, CInt(atrasada.Cells(6).Value))
-                        ' 3% a month of 100 over 30 days
-                        Assert.Equal(3.0, CDbl(atrasada.Cells(10).Value), 2)
-                        Assert.Equal(103.0, CDbl(atrasada.Cells(14).Value), 2)
-                        Assert.Equal(FormatNumber(150), Controle(Of Label)(tela, "LabelDivida").Text)
-                        Assert.Equal(FormatNumber(3), Controle(Of Label)(tela, "LabelJuros").Text)
-                        Assert.Equal(FormatNumber(100), Controle(Of Label)(tela, "LabelvalorVencido").Text)
-                        Assert.False(Controle(Of Button)(tela, "ButtonQuitar").Enabled)
-                    End Sub)
-        Ajustes()("TaxaCrediario") = "0"
-        Fechar(login, programa)
+        Try
+            Dim tela = Pesquisar(pdv, cliente)
+            Fazer(tela, Sub()
+                            Assert.Equal(2, Linhas(tela).Count)
+                            Dim atrasada = Linhas(tela).Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(32).Value) = vencida)
+                            Assert.Equal(30, CInt(atrasada.Cells(6).Value))
+                            ' 3% a month of 100 over 30 days
+                            Assert.Equal(3.0, CDbl(atrasada.Cells(10).Value), 2)
+                            Assert.Equal(103.0, CDbl(atrasada.Cells(14).Value), 2)
+                            Assert.Equal(FormatNumber(150), Controle(Of Label)(tela, "LabelDivida").Text)
+                            Assert.Equal(FormatNumber(3), Controle(Of Label)(tela, "LabelJuros").Text)
+                            Assert.Equal(FormatNumber(100), Controle(Of Label)(tela, "LabelvalorVencido").Text)
+                            Assert.False(Controle(Of Button)(tela, "ButtonQuitar").Enabled)
+                        End Sub)
+        Finally
+            Padrao("TaxaCrediario", "0")
+            Fechar(login, programa)
+        End Try
     End Sub
 
-    <Fact(Skip:="work in progress: the program does not always end when the test closes it (Mono), and a run can hang")>
+    <Fact>
     Public Sub Quitar_DuasSelecionadas_FicamRecebidasEImprimeRecibo()
         Dim cliente = "CLIENTE " & Marca()
         Dim a = Conta(cliente, 100, 5), b = Conta(cliente, 50, 35), c = Conta(cliente, 30, 65)
         Dim login As Form = Nothing, programa As Thread = Nothing
         Dim pdv = Abrir(login, programa)
-        Dim tela = Pesquisar(pdv, cliente)
-        Dim impressas = Paginas(tela, "PrintDocument1")
-
-        Selecionar(tela, a)
-        Selecionar(tela, b)
-        tela.Invoke(Sub()
-                        Assert.Equal(FormatNumber(150), Controle(Of Label)(tela, "LabelValorReceberSelecionado").Text)
-                        Controle(Of Button)(tela, "ButtonQuitar").PerformClick()
-                        Assert.Equal(1, Linhas(tela).Count)
-                        Assert.Equal(FormatNumber(30), Controle(Of Label)(tela, "LabelDivida").Text)
-                    End Sub)
-
-        Assert.Equal("RECEBIDA", Campo(a, "StatusReceber"))
-        Assert.Equal("RECEBIDA", Campo(b, "StatusReceber"))
-        Assert.Equal(Date.Now.ToString("dd/MM/yyyy"), Campo(b, "DataPagamentoReceber"))
-        Assert.Equal("NÃO PAGO", Campo(c, "StatusReceber"))
-        Assert.Equal(1, impressas())
-        Fechar(login, programa)
+        Try
+            Dim tela = Pesquisar(pdv, cliente)
+            Dim impressas = Paginas(tela, "PrintDocument1")
+            Selecionar(tela, a)
+            Selecionar(tela, b)
+            Fazer(tela, Sub()
+                            Assert.Equal(FormatNumber(150), Controle(Of Label)(tela, "LabelValorReceberSelecionado").Text)
+                            Controle(Of Button)(tela, "ButtonQuitar").PerformClick()
+                            Assert.Equal(1, Linhas(tela).Count)
+                            Assert.Equal(FormatNumber(30), Controle(Of Label)(tela, "LabelDivida").Text)
+                        End Sub)
+            Assert.Equal("RECEBIDA", Campo(a, "StatusReceber"))
+            Assert.Equal("RECEBIDA", Campo(b, "StatusReceber"))
+            Assert.Equal(Date.Now.ToString("dd/MM/yyyy"), Campo(b, "DataPagamentoReceber"))
+            Assert.Equal("NÃO PAGO", Campo(c, "StatusReceber"))
+            Assert.Equal(1, impressas())
+        Finally
+            Fechar(login, programa)
+        End Try
     End Sub
 
-    <Fact(Skip:="work in progress: the program does not always end when the test closes it (Mono), and a run can hang")>
+    <Fact>
     Public Sub Quitar_SemSelecao_NaoFazNada()
         Dim cliente = "CLIENTE " & Marca()
         Dim a = Conta(cliente, 100, 5)
         Dim login As Form = Nothing, programa As Thread = Nothing
         Dim pdv = Abrir(login, programa)
-        Dim tela = Pesquisar(pdv, cliente)
-        Dim impressas = Paginas(tela, "PrintDocument1")
-
-        ' Seleciona then Desmarcar Todas: nothing selected again, and Quitar is off.
-        Selecionar(tela, a)
-        tela.Invoke(Sub()
-                        Assert.True(Controle(Of Button)(tela, "ButtonQuitar").Enabled)
-                        Controle(Of Button)(tela, "Button5").PerformClick()
-                        Assert.False(Controle(Of Button)(tela, "ButtonQuitar").Enabled)
-                        Controle(Of Button)(tela, "ButtonQuitar").PerformClick()
-                        Assert.Equal(1, Linhas(tela).Count)
-                    End Sub)
-
-        Assert.Equal("NÃO PAGO", Campo(a, "StatusReceber"))
-        Assert.Equal(0, impressas())
-        Fechar(login, programa)
+        Try
+            Dim tela = Pesquisar(pdv, cliente)
+            Dim impressas = Paginas(tela, "PrintDocument1")
+            ' Seleciona then Desmarcar Todas: nothing selected again, and Quitar is off.
+            Selecionar(tela, a)
+            Fazer(tela, Sub()
+                            Assert.True(Controle(Of Button)(tela, "ButtonQuitar").Enabled)
+                            Controle(Of Button)(tela, "Button5").PerformClick()
+                            Assert.False(Controle(Of Button)(tela, "ButtonQuitar").Enabled)
+                            Controle(Of Button)(tela, "ButtonQuitar").PerformClick()
+                            Assert.Equal(1, Linhas(tela).Count)
+                        End Sub)
+            Assert.Equal("NÃO PAGO", Campo(a, "StatusReceber"))
+            Assert.Equal(0, impressas())
+        Finally
+            Fechar(login, programa)
+        End Try
     End Sub
 
-    <Fact(Skip:="work in progress: the program does not always end when the test closes it (Mono), and a run can hang")>
+    <Fact>
     Public Sub Haver_BaixaParteDaDividaECancelarDesfaz()
         Dim cliente = "CLIENTE " & Marca()
         Dim a = Conta(cliente, 100, 5)
         Dim login As Form = Nothing, programa As Thread = Nothing
         Dim pdv = Abrir(login, programa)
-        Dim tela = Pesquisar(pdv, cliente)
-        Dim impressas = Paginas(tela, "PrintDocument1")
+        Try
+            Dim tela = Pesquisar(pdv, cliente)
+            Dim impressas = Paginas(tela, "PrintDocument1")
+            Fazer(tela, Sub()
+                            Controle(Of Button)(tela, "Button4").PerformClick()
+                            Dim haver = Controle(Of TextBox)(tela, "TextBoxHaver")
+                            Assert.True(haver.Enabled)
+                            haver.Text = "40"
+                            Tecla(haver, Keys.Enter)
+                            Assert.Equal(FormatNumber(60), Controle(Of Label)(tela, "LabelDivida").Text)
+                        End Sub)
+            Assert.Equal(60.0, CDbl(Campo(a, "ValorDividaReceber")), 2)
+            Assert.Equal(40.0, CDbl(Campo(a, "TotalPagoReceber")), 2)
+            Assert.Equal(40.0, CDbl(Sql("SELECT ValorHaver FROM TAB_HAVER_REC WHERE CodCliHaver = @p0 AND DataCancelamentoHaver IS NULL", a)), 2)
+            Assert.Equal(1, impressas())
 
-        tela.Invoke(Sub()
-                        Controle(Of Button)(tela, "Button4").PerformClick()
-                        Dim haver = Controle(Of TextBox)(tela, "TextBoxHaver")
-                        Assert.True(haver.Enabled)
-                        haver.Text = "40"
-                        Tecla(haver, Keys.Enter)
-                        Assert.Equal(FormatNumber(60), Controle(Of Label)(tela, "LabelDivida").Text)
-                    End Sub)
-        Assert.Equal(60.0, CDbl(Campo(a, "ValorDividaReceber")), 2)
-        Assert.Equal(40.0, CDbl(Campo(a, "TotalPagoReceber")), 2)
-        Assert.Equal(40.0, CDbl(Sql("SELECT ValorHaver FROM TAB_HAVER_REC WHERE CodCliHaver = @p0 AND DataCancelamentoHaver IS NULL", a)), 2)
-        Assert.Equal(1, impressas())
-
-        Clicar(tela, "Button9")
-        Assert.Equal(100.0, CDbl(Campo(a, "ValorDividaReceber")), 2)
-        Assert.Equal(0.0, CDbl(Campo(a, "TotalPagoReceber")), 2)
-        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM TAB_HAVER_REC WHERE CodCliHaver = @p0 AND DataCancelamentoHaver IS NULL", a)))
-        Fechar(login, programa)
+            Fazer(tela, Sub() Controle(Of Button)(tela, "Button9").PerformClick())
+            Assert.Equal(100.0, CDbl(Campo(a, "ValorDividaReceber")), 2)
+            Assert.Equal(0.0, CDbl(Campo(a, "TotalPagoReceber")), 2)
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM TAB_HAVER_REC WHERE CodCliHaver = @p0 AND DataCancelamentoHaver IS NULL", a)))
+        Finally
+            Fechar(login, programa)
+        End Try
     End Sub
 
-    <Fact(Skip:="work in progress: the program does not always end when the test closes it (Mono), and a run can hang")>
+    <Fact>
     Public Sub RemoverJuros_ZeraOsJurosDasSelecionadas()
         Dim cliente = "CLIENTE " & Marca()
         Dim a = Conta(cliente, 100, -30)
-        Ajustes()("TaxaCrediario") = "3"
+        Padrao("TaxaCrediario", "3")
         Dim login As Form = Nothing, programa As Thread = Nothing
         Dim pdv = Abrir(login, programa)
-        Dim tela = Pesquisar(pdv, cliente)
-
-        tela.Invoke(Sub()
-                        Assert.Equal(FormatNumber(3), Controle(Of Label)(tela, "LabelJuros").Text)
-                        Controle(Of Button)(tela, "Button3").PerformClick()
-                        Controle(Of Button)(tela, "Button1").PerformClick()
-                        Assert.Equal(FormatNumber(0), Controle(Of Label)(tela, "LabelJuros").Text)
-                    End Sub)
-        Ajustes()("TaxaCrediario") = "0"
-        Assert.Equal(0.0, CDbl(Campo(a, "JurosReceber")), 2)
-        Assert.Equal(100.0, CDbl(Campo(a, "ValorApagarReceber")), 2)
-        Assert.Equal(30, CInt(Campo(a, "DiasReceber")))
-        Fechar(login, programa)
+        Try
+            Dim tela = Pesquisar(pdv, cliente)
+            Fazer(tela, Sub()
+                            Assert.Equal(FormatNumber(3), Controle(Of Label)(tela, "LabelJuros").Text)
+                            Controle(Of Button)(tela, "Button3").PerformClick()
+                            Controle(Of Button)(tela, "Button1").PerformClick()
+                            Assert.Equal(FormatNumber(0), Controle(Of Label)(tela, "LabelJuros").Text)
+                        End Sub)
+            Assert.Equal(0.0, CDbl(Campo(a, "JurosReceber")), 2)
+            Assert.Equal(100.0, CDbl(Campo(a, "ValorApagarReceber")), 2)
+            Assert.Equal(30, CInt(Campo(a, "DiasReceber")))
+        Finally
+            Padrao("TaxaCrediario", "0")
+            Fechar(login, programa)
+        End Try
     End Sub
 End Class
