@@ -165,7 +165,7 @@ ALTER DATABASE _ObsaTo SET MULTI_USER"
         ExecuteSQLStmtEstoque(sql)
     End Sub
     Public Sub InserirPagamentosdavenda()
-        sql = "delete  from TAB_VENDA_PAGAMENTOS where isnull(TipoOperacaoPag, 'VENDA') = 'VENDA'
+        sql = "delete  from TAB_VENDA_PAGAMENTOS where coalesce(TipoOperacaoPag, 'VENDA') = 'VENDA'
 Insert Into TAB_VENDA_PAGAMENTOS(DescricaoPag, ValorEntraPag,pedidovendapag, StatusVendaPag,MaquinaPag,DataPag)
 Select FormasPagVenda, TotalComDescVenda, PedidoVenda,StatusVendaOrcPreVenda, ComputadorVenda,DataVenda from tab_venda"
 

@@ -20,11 +20,6 @@ Public Class ProgramaPix
         pdv = Abrir(login, programa, "PIX1")
     End Sub
 
-    Private Shared Sub Padrao(nome As String, valor As String)
-        Ajustes().Properties(nome).DefaultValue = valor
-        Ajustes()(nome) = valor
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         Fechar(login, programa)
         CultureInfo.DefaultThreadCurrentCulture = Nothing
