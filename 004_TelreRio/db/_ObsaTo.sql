@@ -631,7 +631,7 @@ CREATE TABLE [dbo].[TAB_VENDA_PAGAMENTOS] (
     [DataPag] DATETIME NULL,
     [Historico] NVARCHAR(500) NULL,
     [SituacaoPag] NVARCHAR(50) NULL,
-    [TipoOperacaoPag] NVARCHAR(100) NULL,
+    [TipoOperacaoPag] NVARCHAR(100) NULL DEFAULT 'VENDA',
     [CodigoPag] VARCHAR(500) NULL,
     [nAberturaPag] INT NULL,
     [SuprimentonAberturaPag] INT NULL,

@@ -81,6 +81,7 @@ Public Class DataAccessTests
         Assert.Equal(v.PedidoVenda, p.PedidoVendaPag)
         Assert.Equal("DINHEIRO", p.DescricaoPag)
         Assert.Equal(12.5D, p.ValorEntraPag)
+        Assert.Equal("VENDA", p.TipoOperacaoPag)
     End Sub
 
     <Fact>
