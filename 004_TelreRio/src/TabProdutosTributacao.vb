@@ -13,6 +13,10 @@ Partial Public Class TabProdutosTributacao
     End Sub
 
     Private Sub TabProdutosTributacao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono: the bindings do what .NET's do (LigarNoMono), and a null photo (DBNull) would stop the
+        ' stock's grid and boxes: an empty image stands for it.
+        LigarNoMono(Me)
+        FotoProdutoEstoquePictureBox.DataBindings("Image").NullValue = New Bitmap(1, 1)
         Me.TAB_PRODUTOS_SUBSTTableAdapter.Fill(Me._OBSATODataSet.TAB_PRODUTOS_SUBST)
 
 
@@ -24,6 +28,8 @@ Partial Public Class TabProdutosTributacao
         ' Refills the substitution table by the current product; a non-empty description is taken
         ' as a match, and only then is the item changed.
         Me.TAB_PRODUTOS_SUBSTTableAdapter.FillLikeProd(Me._OBSATODataSet.TAB_PRODUTOS_SUBST, Me.ProdutoEstoqueTextBox.Text)
+        ' Mono: a box bound to a list left empty keeps the last text (.NET empties it).
+        If Me.TAB_PRODUTOS_SUBSTBindingSource.Count = 0 Then DescricaoPSTextBox.Text = ""
         If DescricaoPSTextBox.Text <> "" Then
             SituacaoTrbEstoqueTextBox.Text = "500"
             CFOPSaidaPdEstoqueTextBox.Text = "5405"

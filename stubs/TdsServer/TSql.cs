@@ -66,7 +66,7 @@ static class TSql
         var sig = cur.Where(x => x.Kind != Tk.Space).ToList();
         var prev = sig[^1];
         if (prev.Is("ON") || prev.Is("WITH") || prev.Is("UNION") || prev.Is("ALL") || prev.Is("EXCEPT") || prev.Is("INTERSECT")) return false;
-        if (t.Is("ALTER") && sig[0].Is("ALTER") && sig.Count <= 3) return false;     // ALTER TABLE t ALTER COLUMN
+        if ((t.Is("ALTER") || t.Is("DROP")) && sig[0].Is("ALTER") && sig.Count <= 3) return false; // ALTER TABLE t ALTER/DROP COLUMN
         if (t.Is("SELECT") && sig[0].Is("INSERT") && !sig.Any(x => x.Is("VALUES"))) return false; // INSERT ... SELECT
         return true;
     }
