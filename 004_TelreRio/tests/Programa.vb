@@ -32,7 +32,7 @@ Public Class Programa
         Dim fim = DateTime.Now.AddSeconds(segundos)
         Do
             Try
-                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso (x.GetType().Name = nome OrElse x.Text = nome))
+                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.InvokeRequired AndAlso (x.GetType().Name = nome OrElse x.Text = nome))
                 If f IsNot Nothing Then Return f
             Catch ex As InvalidOperationException
             End Try

@@ -82,7 +82,8 @@ Public Class SaleTests
         Dim fim = DateTime.Now.AddSeconds(20)
         Do
             Try
-                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso aceita(x))
+                ' Mono runs an Invoke on the caller's thread (and its My.Forms) while the window has no handle yet.
+                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.InvokeRequired AndAlso aceita(x))
                 If f IsNot Nothing Then Return f
             Catch ex As InvalidOperationException
             End Try
