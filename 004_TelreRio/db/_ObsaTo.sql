@@ -629,7 +629,7 @@ CREATE TABLE [dbo].[TAB_VENDA_PAGAMENTOS] (
     [StatusVendaPag] NVARCHAR(50) NULL,
     [MaquinaPag] NVARCHAR(70) NULL,
     [DataPag] DATETIME NULL,
-    [Historico] NVARCHAR(500) NULL,
+    [Historico] NVARCHAR(500) NULL DEFAULT '',
     [SituacaoPag] NVARCHAR(50) NULL,
     [TipoOperacaoPag] NVARCHAR(100) NULL DEFAULT 'VENDA',
     [CodigoPag] VARCHAR(500) NULL,

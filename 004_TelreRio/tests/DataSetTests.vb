@@ -34,7 +34,7 @@ Public Class DataSetTests
         i.PedidoVendaProduto = v.PedidoVenda : i.CodigoBarrasProd = usuario : i.QuantidadeProd = 2D : i.PrecoUntProd = 5.25D : i.DataProd = hoje
         ds.TAB_VENDA_PRODUTOS.AddTAB_VENDA_PRODUTOSRow(i)
         Dim p = ds.TAB_VENDA_PAGAMENTOS.NewTAB_VENDA_PAGAMENTOSRow()
-        p.PedidoVendaPag = v.PedidoVenda : p.DescricaoPag = "DINHEIRO" : p.ValorEntraPag = 10.5D : p.DataPag = hoje : p.MaquinaPag = v.ComputadorVenda : p.nAberturaPag = 1 : p.TipoOperacaoPag = "VENDA" : p.GeraContaPag = False : p.ValorSaiPag = 0D
+        p.PedidoVendaPag = v.PedidoVenda : p.DescricaoPag = "DINHEIRO" : p.ValorEntraPag = 10.5D : p.DataPag = hoje : p.MaquinaPag = v.ComputadorVenda : p.nAberturaPag = 1 : p.TipoOperacaoPag = "VENDA" : p.GeraContaPag = False : p.ValorSaiPag = 0D : p.Historico = "VENDA PEDIDO " & v.PedidoVenda
         ds.TAB_VENDA_PAGAMENTOS.AddTAB_VENDA_PAGAMENTOSRow(p)
         Assert.Equal(1, itens.Update(ds.TAB_VENDA_PRODUTOS))
         Assert.Equal(1, pags.Update(ds.TAB_VENDA_PAGAMENTOS))
