@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Mono: the forms bind their boxes as the designer wrote them, and Mono's Binding does less than
 ''' .NET's: it ignores formattingEnabled (a check box bound by CheckState, a null in one bound by
-''' Checked or an empty box throws and stops the source's other boxes and grids), BindingSource.AddNew
+''' Checked or in a date picker, or an empty box throws and stops the source's other boxes and grids), BindingSource.AddNew
 ''' leaves the current row where it was, and EndEdit does not take the text the code put in the boxes.
 ''' LigarNoMono, called first in a form's Load, makes the bindings do what .NET does; on .NET it
 ''' does nothing.
@@ -55,6 +55,9 @@ Friend Module CaixaPDVMono
             e.Value = If(IsDBNull(e.Value), CheckState.Indeterminate, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked))
         ElseIf e.DesiredType Is GetType(Boolean) AndAlso IsDBNull(e.Value) Then
             e.Value = False
+        ElseIf e.DesiredType Is GetType(Date) AndAlso IsDBNull(e.Value) AndAlso TypeOf CType(sender, Binding).Control Is DateTimePicker Then
+            ' An empty date leaves the picker as it is.
+            e.Value = CType(CType(sender, Binding).Control, DateTimePicker).Value
         End If
     End Sub
 

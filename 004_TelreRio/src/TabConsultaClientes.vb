@@ -19,12 +19,8 @@ Partial Public Class TabConsultaClientes
     End Sub
 
     Private Sub TabConsultaClientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Mono: the bindings do what .NET's do (LigarNoMono), and an empty date, which would throw and
-        ' stop the grid, leaves the date picker as it is.
+        ' Mono: the bindings do what .NET's do (LigarNoMono).
         LigarNoMono(Me)
-        For Each Seletor In {DataCadastroClienteDateTimePicker, NascimentoClienteDateTimePicker, UlTvendaClienteDateTimePicker, DataCobrancaClienteDateTimePicker, DataUltFaturaClienteDateTimePicker, VencidasClienteDateTimePicker, UltimaVendaClienteDateTimePicker, DiaPagamentoClienteDateTimePicker}
-            AddHandler Seletor.DataBindings("Value").Format, Sub(o, a) If IsDBNull(a.Value) Then a.Value = CType(CType(o, Binding).Control, DateTimePicker).Value
-        Next
         TextBox1.Focus()
 
     End Sub
