@@ -1,5 +1,4 @@
 ﻿Imports System.Configuration
-Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Reflection
 Imports System.Threading
@@ -13,28 +12,8 @@ Public Class SaleTests
     ' the program (PDV's check boxes) goes back to the defaults: App.config's connection string is
     ' made the default.
     Shared Sub New()
-        Dim ajustes = CType(Configuracao(), ApplicationSettingsBase)
-        ajustes.Properties("_OBSATOConnectionString").DefaultValue = Conexao().ConnectionString
-        ajustes("_OBSATOConnectionString") = Conexao().ConnectionString
+        Padrao("_OBSATOConnectionString", ConfigurationManager.ConnectionStrings("TelreRio.My.MySettings._OBSATOConnectionString").ConnectionString)
     End Sub
-
-    Private Shared Function Configuracao() As Object
-        Return GetType(Login).Assembly.GetType("TelreRio.My.MySettings").GetProperty("Default", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-    End Function
-
-    Private Shared Function Conexao() As SqlConnection
-        Return New SqlConnection(ConfigurationManager.ConnectionStrings("TelreRio.My.MySettings._OBSATOConnectionString").ConnectionString)
-    End Function
-
-    Private Shared Function Sql(texto As String, ParamArray valores() As Object) As Object
-        Using cn = Conexao(), cmd As New SqlCommand(texto, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Sub Produto(codigo As String, nome As String, preco As Decimal, saldo As Decimal)
         Sql("INSERT INTO TAB_ESTOQUE (CodigoBarrasEstoque, ProdutoEstoque, UnidadeEstoque, PrVendaVarejo1Estoque, PrCustoEstoque, SaldoQtdEstoque) VALUES (@p0, @p1, 'UN', @p2, @p3, @p4)", codigo, nome, preco, preco / 2, saldo)
@@ -48,27 +27,17 @@ Public Class SaleTests
     Private Shared Function AbrirPDV(ByRef login As Form) As Form
         ' The settings the sale reads, as shipped (user.config is shared with other runs): no sale left
         ' pending by an earlier test (RecuperarVenda), the discount limit, printing and stock options.
-        Dim ajustes = CType(Configuracao(), ApplicationSettingsBase)
         For Each nome In {"VendaPendente", "AbilitaAlteracaoQtdPreco", "AbilitaGaveta", "BaixaEstoquePeloSqlServer", "BloquearAtacado", "BloqueiaiTemSemEstoque", "Bloqueiaregistros", "CalcularPercVendaNosItens",
                           "CorFontePanelVendaAndamento", "CorFontePanelVendaConcluida", "CorFundoPanelVendaAndamento", "CorFundoPanelVendaConcluida", "DescontoMaxVendedor", "DistanciaTextoY", "EspacoLinas",
                           "FimDoc", "GravarVendasFim", "HabilitaDiversos", "ImpressaoGenerica", "LocalTextoCabecalho", "MelhoraPesquisaPDV", "ModoMercado", "NaoImprimirVenda", "NaoPerguntarAcumulaItemVenda",
                           "PagamentoSelecionado", "PedirVendedorNaFinalizacao", "PrecoAtacado", "TaxaCartao", "TaxaCrediario", "TaxaOutros", "TemaPDV", "TemaPadrao", "TipodePedido", "UsuPDV", "VendaFiscal", "VenderControleEstPDV"}
-            Dim p = ajustes.Properties(nome)
-            ajustes(nome) = ComponentModel.TypeDescriptor.GetConverter(p.PropertyType).ConvertFromString(Nothing, Globalization.CultureInfo.InvariantCulture, CStr(p.DefaultValue))
+            Dim p = Ajustes().Properties(nome)
+            Ajustes()(nome) = ComponentModel.TypeDescriptor.GetConverter(p.PropertyType).ConvertFromString(Nothing, Globalization.CultureInfo.InvariantCulture, CStr(p.DefaultValue))
         Next
-        ajustes.Save()
-        Dim senha = "s" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Sql("INSERT INTO TAB_USUARIOS (Nivel, Usuario, Senha) VALUES (3, 'CAIXA', @p0)", senha)
-        programa = New Thread(Sub() GetType(Login).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
-        programa.SetApartmentState(ApartmentState.STA)
-        programa.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        programa.CurrentUICulture = programa.CurrentCulture
-        programa.IsBackground = True
-        programa.Start()
-        login = Janela(Function(f) TypeOf f Is Login)
+        Ajustes().Save()
+        Dim pdv = Abrir(login, programa)
         contexto = CType(login.Invoke(Function() SynchronizationContext.Current), SynchronizationContext)
-        Entrar(login, senha)
-        Return Janela(Function(f) TypeOf f Is PDV)
+        Return pdv
     End Function
 
     Private Shared Sub Entrar(login As Form, senha As String)
@@ -78,28 +47,9 @@ Public Class SaleTests
                      End Sub)
     End Sub
 
-    Private Shared Function Janela(aceita As Func(Of Form, Boolean)) As Form
-        Dim fim = DateTime.Now.AddSeconds(20)
-        Do
-            Try
-                ' Mono runs an Invoke on the caller's thread (and its My.Forms) while the window has no handle yet.
-                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.InvokeRequired AndAlso aceita(x))
-                If f IsNot Nothing Then Return f
-            Catch ex As InvalidOperationException
-            End Try
-            Thread.Sleep(200)
-        Loop While DateTime.Now < fim
-        Throw New TimeoutException("the window did not open; open: " & Abertas())
-    End Function
-
-    ' Under Mono, MessageBox.Show is a modal form of its own: its text, for the test to read.
-    Private Shared Function Texto(mensagem As Form) As String
-        Return CStr(mensagem.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(mensagem))
-    End Function
-
     ' The open windows, with the text of the message boxes.
     Private Shared Function Abertas() As String
-        Return String.Join("; ", Application.OpenForms.Cast(Of Form)().Select(Function(f) If(f.GetType().Name = "MessageBoxForm", f.Text & ": " & Texto(f), f.GetType().Name)))
+        Return String.Join("; ", Application.OpenForms.Cast(Of Form)().Select(Function(f) If(f.GetType().Name = "MessageBoxForm", f.Text & ": " & TextoDaMensagem(f), f.GetType().Name)))
     End Function
 
     ' The thread of the program's Main, and its synchronization context.
@@ -268,7 +218,7 @@ Public Class SaleTests
                   Dim pdv = AbrirPDV(login)
                   Digitar(pdv, "NAOEXISTE" & Guid.NewGuid().ToString("N"))
                   Dim mensagem = Janela(Function(f) f.Text = "Mensagem!")
-                  Assert.Equal("Produto não cadastrado!", Texto(mensagem))
+                  Assert.Equal("Produto não cadastrado!", TextoDaMensagem(mensagem))
                   mensagem.Invoke(Sub() mensagem.Close())
                   Assert.Equal(0, CInt(pdv.Invoke(Function() Itens(pdv))))
                   End Sub)
@@ -294,10 +244,7 @@ Public Class SaleTests
 
                   ' Logging in again offers the pending sale, which comes back with its item.
                   Dim senha = CStr(Sql("SELECT Senha FROM TAB_USUARIOS WHERE ControleUsuario = (SELECT MAX(ControleUsuario) FROM TAB_USUARIOS)"))
-                  Fazer(login, Sub()
-                                   login.Controls.Find("MaskedTextBox1", True)(0).Text = senha
-                                   CType(login.Controls.Find("Button1", True)(0), Button).PerformClick()
-                               End Sub)
+                  Entrar(login, senha)
                   Dim recuperar = Janela(Function(f) TypeOf f Is RecuperarVenda)
                   Clicar(recuperar, "ButtonRecuperar")
                   pdv = Janela(Function(f) TypeOf f Is PDV)
