@@ -208,6 +208,10 @@ Public Class TillTests
     Private Shared Sub Concluir(dialogo As Form)
         Esperar(Function() dialogo.IsDisposed, dialogo.Text & " did not close")
         dialogo.EndInvoke(Clique)
+        ' IsDisposed is true while the program still runs the dialog's Disposed handlers (back to Login
+        ' and a new PDV): a call on its thread returns only after them.
+        Dim tela = Application.OpenForms.Cast(Of Form)().First()
+        tela.Invoke(Function() tela.Visible)
     End Sub
 
     ' Answers the till's messages (Yes to its question) until the form is gone; their texts.
