@@ -5,7 +5,7 @@ start() { # name port command...
   local name=$1 port=$2; shift 2
   "$@" > "$RUN/$name.log" 2>&1 &
   pids+=($!); disown
-  for _ in $(seq 1 100); do (echo > /dev/tcp/127.0.0.1/$port) 2>/dev/null && return 0; sleep 0.2; done
+  for _ in $(seq 1 100); do (: > /dev/tcp/127.0.0.1/$port) 2>/dev/null && return 0; sleep 0.2; done
   echo "stand-in $name did not start"; cat "$RUN/$name.log"; return 1
 }
 trap 'kill ${pids[@]+"${pids[@]}"} 2>/dev/null' EXIT

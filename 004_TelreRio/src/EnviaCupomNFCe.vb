@@ -130,15 +130,19 @@ Public Class EnviaCupomNFCe
         End If
 
         Dim Lista_det As New List(Of det)
+        Dim estoque As New _OBSATODataSet.TAB_ESTOQUEDataTable
         For Each Item As DataRowView In PDV.TAB_VENDA_PRODUTOSBindingSource.List
+            ' NCM e CFOP do produto no estoque (como FrmNotaFiscal); "00000000" e "5102" quando vazios.
+            PDV.TAB_ESTOQUETableAdapter.FillCodigo(estoque, Item("CodigoBarrasProd").ToString)
+            Dim produto = If(estoque.Count > 0, estoque(0), estoque.NewTAB_ESTOQUERow)
             Dim det As New det
             det.nItem = (Lista_det.Count + 1).ToString
             det.prod = New prod With {
                 .cProd = Item("CodigoBarrasProd").ToString,
                 .cEAN = "SEM GTIN",
                 .xProd = Item("ProdutoProd").ToString.Trim.LimparTexto,
-                .NCM = "00000000",
-                .CFOP = "5102",
+                .NCM = If(produto("NCMSHEstoque").ToString = "", "00000000", produto("NCMSHEstoque").ToString),
+                .CFOP = If(produto("CFOPSaidaPdEstoque").ToString = "", "5102", produto("CFOPSaidaPdEstoque").ToString),
                 .uCom = If(Item("UNProd").ToString.Replace(" ", "") = "", "UN", Item("UNProd").ToString.Replace(" ", "")),
                 .qCom = Valor(Item("QuantidadeProd")),
                 .vUnCom = Valor(Item("PrecoUntProd")),

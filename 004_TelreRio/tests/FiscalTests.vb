@@ -49,16 +49,23 @@ Public Class FiscalTests
 
         Dim v = ds.TAB_VENDA.NewTAB_VENDARow()
         v.ComputadorVenda = Environment.MachineName : v.UsuarioVenda = usuario : v.DataVenda = Date.Today
-        v.StatusVendaOrcPreVenda = "CONCLUIDA" : v.TipoVenda = "VENDA" : v.FormasPagVenda = "DINHEIRO" : v.ItemVenda = 1
+        v.StatusVendaOrcPreVenda = "CONCLUIDA" : v.TipoVenda = "VENDA" : v.FormasPagVenda = "DINHEIRO" : v.ItemVenda = 2
         v.SubTotalVenda = 12.5D : v.DescontoVenda = 0D : v.AcrescimoVenda = 0D : v.TotalComDescVenda = 12.5D : v.ImpostosVenda = 0
         v.ValorPagoVenda = 12.5D : v.APrazoVenda = 0D : v.TrocoVenda = 0D
         ds.TAB_VENDA.AddTAB_VENDARow(v)
         Call New TAB_VENDATableAdapter().Update(ds.TAB_VENDA)
-        Dim i = ds.TAB_VENDA_PRODUTOS.NewTAB_VENDA_PRODUTOSRow()
-        i.PedidoVendaProduto = v.PedidoVenda : i.nItemProd = 1 : i.CodigoBarrasProd = "7891234567895" : i.ProdutoProd = "ARROZ TIPO 1 1KG"
-        i.UNProd = "UN" : i.QuantidadeProd = 2D : i.PrecoUntProd = 6.25D : i.PrecoTotalProd = 12.5D : i.DescontoProd = 0D : i.ImpostosProd = 0D
-        i.StatusProd = "CONCLUIDA"
-        ds.TAB_VENDA_PRODUTOS.AddTAB_VENDA_PRODUTOSRow(i)
+        ' Two products of the stock, each with its NCM and CFOP.
+        For Each p In {("ARROZ TIPO 1 1KG", "10063021", 5102), ("FEIJAO CARIOCA 1KG", "07133399", 5405)}
+            Dim s = ds.TAB_ESTOQUE.NewTAB_ESTOQUERow()
+            s.CodigoBarrasEstoque = Marca() : s.ProdutoEstoque = p.Item1 : s.NCMSHEstoque = p.Item2 : s.CFOPSaidaPdEstoque = p.Item3
+            ds.TAB_ESTOQUE.AddTAB_ESTOQUERow(s)
+            Dim i = ds.TAB_VENDA_PRODUTOS.NewTAB_VENDA_PRODUTOSRow()
+            i.PedidoVendaProduto = v.PedidoVenda : i.nItemProd = ds.TAB_VENDA_PRODUTOS.Count + 1 : i.CodigoBarrasProd = s.CodigoBarrasEstoque : i.ProdutoProd = p.Item1
+            i.UNProd = "UN" : i.QuantidadeProd = 1D : i.PrecoUntProd = 6.25D : i.PrecoTotalProd = 6.25D : i.DescontoProd = 0D : i.ImpostosProd = 0D
+            i.StatusProd = "CONCLUIDA"
+            ds.TAB_VENDA_PRODUTOS.AddTAB_VENDA_PRODUTOSRow(i)
+        Next
+        Call New TAB_ESTOQUETableAdapter().Update(ds.TAB_ESTOQUE)
         Call New TAB_VENDA_PRODUTOSTableAdapter().Update(ds.TAB_VENDA_PRODUTOS)
         numero += 1
         Padrao("NumNFCe", CStr(numero - 1))
@@ -132,6 +139,7 @@ Public Class FiscalTests
             xml.Load(autorizado)
             Assert.Equal("nfeProc", xml.DocumentElement.LocalName)
             Assert.Equal("100", xml.GetElementsByTagName("cStat")(0).InnerText)
+            Assert.Equal({"10063021 5102", "07133399 5405"}, xml.GetElementsByTagName("prod").Cast(Of Xml.XmlElement)().Select(Function(p) p("NCM").InnerText & " " & p("CFOP").InnerText))
         Finally
             If programa IsNot Nothing Then Fechar(login, programa)
         End Try

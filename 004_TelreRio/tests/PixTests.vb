@@ -102,7 +102,8 @@ Public Class PixTests
         Assert.True(Ate(Function() Not String.IsNullOrEmpty(TokenRec)))
     End Sub
 
-    ' A charge as the sale makes it: 002 leaves its txid in TxtIdRec.
+    ' No sale or screen of the program makes a charge: the test makes one at the stand-in through 002's
+    ' CriarCobrancaPix, which leaves its txid in TxtIdRec, for FrmCfPix to look up and list.
     Private Shared Async Function Cobranca(valor As String) As Task
         ConversaoValor.GerarConversoesValores(valor)
         Await CriarCobrancaPix("12345678000199")
