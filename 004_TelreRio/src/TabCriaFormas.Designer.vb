@@ -56,7 +56,7 @@ Partial Class TabCriaFormas
         'DescricaoFormaPagLabel
         '
         DescricaoFormaPagLabel.AutoSize = True
-        DescricaoFormaPagLabel.Location = New System.Drawing.Point(267, 280)
+        DescricaoFormaPagLabel.Location = New System.Drawing.Point(9, 460)
         DescricaoFormaPagLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         DescricaoFormaPagLabel.Name = "DescricaoFormaPagLabel"
         DescricaoFormaPagLabel.Size = New System.Drawing.Size(221, 29)
@@ -146,7 +146,7 @@ Partial Class TabCriaFormas
         Me.Button1.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button1.ForeColor = System.Drawing.Color.White
-        Me.Button1.Location = New System.Drawing.Point(13, 20)
+        Me.Button1.Location = New System.Drawing.Point(13, 60)
         Me.Button1.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(357, 53)
@@ -160,7 +160,7 @@ Partial Class TabCriaFormas
         Me.Button2.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button2.ForeColor = System.Drawing.Color.White
-        Me.Button2.Location = New System.Drawing.Point(378, 20)
+        Me.Button2.Location = New System.Drawing.Point(378, 60)
         Me.Button2.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(304, 53)
@@ -171,7 +171,7 @@ Partial Class TabCriaFormas
         'DescricaoFormaPagTextBox
         '
         Me.DescricaoFormaPagTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_FORMA_PAG_RECBindingSource, "DescricaoFormaPag", True))
-        Me.DescricaoFormaPagTextBox.Location = New System.Drawing.Point(378, 341)
+        Me.DescricaoFormaPagTextBox.Location = New System.Drawing.Point(240, 455)
         Me.DescricaoFormaPagTextBox.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.DescricaoFormaPagTextBox.Name = "DescricaoFormaPagTextBox"
         Me.DescricaoFormaPagTextBox.Size = New System.Drawing.Size(148, 35)

@@ -41,6 +41,10 @@ Public Class TabCriaFormas
         TextBox1.Text = DescricaoFormaPagTextBox.Text
     End Sub
 
+    Private Sub SAIRToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SAIRToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
     Private Sub TabCriaFormas_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()

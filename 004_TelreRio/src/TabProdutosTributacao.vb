@@ -48,5 +48,8 @@ Partial Public Class TabProdutosTributacao
         ' on the following stock item.
         SendKeys.Send("{ENTER}")
         Atualiza()
+        ' Mono: SendKeys goes to the window a window manager made active; with none it reaches no
+        ' window, and the grid moves to the next row here.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso ActiveForm Is Nothing Then TAB_ESTOQUEBindingSource.MoveNext()
     End Sub
 End Class

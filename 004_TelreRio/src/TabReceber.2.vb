@@ -13,6 +13,9 @@ Partial Public Class TabReceber
         ' Mono: the end of InitializeComponent drops the relation of the haver list (it then lists the
         ' receivables themselves); setting it again makes it the current receivable's haver rows.
         TAB_HAVER_RECBindingSource.DataMember = "TAB_RECEBER_TAB_HAVER_REC"
+        ' Mono: an empty StatusStrip sizes itself to no height, and Mono's z-order then leaves the
+        ' controls added before it (search box, grids) under Panel2; it keeps its designed height.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then StatusStrip1.AutoSize = False
     End Sub
 
     ''' <summary>

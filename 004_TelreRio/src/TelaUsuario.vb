@@ -9,6 +9,8 @@ Public Class TelaUsuario
 
     Private Sub TelaUsuario_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LigarNoMono(Me)
+        ' Mono: a null photo (DBNull) throws and leaves the users' grid empty: an empty image stands for it.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then ImagemPictureBox.DataBindings("Image").NullValue = New Bitmap(1, 1)
         Me.TAB_CAIXA1TableAdapter.FillDataComputador(Me._OBSATODataSet.TAB_CAIXA1, CDate(Date.Now.ToString("dd/MM/yyyy")), CDate(Date.Now.ToString("dd/MM/yyyy")), My.Computer.Name)
         Me.TAB_USUARIOSTableAdapter.Fill(Me._OBSATODataSet.TAB_USUARIOS)
     End Sub

@@ -85,29 +85,27 @@ Public Class LayoutFormsTests
         End Try
     End Sub
 
-    ' Each tick of the form's timer sends Enter to the stock grid, which moves it to the next product, and
-    ' corrects the current one (Atualiza). Mono sends keystrokes to the window a window manager made
-    ' active, and Xvfb runs none: the test presses Enter in the grid, once, from a product not listed
-    ' to the next, listed one.
+    ' Atualizar Tributação starts the form's timer: each tick corrects the current product (Atualiza) and
+    ' moves the stock grid to the next one, so that every listed product gets the substitution.
     <Fact>
     Public Sub TabProdutosTributacao_DaSubstituicaoAosProdutosDaLista()
         Dim lote = Marca()
         Sql("INSERT INTO TAB_PRODUTOS_SUBST (CodigoPS, DescricaoPS, NCMST) VALUES (1, @p0, '22030000')", "CERVEJA " & lote & " LATA 350ML")
-        Sql("INSERT INTO TAB_ESTOQUE (ProdutoEstoque, SituacaoTrbEstoque, CFOPSaidaPdEstoque) VALUES (@p0, 102, 5102)", "ARROZ " & lote)
-        Sql("INSERT INTO TAB_ESTOQUE (ProdutoEstoque, SituacaoTrbEstoque, CFOPSaidaPdEstoque) VALUES (@p0, 102, 5102)", "CERVEJA " & lote)
+        Sql("INSERT INTO TAB_PRODUTOS_SUBST (CodigoPS, DescricaoPS, NCMST) VALUES (2, @p0, '22021000')", "REFRIGERANTE " & lote & " PET 2L")
+        For Each produto In {"CERVEJA", "ARROZ", "REFRIGERANTE"}
+            Sql("INSERT INTO TAB_ESTOQUE (ProdutoEstoque, SituacaoTrbEstoque, CFOPSaidaPdEstoque) VALUES (@p0, 102, 5102)", produto & " " & lote)
+        Next
         Dim situacao = Function(produto As String) CStr(Sql("SELECT CAST(SituacaoTrbEstoque AS VARCHAR(10)) + '/' + CAST(CFOPSaidaPdEstoque AS VARCHAR(10)) FROM TAB_ESTOQUE WHERE ProdutoEstoque = @p0", produto & " " & lote))
         Dim login As Form = Nothing, programa As Thread = Nothing
         Try
             Dim pdv = Abrir(login, programa, "GERENTE1")
             Menu(pdv, "ProdutosDeSubstituçãoToolStripMenuItem")
             Dim tela = Janela(Function(f) TypeOf f Is TabProdutosTributacao)
-            Dim grade = Controle(Of DataGridView)(tela, "TAB_ESTOQUEDataGridView")
             Dim estoque = CType(Membro(tela, "TAB_ESTOQUEBindingSource"), BindingSource)
-            tela.Invoke(Sub() estoque.Position = estoque.Find("ProdutoEstoque", "ARROZ " & lote))
+            tela.Invoke(Sub() estoque.Position = estoque.Find("ProdutoEstoque", "CERVEJA " & lote))
             Clicar(tela, "Button1")
-            Thread.Sleep(1000)
-            tela.Invoke(Sub() Tecla(grade, Keys.Enter))
-            Assert.True(Ate(Function() situacao("CERVEJA") = "500/5405"), "the listed product stays " & situacao("CERVEJA"))
+            Assert.True(Ate(Function() situacao("REFRIGERANTE") = "500/5405"), "the last listed product stays " & situacao("REFRIGERANTE"))
+            Assert.Equal("500/5405", situacao("CERVEJA"))
             Assert.Equal("102/5102", situacao("ARROZ"))
             ' Closed, and done with: PDV disposes it once its ShowDialog has returned (the program can end).
             Clicar(tela, "Button2")

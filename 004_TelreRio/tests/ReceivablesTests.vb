@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.Threading
 
 ' Receivables (TabReceber) from PDV's CONTAS menu, against the SQL Server stand-in: each test has a
@@ -41,6 +42,32 @@ Public Class ReceivablesTests
                         grade.CurrentCell = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(32).Value) = numero).Cells(1)
                         Controle(Of Button)(tela, "Button2").PerformClick()
                     End Sub)
+    End Sub
+
+    ' As the screen opens, the user sees the search box and both grids: at their middle is what they
+    ' draw, not Panel2 (the screen's background).
+    <Fact>
+    Public Sub Tela_MostraABuscaEAsGrades()
+        Dim login As Form = Nothing, programa As Thread = Nothing
+        Dim pdv = Abrir(login, programa)
+        Try
+            Menu(pdv, "TITULOSCONTASToolStripMenuItem")
+            Dim tela = Janela(Function(f) TypeOf f Is TabReceber)
+            Fazer(tela, Sub()
+                            Dim fundo = Controle(Of Panel)(tela, "Panel2")
+                            fundo.Refresh()
+                            For Each nome In {"TextBox1", "TAB_RECEBERDataGridView", "TAB_HAVER_RECDataGridView"}
+                                Dim c = Controle(Of Control)(tela, nome)
+                                c.Refresh()
+                                Using visto As New Bitmap(1, 1), g = Graphics.FromImage(visto)
+                                    g.CopyFromScreen(c.PointToScreen(New Point(c.Width \ 2, c.Height \ 2)), Point.Empty, visto.Size)
+                                    Assert.True(fundo.BackColor.ToArgb() <> visto.GetPixel(0, 0).ToArgb(), nome & " lies under Panel2")
+                                End Using
+                            Next
+                        End Sub)
+        Finally
+            Fechar(login, programa)
+        End Try
     End Sub
 
     <Fact>

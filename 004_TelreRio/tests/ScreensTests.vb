@@ -132,8 +132,13 @@ Public Class ScreensTests
         Try
             Dim tela = PeloMenu(Of TabCriaFormas)(pdv, "CriaçãoEFormasDePagamentoToolStripMenuItem")
             tela.Invoke(Sub()
-                            Controle(Of ToolStrip)(tela, "TAB_FORMA_PAG_RECBindingNavigator").Items("BindingNavigatorAddNewItem").PerformClick()
-                            Digitar(Controle(Of TextBox)(tela, "DescricaoFormaPagTextBox"), forma)
+                            ' Nothing lies over the navigator's Novo and the description box.
+                            Dim barra = Controle(Of ToolStrip)(tela, "TAB_FORMA_PAG_RECBindingNavigator"), novo = barra.Items("BindingNavigatorAddNewItem")
+                            Dim caixa = Controle(Of TextBox)(tela, "DescricaoFormaPagTextBox")
+                            Assert.Same(barra, tela.GetChildAtPoint(barra.Location + New Drawing.Size(novo.Bounds.X + novo.Width \ 2, novo.Bounds.Y + novo.Height \ 2)))
+                            Assert.Same(caixa, tela.GetChildAtPoint(caixa.Location + New Drawing.Size(caixa.Width \ 2, caixa.Height \ 2)))
+                            novo.PerformClick()
+                            Digitar(caixa, forma)
                             Controle(Of Button)(tela, "Button1").PerformClick()
                         End Sub)
             Assert.Equal(1, Sql("SELECT COUNT(*) FROM TAB_FORMA_PAG_REC WHERE DescricaoFormaPag = @p0", forma))
@@ -141,6 +146,11 @@ Public Class ScreensTests
             tela.Invoke(Sub() Controle(Of TextBox)(tela, "TextBox1").Text = forma)
             Clicar(tela, "Button2")
             pdv.Invoke(Sub() Assert.Equal(forma, Controle(Of Button)(pdv, "ButtonFromaPag").Text))
+
+            ' ARQUIVO, SAIR closes the screen.
+            tela = PeloMenu(Of TabCriaFormas)(pdv, "CriaçãoEFormasDePagamentoToolStripMenuItem")
+            Menu(tela, "SAIRToolStripMenuItem")
+            Esperar(Function() tela.IsDisposed)
         Finally
             Fechar(login, programa)
         End Try

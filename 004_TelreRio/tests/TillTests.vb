@@ -269,9 +269,10 @@ Public Class TillTests
             sangria.Invoke(Sub() sangria.Close())
             Esperar(Function() sangria.IsDisposed, "the withdrawal did not close")
 
-            ' Usuário Abertura (PDV) hands the open till to the user named in its screen.
+            ' Usuário Abertura (PDV) lists the users and hands the open till to the user named in its screen.
             Dim outro = "OP" & Marca(), linha = CInt(Caixa(operador, "ControleCaixa1"))
-            Dim usuario = UsuarioAbertura(pdv)
+            Dim usuario = UsuarioAbertura(pdv), usuarios = CInt(Sql("SELECT COUNT(*) FROM TAB_USUARIOS"))
+            usuario.Invoke(Sub() Assert.Equal(usuarios, Controle(Of DataGridView)(usuario, "TAB_USUARIOSDataGridView").RowCount))
             usuario.BeginInvoke(Sub()
                                     Controle(Of ComboBox)(usuario, "UsuarioComboBox").Text = outro
                                     Controle(Of Button)(usuario, "Button1").PerformClick()
