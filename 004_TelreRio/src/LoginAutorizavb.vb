@@ -100,7 +100,8 @@ Public Class LoginAutorizavb
 
             End If
 
-            Me.Hide()
+            ' Mono: escondido, o diálogo não reabilita as janelas que desabilitou (só ao fechar).
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then Me.Close() Else Me.Hide()
 
         Catch ex As Exception
             MessageBox.Show("Tente pressionar Enter no campo senha! " + ex.Message, "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -434,6 +434,7 @@ Partial Public Class PDV
         Else
             ExcluirVenda()
         End If
+        ProdutoTextBox.Focus()
     End Sub
     Private Sub CheckBoxNaoImprimirVenda_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxNaoImprimirVenda.CheckedChanged
         ' Save writes the choice to the user settings at once, so it survives a restart.

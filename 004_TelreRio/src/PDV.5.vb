@@ -366,8 +366,8 @@ Partial Public Class PDV
 
     End Sub
     ''' <summary>
-    ''' Compares each row's code in column 1 with every later row. A duplicate pair is either merged
-    ''' or dropped, depending on the setting and the answer.
+    ''' Compares each row's code in column 1 with every later row. Without Acumula Quantidade (which
+    ''' LancarItens does) a duplicate pair is either merged or dropped, depending on the answer.
     ''' </summary>
     Private Sub VerificaItemLancado()
 
@@ -382,24 +382,7 @@ Partial Public Class PDV
 
                 If TAB_VENDA_PRODUTOSDataGridView.Item(1, m).Value = TAB_VENDA_PRODUTOSDataGridView.Item(1, t).Value Then
 
-                    If My.Settings.NaoPerguntarAcumulaItemVenda = True Then
-
-
-                        ' The quantities in column 4 are added together, for example 2 + 3 gives
-                        ' 5. The unit price comes from the earlier row's column 5.
-                        QuantidadeTextBox.Text = CDec(TAB_VENDA_PRODUTOSDataGridView.Item(4, m).Value) + CDec(TAB_VENDA_PRODUTOSDataGridView.Item(4, t).Value)
-
-                        ProdutoTextBox.Text = ProdutoEstoqueTextBox.Text
-
-                        QuantidadeTextBox.Focus()
-
-                        PrecoUnitarioTextbox.Text = CDec(TAB_VENDA_PRODUTOSDataGridView.Item(5, m).Value)
-                        ' The later row t is removed before row m. Removing m first would shift t
-                        ' down by one and remove the wrong row.
-                        TAB_VENDA_PRODUTOSDataGridView.Rows.RemoveAt(t)
-                        TAB_VENDA_PRODUTOSDataGridView.Rows.RemoveAt(m)
-                        Call LancarItens()
-                    Else
+                    If My.Settings.NaoPerguntarAcumulaItemVenda = False Then
 
                         Dim result As Integer = MessageBox.Show("Item ja lançado, acumular quantidades?", "Mensagem!", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
 

@@ -234,6 +234,9 @@ Partial Public Class PDV
 
             Dim Qtd As Double = CDbl(QuantidadeTextBox.Text)
             Dim Preco As Double = CDbl(PrecoUnitarioTextbox.Text)
+            ' Com Acumula Quantidade, o produto já lançado dá lugar a um só item com as quantidades somadas.
+            Dim Lancado As Integer = If(My.Settings.NaoPerguntarAcumulaItemVenda, TAB_VENDA_PRODUTOSBindingSource.Find("CodigoBarrasProd", CodigoBarrasEstoqueTextBox.Text), -1)
+            If Lancado >= 0 Then Qtd = Qtd + ValorNumerico(TAB_VENDA_PRODUTOSBindingSource(Lancado)("QuantidadeProd"))
 
             If My.Settings.BloqueiaiTemSemEstoque = True And ValorNumerico(SaldoQtdEstoqueTextBox.Text) < Qtd Then
                 MessageBox.Show("Produto sem estoque suficiente!", "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -242,6 +245,7 @@ Partial Public Class PDV
                 Exit Sub
             End If
 
+            If Lancado >= 0 Then TAB_VENDA_PRODUTOSBindingSource.RemoveAt(Lancado)
             Me.TAB_VENDA_PRODUTOSBindingSource.AddNew()
             PedidoVendaProdutoTextBox.Text = PedidoVendaTextBox.Text
             NItemProdTextBox.Text = TAB_VENDA_PRODUTOSBindingSource.Count
@@ -334,17 +338,20 @@ Partial Public Class PDV
     Public Sub VerificaSituacaoVenda()
         LabelStatusVenda1.Text = StatusVendaOrcPreVendaTextBox.Text
         LabelPedidodaVenda.Text = PedidoVendaTextBox.Text
+        BtnCaixa.Enabled = True
         If StatusVendaOrcPreVendaTextBox.Text = "EM ANDAMENTO" Then
             PanelBaixo.BackColor = My.Settings.CorFundoPanelVendaAndamento
             LabelStatusVenda1.ForeColor = My.Settings.CorFontePanelVendaAndamento
             BtnFinalizar.Enabled = True
             BtnCancelarItem.Enabled = True
+            BtnAlterarVenda.Enabled = False
         Else
             PanelBaixo.BackColor = My.Settings.CorFundoPanelVendaConcluida
             LabelStatusVenda1.ForeColor = My.Settings.CorFontePanelVendaConcluida
             BtnNovaVenda.Enabled = True
             BtnFinalizar.Enabled = False
             BtnCancelarItem.Enabled = False
+            BtnAlterarVenda.Enabled = True
         End If
     End Sub
 
@@ -608,6 +615,17 @@ Partial Public Class PDV
     ''' </summary>
     Private Sub PDV_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         e.Cancel = False
+    End Sub
+
+    ''' <summary>
+    ''' Mono: quando o PDV fecha, nenhuma janela recebe o foco; o Login volta a receber a senha.
+    ''' </summary>
+    Private Sub PDV_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If Type.GetType("Mono.Runtime") Is Nothing Then Return
+        For Each Tela In Application.OpenForms.OfType(Of Login)()
+            Tela.MaskedTextBox1.Focus()
+            Tela.MaskedTextBox1.SelectAll()
+        Next
     End Sub
 
     Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SairToolStripMenuItem.Click

@@ -23,8 +23,8 @@ Public Class SaleTests
         Return CDec(Sql("SELECT SaldoQtdEstoque FROM TAB_ESTOQUE WHERE CodigoBarrasEstoque = @p0", codigo))
     End Function
 
-    ' Logs a new level-3 user in and returns the Login and PDV windows.
-    Private Shared Function AbrirPDV(ByRef login As Form) As Form
+    ' Logs a new user of the level (3 by default) in and returns the Login and PDV windows.
+    Private Shared Function AbrirPDV(ByRef login As Form, Optional nivel As Integer = 3) As Form
         ' The settings the sale reads, as shipped (user.config is shared with other runs): no sale left
         ' pending by an earlier test (RecuperarVenda), the discount limit, printing and stock options.
         For Each nome In {"VendaPendente", "AbilitaAlteracaoQtdPreco", "AbilitaGaveta", "BaixaEstoquePeloSqlServer", "BloquearAtacado", "BloqueiaiTemSemEstoque", "Bloqueiaregistros", "CalcularPercVendaNosItens",
@@ -35,7 +35,7 @@ Public Class SaleTests
             Ajustes()(nome) = ComponentModel.TypeDescriptor.GetConverter(p.PropertyType).ConvertFromString(Nothing, Globalization.CultureInfo.InvariantCulture, CStr(p.DefaultValue))
         Next
         Ajustes().Save()
-        Dim pdv = Abrir(login, programa)
+        Dim pdv = Abrir(login, programa, "CAIXA1", nivel)
         contexto = CType(login.Invoke(Function() SynchronizationContext.Current), SynchronizationContext)
         Return pdv
     End Function
@@ -249,6 +249,96 @@ Public Class SaleTests
                   Clicar(recuperar, "ButtonRecuperar")
                   pdv = Janela(Function(f) TypeOf f Is PDV)
                   Esperar(pdv, Function() Campo(pdv, "PedidoVendaTextBox").Text = pedido AndAlso Itens(pdv) = 1)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Sair_DepoisDeItemCanceladoComSenha_EntraDeNovoComSenhaEEnter()
+        ComLimite(Sub()
+                  Dim id = Marca()
+                  Produto("S" & id, "SAIR " & id, 2D, 10D)
+                  Produto("T" & id, "TORNAR " & id, 3D, 10D)
+                  Dim login As Form = Nothing
+                  Dim pdv = AbrirPDV(login)
+                  Dim senha = CStr(Sql("SELECT Senha FROM TAB_USUARIOS WHERE ControleUsuario = (SELECT MAX(ControleUsuario) FROM TAB_USUARIOS)"))
+                  Digitar(pdv, "S" & id)
+                  Esperar(pdv, Function() Itens(pdv) = 1)
+                  Digitar(pdv, "T" & id)
+                  Esperar(pdv, Function() Itens(pdv) = 2)
+                  Teclar(pdv, Keys.F9)
+                  Entrar(Janela(Function(f) TypeOf f Is LoginAutorizavb), senha)
+                  Esperar(pdv, Function() Itens(pdv) = 1)
+
+                  ' F12 goes back to Login, where the password and Enter open PDV (with the sale left pending).
+                  Teclar(pdv, Keys.F12)
+                  Teclar(login, Keys.Enter, senha)
+                  Clicar(Janela(Function(f) TypeOf f Is RecuperarVenda), "ButtonRecuperar")
+                  pdv = Janela(Function(f) TypeOf f Is PDV)
+                  Esperar(pdv, Function() Itens(pdv) = 1)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExcluirVenda_F3_AbaixoDoNivel3ComSenhaDoGerenteNoNivel3Direto()
+        ComLimite(Sub()
+                  Dim id = Marca()
+                  Produto("E" & id, "EXCLUIR " & id, 5D, 10D)
+                  Dim gerente = "g" & id
+                  Sql("INSERT INTO TAB_USUARIOS (Nivel, Usuario, Senha) VALUES (3, 'GERENTE', @p0)", gerente)
+                  Dim login As Form = Nothing
+                  Dim pdv = AbrirPDV(login, 1)
+                  ' Sells the product at sight and returns the concluded sale's number.
+                  Dim Vender = Function()
+                                   Digitar(pdv, "E" & id)
+                                   Esperar(pdv, Function() Itens(pdv) = 1)
+                                   Clicar(pdv, "BtnFinalizar")
+                                   Clicar(Janela(Function(f) TypeOf f Is JConcluirVenda), "BtnAvista")
+                                   Clicar(Janela(Function(f) TypeOf f Is TabFinalizaVendaPDV), "ButtonLancar")
+                                   Esperar(pdv, Function() Campo(pdv, "StatusVendaOrcPreVendaTextBox").Text = "CONCLUIDA")
+                                   Return CInt(pdv.Invoke(Function() Campo(pdv, "PedidoVendaTextBox").Text))
+                               End Function
+                  Dim Status = Function(pedido As Integer) CStr(Sql("SELECT StatusVendaOrcPreVenda FROM TAB_VENDA WHERE PedidoVenda = @p0", pedido))
+
+                  ' Level 1: F3 asks for a manager's password; a wrong one is refused.
+                  Dim primeira = Vender()
+                  Teclar(pdv, Keys.F3)
+                  Entrar(Janela(Function(f) TypeOf f Is LoginAutorizavb), "errada")
+                  Responder(Mensagem(), DialogResult.OK)
+                  Assert.Equal("CONCLUIDA", Status(primeira))
+                  Teclar(pdv, Keys.F3)
+                  Entrar(Janela(Function(f) TypeOf f Is LoginAutorizavb), gerente)
+                  Responder(Mensagem(), DialogResult.Yes)
+                  Esperar(pdv, Function() Campo(pdv, "StatusVendaOrcPreVendaTextBox").Text = "EM ANDAMENTO")
+                  Assert.Equal("EXCLUIDA", Status(primeira))
+
+                  ' Level 3 (the manager, logged in again): F3 deletes at once.
+                  Teclar(pdv, Keys.F12)
+                  Teclar(login, Keys.Enter, gerente)
+                  pdv = Janela(Function(f) TypeOf f Is PDV)
+                  Dim segunda = Vender()
+                  Teclar(pdv, Keys.F3)
+                  Responder(Mensagem(), DialogResult.Yes)
+                  Esperar(pdv, Function() Campo(pdv, "StatusVendaOrcPreVendaTextBox").Text = "EM ANDAMENTO")
+                  Assert.Equal("EXCLUIDA", Status(segunda))
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AcumulaQuantidade_MesmoProdutoDuasVezes_UmItemDeQuantidade2()
+        ComLimite(Sub()
+                  Dim id = Marca()
+                  Produto("Q" & id, "LATA " & id, 3.86D, 10D)
+                  Dim login As Form = Nothing
+                  Dim pdv = AbrirPDV(login)
+                  Menu(pdv, "AcumulaQuantidadeToolStripMenuItem")
+                  Digitar(pdv, "Q" & id)
+                  Esperar(pdv, Function() Itens(pdv) = 1)
+                  Digitar(pdv, "Q" & id)
+                  Esperar(pdv, Function() CDec(Campo(pdv, "TotalComDescVendaTextBox").Text) = 7.72D)
+                  Dim pedido = CInt(pdv.Invoke(Function() Campo(pdv, "PedidoVendaTextBox").Text))
+                  Assert.Equal(1, CInt(pdv.Invoke(Function() Itens(pdv))))
+                  Assert.Equal(2D, CDec(Sql("SELECT QuantidadeProd FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
+                  Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
                   End Sub)
     End Sub
 End Class

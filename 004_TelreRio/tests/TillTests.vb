@@ -152,6 +152,23 @@ Friend Module ProgramaCaixa
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {New KeyEventArgs(tecla)})
     End Sub
 
+    ' Presses a key as the keyboard does, once a control of the form has the keyboard focus: in that
+    ' control (after typing the text given into it), through the form's own key handling (menus'
+    ' shortcut keys, AcceptButton). Does not wait for what the key does.
+    Sub Teclar(f As Form, tecla As Keys, Optional texto As String = Nothing)
+        Dim c As Control = Nothing
+        Dim fim = DateTime.Now.AddSeconds(10)
+        Do While c Is Nothing AndAlso DateTime.Now < fim
+            Thread.Sleep(200)
+            c = CType(f.Invoke(Function() If(f.Enabled AndAlso f.ActiveControl IsNot Nothing AndAlso f.ActiveControl.Focused, f.ActiveControl, Nothing)), Control)
+        Loop
+        Assert.True(c IsNot Nothing, f.Text & " takes no keys: it is disabled or none of its controls has the keyboard focus")
+        f.BeginInvoke(Sub()
+                          If texto IsNot Nothing Then c.Text = texto
+                          c.PreProcessMessage(Message.Create(c.Handle, &H100, CType(tecla, IntPtr), IntPtr.Zero))
+                      End Sub)
+    End Sub
+
     ' Types the text into the box and leaves it: the box is validated, and its binding writes the text.
     Sub Digitar(c As Control, texto As String)
         c.Text = texto
