@@ -86,15 +86,6 @@ Public Class FiscalTests
         Return Sql("SELECT " & campo & " FROM TAB_VENDA WHERE PedidoVenda = @p0", pedido).ToString()
     End Function
 
-    Private Shared Function Esperar(condicao As Func(Of Boolean), Optional segundos As Integer = 60) As Boolean
-        Dim fim = DateTime.Now.AddSeconds(segundos)
-        Do Until condicao()
-            If DateTime.Now > fim Then Return False
-            Thread.Sleep(300)
-        Loop
-        Return True
-    End Function
-
     ' Registros (BtnConsulVendas) with the order selected in its list, then the button clicked.
     Private Shared Function NoRegistros(pdv As Form, pedido As Integer, botao As String) As Form
         Dim reg As Form = Application.OpenForms.OfType(Of Registros)().FirstOrDefault(Function(f) f.Visible)
@@ -127,7 +118,7 @@ Public Class FiscalTests
         Try
             Dim pdv = AbrirComVenda(login, programa, pedido)
             EnviarNFCe(pdv, pedido)
-            Assert.True(Esperar(Function() Venda(pedido, "TipoVenda") = "VENDA ELETRÔNICA"), "the sale was not marked as authorised")
+            Assert.True(Ate(Function() Venda(pedido, "TipoVenda") = "VENDA ELETRÔNICA", 60), "the sale was not marked as authorised")
 
             Dim chave = Venda(pedido, "ID_ChaveNFeVenda")
             Assert.Matches("^15\d{4}" & CNPJ & "65001\d{19}$", chave)
@@ -151,13 +142,13 @@ Public Class FiscalTests
         Try
             Dim pdv = AbrirComVenda(login, programa, pedido)
             EnviarNFCe(pdv, pedido)
-            Assert.True(Esperar(Function() Venda(pedido, "TipoVenda") = "VENDA ELETRÔNICA"), "the sale was not authorised")
+            Assert.True(Ate(Function() Venda(pedido, "TipoVenda") = "VENDA ELETRÔNICA", 60), "the sale was not authorised")
             Dim chave = Venda(pedido, "ID_ChaveNFeVenda")
 
             ' Registros' "Cancelar Envio Cupom (NFCe)" asks for the environment: production, as issued.
             NoRegistros(pdv, pedido, "Button10")
             Responder(Mensagem(), DialogResult.Yes)
-            Assert.True(Esperar(Function() Venda(pedido, "TipoVenda") = "VENDA"), "the sale was not marked as cancelled")
+            Assert.True(Ate(Function() Venda(pedido, "TipoVenda") = "VENDA", 60), "the sale was not marked as cancelled")
             Dim proc = Janela(Function(f) TypeOf f Is frmProcess)
             proc.Invoke(Sub() Assert.Contains("Tipo Evento:110111", Controle(Of ListBox)(proc, "listBoxMsg").Items.Cast(Of String)()))
             Assert.Single(Directory.GetFiles(CNPJ, "RM_PDV_NFC-e_Cancelada_N°*__" & chave & ".Xml", SearchOption.AllDirectories))
@@ -184,10 +175,10 @@ Public Class FiscalTests
 
             Dim envio = EnviarNFCe(pdv, pedido)
             Dim retorno As String = ""
-            Assert.True(Esperar(Function()
+            Assert.True(Ate(Function()
                                     retorno = CStr(envio.Invoke(Function() Controle(Of TextBox)(envio, "TextBoxRetorno").Text))
                                     Return retorno.Contains("Rejeição")
-                                End Function), "no rejection shown")
+                                End Function, 60), "no rejection shown")
             Assert.Contains("206Rejeição: NF-e já está inutilizada", retorno)
             Assert.Equal("VENDA", Venda(pedido, "TipoVenda"))
             Assert.Equal("", Venda(pedido, "nProtNFeVenda"))
@@ -220,7 +211,7 @@ Public Class FiscalTests
             Assert.Equal("55", Venda(pedido, "ModNFeVenda"))
             danfe.BeginInvoke(Sub() Controle(Of Button)(danfe, "Button3").PerformClick())
             Dim pdf = Path.Combine(CNPJ, "PDF", "NFe", "Mês " & Date.Now.ToString("MM-yyyy"), chave & ".Pdf")
-            Assert.True(Esperar(Function() File.Exists(pdf)), "no DANFE PDF")
+            Assert.True(Ate(Function() File.Exists(pdf), 60), "no DANFE PDF")
             Assert.StartsWith("%PDF", File.ReadAllText(pdf))
         Finally
             If programa IsNot Nothing Then Fechar(login, programa)

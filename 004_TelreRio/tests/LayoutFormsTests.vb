@@ -7,15 +7,6 @@ Imports System.Threading
 ' SQL Server stand-in, the test certificate of stubs/certs.sh and a display (xvfb-run).
 Public Class LayoutFormsTests
 
-    Private Shared Function Ate(condicao As Func(Of Boolean), Optional segundos As Integer = 30) As Boolean
-        Dim fim = DateTime.Now.AddSeconds(segundos)
-        Do Until condicao()
-            If DateTime.Now > fim Then Return False
-            Thread.Sleep(300)
-        Loop
-        Return True
-    End Function
-
     Private Shared Function Configuracoes(pdv As Form) As Form
         Menu(pdv, "CONFIGURAÇÕESToolStripMenuItem")
         Dim cfg = Janela(Function(f) TypeOf f Is FrmConfigNFe Or f.GetType().Name = "MessageBoxForm")

@@ -51,15 +51,6 @@ Public Class PixTests
         CultureInfo.CurrentCulture = cultura
     End Sub
 
-    Private Shared Function Ate(condicao As Func(Of Boolean)) As Boolean
-        Dim fim = DateTime.Now.AddSeconds(30)
-        Do Until condicao()
-            If DateTime.Now > fim Then Return False
-            Thread.Sleep(200)
-        Loop
-        Return True
-    End Function
-
     ' Fills Config (client id, the secret given, the test certificate), saves and leaves.
     Private Shared Sub Salvar(cfg As Form, segredo As String)
         cfg.Invoke(Sub()

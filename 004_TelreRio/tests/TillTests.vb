@@ -137,6 +137,16 @@ Friend Module ProgramaCaixa
         f.Invoke(Sub() Controle(Of Button)(f, nome).PerformClick())
     End Sub
 
+    ' Waits up to the given seconds for the condition; False when it never holds.
+    Function Ate(condicao As Func(Of Boolean), Optional segundos As Integer = 30) As Boolean
+        Dim fim = DateTime.Now.AddSeconds(segundos)
+        Do Until condicao()
+            If DateTime.Now > fim Then Return False
+            Thread.Sleep(200)
+        Loop
+        Return True
+    End Function
+
     ' Runs acao on the form's thread and waits for it: a modal window it leaves open (message box)
     ' fails the test after the seconds given instead of holding it, so that Fechar can close it.
     Sub Fazer(f As Form, acao As Action, Optional segundos As Integer = 30)
