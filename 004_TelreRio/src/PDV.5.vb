@@ -396,13 +396,13 @@ Partial Public Class PDV
                             QuantidadeTextBox.Focus()
 
                             PrecoUnitarioTextbox.Text = CDec(TAB_VENDA_PRODUTOSDataGridView.Item(5, m).Value)
-                            TAB_VENDA_PRODUTOSDataGridView.Rows.RemoveAt(t)
-                            TAB_VENDA_PRODUTOSDataGridView.Rows.RemoveAt(m)
+                            RemoverItem(t)
+                            RemoverItem(m)
                         Else
 
                             ' On "No", only the later duplicate is removed, and the first row
                             ' keeps its quantity.
-                            TAB_VENDA_PRODUTOSDataGridView.Rows.RemoveAt(t)
+                            RemoverItem(t)
 
                             ProdutoTextBox.Focus()
                         End If
@@ -415,6 +415,15 @@ Partial Public Class PDV
         Next m
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Mono: Rows.RemoveAt on a bound grid removes only the grid's row, and the item stays in the table
+    ''' and the database; .NET deletes it from the source (and SalvarItens from the database). The grid
+    ''' follows a row removed from the source.
+    ''' </summary>
+    Private Sub RemoverItem(Linha As Integer)
+        If Type.GetType("Mono.Runtime") Is Nothing Then TAB_VENDA_PRODUTOSDataGridView.Rows.RemoveAt(Linha) Else TAB_VENDA_PRODUTOSBindingSource.RemoveAt(Linha)
     End Sub
     Private Sub ProdutoTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProdutoTextBox.TextChanged
 

@@ -66,7 +66,8 @@ Partial Public Class PDV
     ''' <summary>
     ''' Mono: BindingSource.AddNew não torna corrente o registro incluído (o segundo item seria
     ''' escrito no primeiro), e as caixas não mostram o registro corrente alterado por outro caminho
-    ''' (a grade), que GravarCampos sobrescreveria.
+    ''' (a grade), que GravarCampos sobrescreveria; nem ficam vazias quando a fonte se esvazia (o .NET
+    ''' as limpa, e PDV_Closing e ExcluirVenda leem ProdutoProdTextBox).
     ''' </summary>
     Private Sub Fonte_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles TAB_VENDA_PRODUTOSBindingSource.ListChanged, TAB_RECEBERBindingSource.ListChanged
         Dim Fonte As BindingSource = CType(sender, BindingSource)
@@ -74,6 +75,10 @@ Partial Public Class PDV
             Fonte.Position = e.NewIndex
         ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged And e.NewIndex = Fonte.Position And Not Gravando Then
             LerCampos(Fonte)
+        ElseIf Fonte.Count = 0 And Type.GetType("Mono.Runtime") IsNot Nothing Then
+            For Each Campo As Binding In Fonte.CurrencyManager.Bindings
+                If Campo.PropertyName = "Text" Then Campo.Control.Text = ""
+            Next
         End If
     End Sub
 

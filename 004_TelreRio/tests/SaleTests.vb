@@ -310,6 +310,8 @@ Public Class SaleTests
                   Responder(Mensagem(), DialogResult.Yes)
                   Esperar(pdv, Function() Campo(pdv, "StatusVendaOrcPreVendaTextBox").Text = "EM ANDAMENTO")
                   Assert.Equal("EXCLUIDA", Status(primeira))
+                  ' The new sale holds no item: F12 (PDV_Closing) does not leave it pending.
+                  Assert.Equal("", CStr(pdv.Invoke(Function() Campo(pdv, "ProdutoProdTextBox").Text)))
 
                   ' Level 3 (the manager, logged in again): F3 deletes at once.
                   Teclar(pdv, Keys.F12)
@@ -339,6 +341,37 @@ Public Class SaleTests
                   Assert.Equal(1, CInt(pdv.Invoke(Function() Itens(pdv))))
                   Assert.Equal(2D, CDec(Sql("SELECT QuantidadeProd FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
                   Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ItemJaLancado_SimAcumulaENaoDescarta_UmItemDeQuantidade2()
+        ComLimite(Sub()
+                  Dim id = Marca()
+                  Produto("R" & id, "REPETIDO " & id, 3D, 10D)
+                  Dim login As Form = Nothing
+                  Dim pdv = AbrirPDV(login)
+                  Digitar(pdv, "R" & id)
+                  Esperar(pdv, Function() Itens(pdv) = 1)
+                  Dim pedido = CInt(pdv.Invoke(Function() Campo(pdv, "PedidoVendaTextBox").Text))
+
+                  ' "Yes": both items go and the boxes hold the product with quantity 2, which Enter launches.
+                  Digitar(pdv, "R" & id)
+                  Responder(Mensagem(), DialogResult.Yes)
+                  Esperar(pdv, Function() Itens(pdv) = 0)
+                  Fazer(pdv, Sub() Tecla(Campo(pdv, "ProdutoTextBox"), Keys.Enter))
+                  Esperar(pdv, Function() Itens(pdv) = 1)
+                  Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
+                  Assert.Equal(2D, CDec(Sql("SELECT QuantidadeProd FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
+
+                  ' "No": the product typed again goes, and F10 saves the sale with its one item.
+                  Digitar(pdv, "R" & id)
+                  Responder(Mensagem(), DialogResult.No)
+                  Esperar(pdv, Function() Itens(pdv) = 1)
+                  Clicar(pdv, "BtnFinalizar")
+                  Janela(Function(f) TypeOf f Is JConcluirVenda)
+                  Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
+                  Assert.Equal(2D, CDec(Sql("SELECT QuantidadeProd FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
                   End Sub)
     End Sub
 End Class
