@@ -658,6 +658,12 @@ Partial Public Class Registros
 
     End Sub
 
+    ' Mono: closing validates every bound box (.NET only the active one), and an empty box of a number
+    ' column (ImpostosVenda, NumNFeVenda) fails and cancels the close.
+    Private Sub Registros_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Cancel = False
+    End Sub
+
     Private Sub DownloadXmlNFCeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DownloadXmlNFCeToolStripMenuItem.Click
 
         FiltrarVenda()

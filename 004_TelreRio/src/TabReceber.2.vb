@@ -18,6 +18,12 @@ Partial Public Class TabReceber
         If Type.GetType("Mono.Runtime") IsNot Nothing Then StatusStrip1.AutoSize = False
     End Sub
 
+    ' Mono: closing validates every bound box (.NET only the active one), and the loaded receivable's
+    ' empty boxes of number columns fail and cancel the close.
+    Private Sub TabReceber_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Cancel = False
+    End Sub
+
     ''' <summary>
     ''' A cell or field with no value counts as 0.
     ''' </summary>

@@ -7,6 +7,9 @@ Public Class TabTributacao
     End Sub
 
     Private Sub TabTributacao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono: the bindings do what .NET's do (LigarNoMono); else an empty Origem, CFOP or CST box
+        ' (Integer columns) fails validation, which holds the focus (Ok is not clicked) and cancels the close.
+        LigarNoMono(Me)
         Try
 
             Me.TAB_ESTOQUETableAdapter.FillCodigo(Me._OBSATODataSet.TAB_ESTOQUE,

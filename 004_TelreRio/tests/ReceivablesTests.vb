@@ -70,6 +70,28 @@ Public Class ReceivablesTests
         End Try
     End Sub
 
+    ' The screen has no exit of its own: the title bar's close request (Close) leaves it, the customer's
+    ' receivables loaded, and PDV's menu opens it again.
+    <Fact>
+    Public Sub Fechar_ComContasCarregadas_VoltaAoPDV()
+        Dim cliente = "CLIENTE " & Marca()
+        Conta(cliente, 100, 5)
+        Dim login As Form = Nothing, programa As Thread = Nothing
+        Dim pdv = Abrir(login, programa)
+        Try
+            Dim tela = Pesquisar(pdv, cliente)
+            Fazer(tela, Sub()
+                            Assert.Equal(1, Linhas(tela).Count)
+                            tela.Close()
+                        End Sub)
+            Assert.True(Ate(Function() tela.IsDisposed), "the receivables did not close")
+            Menu(pdv, "TITULOSCONTASToolStripMenuItem")
+            Assert.NotNull(Janela(Function(f) TypeOf f Is TabReceber AndAlso f IsNot tela))
+        Finally
+            Fechar(login, programa)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Pesquisa_MostraAsContasAbertasComAtrasoEJuros()
         Dim cliente = "CLIENTE " & Marca()

@@ -117,6 +117,41 @@ Public Class ScreensTests
             tela.Invoke(Sub() Digitar(Controle(Of TextBox)(tela, "CFOPSaidaPdEstoqueTextBox"), "5405"))
             Clicar(tela, "Button1")
             Assert.Equal("5405", Sql("SELECT CFOPSaidaPdEstoque FROM TAB_ESTOQUE WHERE CodigoBarrasEstoque = @p0", codigo))
+            ' Ok closes it, Origem and CST (Integer columns) left empty.
+            Esperar(Function() tela.IsDisposed)
+        Finally
+            Fechar(login, programa)
+        End Try
+    End Sub
+
+    ' Registros' Sair, its list holding a finished sale of the user: after that sale PDV closes and the
+    ' same user is logged in again in a new PDV; with the new sale in progress, back to it.
+    <Fact>
+    Public Sub Registros_SairVoltaAoPDV()
+        Dim codigo = "R" & Marca(), usuario = "REG" & Marca()
+        Produto(codigo, "REGISTROS " & codigo, 2D, 10D)
+        Dim login As Form = Nothing, programa As Thread = Nothing
+        Dim pdv = Abrir(login, programa, usuario)
+        Dim Sair = Sub()
+                       Dim registros = PeloMenu(Of Registros)(pdv, "RegistrosToolStripMenuItem")
+                       Assert.Equal(1, Linhas(registros, "TAB_VENDADataGridView"))
+                       Clicar(registros, "Button13")
+                       Esperar(Function() registros.IsDisposed)
+                   End Sub
+        Try
+            LancarItem(pdv, codigo)
+            Menu(pdv, "FinalizarToolStripMenuItem")
+            Dim concluir = Janela(Function(f) TypeOf f Is JConcluirVenda)
+            concluir.BeginInvoke(Sub() Controle(Of Button)(concluir, "BtnAvista").PerformClick())
+            Dim pagamento = Janela(Function(f) TypeOf f Is TabFinalizaVendaPDV)
+            pagamento.BeginInvoke(Sub() Controle(Of Button)(pagamento, "ButtonLancar").PerformClick())
+            Esperar(Function() CStr(pdv.Invoke(Function() Controle(Of TextBox)(pdv, "StatusVendaOrcPreVendaTextBox").Text)) = "CONCLUIDA")
+            Sair()
+            Dim antigo = pdv
+            pdv = Janela(Function(f) TypeOf f Is PDV AndAlso f IsNot antigo AndAlso f.IsHandleCreated)
+            pdv.Invoke(Sub() Assert.Equal(usuario, Controle(Of TextBox)(pdv, "UsuarioVendaTextBox").Text))
+            Sair()
+            LancarItem(pdv, codigo)
         Finally
             Fechar(login, programa)
         End Try
