@@ -1018,9 +1018,15 @@ Public Class FrmNotaFiscal
     End Sub
 
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
+        ' Mono: Application.Exit disposes every window, but only this dialog's message loop gets a quit message (a loop's
+        ' context posts one only while it runs): Registros' and Login's run on with no window. One for each window ends them.
+        Dim Telas = If(Type.GetType("Mono.Runtime") IsNot Nothing, Application.OpenForms.Count, 0)
         Me.Close()
         ' Application.Exit ends the whole application, not just this form.
         Application.Exit()
+        For i = 1 To Telas
+            Application.ExitThread()
+        Next
     End Sub
 
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click

@@ -5,7 +5,7 @@ Imports TelreRio._OBSATODataSetTableAdapters
 
 ' The fiscal documents of a sale, sent by TelreRio (started through its own entry point, ProgramaCaixa
 ' of TillTests.vb) from Registros to the tax-authority stand-in (stubs/SefazServer on 127.0.0.1:5080):
-' the NFC-e authorised, cancelled and rejected, and the NF-e of FrmNotaFiscal with its DANFE. Needs the
+' the NFC-e authorised, cancelled and rejected, the NF-e of FrmNotaFiscal with its DANFE and its exit icon. Needs the
 ' SQL Server stand-in, the test certificate of stubs/certs.sh, MONO_IOMAP=all and a display (xvfb-run).
 Public Class FiscalTests
 
@@ -215,6 +215,22 @@ Public Class FiscalTests
             Assert.StartsWith("%PDF", File.ReadAllText(pdf))
         Finally
             If programa IsNot Nothing Then Fechar(login, programa)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmNotaFiscal_IconeDeSaida_EncerraOPrograma()
+        Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
+        Try
+            Dim pdv = AbrirComVenda(login, programa, pedido)
+            NoRegistros(pdv, pedido, "Button8")
+            Dim nota = Janela(Function(f) TypeOf f Is FrmNotaFiscal)
+            Assert.NotNull(nota)
+            ' The exit picture: its Click closes the form and calls Application.Exit, so the program's Main returns.
+            nota.BeginInvoke(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Controle(Of PictureBox)(nota, "PictureBox3"), New Object() {EventArgs.Empty}))
+            Assert.True(programa.Join(30000), "the program ran on after the exit icon")
+        Finally
+            If programa IsNot Nothing AndAlso Not login.IsDisposed Then Fechar(login, programa)
         End Try
     End Sub
 End Class
