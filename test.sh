@@ -31,10 +31,10 @@ runtests() { # dll [xunit options]: one runner under Xvfb; a run that hangs (5 m
   cat "$RUN/one.log" | tee -a "$out"
   grep -q 'Total:' "$RUN/one.log" || echo "   $(basename "$1"):${3:-all}  Total: 1, Errors: 1, Failed: 0, Skipped: 0 (no summary)" | tee -a "$out"
 }
-for dll in $(find 00[123]_*/tests/bin -name '*.Tests.dll' | sort); do runtests "$dll"; done
+for dll in $(find 00[123]_*/tests/bin -name '*.Tests.dll' | sort); do runtests "$PWD/$dll"; done
 # The program's tests drive its windows: one runner a test class, so that a window left open fails only its class.
 for cls in $(grep -h -oP '^\s*Public Class \K\w+Tests\b' 004_TelreRio/tests/*.vb | sort); do
-  runtests 004_TelreRio/tests/bin/Debug/TelreRio.Tests.dll -class "TelreRio.Tests.$cls"
+  runtests "$PWD/004_TelreRio/tests/bin/Debug/TelreRio.Tests.dll" -class "TelreRio.Tests.$cls"
 done
 total=$(grep -oP '^\s+\S+\s+Total:\s+\K[0-9]+' "$out" | paste -sd+ | bc)
 bad=$(grep -oP '^\s+\S+\s+Total:.*?Errors:\s+\K[0-9]+' "$out" | paste -sd+ | bc)
