@@ -211,7 +211,7 @@ Public Class FiscalTests
             Assert.Equal("55", Venda(pedido, "ModNFeVenda"))
             danfe.BeginInvoke(Sub() Controle(Of Button)(danfe, "Button3").PerformClick())
             Dim pdf = Path.Combine(CNPJ, "PDF", "NFe", "Mês " & Date.Now.ToString("MM-yyyy"), chave & ".Pdf")
-            Assert.True(Ate(Function() File.Exists(pdf), 60), "no DANFE PDF")
+            Assert.True(Ate(Function() File.Exists(pdf) AndAlso New FileInfo(pdf).Length > 0, 60), "no DANFE PDF")
             Assert.StartsWith("%PDF", File.ReadAllText(pdf))
         Finally
             If programa IsNot Nothing Then Fechar(login, programa)
