@@ -82,6 +82,14 @@ Public Class FiscalTests
         Return pdv
     End Function
 
+    ' FrmNotaFiscal of a new sale, opened from Registros ("Nota Fiscal Eletrônica").
+    Private Shared Function NotaFiscal(ByRef login As Form, ByRef programa As Thread, ByRef pedido As Integer) As Form
+        NoRegistros(AbrirComVenda(login, programa, pedido), pedido, "Button8")
+        Dim nota = Janela(Function(f) TypeOf f Is FrmNotaFiscal)
+        Assert.NotNull(nota)
+        Return nota
+    End Function
+
     Private Shared Function Venda(pedido As Integer, campo As String) As String
         Return Sql("SELECT " & campo & " FROM TAB_VENDA WHERE PedidoVenda = @p0", pedido).ToString()
     End Function
@@ -191,16 +199,13 @@ Public Class FiscalTests
     Public Sub NFe_DeFrmNotaFiscal_AutorizadaEDanfeEmPdf()
         Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
         Try
-            Dim pdv = AbrirComVenda(login, programa, pedido)
-            NoRegistros(pdv, pedido, "Button8")
-            Dim nota = Janela(Function(f) TypeOf f Is FrmNotaFiscal)
-            Assert.NotNull(nota)
+            Dim nota = NotaFiscal(login, programa, pedido)
             nota.Invoke(Sub()
                             Controle(Of ComboBox)(nota, "IndIeDestCmboBox").Text = "9"
                             Controle(Of ComboBox)(nota, "ComboBoxTipoEstado").Text = "1"
                         End Sub)
             ' The "emitir" picture: its Click starts GerarEnviarNFe40.
-            nota.BeginInvoke(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Controle(Of PictureBox)(nota, "PictureBox1"), New Object() {EventArgs.Empty}))
+            ClicarControle(nota, "PictureBox1")
 
             ' Authorised: the DANFE window opens; its "Salvar PDF do Sistema na Pasta" renders the PDF.
             Dim danfe = Janela(Function(f) TypeOf f Is TabDanfeNFe)
@@ -222,12 +227,9 @@ Public Class FiscalTests
     Public Sub FrmNotaFiscal_IconeDeSaida_EncerraOPrograma()
         Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
         Try
-            Dim pdv = AbrirComVenda(login, programa, pedido)
-            NoRegistros(pdv, pedido, "Button8")
-            Dim nota = Janela(Function(f) TypeOf f Is FrmNotaFiscal)
-            Assert.NotNull(nota)
+            Dim nota = NotaFiscal(login, programa, pedido)
             ' The exit picture: its Click closes the form and calls Application.Exit, so the program's Main returns.
-            nota.BeginInvoke(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Controle(Of PictureBox)(nota, "PictureBox3"), New Object() {EventArgs.Empty}))
+            ClicarControle(nota, "PictureBox3")
             Assert.True(programa.Join(30000), "the program ran on after the exit icon")
         Finally
             If programa IsNot Nothing AndAlso Not login.IsDisposed Then Fechar(login, programa)

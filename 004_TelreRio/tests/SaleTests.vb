@@ -134,6 +134,12 @@ Public Class SaleTests
         Return CType(Campo(pdv, "TAB_VENDA_PRODUTOSDataGridView"), DataGridView).RowCount
     End Function
 
+    ' The sale holds one item row in the database, of the given quantity.
+    Private Shared Sub UmItem(pedido As Integer, quantidade As Decimal)
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
+        Assert.Equal(quantidade, CDec(Sql("SELECT QuantidadeProd FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
+    End Sub
+
     <Fact>
     Public Sub Venda_DoisItensDescontosDuasFormas_GravaTudoBaixaEstoqueEImprime()
         ComLimite(Sub()
@@ -339,8 +345,7 @@ Public Class SaleTests
                   Esperar(pdv, Function() CDec(Campo(pdv, "TotalComDescVendaTextBox").Text) = 7.72D)
                   Dim pedido = CInt(pdv.Invoke(Function() Campo(pdv, "PedidoVendaTextBox").Text))
                   Assert.Equal(1, CInt(pdv.Invoke(Function() Itens(pdv))))
-                  Assert.Equal(2D, CDec(Sql("SELECT QuantidadeProd FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
-                  Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
+                  UmItem(pedido, 2D)
                   End Sub)
     End Sub
 
@@ -361,8 +366,7 @@ Public Class SaleTests
                   Esperar(pdv, Function() Itens(pdv) = 0)
                   Fazer(pdv, Sub() Tecla(Campo(pdv, "ProdutoTextBox"), Keys.Enter))
                   Esperar(pdv, Function() Itens(pdv) = 1)
-                  Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
-                  Assert.Equal(2D, CDec(Sql("SELECT QuantidadeProd FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
+                  UmItem(pedido, 2D)
 
                   ' "No": the product typed again goes, and F10 saves the sale with its one item.
                   Digitar(pdv, "R" & id)
@@ -370,8 +374,7 @@ Public Class SaleTests
                   Esperar(pdv, Function() Itens(pdv) = 1)
                   Clicar(pdv, "BtnFinalizar")
                   Janela(Function(f) TypeOf f Is JConcluirVenda)
-                  Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
-                  Assert.Equal(2D, CDec(Sql("SELECT QuantidadeProd FROM TAB_VENDA_PRODUTOS WHERE PedidoVendaProduto = @p0", pedido)))
+                  UmItem(pedido, 2D)
                   End Sub)
     End Sub
 End Class

@@ -137,6 +137,11 @@ Friend Module ProgramaCaixa
         f.Invoke(Sub() Controle(Of Button)(f, nome).PerformClick())
     End Sub
 
+    ' Clicks later a control that has no PerformClick (picture, label), through its OnClick.
+    Sub ClicarControle(f As Form, nome As String)
+        f.BeginInvoke(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Controle(Of Control)(f, nome), New Object() {EventArgs.Empty}))
+    End Sub
+
     ' Waits up to the given seconds for the condition; False when it never holds.
     Function Ate(condicao As Func(Of Boolean), Optional segundos As Integer = 30) As Boolean
         Dim fim = DateTime.Now.AddSeconds(segundos)
@@ -258,7 +263,7 @@ Public Class TillTests
 
     ' Clicks PDV's "Usuário Abertura" label, which opens TelaUsuario.
     Private Shared Function UsuarioAbertura(pdv As Form) As Form
-        pdv.BeginInvoke(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Controle(Of Label)(pdv, "Label13"), New Object() {EventArgs.Empty}))
+        ClicarControle(pdv, "Label13")
         Return Janela(Function(f) TypeOf f Is TelaUsuario)
     End Function
 
