@@ -18,6 +18,8 @@ Partial Public Class TabReceber
     Private Sub TabReceber_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.TAB_HAVER_RECTableAdapter.Fill(Me._OBSATODataSet.TAB_HAVER_REC)
         TAB_CLIENTEDataGridView.SendToBack()
+        ' Mono: a row lower than its font (Segoe UI 15.75) shows no text at all, where .NET clips it.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then TAB_CLIENTEDataGridView.RowTemplate.Height = 30
         TextBox1.Focus()
         CheckBox1.Checked = My.Settings.PesquisaAvancReceber
         Dim dao As New SqlServer2014
