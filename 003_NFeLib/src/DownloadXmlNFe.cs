@@ -112,6 +112,7 @@ namespace NFeLib
                     // into the same fields.
                     ManifestarDestinatario();
                     EnviarSefaz();
+                    return;
                 }
 
                 foreach (var item in retornoWS.loteDistDFeInt.docZip)
