@@ -77,10 +77,8 @@ namespace NFeLib
                 XmlDocument xmlEnvTemp = Funcoes1.Serialize1(_envInutNFe);
                 XmlDocument xmlDoc = CertificadoDigital1.Assinar(xmlEnvTemp, "infInut", _certificateDigit);
                 string erro = ValidaXML.ValidarXML(xmlDoc, My.MyProject.Application.Info.DirectoryPath + "\\Xsd\\inutNFe_v4.00.xsd");
-                MessageBox.Show(erro);
                 if (erro.Length == 0)
                 {
-                    MessageBox.Show(erro);
                     object t = ConfigWsUrls.ConfigServico("1", _parametrosInutNFe.UF, _parametrosInutNFe.TipoAmbiente, "65", TipoServico.NfeInutilizacao);
                     dynamic nfeInutilizacao = new NFeInutilizacao(xmlDoc);
                     nfeInutilizacao.CertificadoDigital = _certificateDigit;
@@ -103,6 +101,7 @@ namespace NFeLib
                         else
                         {
                             ValidaXML.Erro = _retInutilizacaoNFe.infInut.xMotivo;
+                            _erros = _retInutilizacaoNFe.infInut.xMotivo;
                         }
                     }
                     else
@@ -118,6 +117,7 @@ namespace NFeLib
             catch (Exception ex)
             {
                 ValidaXML.Erro = ex.Message;
+                _erros = ex.Message;
             }
         }
     }
