@@ -65,7 +65,7 @@ namespace NFeLib
                 // Id layout: "ID" + UF code + year + CNPJ + model 55 + series padded to 3 digits +
                 // first and last numbers padded to 9 digits. For example, series 1 and numbers 10
                 // to 12 become "001", "000000010" and "000000012". A series or number that is not
-                // numeric throws and ends up in ValidaXML.Erro.
+                // numeric throws and ends up in GetErros.
                 var sb = new StringBuilder();
                 sb.Append("ID");
                 sb.Append(_parametrosInutNFe.CodUF);
@@ -97,11 +97,8 @@ namespace NFeLib
                 XmlDocument docAssinado = CertificadoDigital.Assinar(dados, "infInut", _certificateDigit);
 
                 var erroValidacao = ValidaXML.ValidarXML(docAssinado, Application.Info.DirectoryPath + "\\Xsd\\inutNFe_v4.00.xsd");
-                Microsoft.VisualBasic.Interaction.MsgBox(erroValidacao, Microsoft.VisualBasic.MsgBoxStyle.OkOnly);
                 if (erroValidacao.Length == 0)
                 {
-                    Microsoft.VisualBasic.Interaction.MsgBox(erroValidacao, Microsoft.VisualBasic.MsgBoxStyle.OkOnly);
-
                     var cfgServico = ConfigWsUrls.ConfigServico("1", _parametrosInutNFe.UF, _parametrosInutNFe.TipoAmbiente, "55", TipoServico.NfeInutilizacao);
 
                     object sefazInut = new NFeInutilizacao(docAssinado);
@@ -127,9 +124,8 @@ namespace NFeLib
                         }
                         else
                         {
-                            // Rejections and exceptions go to ValidaXML.Erro, not GetErros.
-                            // Callers have to check both.
                             ValidaXML.Erro = _retInutilizacaoNFe.infInut.xMotivo;
+                            _erros = _retInutilizacaoNFe.infInut.xMotivo;
                         }
                     }
                     else
@@ -145,6 +141,7 @@ namespace NFeLib
             catch (Exception ex)
             {
                 ValidaXML.Erro = ex.Message;
+                _erros = ex.Message;
             }
         }
     }
