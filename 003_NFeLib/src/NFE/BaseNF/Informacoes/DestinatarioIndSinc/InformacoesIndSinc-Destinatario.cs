@@ -225,7 +225,7 @@ namespace NFeLib.NFE.BaseNF.Informacoes.DestinatarioIndSinc {
         /// <summary>
         /// Determina se esta propiedade deve ser serializada 
         /// </summary>
-        private bool ShouldSerializefone() {
+        public bool ShouldSerializefone() {
             return (m_fone != null) && (this.m_fone != string.Empty) && (m_fone.Length >= 8);
         }
     }
