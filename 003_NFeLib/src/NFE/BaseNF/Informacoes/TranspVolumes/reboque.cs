@@ -1,3 +1,5 @@
+using System.Xml.Serialization;
+
 namespace NFeLib.NFE.BaseNF.Informacoes.TranspVolumes
 {
     public class reboque
@@ -41,6 +43,7 @@ namespace NFeLib.NFE.BaseNF.Informacoes.TranspVolumes
             }
         }
 
+        [XmlElement("RNTC")]
         public string RTNC
         {
             get
