@@ -38,7 +38,7 @@ public class vol
         }
     }
 
-    private bool ShouldSerializeqVol()
+    public bool ShouldSerializeqVol()
     {
         return qVol != 0;
     }
@@ -56,7 +56,7 @@ public class vol
         }
     }
 
-    private bool ShouldSerializeesp()
+    public bool ShouldSerializeesp()
     {
         return (esp is not null) && (esp != string.Empty);
     }
@@ -73,7 +73,7 @@ public class vol
         }
     }
 
-    private bool ShouldSerializemarca()
+    public bool ShouldSerializemarca()
     {
         return (marca is not null) && (marca != string.Empty);
     }
@@ -91,7 +91,7 @@ public class vol
         }
     }
 
-    private bool ShouldSerializenVol()
+    public bool ShouldSerializenVol()
     {
         return nVol != null;
     }
