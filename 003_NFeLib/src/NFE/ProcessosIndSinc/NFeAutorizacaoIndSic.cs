@@ -78,6 +78,7 @@ namespace NFeLib.NFE.ProcessosIndSinc
 			}
 			catch (Exception ex) 
 			{
+				GetErros = ex.Message;
 				Interaction.MsgBox(ex.Message + " Erro no retorno", MsgBoxStyle.OkOnly);
 			}
 		}
