@@ -132,7 +132,9 @@ namespace NFeLib.NFE.WebServicesIndSinc
                 // on the new() constraint.
                 xmlRetornoExtraido = ExtractNodesXmlSoap(xmlRetorno, Activator.CreateInstance<T>().GetType().Name);
                 XmlRetornoSefaz = xmlRetornoExtraido;
-                if (deserializar)
+                if (xmlRetornoExtraido == null)
+                    retorno = null;
+                else if (deserializar)
                     retorno = Funcoes1.DeserializarNFe1<T>(xmlRetornoExtraido.OuterXml);
                 else
                     retorno = (T)(object)xmlRetornoExtraido;
@@ -218,8 +220,15 @@ namespace NFeLib.NFE.WebServicesIndSinc
                 {
                     var resp = new StreamReader(ex.Response.GetResponseStream()).ReadToEnd();
                     var docErro = new XmlDocument();
-                    docErro.LoadXml(resp);
-                    _erros = docErro.InnerText;
+                    try
+                    {
+                        docErro.LoadXml(resp);
+                        _erros = docErro.InnerText;
+                    }
+                    catch (XmlException)
+                    {
+                        _erros = resp;
+                    }
                 }
                 return null;
             }
