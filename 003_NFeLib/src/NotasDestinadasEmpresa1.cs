@@ -3,6 +3,7 @@ using System.Collections.Generic;
 using System.Linq;
 using System.Security.Cryptography.X509Certificates;
 using System.Xml;
+using System.Globalization;
 using NFeLib.NFE.BaseNF.Servicos.DistribuicaoDFeIndSinc;
 using NFeLib.NFE.WebServicesIndSinc;
 using NFeLib.NFE.UtilsIndSinc;
@@ -101,7 +102,7 @@ namespace NFeLib
                                 {
                                     resNFe resNFeTemp = Funcoes1.DeserializarNFe1<resNFe>(xmlDocInterno.OuterXml);
                                     resNFeTemp.NSU = doc.NSU;
-                                    resNFeTemp.dEmi = Convert.ToDateTime(resNFeTemp.dhRecbto.ToString("dd/MM/yyyy"));
+                                    resNFeTemp.dEmi = resNFeTemp.dhRecbto.Date;
                                     resNFeTemp.cSitConf = string.Empty;
                                     _lstRetNFeDest.Add(resNFeTemp);
                                 }
@@ -120,17 +121,13 @@ namespace NFeLib
                                     resNFeTemp.IE = xmlDocInterno.SelectSingleNode("n:nfeProc/n:NFe/n:infNFe/n:emit/n:IE", nsTemp).InnerText ?? string.Empty;
                                     resNFeTemp.NSU = doc.NSU;
                                     resNFeTemp.tpNF = xmlDocInterno.SelectSingleNode("n:nfeProc/n:NFe/n:infNFe/n:ide/n:tpNF", nsTemp).InnerText;
-                                    resNFeTemp.vNF = Convert.ToDecimal(xmlDocInterno.SelectSingleNode("n:nfeProc/n:NFe/n:infNFe/n:total/n:ICMSTot/n:vNF", nsTemp).InnerText.Replace(".", ","));
+                                    resNFeTemp.vNF = Convert.ToDecimal(xmlDocInterno.SelectSingleNode("n:nfeProc/n:NFe/n:infNFe/n:total/n:ICMSTot/n:vNF", nsTemp).InnerText, CultureInfo.InvariantCulture);
                                     resNFeTemp.xNome = xmlDocInterno.SelectSingleNode("n:nfeProc/n:NFe/n:infNFe/n:emit/n:xNome", nsTemp).InnerText;
                                     _lstRetNFeDest.Add(resNFeTemp);
-                                    MessageBox.Show(" Chave: " + resNFeTemp.chNFe + " CNPJ: " + resNFeTemp.CNPJ + " Nome: " + resNFeTemp.xNome + " Valor NFe: " + resNFeTemp.vNF);
                                 }
 
                             }
                         }
-                        MessageBox.Show(retDistDFe.cStat);
-                        MessageBox.Show(retDistDFe.xMotivo);
-                        MessageBox.Show(retDistDFe.ultNSU);
                         if (st_cStat == "656")
                             _erros = retDistDFe.xMotivo;
                     }
