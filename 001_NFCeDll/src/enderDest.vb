@@ -32,7 +32,7 @@ Public Class enderDest
 	''' A phone counts as present only with at least 8 characters; shorter values are treated like
 	''' Nothing.
 	''' </summary>
-	Private Function ShouldSerializefone() As Boolean
+	Public Function ShouldSerializefone() As Boolean
 		Return _fone IsNot Nothing AndAlso _fone <> String.Empty AndAlso _fone.Length >= 8
 	End Function
 	Public Property fone() As String

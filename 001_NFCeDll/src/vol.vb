@@ -14,7 +14,7 @@ Public Class vol
     Public Property esp() As String
 
 
-    Private Function ShouldSerializeesp() As Boolean
+    Public Function ShouldSerializeesp() As Boolean
         ' Nothing or an empty string omits the element, so no blank tag is written.
         Return (esp IsNot Nothing AndAlso esp <> String.Empty)
     End Function
@@ -22,7 +22,7 @@ Public Class vol
     Public Property marca() As String
 
 
-    Private Function ShouldSerializemarca() As Boolean
+    Public Function ShouldSerializemarca() As Boolean
         Return (marca IsNot Nothing AndAlso marca <> String.Empty)
     End Function
 
@@ -32,7 +32,7 @@ Public Class vol
     ''' <summary>
     ''' Unlike esp and marca, an empty nVol is still written; only Nothing omits it.
     ''' </summary>
-    Private Function ShouldSerializenVol() As Boolean
+    Public Function ShouldSerializenVol() As Boolean
         Return (nVol IsNot Nothing)
     End Function
 
