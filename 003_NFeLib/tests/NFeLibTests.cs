@@ -171,6 +171,10 @@ namespace NFeLib.Tests
             Assert.Equal("", inut.GetErros);
             Assert.Equal(102, inut.GetRetInutNFe.infInut.cStat);
             Assert.Equal("ProcInutNFe", inut.GetXmlProcInut.DocumentElement.LocalName);
+
+            var outraVez = new InutilizacaoNFe(Faixa(ini, ini + 1));
+            outraVez.EnviarSefaz();
+            Assert.Contains("já está inutilizada", outraVez.GetErros);
         }
 
         [Fact]
@@ -182,6 +186,10 @@ namespace NFeLib.Tests
             Assert.Equal("", inut.GetErros);
             Assert.Equal(102, inut.GetRetInutNFe.infInut.cStat);
             Assert.Equal("65", inut.GetRetInutNFe.infInut.mod);
+
+            var outraVez = new InutilizacaoNFCe1(Faixa(ini, ini));
+            outraVez.EnviarSefaz();
+            Assert.Contains("já está inutilizada", outraVez.GetErros);
         }
 
         [Fact]
@@ -246,6 +254,7 @@ namespace NFeLib.Tests
                 ChaveNFe = chave, UF = "PA", CodUF = "15", CnpjEmpresa = Cnpj, TipoAmbiente = "2", VersaoDados = "1.00", SerieCertDigital = Serie
             }, "1.01");
             download.EnviarSefaz();
+            Assert.Equal("", download.GetErros);
             Assert.Equal("nfeProc", download.GetXmlProcNFe.DocumentElement.LocalName);
             Assert.Contains(chave, download.GetXmlProcNFe.OuterXml);
         }
@@ -260,6 +269,21 @@ namespace NFeLib.Tests
             var nota = notas.GetRetNFeDestinadas.Single(n => n.chNFe == chave);
             Assert.Equal(Outro, nota.CNPJ);
             Assert.Equal(10.00m, nota.vNF);
+        }
+
+        [Fact]
+        public void NotasDestinadas_EmCulturaDeMesPrimeiroEPontoDecimal()
+        {
+            Autorizada("55", Outro, Cnpj, out var chave);
+            new EventosNFe(Evento(TipoEvento.CienciaOperacao, chave, Cnpj)).ManifestacaoDestinatario();
+            Thread.CurrentThread.CurrentCulture = new CultureInfo("en-US");
+            var notas = new NotasDestinadasEmpresa1("0", Cnpj, "15", "2", "1.01", Serie);
+            notas.EnviarSefaz();
+            Assert.Equal("", notas.GetErros);
+            var daNota = notas.GetRetNFeDestinadas.Where(n => n.chNFe == chave).ToList();
+            Assert.Equal(2, daNota.Count);   // its summary and, after the ciência, the whole document
+            Assert.All(daNota, n => Assert.Equal(10.00m, n.vNF));
+            Assert.All(daNota, n => Assert.Equal(n.dhRecbto.Date, n.dEmi.Date));
         }
 
         [Fact]
