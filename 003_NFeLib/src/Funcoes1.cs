@@ -5,7 +5,6 @@ using System;
 using System.Collections.Generic;
 using System.IO;
 using System.IO.Compression;
-using System.Runtime.CompilerServices;
 using System.Security.Cryptography;
 using System.Xml;
 using System.Xml.Serialization;
@@ -25,7 +24,7 @@ namespace NFeLib
 			xmlSerializerNamespaces.Add("", "http://www.portalfiscal.inf.br/nfe");
 			XmlSerializer xmlSerializer = new XmlSerializer(xsdPropriedades.GetType());
 			StringWriter stringWriter = new StringWriter();
-			xmlSerializer.Serialize(stringWriter, RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(xsdPropriedades)), xmlSerializerNamespaces);
+			xmlSerializer.Serialize(stringWriter, xsdPropriedades, xmlSerializerNamespaces);
 			XmlDocument xmlDocument = new XmlDocument();
 			xmlDocument.LoadXml(stringWriter.ToString());
 			return xmlDocument;
@@ -39,7 +38,7 @@ namespace NFeLib
 			XmlDocument xmlDocument = new XmlDocument();
 			XmlWriter xmlWriter = XmlWriter.Create(stream);
 			XmlSerializer xmlSerializer = new XmlSerializer(objectToSerialize.GetType());
-			xmlSerializer.Serialize(xmlWriter, RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(objectToSerialize)), xmlSerializerNamespaces);
+			xmlSerializer.Serialize(xmlWriter, objectToSerialize, xmlSerializerNamespaces);
 			xmlWriter.Flush();
 			stream.Flush();
 			// The stream is rewound after flushing so that Load reads the document from the start.
@@ -52,8 +51,7 @@ namespace NFeLib
 		{
 			StringReader input = new StringReader(xml);
 			XmlSerializer xmlSerializer = new XmlSerializer(xsdPropriedades.GetType());
-			xsdPropriedades = RuntimeHelpers.GetObjectValue(xmlSerializer.Deserialize(input));
-			return RuntimeHelpers.GetObjectValue(xsdPropriedades);
+			return xmlSerializer.Deserialize(input);
 		}
         public static T DeserializarNFe1<T>(string xml) where T : class, new()
         {
@@ -61,11 +59,9 @@ namespace NFeLib
 			T result;
             try
             {
-                T val = Activator.CreateInstance<T>();
                 StringReader stringReader = new StringReader(xml);
-                xmlSerializer = new XmlSerializer(val.GetType());
-                T t = (T)xmlSerializer.Deserialize(stringReader);
-                result = t;
+                xmlSerializer = new XmlSerializer(typeof(T));
+                result = (T)xmlSerializer.Deserialize(stringReader);
             }
             catch (Exception ex)
             {
@@ -115,44 +111,44 @@ namespace NFeLib
 			}
 			// These are the weights, aligned left to right with the key. They cycle 2 to 9 counted
 			// from the rightmost digit.
-			string text = "4329876543298765432987654329876543298765432";
-			int num = 0;
+			string pesos = "4329876543298765432987654329876543298765432";
+			int soma = 0;
 			checked
 			{
 				for (int i = 0; i <= chaveNFE.Length - 1; i++)
 				{
-					int num2 = Convert.ToInt32(chaveNFE[i].ToString());
-					int num4 = Convert.ToInt32(text[i].ToString());
-					num += num4 * num2;
+					int digito = Convert.ToInt32(chaveNFE[i].ToString());
+					int peso = Convert.ToInt32(pesos[i].ToString());
+					soma += peso * digito;
 				}
 				// A remainder of 0 or 1 would give 11 or 10, so the digit becomes 0. A sum of 105
 				// leaves 6 and gives 5, while a sum of 100 leaves 1 and gives 0.
-				int num6 = num % 11;
-				int num8 = 11 - num6;
-				if (num8 == 0 || num8 > 9)
+				int resto = soma % 11;
+				int dv = 11 - resto;
+				if (dv == 0 || dv > 9)
 				{
 					return 0;
 				}
-				return num8;
+				return dv;
 			}
 		}
 		public static evento GerarEventoNFe(ClassesIndSinc.Structs.ParametrosEventoNFe parametrosEventoNFe)
 		{
-			string text = ((int)parametrosEventoNFe.TipoEvento).ToString();
+			string tpEvento = ((int)parametrosEventoNFe.TipoEvento).ToString();
 			evento evento = new evento();
 			evento.infEvento = new infEventoEnv();
 			evento.infEvento.nSeqEvento = Conversions.ToString(parametrosEventoNFe.SeqEvento);
 			evento.versao = parametrosEventoNFe.VersaoDados;
 			// The Id is "ID" followed by the event type, the access key and the sequence padded to
 			// two digits, so sequence 1 becomes "01".
-			evento.infEvento.Id = "ID" + text + parametrosEventoNFe.ChaveNFe + evento.infEvento.nSeqEvento.ToString().PadLeft(2, '0');
+			evento.infEvento.Id = "ID" + tpEvento + parametrosEventoNFe.ChaveNFe + evento.infEvento.nSeqEvento.ToString().PadLeft(2, '0');
 			evento.infEvento.cOrgao = parametrosEventoNFe.CodUF;
 			evento.infEvento.tpAmb = parametrosEventoNFe.TipoAmbiente;
 			evento.infEvento.CNPJ = parametrosEventoNFe.CnpjEmpresa;
 			evento.infEvento.chNFe = parametrosEventoNFe.ChaveNFe;
 			// The zzz specifier writes the local UTC offset with a colon, for example -03:00.
 			evento.infEvento.dhEvento = DateTime.Now.ToString("yyyy-MM-ddTHH:mm:sszzz");
-			evento.infEvento.tpEvento = text;
+			evento.infEvento.tpEvento = tpEvento;
 			evento.infEvento.verEvento = parametrosEventoNFe.VersaoDados;
 			evento.infEvento.detEvento.versao = parametrosEventoNFe.VersaoDados;
 			evento.infEvento.detEvento.descEvento = parametrosEventoNFe.DescricaoEvento;
@@ -243,7 +239,7 @@ namespace NFeLib
 		public static string DecompressGZip(string textBase64)
 		{
 			byte[] bytes = Convert.FromBase64String(textBase64);
-			byte[] bytes2;
+			byte[] descompactados;
 			using (MemoryStream memoryStream = new MemoryStream())
 			{
 				memoryStream.Write(bytes, 0, bytes.Length);
@@ -252,29 +248,29 @@ namespace NFeLib
 				using (GZipStream gZipStream = new GZipStream(memoryStream, CompressionMode.Decompress, true))
 				{
 					memoryStream.Position = 0L;
-					bytes2 = ToByteArray(gZipStream);
+					descompactados = ToByteArray(gZipStream);
 				}
 			}
-			return System.Text.Encoding.UTF8.GetString(bytes2);
+			return System.Text.Encoding.UTF8.GetString(descompactados);
 		}
 		public static string DecompressGZip(byte[] bytes)
         {
-            byte[] bytes2;
+            byte[] descompactados;
             using (MemoryStream memoryStream = new MemoryStream())
             {
                 memoryStream.Write(bytes, 0, bytes.Length);
                 using (GZipStream gZipStream = new GZipStream(memoryStream, CompressionMode.Decompress, true))
                 {
                     memoryStream.Position = 0L;
-                    bytes2 = ToByteArray(gZipStream);
+                    descompactados = ToByteArray(gZipStream);
                 }
             }
-            return System.Text.Encoding.UTF8.GetString(bytes2);
+            return System.Text.Encoding.UTF8.GetString(descompactados);
         }
 		public static string CompresGZip(string texto)
         {
             byte[] bytes = System.Text.Encoding.UTF8.GetBytes(texto);
-			byte[] bytes2;
+			byte[] compactados;
 			using (MemoryStream memoryStream = new MemoryStream())
 			{
 				using (GZipStream gZipStream = new GZipStream(memoryStream, CompressionMode.Compress, true))
@@ -282,9 +278,9 @@ namespace NFeLib
 					gZipStream.Write(bytes, 0, bytes.Length);
 				}
 				memoryStream.Position = 0L;
-				bytes2 = ToByteArray(memoryStream);
+				compactados = ToByteArray(memoryStream);
 			}
-			return Convert.ToBase64String(bytes2);
+			return Convert.ToBase64String(compactados);
 		}
 
 		/// <summary>
@@ -296,14 +292,13 @@ namespace NFeLib
 			checked
 			{
 				List<byte> list = new List<byte>();
-				byte[] array = new byte[131072];
-				int num2;
-				while ((num2 = stream.Read(array, 0, 131072)) > 0)
+				byte[] buffer = new byte[131072];
+				int lidos;
+				while ((lidos = stream.Read(buffer, 0, buffer.Length)) > 0)
 				{
-					int num3 = num2 - 1;
-					for (int i = 0; i <= num3; i++)
+					for (int i = 0; i < lidos; i++)
 					{
-						list.Add(array[i]);
+						list.Add(buffer[i]);
 					}
 				}
 				return list.ToArray();

@@ -128,9 +128,7 @@ namespace NFeLib.NFE.WebServicesIndSinc
 
             if (xmlRetorno != null)
             {
-                // Activator creates a throwaway instance only to read T's type name; this relies
-                // on the new() constraint.
-                xmlRetornoExtraido = ExtractNodesXmlSoap(xmlRetorno, Activator.CreateInstance<T>().GetType().Name);
+                xmlRetornoExtraido = ExtractNodesXmlSoap(xmlRetorno, typeof(T).Name);
                 XmlRetornoSefaz = xmlRetornoExtraido;
                 if (xmlRetornoExtraido == null)
                     retorno = null;
