@@ -180,16 +180,16 @@ namespace NFeLib
 
                 var cfgServico = ConfigWsUrls.ConfigServico("1", _parametroEvento.UF, _parametroEvento.TipoAmbiente, "55", TipoServico.RecepcaoEvento);
 
-                object sefazNFEEventosDanfe = new NFeRecepcaoEvento((XmlDocument)dadosEventoNFe, true);
-                ((dynamic)sefazNFEEventosDanfe).CertificadoDigital = _certificateDigit;
-                ((dynamic)sefazNFEEventosDanfe).ConfigServico = cfgServico;
-                ((dynamic)sefazNFEEventosDanfe).EnviarSefaz();
+                var sefazNFEEventosDanfe = new NFeRecepcaoEvento(dadosEventoNFe, true);
+                sefazNFEEventosDanfe.CertificadoDigital = _certificateDigit;
+                sefazNFEEventosDanfe.ConfigServico = cfgServico;
+                sefazNFEEventosDanfe.EnviarSefaz();
 
                 // A null reply XML is treated as a communication failure. Any reply, whatever its
                 // status, fills GetRetEnvioEvento.
-                if (((dynamic)sefazNFEEventosDanfe).XmlRetornoSefaz != null)
+                if (sefazNFEEventosDanfe.XmlRetornoSefaz != null)
                 {
-                    _retEnvioEvento = (retEnvEvento)((dynamic)sefazNFEEventosDanfe).RetornoSefaz;
+                    _retEnvioEvento = sefazNFEEventosDanfe.RetornoSefaz;
 
                     // A proc document is built only for status 135, so GetXmlProcEvento stays null
                     // for rejected events.

@@ -79,16 +79,16 @@ namespace NFeLib
                 string erro = ValidaXML.ValidarXML(xmlDoc, My.MyProject.Application.Info.DirectoryPath + "\\Xsd\\inutNFe_v4.00.xsd");
                 if (erro.Length == 0)
                 {
-                    object t = ConfigWsUrls.ConfigServico("1", _parametrosInutNFe.UF, _parametrosInutNFe.TipoAmbiente, "65", TipoServico.NfeInutilizacao);
-                    dynamic nfeInutilizacao = new NFeInutilizacao(xmlDoc);
+                    var configServico = ConfigWsUrls.ConfigServico("1", _parametrosInutNFe.UF, _parametrosInutNFe.TipoAmbiente, "65", TipoServico.NfeInutilizacao);
+                    var nfeInutilizacao = new NFeInutilizacao(xmlDoc);
                     nfeInutilizacao.CertificadoDigital = _certificateDigit;
-                    nfeInutilizacao.ConfigServico = (ConfigWsUrls)t;
+                    nfeInutilizacao.ConfigServico = configServico;
                     nfeInutilizacao.Timeout = 60000;
                     nfeInutilizacao.EnviarSefaz();
                     XmlNode auxNode = nfeInutilizacao.XmlRetornoSefaz;
                     if (auxNode != null)
                     {
-                        _retInutilizacaoNFe = (retInutNFe)nfeInutilizacao.RetornoSefaz;
+                        _retInutilizacaoNFe = nfeInutilizacao.RetornoSefaz;
                         if (_retInutilizacaoNFe.infInut.cStat == 102)
                         {
                             string declaration = auxNode.OuterXml;

@@ -101,16 +101,16 @@ namespace NFeLib
                 {
                     var cfgServico = ConfigWsUrls.ConfigServico("1", _parametrosInutNFe.UF, _parametrosInutNFe.TipoAmbiente, "55", TipoServico.NfeInutilizacao);
 
-                    object sefazInut = new NFeInutilizacao(docAssinado);
-                    ((dynamic)sefazInut).CertificadoDigital = _certificateDigit;
-                    ((dynamic)sefazInut).ConfigServico = (ConfigWsUrls)cfgServico;
-                    ((dynamic)sefazInut).Timeout = 60000;
-                    ((dynamic)sefazInut).EnviarSefaz();
+                    var sefazInut = new NFeInutilizacao(docAssinado);
+                    sefazInut.CertificadoDigital = _certificateDigit;
+                    sefazInut.ConfigServico = cfgServico;
+                    sefazInut.Timeout = 60000;
+                    sefazInut.EnviarSefaz();
 
-                    XmlNode RetorNFeTmp = (XmlNode)((dynamic)sefazInut).XmlRetornoSefaz;
+                    XmlNode RetorNFeTmp = sefazInut.XmlRetornoSefaz;
                     if (RetorNFeTmp != null)
                     {
-                        _retInutilizacaoNFe = (retInutNFe)((dynamic)sefazInut).RetornoSefaz;
+                        _retInutilizacaoNFe = sefazInut.RetornoSefaz;
                         // Status 102 means the range was voided. Only then is the inutNFe proc
                         // built from the signed request and the reply with its namespaces removed.
                         if (_retInutilizacaoNFe.infInut.cStat == 102)

@@ -6,7 +6,6 @@ using NFeLib.NFE.BaseNF.Servicos.ConsSitNFeIndSinc;
 using NFeLib.NFE.ProcessosIndSinc;
 using NFeLib.NFE.WebServicesIndSinc;
 using System.Security.Cryptography.X509Certificates;
-using Microsoft.VisualBasic.CompilerServices;
 using NFeLib.NFE.UtilsIndSinc;
 
 namespace NFeLib.NFE.Servicos
@@ -110,8 +109,7 @@ namespace NFeLib.NFE.Servicos
                 }
                 else
                 {
-                    // GetErros is read through late binding, not direct property access.
-                    _erros = Conversions.ToString(consultarNFe.GetType().InvokeMember("GetErros", System.Reflection.BindingFlags.GetProperty, null, consultarNFe, null));
+                    _erros = consultarNFe.GetErros;
                 }
             }
             catch (Exception ex)
