@@ -1,4 +1,3 @@
-using Microsoft.VisualBasic.CompilerServices;
 
 namespace NFeLib.NFE.BaseNF.Informacoes.EmitenteIndSinc
 {
@@ -165,7 +164,7 @@ namespace NFeLib.NFE.BaseNF.Informacoes.EmitenteIndSinc
 
         public bool ShouldSerializefone()
         {
-            return !(fone == null || Operators.CompareString(fone, string.Empty, false) == 0 || fone.Length < 8);
+            return !(fone == null || fone == string.Empty || fone.Length < 8);
         }
     }
 }

@@ -1,6 +1,5 @@
 using System.Collections.Generic;
 using System.Xml.Serialization;
-using Microsoft.VisualBasic.CompilerServices;
 
 namespace NFeLib.NFE.BaseNF.Informacoes.IdentificacaoIndSinc
 {
@@ -171,7 +170,7 @@ namespace NFeLib.NFE.BaseNF.Informacoes.IdentificacaoIndSinc
 
         public bool ShouldSerializedhEmi()
         {
-            return !(dhEmi == null || Operators.CompareString(dhEmi, string.Empty, false) == 0);
+            return !(dhEmi == null || dhEmi == string.Empty);
         }
 
         public string dhSaiEnt
@@ -188,7 +187,7 @@ namespace NFeLib.NFE.BaseNF.Informacoes.IdentificacaoIndSinc
 
         public bool ShouldSerializedhSaiEnt()
         {
-            return !(dhSaiEnt == null || Operators.CompareString(dhSaiEnt, string.Empty, false) == 0);
+            return !(dhSaiEnt == null || dhSaiEnt == string.Empty);
         }
 
         public string tpNF
@@ -217,7 +216,7 @@ namespace NFeLib.NFE.BaseNF.Informacoes.IdentificacaoIndSinc
 
         public bool ShouldSerializeidDest()
         {
-            return !(idDest == null || Operators.CompareString(idDest, string.Empty, false) == 0);
+            return !(idDest == null || idDest == string.Empty);
         }
 
         public string cMunFG
@@ -306,7 +305,7 @@ namespace NFeLib.NFE.BaseNF.Informacoes.IdentificacaoIndSinc
 
         public bool ShouldSerializeindFinal()
         {
-            return !(indFinal == null || Operators.CompareString(indFinal, string.Empty, false) == 0);
+            return !(indFinal == null || indFinal == string.Empty);
         }
 
         public string indPres
@@ -323,7 +322,7 @@ namespace NFeLib.NFE.BaseNF.Informacoes.IdentificacaoIndSinc
 
         public bool ShouldSerializeindPres()
         {
-            return !(indPres == null || Operators.CompareString(indPres, string.Empty, false) == 0);
+            return !(indPres == null || indPres == string.Empty);
         }
 
         public string procEmi
@@ -364,7 +363,7 @@ namespace NFeLib.NFE.BaseNF.Informacoes.IdentificacaoIndSinc
 
         public bool ShouldSerializedhCont()
         {
-            return !(dhCont == null || Operators.CompareString(dhCont, string.Empty, false) == 0);
+            return !(dhCont == null || dhCont == string.Empty);
         }
 
         public string xJust
@@ -381,7 +380,7 @@ namespace NFeLib.NFE.BaseNF.Informacoes.IdentificacaoIndSinc
 
         public bool ShouldSerializexJust()
         {
-            return !(xJust == null || Operators.CompareString(xJust, string.Empty, false) == 0);
+            return !(xJust == null || xJust == string.Empty);
         }
 
         [XmlElement("NFref")]
