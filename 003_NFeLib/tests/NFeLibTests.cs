@@ -20,8 +20,8 @@ namespace NFeLib.Tests
     /// <summary>
     /// Each job of the library against the tax-authority stand-in (stubs/SefazServer on
     /// 127.0.0.1:5080, reached through the UrlServidorSefaz setting of App.config), signed with the
-    /// test certificate of stubs/certs.sh. Run under xvfb-run: some jobs show message boxes, which
-    /// the tests close.
+    /// test certificate of stubs/certs.sh. Run under xvfb-run: the tests close any message box that
+    /// a job shows.
     /// </summary>
     public class NFeLibTests
     {
