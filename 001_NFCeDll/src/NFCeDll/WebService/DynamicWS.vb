@@ -21,7 +21,7 @@ Public Class DynamicWS
     ''' <summary>
     ''' Used only when Timeout is never set.
     ''' </summary>
-    Private timeout_Renamed As Integer = 30000
+    Private _timeout As Integer = 30000
     Private nfeConfig As ConfigServWeb
     Private certDig As Security.Cryptography.X509Certificates.X509Certificate2
     Private assemblyWS As CompilerResults
@@ -66,7 +66,7 @@ Public Class DynamicWS
     ''' <value>Propriedade somente de Escrita tempo limite de resposta do WebService.</value>
     Public WriteOnly Property Timeout As Integer Implements IWebService.Timeout
         Set(value As Integer)
-            timeout_Renamed = value
+            _timeout = value
         End Set
     End Property
 
@@ -194,7 +194,7 @@ Public Class DynamicWS
                 'Define a Url do Serviço.
                 SetPropertyValue(objWS, "Url", nfeConfig.Url)
                 'Define o tempo limite de resposta do serviço.
-                SetPropertyValue(objWS, "Timeout", Me.timeout_Renamed)
+                SetPropertyValue(objWS, "Timeout", Me._timeout)
                 ' Must match the "Soap12" protocol used when importing the WSDL.
                 SetPropertyValue(objWS, "SoapVersion", System.Web.Services.Protocols.SoapProtocolVersion.Soap12)
                 'Se for requerido o preenchimento dos cabeçalhos.

@@ -16,7 +16,7 @@ Namespace NFCeDll.WebService
 
         Private ReadOnly nfeConfig As ConfigServWeb
         Private ReadOnly certDig As X509Certificate2
-        Private timeout_Renamed As Integer = 30000
+        Private _timeout As Integer = 30000
         Private msgErros As String = String.Empty
 
         Public Sub New(nfeConfig As ConfigServWeb, certificadoDigital As X509Certificate2)
@@ -34,7 +34,7 @@ Namespace NFCeDll.WebService
 
         Public WriteOnly Property Timeout As Integer Implements IWebService.Timeout
             Set(value As Integer)
-                timeout_Renamed = value
+                _timeout = value
             End Set
         End Property
 
@@ -86,7 +86,7 @@ Namespace NFCeDll.WebService
                 Dim request As HttpWebRequest = CType(WebRequest.Create(nfeConfig.Url), HttpWebRequest)
                 request.Method = "POST"
                 request.ContentType = "application/soap+xml; charset=utf-8; action=""" & If(nfeConfig.SoapAction, "") & """"
-                request.Timeout = timeout_Renamed
+                request.Timeout = _timeout
                 request.ClientCertificates.Add(certDig)
                 request.ContentLength = bytes.Length
                 Using reqStream As Stream = request.GetRequestStream()
