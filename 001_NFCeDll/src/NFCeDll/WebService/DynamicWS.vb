@@ -88,9 +88,7 @@ Public Class DynamicWS
     ''' </summary>
     Public Function NFeAutorizacao(xmlDoc As XmlDocument) As retEnviNFe Implements IWebService.NFeAutorizacao
         Try
-            Dim retorno As retEnviNFe = Nothing
-            retorno = EnviarSefaz(Of retEnviNFe)(xmlDoc)
-            Return retorno
+            Return EnviarSefaz(Of retEnviNFe)(xmlDoc)
         Catch ex As Exception
             Me.msgErros = ex.Message
             Return Nothing
@@ -99,9 +97,7 @@ Public Class DynamicWS
 
     Public Function NFeRetAutorizacao(xmlDoc As XmlDocument) As retConsReciNFe Implements IWebService.NFeRetAutorizacao
         Try
-            Dim retorno As retConsReciNFe = Nothing
-            retorno = EnviarSefaz(Of retConsReciNFe)(xmlDoc)
-            Return retorno
+            Return EnviarSefaz(Of retConsReciNFe)(xmlDoc)
         Catch ex As Exception
             Me.msgErros = ex.Message
             Return Nothing
@@ -110,9 +106,7 @@ Public Class DynamicWS
 
     Public Function NFeConsultaProtocolo(xmlDoc As XmlDocument) As retConsSitNFe Implements IWebService.NFeConsultaProtocolo
         Try
-            Dim retorno As retConsSitNFe = Nothing
-            retorno = EnviarSefaz(Of retConsSitNFe)(xmlDoc)
-            Return retorno
+            Return EnviarSefaz(Of retConsSitNFe)(xmlDoc)
         Catch ex As Exception
             Me.msgErros = ex.Message
             Return Nothing
@@ -121,9 +115,7 @@ Public Class DynamicWS
 
     Public Function RecepcaoEvento(xmlDoc As XmlDocument) As retEnvEvento Implements IWebService.RecepcaoEvento
         Try
-            Dim retorno As retEnvEvento = Nothing
-            retorno = EnviarSefaz(Of retEnvEvento)(xmlDoc)
-            Return retorno
+            Return EnviarSefaz(Of retEnvEvento)(xmlDoc)
         Catch ex As Exception
             Me.msgErros = ex.Message
             Return Nothing
@@ -133,9 +125,7 @@ Public Class DynamicWS
 
     Public Function NFeInutilizacao(xmlDoc As XmlDocument) As retInutNFe Implements IWebService.NFeInutilizacao
         Try
-            Dim retorno As retInutNFe = Nothing
-            retorno = EnviarSefaz(Of retInutNFe)(xmlDoc)
-            Return retorno
+            Return EnviarSefaz(Of retInutNFe)(xmlDoc)
         Catch ex As Exception
             Me.msgErros = ex.Message
             Return Nothing
@@ -144,9 +134,7 @@ Public Class DynamicWS
 
     Public Function NFeStatusServico(xmlDoc As XmlDocument) As retConsStatServ Implements IWebService.NFeStatusServico
         Try
-            Dim retorno As retConsStatServ = Nothing
-            retorno = EnviarSefaz(Of retConsStatServ)(xmlDoc)
-            Return retorno
+            Return EnviarSefaz(Of retConsStatServ)(xmlDoc)
         Catch ex As Exception
             Me.msgErros = ex.Message
             Return Nothing
@@ -155,9 +143,7 @@ Public Class DynamicWS
 
     Public Function NFeDownloadNF(xmlDoc As XmlDocument) As retDownloadNFe Implements IWebService.NFeDownloadNF
         Try
-            Dim retorno As retDownloadNFe = Nothing
-            retorno = EnviarSefaz(Of retDownloadNFe)(xmlDoc)
-            Return retorno
+            Return EnviarSefaz(Of retDownloadNFe)(xmlDoc)
         Catch ex As Exception
             Me.msgErros = ex.Message
             Return Nothing
@@ -166,9 +152,7 @@ Public Class DynamicWS
 
     Public Function NFeConsultaCadastro(xmlDoc As XmlDocument) As retConsCad Implements IWebService.NFeConsultaCadastro
         Try
-            Dim retorno As retConsCad = Nothing
-            retorno = EnviarSefaz(Of retConsCad)(xmlDoc)
-            Return retorno
+            Return EnviarSefaz(Of retConsCad)(xmlDoc)
         Catch ex As Exception
             Me.msgErros = ex.Message
             Return Nothing
@@ -230,8 +214,7 @@ Public Class DynamicWS
                     If deserializar Then
                         Return FuncoesNFe.DeserializarNFe(Of T)(res.OuterXml)
                     Else
-                        Dim retorno As T = CType(CObj(XmlRetornoSefaz), T)
-                        Return retorno
+                        Return CType(CObj(XmlRetornoSefaz), T)
                     End If
                 Else
                     Return Nothing
@@ -290,8 +273,7 @@ Public Class DynamicWS
                 Dim codeProvider As CodeDomProvider = CodeDomProvider.CreateProvider("CSharp")
                 ' Assemblies the generated proxy code needs to compile.
                 Dim parameter As New CompilerParameters(New String() {"System.dll", "System.Xml.dll", "System.Web.Services.dll", "System.Data.dll"})
-                Dim results As CompilerResults = codeProvider.CompileAssemblyFromDom(parameter, ccu)
-                Me.assemblyWS = results
+                Me.assemblyWS = codeProvider.CompileAssemblyFromDom(parameter, ccu)
             Else
                 Me.assemblyWS = Nothing
                 Me.msgErros = warnings.ToString()
