@@ -219,8 +219,7 @@ Public Module Extension
     <Extension()>
     Public Function UltimoDiaMes(ByVal value As DateTime) As DateTime
         ' The time of day is dropped. Example: any day in February 2024 gives 29/02/2024.
-        Dim r = New DateTime(value.Year, value.Month, DateTime.DaysInMonth(value.Year, value.Month))
-        Return r
+        Return New DateTime(value.Year, value.Month, DateTime.DaysInMonth(value.Year, value.Month))
     End Function
 
     <Extension()>

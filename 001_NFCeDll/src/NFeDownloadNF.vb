@@ -41,15 +41,13 @@ Public Class NFeDownloadNF
 
             Dim xmlPedido As XmlDocument = FuncoesNFe.Serializar(pedDownload, Nothing)
 
-            ' Zero means unset and falls back to 20000 ms.
-            Dim _Timeout As Integer = If(Me.Timeout = 0, 20000, Me.Timeout)
-
             Dim ws As NFCeDll.WebService.IWebService
 
             ' The service configuration and certificate used here must already have passed
             ' ValidaDados.
             ws = New NFCeDll.WebService.DynamicWS(Me.ConfigServico, Me.CertDigital)
-            ws.Timeout = _Timeout
+            ' Zero means unset and falls back to 20000 ms.
+            ws.Timeout = If(Me.Timeout = 0, 20000, Me.Timeout)
 
             Me.RetornoSefaz = ws.NFeDownloadNF(xmlPedido)
             Me.XmlRetornoSefaz = ws.XmlRetornoSefaz

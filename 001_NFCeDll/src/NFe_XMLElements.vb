@@ -124,8 +124,7 @@ Public Class enviNFe
     ''' Starts with an empty list so callers can Add invoices without a null check.
     ''' </summary>
     Public Sub New()
-        Dim tmpNfe As New List(Of NFe)
-        Me.NFe = tmpNfe
+        Me.NFe = New List(Of NFe)
     End Sub
 End Class
 <System.Xml.Serialization.XmlRoot(Namespace:="http://www.portalfiscal.inf.br/nfe", ElementName:="evento", DataType:="string")>

@@ -27,9 +27,7 @@ Public Class cancNFe
 	''' infCanc is created here so callers can set its properties without building it first.
 	''' </summary>
 	Public Sub New()
-		Dim objInfCanc As New infCanc()
-
-		Me.infCanc = objInfCanc
+		Me.infCanc = New infCanc()
 	End Sub
 End Class
 
