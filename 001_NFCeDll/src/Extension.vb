@@ -225,10 +225,9 @@ Public Module Extension
     <Extension()>
     Public Function IsNumeric(ByVal value As String) As Boolean
         Dim number As Double = 0.0
-        Dim numberWork = Convert.ToString(value)
         ' NumberStyles.Any with the current culture accepts signs, thousands separators, currency
         ' symbols, parentheses and surrounding spaces, so True does not mean digits only.
-        Return Double.TryParse(numberWork, NumberStyles.Any, Nothing, number)
+        Return Double.TryParse(value, NumberStyles.Any, Nothing, number)
     End Function
 
     <Extension()>

@@ -30,7 +30,7 @@ Public Class Field
             'Tratando null
             Dim ResultValue As Object = Prop.GetValue(objectType, Nothing).ConvertToNull(propType)
             'Tratando String
-            If CType(propType, System.Type) Is GetType(System.String) Then
+            If propType Is GetType(System.String) Then
                 ' Single quotes in string values are stored as backticks, even though values are
                 ' sent as parameters.
                 ResultValue = ResultValue.ToString().Replace("'", "`")

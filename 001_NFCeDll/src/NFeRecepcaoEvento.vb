@@ -52,7 +52,7 @@ Public Class NFeRecepcaoEvento
     Public Sub ManifDest(seqEvento As String, chaveNFe As String, cnpjEmpresa As String, tipoEvento As TipoEvento, descEvento As String)
         Me.eventoNFe = FuncoesNFe.GerarEventoNFe(Me.ConfigServico.Versao, ConfigServico.TpAmb, seqEvento, chaveNFe, ConfigServico.CodUF, cnpjEmpresa, descEvento, tipoEvento)
         ' Uses the enum's numeric code in the schema file name: a value N gives "eN_v1.00.xsd".
-        Dim idEvento As Integer = Math.Truncate(CType(tipoEvento, Decimal))
+        Dim idEvento As Integer = CInt(tipoEvento)
         Me.pathSchema = System.Environment.CurrentDirectory & "\SchemaNFe\EventoManifDest\e" & idEvento.ToString & "_v1.00.xsd"
         ' Turns off schema validation, so the path above is not used by EnviarSefaz. Nothing sets
         ' the flag back to True, so later events sent on the same instance are also not validated.
