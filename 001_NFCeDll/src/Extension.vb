@@ -320,7 +320,7 @@ Public Module Extension
 
         ' The first 12 digits are the base. A non-digit among them makes Integer.Parse throw
         ' FormatException instead of returning False.
-        Dim _cpf As String = value.Substring(0, 12)
+        Dim _cnpj As String = value.Substring(0, 12)
 
         Dim _soma As Integer
         _soma = 0
@@ -328,7 +328,7 @@ Public Module Extension
         ' The first check digit uses weights 5..2 then 9..2 over 12 digits. The second adds the
         ' first check digit and uses 6..2 then 9..2 over 13.
         For i As Integer = 0 To 11
-            _soma = _soma + (Integer.Parse(_cpf(i).ToString()) * _algCnpj(i))
+            _soma = _soma + (Integer.Parse(_cnpj(i).ToString()) * _algCnpj(i))
         Next
 
         Dim _resto As Integer
@@ -341,11 +341,11 @@ Public Module Extension
         End If
 
         Dim _digito As String = _resto.ToString()
-        _cpf = _cpf + _digito
+        _cnpj = _cnpj + _digito
 
         _soma = 0
         For i As Integer = 0 To 12
-            _soma = _soma + (Integer.Parse(_cpf(i).ToString()) * _algCnpj2(i))
+            _soma = _soma + (Integer.Parse(_cnpj(i).ToString()) * _algCnpj2(i))
         Next
 
         _resto = _soma Mod 11
