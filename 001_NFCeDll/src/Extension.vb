@@ -219,17 +219,15 @@ Public Module Extension
     <Extension()>
     Public Function UltimoDiaMes(ByVal value As DateTime) As DateTime
         ' The time of day is dropped. Example: any day in February 2024 gives 29/02/2024.
-        Dim r = New DateTime(value.Year, value.Month, DateTime.DaysInMonth(value.Year, value.Month))
-        Return r
+        Return New DateTime(value.Year, value.Month, DateTime.DaysInMonth(value.Year, value.Month))
     End Function
 
     <Extension()>
     Public Function IsNumeric(ByVal value As String) As Boolean
         Dim number As Double = 0.0
-        Dim numberWork = Convert.ToString(value)
         ' NumberStyles.Any with the current culture accepts signs, thousands separators, currency
         ' symbols, parentheses and surrounding spaces, so True does not mean digits only.
-        Return Double.TryParse(numberWork, NumberStyles.Any, Nothing, number)
+        Return Double.TryParse(value, NumberStyles.Any, Nothing, number)
     End Function
 
     <Extension()>
@@ -322,7 +320,7 @@ Public Module Extension
 
         ' The first 12 digits are the base. A non-digit among them makes Integer.Parse throw
         ' FormatException instead of returning False.
-        Dim _cpf As String = value.Substring(0, 12)
+        Dim _cnpj As String = value.Substring(0, 12)
 
         Dim _soma As Integer
         _soma = 0
@@ -330,7 +328,7 @@ Public Module Extension
         ' The first check digit uses weights 5..2 then 9..2 over 12 digits. The second adds the
         ' first check digit and uses 6..2 then 9..2 over 13.
         For i As Integer = 0 To 11
-            _soma = _soma + (Integer.Parse(_cpf(i).ToString()) * _algCnpj(i))
+            _soma = _soma + (Integer.Parse(_cnpj(i).ToString()) * _algCnpj(i))
         Next
 
         Dim _resto As Integer
@@ -343,11 +341,11 @@ Public Module Extension
         End If
 
         Dim _digito As String = _resto.ToString()
-        _cpf = _cpf + _digito
+        _cnpj = _cnpj + _digito
 
         _soma = 0
         For i As Integer = 0 To 12
-            _soma = _soma + (Integer.Parse(_cpf(i).ToString()) * _algCnpj2(i))
+            _soma = _soma + (Integer.Parse(_cnpj(i).ToString()) * _algCnpj2(i))
         Next
 
         _resto = _soma Mod 11
