@@ -220,9 +220,7 @@ Public Module ApiPixSicredi
             If response.IsSuccessStatusCode Then
                 Dim resposeContent As String = Await response.Content.ReadAsStringAsync()
 
-                Dim content As String = resposeContent 'json a ser obtido
-
-                Dim obj As JObject = JObject.Parse(content)
+                Dim obj As JObject = JObject.Parse(resposeContent)
 
                 Dim statusPix As String = obj("status").ToString()
 
@@ -326,8 +324,7 @@ Public Module ApiPixSicredi
             If response.IsSuccessStatusCode Then
                 Dim responseContent As String = Await response.Content.ReadAsStringAsync()
 
-                Dim content As String = responseContent
-                Dim obj As JObject = JObject.Parse(content)
+                Dim obj As JObject = JObject.Parse(responseContent)
 
                 DadosRec = $"Webhook Pix: {obj.ToString}"
 
