@@ -179,14 +179,14 @@ Public Module ApiPixSicredi
                     ' A missing field throws here, and the Catch below reports it.
                     Dim status As String = obj("status").ToString()
                     Dim txid As String = obj("txid").ToString()
-                    Dim TxteiColar As String = obj("pixCopiaECola").ToString()
+                    Dim pixCopiaECola As String = obj("pixCopiaECola").ToString()
 
 
                     ' Each prefix is added and then removed, so only the bare value is stored. A
                     ' value that itself contains the prefix text loses that part too.
                     StatusRec = $"Status: {status}".Replace("Status: ", "")
                     TxtIdRec = $"Txid: {txid}".Replace("Txid: ", "")
-                    TxtCopiaEColaRec = $"Pix Copia e Cola: {TxteiColar}".Replace("Pix Copia e Cola: ", "")
+                    TxtCopiaEColaRec = $"Pix Copia e Cola: {pixCopiaECola}".Replace("Pix Copia e Cola: ", "")
 
                     CodRespostaRec = response.StatusCode
                 Else
