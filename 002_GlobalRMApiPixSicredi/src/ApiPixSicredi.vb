@@ -179,14 +179,14 @@ Public Module ApiPixSicredi
                     ' A missing field throws here, and the Catch below reports it.
                     Dim status As String = obj("status").ToString()
                     Dim txid As String = obj("txid").ToString()
-                    Dim TxteiColar As String = obj("pixCopiaECola").ToString()
+                    Dim pixCopiaECola As String = obj("pixCopiaECola").ToString()
 
 
                     ' Each prefix is added and then removed, so only the bare value is stored. A
                     ' value that itself contains the prefix text loses that part too.
                     StatusRec = $"Status: {status}".Replace("Status: ", "")
                     TxtIdRec = $"Txid: {txid}".Replace("Txid: ", "")
-                    TxtCopiaEColaRec = $"Pix Copia e Cola: {TxteiColar}".Replace("Pix Copia e Cola: ", "")
+                    TxtCopiaEColaRec = $"Pix Copia e Cola: {pixCopiaECola}".Replace("Pix Copia e Cola: ", "")
 
                     CodRespostaRec = response.StatusCode
                 Else
@@ -220,9 +220,7 @@ Public Module ApiPixSicredi
             If response.IsSuccessStatusCode Then
                 Dim resposeContent As String = Await response.Content.ReadAsStringAsync()
 
-                Dim content As String = resposeContent 'json a ser obtido
-
-                Dim obj As JObject = JObject.Parse(content)
+                Dim obj As JObject = JObject.Parse(resposeContent)
 
                 Dim statusPix As String = obj("status").ToString()
 
@@ -326,8 +324,7 @@ Public Module ApiPixSicredi
             If response.IsSuccessStatusCode Then
                 Dim responseContent As String = Await response.Content.ReadAsStringAsync()
 
-                Dim content As String = responseContent
-                Dim obj As JObject = JObject.Parse(content)
+                Dim obj As JObject = JObject.Parse(responseContent)
 
                 DadosRec = $"Webhook Pix: {obj.ToString}"
 
