@@ -200,26 +200,26 @@ Partial Public Class InformaValorFechamento
         posicao = posicao + 10
         e.Graphics.DrawString("------------------------------", New Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, posicao)
         posicao = posicao + 18
-        e.Graphics.DrawString("TOTAL VENDAS:  " + CType(FormatNumber(Label2.Text), String), New Drawing.Font("Arial", 13, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("TOTAL VENDAS:  " + FormatNumber(Label2.Text), New Drawing.Font("Arial", 13, FontStyle.Bold), Brushes.Black, 5, posicao)
         posicao = posicao + 18
-        e.Graphics.DrawString("TOTAL Dinheiro:  " + CType(FormatNumber(LabelDinheiro.Text), String), New Drawing.Font("Arial", 13, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("TOTAL Dinheiro:  " + FormatNumber(LabelDinheiro.Text), New Drawing.Font("Arial", 13, FontStyle.Bold), Brushes.Black, 5, posicao)
 
         posicao = posicao + 20
         Try
-            e.Graphics.DrawString("SUPRIMENTO:      " + CType(FormatNumber(SuprimentoCaixa1TextBox.Text), String), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+            e.Graphics.DrawString("SUPRIMENTO:      " + FormatNumber(SuprimentoCaixa1TextBox.Text), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
             posicao = posicao + 15
         Catch ex As Exception
 
-            e.Graphics.DrawString("SUPRIMENTO:      " + CType(FormatNumber(0), String), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+            e.Graphics.DrawString("SUPRIMENTO:      " + FormatNumber(0), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
             posicao = posicao + 20
 
         End Try
         Try
 
-            e.Graphics.DrawString("SANGRIAS:         " + CType(FormatNumber(SangriaCaixa1TextBox.Text), String), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+            e.Graphics.DrawString("SANGRIAS:         " + FormatNumber(SangriaCaixa1TextBox.Text), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
             posicao = posicao + 15
         Catch ex As Exception
-            e.Graphics.DrawString("SANGRIAS:         " + CType(FormatNumber(0), String), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+            e.Graphics.DrawString("SANGRIAS:         " + FormatNumber(0), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
             posicao = posicao + 15
         End Try
 
@@ -234,13 +234,13 @@ Partial Public Class InformaValorFechamento
 
         ' Net cash is cash sales plus supply minus withdrawals, so 450 + 100 - 50 prints 350.
         Dim DINHEIROCOMSUPRIMENTO As Double = CType(LabelDinheiro.Text, Double) + Val(SuprimentoCaixa1TextBox.Text) - CType(SangriaCaixa1TextBox.Text, Double)
-        e.Graphics.DrawString("Liquido Dinheiro:  " + CType(FormatNumber(DINHEIROCOMSUPRIMENTO), String), New Drawing.Font("Arial", 13, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("Liquido Dinheiro:  " + FormatNumber(DINHEIROCOMSUPRIMENTO), New Drawing.Font("Arial", 13, FontStyle.Bold), Brushes.Black, 5, posicao)
 
 
         posicao = posicao + 25
-        e.Graphics.DrawString("Valor Informado  " + CType(FormatNumber(TextBox1.Text), String), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("Valor Informado  " + FormatNumber(TextBox1.Text), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
         posicao = posicao + 20
-        e.Graphics.DrawString("Valor Diferença  " + CType(FormatNumber(Label5.Text), String), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("Valor Diferença  " + FormatNumber(Label5.Text), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
 
         posicao = posicao + 25
         e.Graphics.DrawString("Data Impresso " + Date.Now.ToString("dd/MM/yyyy"), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
