@@ -8,8 +8,8 @@ Public Class AlteracaoEstoqueSimples
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim opt As Integer = MessageBox.Show("Fazer alterações no estoque?", "Mensagem!", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        ' 6 is DialogResult.Yes; answering No keeps the form open and saves nothing.
-        If opt = 6 Then
+        ' Answering No keeps the form open and saves nothing.
+        If opt = DialogResult.Yes Then
             salvar()
             Me.Close()
         End If
