@@ -314,9 +314,9 @@ Partial Public Class PDV
         Me.ProdutoTextBox.Focus()
     End Sub
     Private Sub QuantidadeTextBox_KeyDown(sender As Object, e As KeyEventArgs) Handles QuantidadeTextBox.KeyDown
-        ' Key code 13 is Enter. The product is looked up by code first and by name only when the
+        ' The product is looked up by code first and by name only when the
         ' code lookup leaves ProdutoEstoqueTextBox empty.
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             TAB_ESTOQUETableAdapter.FillCodigo(_OBSATODataSet.TAB_ESTOQUE, ProdutoTextBox.Text)
             If ProdutoEstoqueTextBox.Text = "" Then
                 TAB_ESTOQUETableAdapter.FillnOME(_OBSATODataSet.TAB_ESTOQUE, ProdutoTextBox.Text)
@@ -332,7 +332,7 @@ Partial Public Class PDV
         End If
     End Sub
     Private Sub PrecoUnitarioTextbox_KeyDown(sender As Object, e As KeyEventArgs) Handles PrecoUnitarioTextbox.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             ' An empty price or quantity becomes 1 before the item is posted by LancarItens.
             If PrecoUnitarioTextbox.Text = "" Then
                 PrecoUnitarioTextbox.Text = 1
