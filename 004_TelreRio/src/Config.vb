@@ -1,6 +1,6 @@
 Public Class Config
 
-    Private Sub ButtonToken_Click(sender As Object, e As EventArgs) Handles ButtonSalvar.Click
+    Private Sub ButtonSalvar_Click(sender As Object, e As EventArgs) Handles ButtonSalvar.Click
         My.Settings.PixClienteIdCredencOAuth = TextBox2.Text
         My.Settings.PixClienteSecret = TextBox3.Text
         My.Settings.PixCaminhoCerficadoPfx = TextBox4.Text
