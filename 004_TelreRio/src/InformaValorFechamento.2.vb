@@ -290,7 +290,7 @@ Partial Public Class InformaValorFechamento
         CheckBox2.Checked = My.Settings.CalculardiferencaDinheiro
     End Sub
 
-    Private Sub ComboBox3_MouseClick(sender As Object, e As MouseEventArgs) Handles ComboBoxUSUARIO.MouseClick
+    Private Sub ComboBoxUSUARIO_MouseClick(sender As Object, e As MouseEventArgs) Handles ComboBoxUSUARIO.MouseClick
         Me.TAB_USUARIOSTableAdapter.Fill(Me._OBSATODataSet.TAB_USUARIOS)
     End Sub
 
