@@ -301,7 +301,7 @@ Partial Public Class PDV
     ''' <summary>
     ''' Forwards to the wholesale menu item so both entry points share one handler.
     ''' </summary>
-    Private Sub ButtonImprimirCaixa_Click(sender As Object, e As EventArgs) Handles ButtonVarejAtac.Click
+    Private Sub ButtonVarejAtac_Click(sender As Object, e As EventArgs) Handles ButtonVarejAtac.Click
         AtacadoToolStripMenuItem.PerformClick()
         ProdutoTextBox.Focus()
     End Sub
