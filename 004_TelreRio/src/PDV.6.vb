@@ -62,7 +62,7 @@ Partial Public Class PDV
         ObsPdv.Close()
     End Sub
 
-    Private Sub MetroComboBoxQtdparc_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MetroComboBoxFolhaImpressao.SelectedIndexChanged
+    Private Sub MetroComboBoxFolhaImpressao_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MetroComboBoxFolhaImpressao.SelectedIndexChanged
 
         My.Settings.FolhaImpressaoPrazo = MetroComboBoxFolhaImpressao.Text
 
