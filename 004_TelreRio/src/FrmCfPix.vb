@@ -105,7 +105,7 @@ Public Class FrmCfPix
         My.Settings.Reload() 'atualiza o formulario com as ultimas informações 
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmCfPix_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         UrlBaseSicredi = My.Settings.PixUrlBaseSicredi
         TextBoxToken.Text = My.Settings.TokenPix
         TextBox1Status.Text = My.Settings.StatusPix
