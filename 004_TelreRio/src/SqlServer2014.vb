@@ -73,7 +73,7 @@ Public Class SqlServer2014
 
 
         Catch err As SqlException
-            MessageBox.Show(err.Message.ToString)
+            MessageBox.Show(err.Message)
         End Try
         conn.Close()
 
@@ -95,7 +95,7 @@ Public Class SqlServer2014
             MsgBox("Operação realizada", MsgBoxStyle.Information, "Executa instrução")
 
         Catch err As SqlException
-            MessageBox.Show(err.Message.ToString)
+            MessageBox.Show(err.Message)
         End Try
         conn.Close()
 
@@ -125,7 +125,7 @@ Public Class SqlServer2014
             LeitorDadosSQL.Read()
 
         Catch err As SqlException
-            MessageBox.Show(err.Message.ToString)
+            MessageBox.Show(err.Message)
 
         End Try
 
