@@ -83,6 +83,9 @@ Friend Module ProgramaCaixa
                 Thread.Sleep(200)
             Next
         Loop
+        ' Mono: a dialog's message loop ends only at its next message once the dialog is gone, and Login's
+        ' Close handled inside such a loop ends that loop, not the program's: messages go until none is left.
+        Ate(Function() CInt(login.Invoke(Function() Text.RegularExpressions.Regex.Matches(Environment.StackTrace, "RunLoop").Count)) <= 1, 10)
         login.Invoke(Sub() login.Close())
         If Not programa.Join(30000) Then Janela(Function(f) False, 0)
         Assert.False(programa.IsAlive, "the program did not end when Login closed")
