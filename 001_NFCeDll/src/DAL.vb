@@ -136,16 +136,19 @@ Public Class DAL
         Try
             conn.Open()
             Dim count As Integer = 0
+            Dim trans As IDbTransaction = If(Transacao, conn.BeginTransaction(), Nothing)
 
             For Each Item As IDbCommand In listCommand
 
                 count += 1
 
                 Item.Connection = conn
+                Item.Transaction = trans
                 Item.CommandTimeout = 120
                 Item.ExecuteNonQuery()
 
             Next
+            If trans IsNot Nothing Then trans.Commit()
             ' This is the number of commands run, not the number of rows affected.
             Return count
 
@@ -203,8 +206,8 @@ Public Class DAL
 
     ''' <returns>Retornar IDataReader</returns>
     Public Shared Function GetDataReader(ObjectCommand As IDbCommand) As IDataReader
+        Dim conn As IDbConnection = ObjectConnection()
         Try
-            Dim conn As IDbConnection = ObjectConnection()
             conn.Open()
             ObjectCommand.Connection = conn
             ObjectCommand.CommandTimeout = 120000
@@ -212,6 +215,8 @@ Public Class DAL
             ' reader is what closes the connection.
             Return ObjectCommand.ExecuteReader(CommandBehavior.CloseConnection)
         Catch
+            conn.Close()
+            conn.Dispose()
             Throw
         End Try
     End Function

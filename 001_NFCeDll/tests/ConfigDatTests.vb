@@ -1,3 +1,5 @@
+Imports System.Data
+
 Public Class ConfigDatTests
     Implements IClassFixture(Of ConfigDat)
 
@@ -8,5 +10,14 @@ Public Class ConfigDatTests
         Assert.Equal("15", cfg.CodUF)
         Assert.Equal("NFeStatusServico4", cfg.NomeClasse)
         Assert.Null(ConfigServWeb.ConfigServico("PA", "2", "65", TipoServico.NFeDistribuicaoDFe))
+    End Sub
+
+    <Fact>
+    Public Sub ExecuteListCommand_ComTransacaoNadaFicaQuandoUmComandoFalha()
+        Dim comandos As New List(Of IDbCommand) From {
+            DAL.ObjectCommand("Insert Into UFs (UF, CodUF, SefazAut) Values ('XX', '99', 'SVRS')"),
+            DAL.ObjectCommand("Insert Into TabelaInexistente Values (1)")}
+        Assert.ThrowsAny(Of Exception)(Function() DAL.ExecuteListCommand(comandos, True))
+        Assert.Equal(0L, CLng(DAL.ExecuteScalar(DAL.ObjectCommand("Select Count(*) From UFs Where UF = 'XX'"))))
     End Sub
 End Class
