@@ -45,7 +45,9 @@ Public Class DataCommand
 						Dim propInfo As Reflection.PropertyInfo = GetType(T).GetProperty(rdr.GetName(i))
 						' DBNull becomes Nothing. A non-null value must already have the
 						' property's type, or SetValue throws.
-						propInfo.SetValue(objType, If(rdr(i) Is DBNull.Value, Nothing, rdr(i)), Nothing)
+						If propInfo IsNot Nothing Then
+							propInfo.SetValue(objType, If(rdr(i) Is DBNull.Value, Nothing, rdr(i)), Nothing)
+						End If
 
 					Next
 					objList.Add(objType)
@@ -77,7 +79,9 @@ Public Class DataCommand
                         Dim Value As Object = rdr(i)
 
                         Dim propInfo As Reflection.PropertyInfo = GetType(T).GetProperty(rdr.GetName(i))
-                        propInfo.SetValue(objType, If(rdr(i) Is DBNull.Value, Nothing, rdr(i)), Nothing)
+                        If propInfo IsNot Nothing Then
+                            propInfo.SetValue(objType, If(rdr(i) Is DBNull.Value, Nothing, rdr(i)), Nothing)
+                        End If
 
                     Next
 

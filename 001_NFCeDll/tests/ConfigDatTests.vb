@@ -20,4 +20,11 @@ Public Class ConfigDatTests
         Assert.ThrowsAny(Of Exception)(Function() DAL.ExecuteListCommand(comandos, True))
         Assert.Equal(0L, CLng(DAL.ExecuteScalar(DAL.ObjectCommand("Select Count(*) From UFs Where UF = 'XX'"))))
     End Sub
+
+    <Fact>
+    Public Sub ListTEFind_IgnoramColunaSemPropriedade()
+        Dim sql = "Select UF, CodUF, 'x' As Extra From UFs Where UF = 'PA'"
+        Assert.Equal("15", DataCommand.ListT(Of WSUrls)(DAL.ObjectCommand(sql)).Single().CodUF)
+        Assert.Equal("15", DataCommand.Find(Of WSUrls)(DAL.ObjectCommand(sql)).CodUF)
+    End Sub
 End Class
