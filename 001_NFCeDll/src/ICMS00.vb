@@ -57,7 +57,7 @@ Public Class PIS
     ''' <summary>
     ''' Classe Q03: Tributação PIS por Quantidade (PISQtde)
     ''' </summary>
-    Public Property PISQtd As PISQtde
+    <XmlElement("PISQtde")> Public Property PISQtd As PISQtde
 
     ''' <summary>
     ''' Classe Q04: Tributação PIS Não Tributável (PISNT)

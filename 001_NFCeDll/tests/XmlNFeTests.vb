@@ -16,4 +16,10 @@ Public Class XmlNFeTests
         Assert.Equal("NFe" & chave & dv, nfe.infNFe.Id)
         Assert.Equal(dv.ToString(), nfe.infNFe.ide.cDV)
     End Sub
+
+    <Fact>
+    Public Sub Serializar_PisPorQuantidadeNoElementoPISQtde()
+        Dim xml = FuncoesNFe.Serializar(New PIS With {.PISQtd = New PISQtde With {.CST = "03"}}, Nothing)
+        Assert.Equal("PISQtde", xml.DocumentElement.FirstChild.LocalName)
+    End Sub
 End Class
