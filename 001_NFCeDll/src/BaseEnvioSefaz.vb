@@ -108,8 +108,7 @@ Public Class NFeConsultaProtocolo
             ' call.
             Application.DoEvents()
 
-            ' Unlike the download request, the environment here comes from the service
-            ' configuration.
+            ' As in the download request, the environment comes from the service configuration.
             Dim consSitNFe As New consSitNFe With {
                 .versao = Me.ConfigServico.Versao,
                 .tpAmb = Me.ConfigServico.TpAmb,

@@ -34,9 +34,9 @@ Public Class NFeDownloadNF
     Private Sub ProcEnvioSefaz()
         Try
 
-            ' tpAmb is fixed at "1" whatever ConfigServico.TpAmb holds, so every request names
-            ' that environment.
-            Dim pedDownload As New downloadNFe With {.versao = Me.ConfigServico.Versao, .tpAmb = "1",
+            ' tpAmb follows ConfigServico.TpAmb, so every request names the configured
+            ' environment.
+            Dim pedDownload As New downloadNFe With {.versao = Me.ConfigServico.Versao, .tpAmb = Me.ConfigServico.TpAmb,
                                                      .xServ = "DOWNLOAD NFE", .CNPJ = cnpjEmpresa, .chNFe = chaveNFe}
 
             Dim xmlPedido As XmlDocument = FuncoesNFe.Serializar(pedDownload, Nothing)

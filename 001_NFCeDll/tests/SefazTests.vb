@@ -37,6 +37,7 @@ Public Class SefazTests
         req.EnviarSefaz()
         Assert.Equal("", req.GetErros)
         Assert.Equal("139", req.RetornoSefaz.cStat)
+        Assert.Equal("2", req.RetornoSefaz.tpAmb)
         Assert.Equal(chave, req.RetornoSefaz.retNFe(0).chNFe)
         Assert.Equal("217", req.RetornoSefaz.retNFe(0).cStat)
     End Sub
