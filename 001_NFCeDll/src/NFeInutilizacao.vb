@@ -100,7 +100,7 @@ Public Class NFeInutilizacao
                 }
             }
         Catch ex As Exception
-            Me.GetErros = ex.Message
+            Throw
         End Try
     End Sub
 
