@@ -76,6 +76,7 @@ Public Class NFeXml
             Else
                 IE = Extension.ValuesNumeric(Destinatario.IE)
             End If
+            Destinatario.IE = IE
 
             ' A buyer with an empty xNome is not attached.
             If Destinatario.xNome = "" Then

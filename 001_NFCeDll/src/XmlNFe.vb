@@ -95,6 +95,7 @@ Public Class XmlNFe
 			Else
 				indIEDestinatario = Extension.ValuesNumeric(Destinatario.IE)
 			End If
+			Destinatario.IE = indIEDestinatario
 
 			If Destinatario.xNome = "" Then
 

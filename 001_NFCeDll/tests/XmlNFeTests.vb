@@ -22,4 +22,19 @@ Public Class XmlNFeTests
         Dim xml = FuncoesNFe.Serializar(New PIS With {.PISQtd = New PISQtde With {.CST = "03"}}, Nothing)
         Assert.Equal("PISQtde", xml.DocumentElement.FirstChild.LocalName)
     End Sub
+
+    Private Shared Function IdeDeTeste() As ide
+        Return New ide With {.cUF = "15", .mod = "65", .serie = "1", .nNF = "123", .cNF = "42", .tpEmis = "1", .tpAmb = "2", .finNFe = "1", .dhEmi = "2024-01-31T23:59:59-03:00"}
+    End Function
+
+    <Theory>
+    <InlineData("12.345.678-9", "123456789")>
+    <InlineData("ISENTO", Nothing)>
+    Public Sub GerarNFCeEGerarNFe_IEDoDestinatarioSoComDigitos(ie As String, esperado As String)
+        Dim emit As New emit With {.CNPJ = ConfigDat.CNPJ}
+        Dim nfce = NFeXml.GerarNFCe(IdeDeTeste(), Nothing, emit, New dest With {.xNome = "CLIENTE", .IE = ie}, New List(Of det), New total, New transp, New List(Of pag), New infAdic)
+        Assert.Equal(esperado, nfce.infNFe.dest.IE)
+        Dim nfe = XmlNFe.GerarNFe(IdeDeTeste(), Nothing, emit, New dest With {.xNome = "CLIENTE", .IE = ie}, New List(Of det), New total, New transp, New List(Of pag), New infAdic)
+        Assert.Equal(esperado, nfe.infNFe.dest.IE)
+    End Sub
 End Class
