@@ -222,7 +222,7 @@ Public Class WsAmbientesSefaz
 						_listaUrl.UrlNfeAutorizacao = "https://homologacao.sefaz.mt.gov.br/nfews/v2/services/NfeAutorizacao?wsdl"
 						_listaUrl.UrlNfeRetAutorizacao = "https://homologacao.sefaz.mt.gov.br/nfews/v2/services/NfeRetAutorizacao?wsdl"
 					End If
-					_listaUrl.CodigoUF = "50"
+					_listaUrl.CodigoUF = "51"
 				Case "PA"
 					_listaUrl = UrlsSefazVirtualRs(ambienteNFe, AutorizacaoNFe, RetAutorizacaoNFe)
 					_listaUrl.CodigoUF = "15"
@@ -285,7 +285,7 @@ Public Class WsAmbientesSefaz
 						_listaUrl.UrlNfeAutorizacao = ""
 						_listaUrl.UrlNfeRetAutorizacao = ""
 					Else
-						_listaUrl.UrlNfeRecepcaoEvento = "https://nfe2.fazenda.pr.gov.br/nfe-evento/NFeRecepcaoEvento?wsdl"
+						_listaUrl.UrlNfeRecepcaoEvento = "https://homologacao.nfe2.fazenda.pr.gov.br/nfe-evento/NFeRecepcaoEvento?wsdl"
 						_listaUrl.UrlNfeRecepcao = "https://homologacao.nfe2.fazenda.pr.gov.br/nfe/NFeRecepcao2?wsdl"
 						_listaUrl.UrlNfeRetRecepcao = "https://homologacao.nfe2.fazenda.pr.gov.br/nfe/NFeRetRecepcao2?wsdl"
 						_listaUrl.UrlNfeCancelamento = ""

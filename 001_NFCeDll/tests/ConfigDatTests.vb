@@ -27,4 +27,10 @@ Public Class ConfigDatTests
         Assert.Equal("15", DataCommand.ListT(Of WSUrls)(DAL.ObjectCommand(sql)).Single().CodUF)
         Assert.Equal("15", DataCommand.Find(Of WSUrls)(DAL.ObjectCommand(sql)).CodUF)
     End Sub
+
+    <Fact>
+    Public Sub InicializaURL_CodigoDoMTEEventoDoPREmHomologacao()
+        Assert.Equal("51", WsAmbientesSefaz.InicializaURL("MT", "PRODUCAO", "", "").CodigoUF)
+        Assert.StartsWith("https://homologacao.", WsAmbientesSefaz.InicializaURL("PR", "HOMOLOGACAO", "", "").UrlNfeRecepcaoEvento)
+    End Sub
 End Class
