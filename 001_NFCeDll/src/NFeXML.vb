@@ -38,8 +38,8 @@ Public Class NFeXml
         nfcEletr.infNFe.ide = IdeNFe
         tpAmb = nfcEletr.infNFe.ide.tpAmb
         cUF = nfcEletr.infNFe.ide.cUF
-        ' The year and month come from the current clock, not from any value in ide.
-        AAMM = Date.Now.ToString("yyMM")
+        ' The year and month come from the emission date in ide.dhEmi.
+        AAMM = nfcEletr.infNFe.ide.dhEmi.Substring(2, 2) & nfcEletr.infNFe.ide.dhEmi.Substring(5, 2)
         CNPJ = nfcEletr.infNFe.emit.CNPJ
         modelo = nfcEletr.infNFe.ide.[mod]
         ' Zero-padded to fixed widths: serie 3, nNF 9 and cNF 8 digits. For example, serie "1"

@@ -32,7 +32,7 @@ Public Class XmlNFe
 		'----------------------
 
 		' Gerando a AAMM (Ano e mês)
-		AAMM = DateTime.Now.ToString("yyMM")
+		AAMM = NFe.infNFe.ide.dhEmi.Substring(2, 2) + NFe.infNFe.ide.dhEmi.Substring(5, 2)
 		'----------------------
 
 		' Pegando o CNPJ do emitente
@@ -60,7 +60,7 @@ Public Class XmlNFe
 		Chave = cUF + AAMM + CNPJ + Modelo + Serie + nNF + NFe.infNFe.ide.tpEmis + cNF
 		' The key joins cUF, AAMM, CNPJ, model, series padded to 3, nNF padded to 9, tpEmis and
 		' cNF padded to 8, so series "1" gives "001". Integer.Parse throws on an empty or
-		' non-numeric series, number or code. AAMM comes from the clock at build time.
+		' non-numeric series, number or code. AAMM comes from the emission date in ide.dhEmi.
 		cDV = FuncoesNFe.Modulo11(Chave)
 		' The same check digit goes into ide and onto the end of Id, so the two must stay equal.
 		NFe.infNFe.ide.cDV = cDV.ToString()

@@ -2,11 +2,11 @@ Public Class XmlNFeTests
 
     <Fact>
     Public Sub GerarNFe_MontaChaveComDigitoVerificador()
-        Dim ide As New ide With {.cUF = "15", .mod = "65", .serie = "1", .nNF = "123", .cNF = "42", .tpEmis = "1", .tpAmb = "2", .finNFe = "1"}
+        Dim ide As New ide With {.cUF = "15", .mod = "65", .serie = "1", .nNF = "123", .cNF = "42", .tpEmis = "1", .tpAmb = "2", .finNFe = "1", .dhEmi = "2024-01-31T23:59:59-03:00"}
         Dim nfe = XmlNFe.GerarNFe(ide, Nothing, New emit With {.CNPJ = ConfigDat.CNPJ}, Nothing, New List(Of det) From {New det With {.nItem = "1"}},
                                   New total, New transp, New List(Of pag), New infAdic)
 
-        Dim chave = "15" & Date.Now.ToString("yyMM") & ConfigDat.CNPJ & "65" & "001" & "000000123" & "1" & "00000042"
+        Dim chave = "15" & "2401" & ConfigDat.CNPJ & "65" & "001" & "000000123" & "1" & "00000042"
         ' Check digit of the layout: weights 2..9 from the right, 0 when the rest is 0 or 1.
         Dim soma = 0
         For i = 0 To 42
@@ -15,6 +15,7 @@ Public Class XmlNFeTests
         Dim dv = If(soma Mod 11 < 2, 0, 11 - soma Mod 11)
         Assert.Equal("NFe" & chave & dv, nfe.infNFe.Id)
         Assert.Equal(dv.ToString(), nfe.infNFe.ide.cDV)
+        Assert.Equal(nfe.infNFe.Id, NFeXml.GerarNFCe(IdeDeTeste(), Nothing, New emit With {.CNPJ = ConfigDat.CNPJ}, Nothing, New List(Of det), New total, New transp, New List(Of pag), New infAdic).infNFe.Id)
     End Sub
 
     <Fact>
