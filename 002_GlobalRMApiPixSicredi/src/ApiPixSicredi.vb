@@ -126,12 +126,15 @@ Public Module ApiPixSicredi
     End Function
 
     ''' <summary>
-    ''' On a non-success status, the status and body go into CodRespostaRec, and StatusRec, TxtIdRec
-    ''' and TxtCopiaEColaRec keep their earlier values.
+    ''' On a non-success status, the status and body go into CodRespostaRec. StatusRec, TxtIdRec
+    ''' and TxtCopiaEColaRec are emptied first, so a failed charge leaves none of an earlier one.
     ''' </summary>
     Public Async Function CriarCobrancaPix(ChavePix As String) As Task
 
         Try
+            StatusRec = String.Empty
+            TxtIdRec = String.Empty
+            TxtCopiaEColaRec = String.Empty
             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
 
             ' Configurar certificado e cliente HTTP
@@ -243,15 +246,12 @@ Public Module ApiPixSicredi
             client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue("Bearer", TokenRec)
 
 
-            ' dataini goes through VB's implicit Date-to-String conversion, which uses the current
-            ' culture, before being parsed; anything other than exactly dd/MM/yyyy throws
-            ' FormatException.
-            Dim parsedStartDate As DateTime = DateTime.ParseExact(dataini, "dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
-            Dim formattedStartDate As String = dataini.ToString("yyyy-MM-dd")
+            ' The dates are used directly and formatted with the invariant culture, so any time
+            ' part is ignored.
+            Dim formattedStartDate As String = dataini.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)
 
 
-            Dim parsedEndDate As DateTime = DateTime.ParseExact(datafim, "dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
-            Dim formattedEndDate As String = parsedEndDate.ToString("yyyy-MM-dd")
+            Dim formattedEndDate As String = datafim.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)
 
             ' An absolute URI overrides BaseAddress. The range covers whole UTC days, from
             ' 00:00:00Z on the start date to 23:59:59Z on the end date.
@@ -263,6 +263,11 @@ Public Module ApiPixSicredi
                 Dim resposeContent As String = Await response.Content.ReadAsStringAsync()
 
                 Dim obj As JObject = JObject.Parse(resposeContent)
+                ' The reply holds one page of cobs; the cobs of the further pages join them, so the
+                ' loop below reads every charge of the range.
+                For pagina = 1 To CInt(obj("parametros")("paginacao")("quantidadeDePaginas").ToString()) - 1
+                    CType(obj("cobs"), JArray).Merge(JObject.Parse(Await client.GetStringAsync(query & "&paginacao.paginaAtual=" & pagina))("cobs"))
+                Next
 
                 Dim paginaAtualStr As String = obj("parametros")("paginacao")("paginaAtual").ToString()
                 Dim paginaAtual As Integer = CInt(paginaAtualStr)
@@ -276,10 +281,10 @@ Public Module ApiPixSicredi
                 dtx.Columns.Add("Data")
                 dtx.Columns.Add("Valor")
 
-                ' The loop bounds come from paginaAtual and quantidadeTotalDeItens; when the total
-                ' is not greater than paginaAtual, the body never runs and dt1 keeps its previous
-                ' table.
-                For contador = paginaAtual To paginaTotalI - 1
+                ' The loop bounds come from paginaAtual and the smaller of quantidadeTotalDeItens
+                ' and the returned cobs count; when that is not greater than paginaAtual, the body
+                ' never runs and dt1 keeps its previous table.
+                For contador = paginaAtual To Math.Min(paginaTotalI, CType(obj("cobs"), JArray).Count) - 1
 
 
                     Dim status As String = obj("cobs")(contador)("status").ToString
