@@ -188,9 +188,9 @@ Public Class Valor1
     <JsonIgnore>
     Public ReadOnly Property ToDecimal As Decimal
         Get
-            ' Parses with the current culture, so the separator in Original must match it. Throws
+            ' Parses with the invariant culture, so Original uses a dot as decimal separator. Throws
             ' when Original is Nothing or not numeric.
-            Return Decimal.Parse(Original)
+            Return Decimal.Parse(Original, System.Globalization.CultureInfo.InvariantCulture)
         End Get
     End Property
 
