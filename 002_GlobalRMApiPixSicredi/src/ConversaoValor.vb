@@ -1,8 +1,7 @@
 Public Module ConversaoValor
 
     ''' <summary>
-    ''' Shared result slot: each call overwrites it, and when no length branch matches, the previous
-    ''' value stays.
+    ''' Shared result slot: each call that reads a number overwrites it.
     ''' </summary>
     Public ValorCorreto As String
 
@@ -22,9 +21,9 @@ Public Module ConversaoValor
         ' N0 inserts culture group separators, so the length counts them. For example, 12.5
         ' becomes 12500, which formats as "12.500" under a dot-grouping culture (length 6), and
         ' Left 5 gives "12.50".
-        Dim TextoPerimetro = String.Format("{0:N0}", ValorString2)
+        Dim TextoPerimetro = String.Format("{0:N0}", ValorString2).Replace(",", ".")
 
-        If TextoPerimetro.ToString.Length = 10 Then ''''BILIÃO R$
+        If TextoPerimetro.ToString.Length >= 10 Then ''''BILIÃO R$
             ValorCorreto = ValorString.ToString.Replace(",", ".")
         End If
         If TextoPerimetro.ToString.Length = 9 Then ''MILHÃO
@@ -84,9 +83,8 @@ Public Module ConversaoValor
         If TextoPerimetro.Length >= 3 Then
             ValorCorreto = ValorString.ToString.Replace(",", ".")
         Else
-            ' Drops the last digit: 0.05 gives 50, then "5". An input of 0 gives "0", then an
-            ' empty string.
-            ValorCorreto = Left(TextoPerimetro, TextoPerimetro.Length - 1)
+            ' Small amounts pass through with a dot decimal, as in GerarConversoesValores.
+            ValorCorreto = ValorString.ToString.Replace(",", ".")
         End If
     End Sub
 
