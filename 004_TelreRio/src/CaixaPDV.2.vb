@@ -8,13 +8,13 @@ Partial Public Class CaixaPDV
     ''' </summary>
     Public Sub SomarPrazoVenda()
         Dim Total As Decimal
+        LabelVendaPrazo.Text = FormatNumber(Total)
         Try
             For Each row As DataGridViewRow In TAB_VENDA_PAGAMENTOSDataGridView.Rows
 
                 If row.Cells(7).Value = True And row.Cells(12).Value = "VENDA" Then
                     Total = Total + row.Cells(3).Value
-                    ' The label is written only when a row matches. If no row matches, it keeps
-                    ' whatever it showed before instead of going to zero.
+                    ' The label starts at zero and is rewritten each time a row matches.
                     LabelVendaPrazo.Text = FormatNumber(Total)
 
 
@@ -33,6 +33,7 @@ Partial Public Class CaixaPDV
     ''' </summary>
     Public Sub SomarVistaVendas()
         Dim Total As Decimal
+        LabelVendaVista.Text = FormatNumber(Total)
         Try
             For Each row As DataGridViewRow In TAB_VENDA_PAGAMENTOSDataGridView.Rows
 
@@ -48,6 +49,7 @@ Partial Public Class CaixaPDV
     End Sub
     Public Sub SomarVistaRecebimentos()
         Dim Total As Decimal
+        LabelRecVista.Text = FormatNumber(Total)
         Try
             For Each row As DataGridViewRow In TAB_VENDA_PAGAMENTOSDataGridView.Rows
 
@@ -63,6 +65,7 @@ Partial Public Class CaixaPDV
     End Sub
     Public Sub SomarPrazoRecebimentos()
         Dim Total As Decimal
+        LabelRecPrazo.Text = FormatNumber(Total)
         Try
             For Each row As DataGridViewRow In TAB_VENDA_PAGAMENTOSDataGridView.Rows
 
@@ -82,6 +85,7 @@ Partial Public Class CaixaPDV
     ''' </summary>
     Public Sub SomarPrazo()
         Dim Total As Decimal
+        LabelTotPrazo.Text = FormatNumber(Total)
         Try
             For Each row As DataGridViewRow In TAB_VENDA_PAGAMENTOSDataGridView.Rows
 
@@ -97,6 +101,7 @@ Partial Public Class CaixaPDV
     End Sub
     Public Sub SomarVista()
         Dim Total As Decimal
+        Label5TotVista.Text = FormatNumber(Total)
         Try
             For Each row As DataGridViewRow In TAB_VENDA_PAGAMENTOSDataGridView.Rows
 
@@ -139,8 +144,8 @@ Partial Public Class CaixaPDV
         Else
             Me.TAB_VENDA_PAGAMENTOSTableAdapter.FillComputadorData(Me._OBSATODataSet.TAB_VENDA_PAGAMENTOS, DateTimePicker1.Text, DateTimePicker2.Text, My.Computer.Name)
         End If
-        ' This refresh sequence is repeated in Button8 and in the reload menu item. Keep the three
-        ' in step.
+        ' This refresh sequence is repeated in Button7 (after a deletion), Button8 and the reload
+        ' menu item. Keep the four in step.
         SomarCaixasaida()
         SomarVendas()
         SomarRec()
@@ -177,18 +182,23 @@ Partial Public Class CaixaPDV
     End Sub
 
     Private Sub TAB_VENDA_PAGAMENTOSDataGridView_KeyUp(sender As Object, e As KeyEventArgs) Handles TAB_VENDA_PAGAMENTOSDataGridView.KeyUp
+        ' An empty grid or an order number that is not an integer loads nothing.
+        Dim pedido As Integer
+        If Not Integer.TryParse(PedidoVendaPagTextBox.Text, pedido) Then Exit Sub
         If e.KeyCode = Keys.Down Then
-            ' CInt throws if the current payment's order number is empty or not numeric.
-            Me.TAB_VENDA_PRODUTOSTableAdapter.FillPedidoVenda(Me._OBSATODataSet.TAB_VENDA_PRODUTOS, CInt(PedidoVendaPagTextBox.Text))
+            Me.TAB_VENDA_PRODUTOSTableAdapter.FillPedidoVenda(Me._OBSATODataSet.TAB_VENDA_PRODUTOS, pedido)
 
         End If
         If e.KeyCode = Keys.Up Then
-            Me.TAB_VENDA_PRODUTOSTableAdapter.FillPedidoVenda(Me._OBSATODataSet.TAB_VENDA_PRODUTOS, CInt(PedidoVendaPagTextBox.Text))
+            Me.TAB_VENDA_PRODUTOSTableAdapter.FillPedidoVenda(Me._OBSATODataSet.TAB_VENDA_PRODUTOS, pedido)
         End If
     End Sub
 
     Private Sub TAB_VENDA_PAGAMENTOSDataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles TAB_VENDA_PAGAMENTOSDataGridView.MouseClick
-        Me.TAB_VENDA_PRODUTOSTableAdapter.FillPedidoVenda(Me._OBSATODataSet.TAB_VENDA_PRODUTOS, CInt(PedidoVendaPagTextBox.Text))
+        Dim pedido As Integer
+        If Integer.TryParse(PedidoVendaPagTextBox.Text, pedido) Then
+            Me.TAB_VENDA_PRODUTOSTableAdapter.FillPedidoVenda(Me._OBSATODataSet.TAB_VENDA_PRODUTOS, pedido)
+        End If
     End Sub
     Private Sub SalvarVenda()
         Me.Validate()
@@ -237,6 +247,17 @@ Partial Public Class CaixaPDV
             Me.TAB_VENDA_PAGAMENTOSBindingSource.RemoveCurrent()
             Me.TAB_VENDA_PAGAMENTOSBindingSource.EndEdit()
             Me.TAB_VENDA_PAGAMENTOSTableAdapter.Update(Me._OBSATODataSet.TAB_VENDA_PAGAMENTOS)
+            SomarCaixasaida()
+            SomarVendas()
+            SomarRec()
+            SomarCaixa()
+            SomarPrazoVenda()
+            SomarVistaVendas()
+            SomarPrazoRecebimentos()
+            SomarVistaRecebimentos()
+            SomarPrazo()
+            SomarVista()
+            SomarCaixaAbertura()
 
         End If
     End Sub

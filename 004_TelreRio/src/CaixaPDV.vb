@@ -18,8 +18,9 @@ Partial Public Class CaixaPDV
     Sub SomarVendas()
         Try
             Dim TotalVendas As Decimal
-            ' The labels change only when a row matches, so with no VENDA rows they keep their
-            ' earlier text; after an error they show the partial sum reached.
+            ' The labels start at zero; after an error they show the partial sum reached.
+            Me.LabelVendas.Text = FormatNumber(TotalVendas)
+            Me.LabelVenda2.Text = FormatNumber(TotalVendas)
             For Each row As DataGridViewRow In Me.TAB_VENDA_PAGAMENTOSDataGridView.Rows
                 If row.Cells(12).Value = "VENDA" Then
                     TotalVendas += row.Cells(3).Value
@@ -37,8 +38,8 @@ Partial Public Class CaixaPDV
     Sub SomarRec()
         Try
             Dim TotalRec As Decimal
+            Me.LabelRec.Text = FormatNumber(TotalRec)
             For Each row As DataGridViewRow In Me.TAB_VENDA_PAGAMENTOSDataGridView.Rows
-                ' As in SomarVendas, LabelRec is left untouched when no row is RECEBIMENTO.
                 If row.Cells(12).Value = "RECEBIMENTO" Then
                     TotalRec += row.Cells(3).Value
                     Me.LabelRec.Text = FormatNumber(TotalRec)
@@ -54,6 +55,7 @@ Partial Public Class CaixaPDV
     Sub SomarCaixasaida()
         Try
             Dim Totalsai As Decimal
+            Me.LabelSaida.Text = FormatNumber(Totalsai)
             For Each row As DataGridViewRow In Me.TAB_VENDA_PAGAMENTOSDataGridView.Rows
                 ' A cell with no value throws here and the empty Catch ends the loop silently, so
                 ' LabelSaida keeps the sum of the rows before it.
@@ -76,6 +78,7 @@ Partial Public Class CaixaPDV
     Sub SomarCaixa()
         Try
             Dim TotalCaixa As Decimal
+            Me.LabelVCaixa.Text = FormatNumber(TotalCaixa)
             For Each row As DataGridViewRow In Me.TAB_VENDA_PAGAMENTOSDataGridView.Rows
                 TotalCaixa += row.Cells(3).Value
                 ' Depends on SomarCaixasaida having run first, since LabelSaida supplies the
@@ -92,6 +95,7 @@ Partial Public Class CaixaPDV
     Sub SomarCaixaAbertura()
         Try
             Dim TotalAbert As Decimal
+            Me.LabelAbert.Text = FormatNumber(TotalAbert)
             For Each row As DataGridViewRow In Me.TAB_VENDA_PAGAMENTOSDataGridView.Rows
                 ' Only these listed spellings of column 2 count as an opening entry. Or evaluates
                 ' every comparison for each row.
