@@ -57,8 +57,8 @@ Partial Public Class CaixaPDV
             Dim Totalsai As Decimal
             Me.LabelSaida.Text = FormatNumber(Totalsai)
             For Each row As DataGridViewRow In Me.TAB_VENDA_PAGAMENTOSDataGridView.Rows
-                ' A cell with no value throws here and the empty Catch ends the loop silently, so
-                ' LabelSaida keeps the sum of the rows before it.
+                ' A cell with no value or a null database value adds nothing and the loop goes on.
+                If row.Cells(4).Value Is Nothing OrElse IsDBNull(row.Cells(4).Value) Then Continue For
                 If row.Cells(4).Value.ToString = 0 Then
                     ' Stores a numeric 0 in a cell whose text equals 0 and commits it to the bound
                     ' row before it is added.
