@@ -247,11 +247,12 @@ Partial Public Class FrmConfigNFe
 
         Dim FontDialog1 As New FontDialog
 
-        FontDialog1.ShowDialog()
+        If FontDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         My.Settings.FonteEmitenteImpressao = FontDialog1.Font
         My.Settings.Save()
         My.Settings.Reload()
+        ComboBox1.Font = FontDialog1.Font
 
         MessageBox.Show(" Abrindo Exemplo!")
         ' Uses the default PDV form instance to trigger its print preview.
@@ -271,11 +272,12 @@ Partial Public Class FrmConfigNFe
         Else
             ' No offers one more font choice. That choice is saved and previewed without another
             ' prompt, so the setting keeps the last font picked.
-            FontDialog1.ShowDialog()
+            If FontDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
             My.Settings.FonteEmitenteImpressao = FontDialog1.Font
             My.Settings.Save()
             My.Settings.Reload()
+            ComboBox1.Font = FontDialog1.Font
 
             MessageBox.Show(" Abrindo Exemplo!")
             PDV.VisualizarImpressaoToolStripMenuItem.PerformClick()
