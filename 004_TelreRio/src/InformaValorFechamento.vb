@@ -12,11 +12,14 @@ Partial Public Class InformaValorFechamento
         Me.TAB_VENDA_PAGAMENTOSTableAdapter.Update(Me._OBSATODataSet.TAB_VENDA_PAGAMENTOS)
     End Sub
 
+    Private falhaFechamento As Boolean
+
     ''' <summary>
-    ''' Errors are only shown in a message box and not rethrown, so Button1_Click goes on to print
-    ''' and close even if this save failed.
+    ''' Errors are only shown in a message box and not rethrown; Button1_Click checks
+    ''' falhaFechamento and stops before printing and closing if this save failed.
     ''' </summary>
     Public Sub AplicaFechamento()
+        falhaFechamento = False
         Try
             For Each l As DataGridViewRow In TAB_VENDA_PAGAMENTOSDataGridView.Rows
                 ' Column 12 is addressed by position; reordering the grid columns changes which
@@ -26,6 +29,7 @@ Partial Public Class InformaValorFechamento
 
             SalvarPagamenbto()
         Catch ex As Exception
+            falhaFechamento = True
             MessageBox.Show(ex.Message, "Aplica Fechamento")
         End Try
     End Sub
@@ -66,6 +70,9 @@ Partial Public Class InformaValorFechamento
             Sql.FechaCaixa()
 
             AplicaFechamento()
+            If falhaFechamento Then
+                Exit Sub
+            End If
 
             Try
                 ' StandardPrintController prints without showing the progress dialog.
