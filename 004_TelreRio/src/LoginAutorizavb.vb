@@ -58,7 +58,9 @@ Public Class LoginAutorizavb
             TAB_USUARIOSTableAdapter.FillSenha(_OBSATODataSet.TAB_USUARIOS, MaskedTextBox1.Text)
 
         Catch ex As Exception
-
+            MessageBox.Show("Não foi possível consultar o usuário! " + ex.Message, "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Me.Close()
+            Exit Sub
         End Try
 
         Try
@@ -72,7 +74,7 @@ Public Class LoginAutorizavb
 
                 Else
 
-                    MessageBox.Show("Usuário sem Permissão para o fechamento da vendaNivel " + PDV.NivelTextBox.Text)
+                    MessageBox.Show("Usuário sem Permissão para o fechamento da vendaNivel " + NivelTextBox.Text)
 
                 End If
 
@@ -85,7 +87,7 @@ Public Class LoginAutorizavb
 
                 Else
 
-                    MessageBox.Show("Usuário sem PermissaoNivel " + PDV.NivelTextBox.Text)
+                    MessageBox.Show("Usuário sem PermissaoNivel " + NivelTextBox.Text)
 
                 End If
 
