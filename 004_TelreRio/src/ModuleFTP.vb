@@ -25,6 +25,7 @@ Module ModuleFTP
         Dim response As FtpWebResponse = request.GetResponse()
 
         Size = response.ContentLength
+        response.Close()
 
         MaxValue = Size.ToString
 
@@ -45,6 +46,7 @@ Module ModuleFTP
         Dim response As FtpWebResponse = request.GetResponse()
 
         Size = response.ContentLength
+        response.Close()
 
         MaxValue = Size.ToString
 
@@ -65,6 +67,11 @@ Module ModuleFTP
         WClient.DownloadFileAsync(uri, download_dir + "\" + "ExtrairZipTORROVEX.exe")
     End Sub
     Public Sub WClient_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles WClient.DownloadFileCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message)
+        ElseIf e.Cancelled Then
+            MessageBox.Show("Download cancelado.")
+        End If
         start_download = False
         start_downloadzip = False
     End Sub
