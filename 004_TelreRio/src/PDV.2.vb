@@ -144,7 +144,7 @@ Partial Public Class PDV
         e.Graphics.DrawString(FormasPagVendaTextBox.Text + ":                                                       " + FormatNumber(ValorPagoVendaTextBox.Text), font3, Brushes.Black, 10 + 0, CType(Y, Single))
         Y = Y + 10
         e.Graphics.DrawString("                                                                      Troco", font3, Brushes.Black, 10 + 0, CType(Y, Single))
-        e.Graphics.DrawString("EXTRATO DA CONTA " + FormatNumber(APrazoVendaTextBox.Text), New Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 10 + 0, CType(Y, Single))
+        e.Graphics.DrawString("EXTRATO DA CONTA " + FormatNumber(APrazoVendaTextBox.Text), font6, Brushes.Black, 10 + 0, CType(Y, Single))
         Y = Y + 10
 
         'Extradto Contas ' 
@@ -157,11 +157,11 @@ Partial Public Class PDV
             If extconta > 0 Then
                 ' Each open-account row takes three lines (30 units): cell 0, cell 1, then cells
                 ' 6, 2 and 4 with cell 3 formatted as the amount.
-                e.Graphics.DrawString(CType(row.Cells(0).Value, String), New Drawing.Font("Arial", 7, FontStyle.Regular), Brushes.Black, 5 + 0, CType(Y, Single))
+                e.Graphics.DrawString(CType(row.Cells(0).Value, String), font, Brushes.Black, 5 + 0, CType(Y, Single))
                 Y = Y + 10
-                e.Graphics.DrawString(CType(row.Cells(1).Value, String), New Drawing.Font("Arial", 7, FontStyle.Regular), Brushes.Black, 5 + 0, CType(Y, Single))
+                e.Graphics.DrawString(CType(row.Cells(1).Value, String), font, Brushes.Black, 5 + 0, CType(Y, Single))
                 Y = Y + 10
-                e.Graphics.DrawString(row.Cells(6).Value & "       " & row.Cells(2).Value & "   " & row.Cells(4).Value & "   =    " & FormatNumber(row.Cells(3).Value), New Drawing.Font("Arial", 7, FontStyle.Regular), Brushes.Black, 5 + 0, CType(Y, Single))
+                e.Graphics.DrawString(row.Cells(6).Value & "       " & row.Cells(2).Value & "   " & row.Cells(4).Value & "   =    " & FormatNumber(row.Cells(3).Value), font, Brushes.Black, 5 + 0, CType(Y, Single))
                 Y = Y + 10
                 extconta = extconta - 1
             Else
@@ -230,6 +230,13 @@ Partial Public Class PDV
         ' EspacoLinas in settings sets the gap between the QR code and the closing rule.
         Y = Y + My.Settings.EspacoLinas
         e.Graphics.DrawString("___________________________________________________________", font3, Brushes.Black, 5 + 0, CType(Y + 70, Single))
+        font1.Dispose()
+        font.Dispose()
+        font3.Dispose()
+        font4.Dispose()
+        font5.Dispose()
+        font6.Dispose()
+        font7.Dispose()
     End Sub
 
     ''' <summary>
@@ -245,7 +252,9 @@ Partial Public Class PDV
             ' can give a bitmap larger than 50x50.
             Dim width As Integer = Convert.ToInt32(50)
             Dim height As Integer = Convert.ToInt32(50)
+            Dim anterior As Drawing.Image = PictureBoxQrCodePDV.Image
             PictureBoxQrCodePDV.Image = GerarQRCodeXml(width, height, meuqrcode)
+            If anterior IsNot Nothing Then anterior.Dispose()
 
         Catch ex As Exception
 
@@ -268,9 +277,11 @@ Partial Public Class PDV
             writer.Format = BarcodeFormat.QR_CODE
 
             ' On any exception this function falls through and returns Nothing.
-            Dim img As New Bitmap(writer.Write(text))
+            Using qr As Bitmap = writer.Write(text)
+                Dim img As New Bitmap(qr)
 
-            Return img
+                Return img
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -288,7 +299,7 @@ Partial Public Class PDV
         Else
             ButtonTipoVenda.Text = "Venda Não Fiscal"
             ButtonTipoVenda.BackColor = Color.Gold
-            ButtonTipoVenda.ForeColor = Color.Gold
+            ButtonTipoVenda.ForeColor = Color.Black
             My.Settings.VendaFiscal = False
 
         End If
