@@ -7,6 +7,11 @@ Partial Public Class PDV
 
     Private Sub PrintDocument40ColDet_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument40ColDet.PrintPage
         Dim Fonte As New Font("Arial", 4, FontStyle.Bold)
+        Dim Fonte7N As New Font("Arial", 7, FontStyle.Bold)
+        Dim Fonte7R As New Font("Arial", 7, FontStyle.Regular)
+        Dim Fonte8N As New Font("Arial", 8, FontStyle.Bold)
+        Dim Fonte6N As New Font("Arial", 6, FontStyle.Bold)
+        Try
         ' Item rows start at a fixed 190, but the header rows are placed from LocalTextoCabecalho
         ' up to +140. The header stays clear of the items only while that setting plus 140 is
         ' below 190.
@@ -18,23 +23,23 @@ Partial Public Class PDV
         'NOME DA EMPRESA EM FAORMA DE TITULO
 
 
-        e.Graphics.DrawString("" & NomeEmitenteTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta))
-        e.Graphics.DrawString("" & LogradouroEmitenteTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 10))
-        e.Graphics.DrawString("BAIRRO: " & BairroEmitenteTextBox.Text & "Nº.: " & NumeroEmitenteTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 20))
-        e.Graphics.DrawString("" & MunicipioEmitenteTextBox.Text & " FONE: " & Fone1EmitenteTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 30))
-        e.Graphics.DrawString("------------------------------", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 35))
-        e.Graphics.DrawString("CLIENTE: " & NomeCliVendaTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 40))
-        e.Graphics.DrawString("CPF/CNPJ: " & CPFCNPJVendaTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 50))
-        e.Graphics.DrawString("END: " & EnderecoVendaTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 60))
-        e.Graphics.DrawString("COMP.: " & ComplVendaTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 70))
-        e.Graphics.DrawString("FONE: " & TelefoneVendaTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 80))
-        e.Graphics.DrawString("------------------------------", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 90))
-        e.Graphics.DrawString("VENDEDOR ......... DATA/HORA", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 100))
-        e.Graphics.DrawString("" & VendedorVendaTextBox.Text & "     " & Date.Now.ToString(), New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 110))
-        e.Graphics.DrawString("" & TipoVendaTextBox.Text & "   PEDIDO:" & PedidoVendaTextBox.Text & "  ***", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 120))
+        e.Graphics.DrawString("" & NomeEmitenteTextBox.Text, Fonte7N, Brushes.Black, coluna1, CInt(Apresenta))
+        e.Graphics.DrawString("" & LogradouroEmitenteTextBox.Text, Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 10))
+        e.Graphics.DrawString("BAIRRO: " & BairroEmitenteTextBox.Text & "Nº.: " & NumeroEmitenteTextBox.Text, Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 20))
+        e.Graphics.DrawString("" & MunicipioEmitenteTextBox.Text & " FONE: " & Fone1EmitenteTextBox.Text, Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 30))
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 35))
+        e.Graphics.DrawString("CLIENTE: " & NomeCliVendaTextBox.Text, Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 40))
+        e.Graphics.DrawString("CPF/CNPJ: " & CPFCNPJVendaTextBox.Text, Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 50))
+        e.Graphics.DrawString("END: " & EnderecoVendaTextBox.Text, Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 60))
+        e.Graphics.DrawString("COMP.: " & ComplVendaTextBox.Text, Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 70))
+        e.Graphics.DrawString("FONE: " & TelefoneVendaTextBox.Text, Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 80))
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 90))
+        e.Graphics.DrawString("VENDEDOR ......... DATA/HORA", Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 100))
+        e.Graphics.DrawString("" & VendedorVendaTextBox.Text & "     " & Date.Now.ToString(), Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 110))
+        e.Graphics.DrawString("" & TipoVendaTextBox.Text & "   PEDIDO:" & PedidoVendaTextBox.Text & "  ***", Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 120))
 
-        e.Graphics.DrawString("------------------------------", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 130))
-        e.Graphics.DrawString("COD DESC QTD PR UNIT PR TOTAL ", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Apresenta + 140))
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 130))
+        e.Graphics.DrawString("COD DESC QTD PR UNIT PR TOTAL ", Fonte7N, Brushes.Black, coluna1, CInt(Apresenta + 140))
 
         ' Each product row takes three 10-unit lines: the value of cell 1, the value of cell 2,
         ' then quantity, price, total, discount and net. This matches the 30 per row added to the
@@ -44,11 +49,11 @@ Partial Public Class PDV
         For Each dgr As DataGridViewRow In TAB_VENDA_PRODUTOSDataGridView.Rows
             If Registros > 0 Then
 
-                e.Graphics.DrawString(dgr.Cells(1).Value, New Font("Arial", 7, FontStyle.Regular), Brushes.Black, coluna1, CInt(Linha))
+                e.Graphics.DrawString(dgr.Cells(1).Value, Fonte7R, Brushes.Black, coluna1, CInt(Linha))
                 Linha = Linha + 10
-                e.Graphics.DrawString(dgr.Cells(2).Value, New Font("Arial", 7, FontStyle.Regular), Brushes.Black, coluna1, CInt(Linha))
+                e.Graphics.DrawString(dgr.Cells(2).Value, Fonte7R, Brushes.Black, coluna1, CInt(Linha))
                 Linha = Linha + 10
-                e.Graphics.DrawString("" & FormatNumber(dgr.Cells(4).Value, , , , ) & "  " & dgr.Cells(3).Value & " x " & FormatNumber(dgr.Cells(5).Value, , , , ) & " = " & FormatNumber(dgr.Cells(7).Value, , , , ) & " Desc: " & FormatNumber(dgr.Cells(6).Value, , , , ) & "Liq: " & FormatNumber(dgr.Cells(11).Value, , , , ), New Font("Arial", 7, FontStyle.Regular), Brushes.Black, coluna1, CInt(Linha))
+                e.Graphics.DrawString("" & FormatNumber(dgr.Cells(4).Value, , , , ) & "  " & dgr.Cells(3).Value & " x " & FormatNumber(dgr.Cells(5).Value, , , , ) & " = " & FormatNumber(dgr.Cells(7).Value, , , , ) & " Desc: " & FormatNumber(dgr.Cells(6).Value, , , , ) & "Liq: " & FormatNumber(dgr.Cells(11).Value, , , , ), Fonte7R, Brushes.Black, coluna1, CInt(Linha))
                 Linha = Linha + 10
                 Registros = Registros - 1
             ElseIf Registros = 0 Then
@@ -59,67 +64,74 @@ Partial Public Class PDV
         Next
         Linha = Linha + 20
 
-        e.Graphics.DrawString("________________________________________", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
+        e.Graphics.DrawString("________________________________________", Fonte7N, Brushes.Black, coluna1, CInt(Linha))
         Linha = Linha + 20
         ' Payments are read from the TAB_VENDA_PAGAMENTOSDataGridView of TabFinalizaVendaPDV's
         ' default instance. That form must already hold this sale's payment rows when the page
         ' prints.
         For Each dgr3 As DataGridViewRow In TabFinalizaVendaPDV.TAB_VENDA_PAGAMENTOSDataGridView.Rows
 
-            e.Graphics.DrawString(dgr3.Cells(1).Value & " Valor " & FormatNumber(dgr3.Cells(2).Value, , , , ), New Font("Arial", 8, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
+            e.Graphics.DrawString(dgr3.Cells(1).Value & " Valor " & FormatNumber(dgr3.Cells(2).Value, , , , ), Fonte8N, Brushes.Black, coluna1, CInt(Linha))
             Linha = Linha + 10
             Registros = Registros - 1
         Next
 
-        e.Graphics.DrawString("________________________________", New Font("Arial", 8, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
+        e.Graphics.DrawString("________________________________", Fonte8N, Brushes.Black, coluna1, CInt(Linha))
 
         Linha = Linha + 20
 
         Linha = Linha + 10
 
-        e.Graphics.DrawString("------------------------------", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, coluna1, CInt(Linha))
         Linha = Linha + 10
         ' Each total box must hold numeric text. FormatNumber throws on empty or non-numeric text,
         ' and the exception leaves PrintPage.
-        e.Graphics.DrawString("SUB TOTAL:  " & FormatNumber(SubTotalVendaTextBox.Text, , , , ), New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
+        e.Graphics.DrawString("SUB TOTAL:  " & FormatNumber(SubTotalVendaTextBox.Text, , , , ), Fonte7N, Brushes.Black, coluna1, CInt(Linha))
         Linha = Linha + 10
-        e.Graphics.DrawString("DESCONTO:  " & FormatNumber(DescontoVendaTextBox.Text, , , , ), New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
+        e.Graphics.DrawString("DESCONTO:  " & FormatNumber(DescontoVendaTextBox.Text, , , , ), Fonte7N, Brushes.Black, coluna1, CInt(Linha))
         Linha = Linha + 10
-        e.Graphics.DrawString("TOTAL:  " & FormatNumber(TotalComDescVendaTextBox.Text, , , , ), New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
+        e.Graphics.DrawString("TOTAL:  " & FormatNumber(TotalComDescVendaTextBox.Text, , , , ), Fonte7N, Brushes.Black, coluna1, CInt(Linha))
         Linha = Linha + 10
-        e.Graphics.DrawString("VAL PAGO:  " & FormatNumber(ValorPagoVendaTextBox.Text, , , , ), New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
+        e.Graphics.DrawString("VAL PAGO:  " & FormatNumber(ValorPagoVendaTextBox.Text, , , , ), Fonte7N, Brushes.Black, coluna1, CInt(Linha))
         Linha = Linha + 10
-        e.Graphics.DrawString("TROCO: " & FormatNumber(TrocoVendaTextBox.Text, , , , ), New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
+        e.Graphics.DrawString("TROCO: " & FormatNumber(TrocoVendaTextBox.Text, , , , ), Fonte7N, Brushes.Black, coluna1, CInt(Linha))
         Linha = Linha + 10
-        e.Graphics.DrawString("A PRAZO: " & FormatNumber(APrazoVendaTextBox.Text, , , , ), New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
+        e.Graphics.DrawString("A PRAZO: " & FormatNumber(APrazoVendaTextBox.Text, , , , ), Fonte7N, Brushes.Black, coluna1, CInt(Linha))
 
         Linha = Linha + 10
-        e.Graphics.DrawString("ASS: ", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
+        e.Graphics.DrawString("ASS: ", Fonte7N, Brushes.Black, coluna1, CInt(Linha))
 
         Linha = Linha + 10
-        e.Graphics.DrawString("____________________________________________", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
+        e.Graphics.DrawString("____________________________________________", Fonte7N, Brushes.Black, coluna1, CInt(Linha))
 
 
-        Linha = Linha + 10
-
-
-        e.Graphics.DrawString("Obs..:" & ObsVendaTextBox.Text, New Font("Arial", 6, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
-        Linha = Linha + 10
-
-        e.Graphics.DrawString("------------------------------", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
-        Linha = Linha + 10
-
-        e.Graphics.DrawString(My.Settings.FimDoc, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
-        Linha = Linha + 10
-
-        e.Graphics.DrawString("------------------------------", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
         Linha = Linha + 10
 
 
-        e.Graphics.DrawString("------------------------------", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, coluna1, CInt(Linha))
+        e.Graphics.DrawString("Obs..:" & ObsVendaTextBox.Text, Fonte6N, Brushes.Black, coluna1, CInt(Linha))
+        Linha = Linha + 10
+
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, coluna1, CInt(Linha))
+        Linha = Linha + 10
+
+        e.Graphics.DrawString(My.Settings.FimDoc, Fonte7N, Brushes.Black, coluna1, CInt(Linha))
+        Linha = Linha + 10
+
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, coluna1, CInt(Linha))
+        Linha = Linha + 10
+
+
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, coluna1, CInt(Linha))
 
         Linha = Linha + 10
 
+        Finally
+            Fonte.Dispose()
+            Fonte7N.Dispose()
+            Fonte7R.Dispose()
+            Fonte8N.Dispose()
+            Fonte6N.Dispose()
+        End Try
     End Sub
     Public Sub ExcluirVenda()
         Try
@@ -151,7 +163,7 @@ Partial Public Class PDV
                 End If
 
                 ' The text is converted to a number for the comparison, so a non-numeric level
-                ' raises an exception that the Catch below absorbs.
+                ' raises an exception that the Catch below shows as a message.
                 If NivelTextBox.Text < 3 Then
                     FrmClienteRemoto.btnEnviarMensagem.PerformClick()
                     FrmClienteRemoto.btnEnviarMensagem.Text = "Mandar Mensagem"
@@ -163,7 +175,7 @@ Partial Public Class PDV
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Public Sub Imprime40colunas()
@@ -198,7 +210,7 @@ Partial Public Class PDV
         End If
 
 
-        PrintDocument40ColDet.PrintController = New System.Drawing.Printing.StandardPrintController
+        PrintDocumentNFCe.PrintController = New System.Drawing.Printing.StandardPrintController
         PrintDocumentNFCe.Print()
 
         TAB_RECEBERTableAdapter.FillPedidoVenda(_OBSATODataSet.TAB_RECEBER, CInt("0"))
