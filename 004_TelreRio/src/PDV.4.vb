@@ -20,6 +20,7 @@ Partial Public Class PDV
         Dim Font7b As New Font("Arial", 7, FontStyle.Bold)
         Dim Font8b As New Font("Arial", 8, FontStyle.Bold)
         Dim Font10 As New Font("Arial", 10, FontStyle.Bold)
+        Dim Font6b As New Font("Arial", 6, FontStyle.Bold)
         Dim FontEmitente As System.Drawing.Font = My.Settings.FonteEmitenteImpressao
 
 
@@ -127,7 +128,7 @@ Partial Public Class PDV
             e.Graphics.DrawString("SUB TOTAL:  " & FormatNumber(SubTotalVendaTextBox.Text, -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault), Font7, Brushes.Black, 5, LocalTexto)
             LocalTexto = LocalTexto + 10
         Else
-            e.Graphics.DrawString("TOTAL:  " & FormatNumber(TotalComDescVendaTextBox.Text, -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault), New Font("Arial", 8, FontStyle.Bold), Brushes.Black, 5, LocalTexto)
+            e.Graphics.DrawString("TOTAL:  " & FormatNumber(TotalComDescVendaTextBox.Text, -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault), Font8b, Brushes.Black, 5, LocalTexto)
             LocalTexto = LocalTexto + 10
             e.Graphics.DrawString("DESCONTO:  " & FormatNumber(DescontoVendaTextBox.Text, -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault), Font7, Brushes.Black, 5, LocalTexto)
             LocalTexto = LocalTexto + 10
@@ -145,7 +146,7 @@ Partial Public Class PDV
             LocalTexto = LocalTexto + 10
             e.Graphics.DrawString("VAL PAGO:  " & FormatNumber(ValorPagoVendaTextBox.Text, -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault), Font7b, Brushes.Black, 5, LocalTexto)
             LocalTexto = LocalTexto + 10
-            e.Graphics.DrawString("TROCO: " & FormatNumber(TrocoVendaTextBox.Text, -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault), New Font("Arial", 8, FontStyle.Bold), Brushes.Black, 5, LocalTexto)
+            e.Graphics.DrawString("TROCO: " & FormatNumber(TrocoVendaTextBox.Text, -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault), Font8b, Brushes.Black, 5, LocalTexto)
             LocalTexto = LocalTexto + 10
         End If
 
@@ -186,10 +187,10 @@ Partial Public Class PDV
             For Each r As DataGridViewRow In TAB_RECEBERDataGridView.Rows 'FINANCEIRO
                 If Qtd_Parcelas > 0 Then
 
-                    e.Graphics.DrawString("Emissão " & r.Cells(0).Value, New Font("Arial", 7, FontStyle.Regular), Brushes.Black, 5, LocalTexto)
+                    e.Graphics.DrawString("Emissão " & r.Cells(0).Value, Font7, Brushes.Black, 5, LocalTexto)
                     LocalTexto = LocalTexto + 10
 
-                    e.Graphics.DrawString("Pagamento " & r.Cells(1).Value, New Font("Arial", 7, FontStyle.Regular), Brushes.Black, 5, LocalTexto)
+                    e.Graphics.DrawString("Pagamento " & r.Cells(1).Value, Font7, Brushes.Black, 5, LocalTexto)
                     LocalTexto = LocalTexto + 10
 
                     e.Graphics.DrawString("Valor " & FormatNumber(r.Cells(3).Value, -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault) & " Parc. " & r.Cells(2).Value & " Venc." & r.Cells(4).Value & "    NºDoc " & r.Cells(6).Value, Font7b, Brushes.Black, 5, LocalTexto)
@@ -204,7 +205,7 @@ Partial Public Class PDV
 
         LocalTexto = LocalTexto + 10
 
-        e.Graphics.DrawString("Obs..:" & ObsVendaTextBox.Text, New Font("Arial", 6, FontStyle.Bold), Brushes.Black, 5, LocalTexto)
+        e.Graphics.DrawString("Obs..:" & ObsVendaTextBox.Text, Font6b, Brushes.Black, 5, LocalTexto)
         LocalTexto = LocalTexto + 10
 
         e.Graphics.DrawString("---------------------------------------------------------------", Font7, Brushes.Black, 5, LocalTexto)
@@ -235,7 +236,12 @@ Partial Public Class PDV
             LocalTexto = LocalTexto + 10
         End If
 
-
+        Font.Dispose()
+        Font7.Dispose()
+        Font7b.Dispose()
+        Font8b.Dispose()
+        Font10.Dispose()
+        Font6b.Dispose()
     End Sub
 
     Private Sub EtiquetasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EtiquetasToolStripMenuItem.Click
