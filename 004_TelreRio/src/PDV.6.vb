@@ -184,9 +184,10 @@ Partial Public Class PDV
     End Sub
 
     Private Sub CriaçãoEFormasDePagamentoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CriaçãoEFormasDePagamentoToolStripMenuItem.Click
-        ' The dialog opens modeless here. While it is open, ShowDialog on the same default
-        ' instance raises an exception.
-        TabCriaFormas.Show()
+        ' The dialog opens modal here, as from the payment-method button, and is closed
+        ' afterwards.
+        TabCriaFormas.ShowDialog()
+        TabCriaFormas.Close()
     End Sub
 
     Private Sub QuantidadeTextBox_TextChanged(sender As Object, e As EventArgs) Handles QuantidadeTextBox.TextChanged
@@ -236,6 +237,12 @@ Partial Public Class PDV
 
         e.Graphics.DrawString("PED: " + PedidoVendaTextBox.Text, tamanhoLogotipo1, Brushes.Black, 5, LOGOTIPO1 + 150)
         e.Graphics.DrawString("ASS:__________________________________________________" + (DateTime.Now).ToString, VendaTexto8, Brushes.Black, 5, LOGOTIPO1 + 200)
+
+        VendaTexto.Dispose()
+        VendaTexto8.Dispose()
+        VendaTextoB.Dispose()
+        VendaTextoGB.Dispose()
+        VendaTexto10B.Dispose()
 
     End Sub
 
@@ -303,8 +310,8 @@ Partial Public Class PDV
             Try
 
                 ' Enter loads a past order by the number typed here. CInt rejects empty or
-                ' non-numeric text, and the empty Catch swallows that, so nothing loads and no
-                ' message appears. If the header fill fails, the items fill below is skipped.
+                ' non-numeric text, and the Catch shows that error as a message, so nothing
+                ' loads. If the header fill fails, the items fill below is skipped.
                 Me.TAB_VENDATableAdapter.FillPEDIDOVENDAPRODUTO(Me._OBSATODataSet.TAB_VENDA, CInt(TextBox1.Text))
 
                 ' The items are filled with the same order number, after the header, so both
@@ -312,7 +319,7 @@ Partial Public Class PDV
                 Me.TAB_VENDA_PRODUTOSTableAdapter.FillPedidoVenda(Me._OBSATODataSet.TAB_VENDA_PRODUTOS, CInt(TextBox1.Text))
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
 
         End If
@@ -342,16 +349,20 @@ Partial Public Class PDV
 
         ' Positions on this receipt are fixed and ignore the header-offset setting that the order
         ' slip uses.
-        e.Graphics.DrawString("Comprovante de Pix ", New Font("Arial", 13, FontStyle.Bold), Brushes.Black, 5, 30)
+        Dim PixTexto13B As New Font("Arial", 13, FontStyle.Bold)
+        Dim PixTexto18B As New Font("Arial", 18, FontStyle.Bold)
+        Dim PixTexto7B As New Font("Arial", 7, FontStyle.Bold)
+        Dim PixTexto8B As New Font("Arial", 8, FontStyle.Bold)
+        e.Graphics.DrawString("Comprovante de Pix ", PixTexto13B, Brushes.Black, 5, 30)
         ' The amount and transaction id come from the default TabFinalizaVendaPDV instance, so
         ' they reflect whatever that form holds when printing happens.
-        e.Graphics.DrawString("Valor: " + TabFinalizaVendaPDV.TextBoxValorPago.Text, New Font("Arial", 18, FontStyle.Bold), Brushes.Black, 5, 70)
-        e.Graphics.DrawString("Realizado em: " + (Date.Now).ToString("dd/MM/yyyy-" + TimeOfDay), New Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, 100)
-        e.Graphics.DrawString("Nome do Solicitante: " + NomeEmitenteTextBox.Text, New Font("Arial", 8, FontStyle.Bold), Brushes.Black, 5, 130)
-        e.Graphics.DrawString("Id da transação: " & TabFinalizaVendaPDV.txtidrecf, New Font("Arial", 8, FontStyle.Bold), Brushes.Black, 5, 160)
-        e.Graphics.DrawString("Autenticação Eletrônica: " & TabFinalizaVendaPDV.txtidrecf, New Font("Arial", 8, FontStyle.Bold), Brushes.Black, 5, 250)
-        e.Graphics.DrawString("Número Controle: " + LabelPedidodaVenda.Text, New Font("Arial", 8, FontStyle.Bold), Brushes.Black, 5, 280)
-        e.Graphics.DrawString("Emitido em: " + (Date.Now).ToString("dd/MM/yyyy-" + TimeOfDay), New Font("Arial", 8, FontStyle.Bold), Brushes.Black, 5, 310)
+        e.Graphics.DrawString("Valor: " + TabFinalizaVendaPDV.TextBoxValorPago.Text, PixTexto18B, Brushes.Black, 5, 70)
+        e.Graphics.DrawString("Realizado em: " + (Date.Now).ToString("dd/MM/yyyy-") + CStr(TimeOfDay), PixTexto7B, Brushes.Black, 5, 100)
+        e.Graphics.DrawString("Nome do Solicitante: " + NomeEmitenteTextBox.Text, PixTexto8B, Brushes.Black, 5, 130)
+        e.Graphics.DrawString("Id da transação: " & TabFinalizaVendaPDV.txtidrecf, PixTexto8B, Brushes.Black, 5, 160)
+        e.Graphics.DrawString("Autenticação Eletrônica: " & TabFinalizaVendaPDV.txtidrecf, PixTexto8B, Brushes.Black, 5, 250)
+        e.Graphics.DrawString("Número Controle: " + LabelPedidodaVenda.Text, PixTexto8B, Brushes.Black, 5, 280)
+        e.Graphics.DrawString("Emitido em: " + (Date.Now).ToString("dd/MM/yyyy-") + CStr(TimeOfDay), PixTexto8B, Brushes.Black, 5, 310)
         e.Graphics.DrawString("* O comprovante acima foi identificado no " & vbCrLf &
 "nosso Aplicativo Sicredi pelo sistema " & vbCrLf &
 "de integração Nexo Integrações conforme " & vbCrLf &
@@ -363,7 +374,12 @@ Partial Public Class PDV
 "/ 0800 724 4770 (Demais Regiões)" & vbCrLf &
 "SAC 800 724 7220 / " & vbCrLf &
 "Ouvidoria 0800 646 25 19",
-New Font("Arial", 8, FontStyle.Bold), Brushes.Black, 5, 360)
+PixTexto8B, Brushes.Black, 5, 360)
+
+        PixTexto13B.Dispose()
+        PixTexto18B.Dispose()
+        PixTexto7B.Dispose()
+        PixTexto8B.Dispose()
 
 
     End Sub
