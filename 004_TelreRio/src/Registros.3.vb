@@ -228,16 +228,17 @@ Partial Public Class Registros
     End Sub
     Private Sub FiltrarVendanOTA()
 
+        Dim pedido As Integer = CInt(PedidoVendaTextBox.Text)
         Dim TAB As New TabProcessamento
         TAB.Show()
         TAB.Refresh()
         ' Loads the chosen order into PDV's own dataset. The sale, its items and its receivables
         ' must all be in place before PDV checks the situation and sums.
-        PDV.TAB_VENDATableAdapter.FillPedido(PDV._OBSATODataSet.TAB_VENDA, CInt(PedidoVendaTextBox.Text))
+        PDV.TAB_VENDATableAdapter.FillPedido(PDV._OBSATODataSet.TAB_VENDA, pedido)
         TAB.Refresh()
-        PDV.TAB_VENDA_PRODUTOSTableAdapter.FillPedidoVenda(PDV._OBSATODataSet.TAB_VENDA_PRODUTOS, CInt(PedidoVendaTextBox.Text))
+        PDV.TAB_VENDA_PRODUTOSTableAdapter.FillPedidoVenda(PDV._OBSATODataSet.TAB_VENDA_PRODUTOS, pedido)
         TAB.Refresh()
-        PDV.TAB_RECEBERTableAdapter.FillPedidoVenda(PDV._OBSATODataSet.TAB_RECEBER, CInt(PedidoVendaTextBox.Text))
+        PDV.TAB_RECEBERTableAdapter.FillPedidoVenda(PDV._OBSATODataSet.TAB_RECEBER, pedido)
         TAB.Refresh()
         PDV.VerificaSituacaoVenda()
         PDV.Somar()
@@ -252,14 +253,15 @@ Partial Public Class Registros
     End Sub
     Private Sub FiltrarVenda()
 
+        Dim pedido As Integer = CInt(PedidoVendaTextBox.Text)
         Dim TAB As New TabProcessamento
         TAB.Show()
         TAB.Refresh()
-        PDV.TAB_VENDATableAdapter.FillPedido(PDV._OBSATODataSet.TAB_VENDA, CInt(PedidoVendaTextBox.Text))
+        PDV.TAB_VENDATableAdapter.FillPedido(PDV._OBSATODataSet.TAB_VENDA, pedido)
         TAB.Refresh()
-        PDV.TAB_VENDA_PRODUTOSTableAdapter.FillPedidoVenda(PDV._OBSATODataSet.TAB_VENDA_PRODUTOS, CInt(PedidoVendaTextBox.Text))
+        PDV.TAB_VENDA_PRODUTOSTableAdapter.FillPedidoVenda(PDV._OBSATODataSet.TAB_VENDA_PRODUTOS, pedido)
         TAB.Refresh()
-        PDV.TAB_RECEBERTableAdapter.FillPedidoVenda(PDV._OBSATODataSet.TAB_RECEBER, CInt(PedidoVendaTextBox.Text))
+        PDV.TAB_RECEBERTableAdapter.FillPedidoVenda(PDV._OBSATODataSet.TAB_RECEBER, pedido)
         TAB.Refresh()
         PDV.VerificaSituacaoVenda()
         PDV.Somar()
@@ -301,10 +303,10 @@ Partial Public Class Registros
         ' This runs before any check, so it happens even when the receipt is refused.
         RenumerarToolStripMenuItem.PerformClick()
         Try
-            ' Only the month number is compared. A sale from the same month of an earlier year
-            ' passes the check. A date that cannot be parsed falls to the outer catch.
-            Dim datavdalancamento As String = Convert.ToDateTime(Me.DataVendaMaskedTextBox.Text).ToString("MM")
-            Dim datasistema As String = DateTime.Now.ToString("MM")
+            ' Month and year are compared, so a sale from an earlier month of any year is refused.
+            ' A date that cannot be parsed falls to the outer catch.
+            Dim datavdalancamento As String = Convert.ToDateTime(Me.DataVendaMaskedTextBox.Text).ToString("MM/yyyy")
+            Dim datasistema As String = DateTime.Now.ToString("MM/yyyy")
             If datasistema <> datavdalancamento Then
                 MessageBox.Show("Não é possivel emitir cupons de Venda de meses anteriores!")
                 Return
