@@ -28,7 +28,7 @@ Partial Public Class Registros
 
                 ' A quote (ORCAMENTO) skips AlteraVendaBaixaEstoque; every other sale type goes
                 ' through it.
-                If PDV.TipoVendaTextBox.Text = "ORCAMENTO" Then
+                If TipoVendaTextBox.Text = "ORCAMENTO" Then
                 Else
                     Dim venda As New SqlServer2014
 
@@ -180,11 +180,11 @@ Partial Public Class Registros
         Try
             'VERIFICAR SE EXISTE VENDA ENVIADA
             Dim DataListaCupom As String
-            ' An empty or invalid date throws here, and the outer catch shows the message. Only
-            ' the two-digit month is compared, e.g. "03" against "03".
-            DataListaCupom = Convert.ToDateTime(DataVendaMaskedTextBox.Text).ToString("MM")
+            ' An empty or invalid date throws here, and the outer catch shows the message. The
+            ' month and year are compared together, as "MM-yyyy".
+            DataListaCupom = Convert.ToDateTime(DataVendaMaskedTextBox.Text).ToString("MM-yyyy")
 
-            Dim hoje As String = DateTime.Now.ToString("MM")
+            Dim hoje As String = DateTime.Now.ToString("MM-yyyy")
 
             If hoje <> DataListaCupom Then
 
@@ -228,7 +228,7 @@ Partial Public Class Registros
     Sub CancelarVenda()
         Dim venda As New SqlServer2014
         'Tabela Produto
-        If PDV.TipoVendaTextBox.Text = "ORCAMENTO" Then
+        If TipoVendaTextBox.Text = "ORCAMENTO" Then
         Else
             venda.cANCELAVendaBaixaEstoque(PedidoVendaTextBox.Text)
         End If
@@ -348,14 +348,15 @@ Partial Public Class Registros
                         Dim xmlenviado = PDV.CnpjEmitenteTextBox.Text & "\Xml\4 - Enviados\Mês " + MesAno
                         Dim xmlautorizado = PDV.CnpjEmitenteTextBox.Text & "\Xml\5 - Autorizadas\Mês " + MesAno
 
-                        ' The rename comes before the sale-type reset, so if the rename throws,
-                        ' the catch runs and the type stays unchanged.
-                        My.Computer.FileSystem.RenameFile(xmlautorizado & "\RM_PDV_NFC-e_N°" & Me.NumNFeVendaTextBox.Text & "__" & Me.ID_ChaveNFeVendaTextBox.Text & ".Xml", "RM_PDV_NFC-e_Cancelada_N°" & Me.NumNFeVendaTextBox.Text & "__" & Me.ID_ChaveNFeVendaTextBox.Text & ".Xml")
-
                         ' "VENDA" takes the sale off the VENDA ELETRÔNICA checks, so this screen
                         ' no longer cancels or reprints it as authorised.
                         PDV.TipoVendaTextBox.Text = "VENDA"
                         PDV.GravarVEnda()
+
+                        ' The sale-type reset comes before the rename, so if the rename throws,
+                        ' the catch runs and the type is already reset.
+                        My.Computer.FileSystem.RenameFile(xmlautorizado & "\RM_PDV_NFC-e_N°" & Me.NumNFeVendaTextBox.Text & "__" & Me.ID_ChaveNFeVendaTextBox.Text & ".Xml", "RM_PDV_NFC-e_Cancelada_N°" & Me.NumNFeVendaTextBox.Text & "__" & Me.ID_ChaveNFeVendaTextBox.Text & ".Xml")
+
                         PINTARGRID()
 
                     Else
@@ -382,6 +383,7 @@ Partial Public Class Registros
 
             Dim Proce As New frmProcess
             Proce.listBoxMsg.Items.Add("Erro:" & ex.Message)
+            Proce.Show()
 
         End Try
 
@@ -543,7 +545,8 @@ Partial Public Class Registros
             frmProcess.Close()
 
         Catch ex As Exception
-
+            frmProcess.Close()
+            MessageBox.Show(ex.Message)
         End Try
 
 
