@@ -1532,7 +1532,7 @@ Partial Class Registros
         Me.ComboBox1.DisplayMember = "DescricaoFormaPag"
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.ItemHeight = 23
-        Me.ComboBox1.Items.AddRange(New Object() {"PDV01", "PDV02", "PDV03", "PDV04", "PDV05", "PSV06"})
+        Me.ComboBox1.Items.AddRange(New Object() {"PDV01", "PDV02", "PDV03", "PDV04", "PDV05", "PDV06"})
         Me.ComboBox1.Location = New System.Drawing.Point(766, 134)
         Me.ComboBox1.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.ComboBox1.Name = "ComboBox1"
