@@ -62,7 +62,7 @@ Public Class Suprimento
         End If
         ' Adds the typed amount to the amount already on the record, e.g. 100 stored + 50 typed
         ' gives 150.
-        Me.SuprimentoCaixa1TextBox.Text = CDbl(SuprimentoCaixa1TextBox.Text) + Val(TextBox1.Text)
+        Me.SuprimentoCaixa1TextBox.Text = CDbl(SuprimentoCaixa1TextBox.Text) + CDbl(TextBox1.Text)
     End Sub
 
     Private Sub Suprimento_Load(sender As Object, e As EventArgs) Handles MyBase.Load
