@@ -59,8 +59,10 @@ Public Class TabClientes
         Dim Codigo As Integer
 
         ' Read before AddNew, because the new row moves the bound box to a blank control value. If
-        ' the table is empty, converting "" to Integer throws.
-        Codigo = ControleClienteTextBox.Text
+        ' the table is empty, Codigo stays 0.
+        If ControleClienteTextBox.Text <> "" Then
+            Codigo = ControleClienteTextBox.Text
+        End If
         Label1.Text = Codigo
         Me.TAB_CLIENTEBindingSource.AddNew()
         ' Adding 1 to the label's text converts it to a number, e.g. control 57 gives code 58.
@@ -86,7 +88,7 @@ Public Class TabClientes
 
     Private Sub ButtonSeleciona_Click(sender As Object, e As EventArgs) Handles ButtonSeleciona.Click
 
-        If TextBox2.Text <> "" OrElse TextBox2.Text <> 0 Then
+        If TextBox2.Text <> "" AndAlso TextBox2.Text <> 0 Then
             PDV.TotalComDescVendaTextBox.Text = LabelvALORnOTA.Text
             PDV.AcrescimoVendaTextBox.Text = TextBox2.Text
             PDV.LabelTotalPagarNumero.Text = FormatNumber(LabelvALORnOTA.Text)
@@ -115,8 +117,10 @@ Public Class TabClientes
             ' Surcharge value is the sale total times the percentage over 100, e.g. a total of
             ' 200,00 at 10 gives 20. The text is converted using the current culture, so a comma
             ' is the decimal separator here.
-            TextBox2.Text = PDV.LabelTotalPagarNumero.Text * TextBox1.Text / 100
-            LabelvALORnOTA.Text = CDbl(PDV.LabelTotalPagarNumero.Text) + CDbl(TextBox2.Text)
+            If TextBox1.Text <> "" Then
+                TextBox2.Text = PDV.LabelTotalPagarNumero.Text * TextBox1.Text / 100
+                LabelvALORnOTA.Text = CDbl(PDV.LabelTotalPagarNumero.Text) + CDbl(TextBox2.Text)
+            End If
             TextBox2.Focus()
             TextBox2.SelectAll()
         End If
