@@ -60,9 +60,11 @@ Partial Public Class TabConsultaClientes
 
             End If
 
-            ' This path sets Pdv's control label, while Button2 sets its control text box and the
-            ' state registration instead. Keep both confirm paths in step when fields change.
+            ' This path sets Pdv's control label as well as the control text box and the state
+            ' registration that Button2 sets. Keep both confirm paths in step when fields change.
             Pdv.LabelControleCli.Text = ControleClienteTextBox.Text
+            Pdv.ControleClienteTextBox.Text = ControleClienteTextBox.Text
+            Pdv.DocRGVendaTextBox.Text = InscricaoEstadClienteTextBox.Text
             Me.Close()
 
         End If
@@ -96,16 +98,18 @@ Partial Public Class TabConsultaClientes
             End If
 
             If CheckBox2.Checked = True Then
-                ' Non-numeric text makes CInt throw here; the Catch ends the search quietly and
-                ' the grid keeps what the earlier fills loaded.
+                ' Non-numeric text makes CInt throw here; the Catch reports the error and ends
+                ' the search, and the grid keeps what the earlier fills loaded.
                 TAB_CLIENTETableAdapter.FillControle(_OBSATODataSet.TAB_CLIENTE, CInt(TextBox1.Text))
             End If
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            TextBox1.Focus()
+            Return
         End Try
-        ' Focus moves to the grid even after a failed search, so Enter there confirms the current
+        ' Focus moves to the grid after a successful search, so Enter there confirms the current
         ' row.
         TAB_CLIENTEDataGridView.Focus()
     End Sub
