@@ -48,6 +48,9 @@ Partial Public Class TabProdutosTributacao
         ' on the following stock item.
         SendKeys.Send("{ENTER}")
         Atualiza()
+        If Me.TAB_ESTOQUEBindingSource.Position >= Me.TAB_ESTOQUEBindingSource.Count - 1 Then
+            Me.Timer1.Enabled = False
+        End If
         ' Mono: SendKeys goes to the window a window manager made active; with none it reaches no
         ' window, and the grid moves to the next row here.
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso ActiveForm Is Nothing Then TAB_ESTOQUEBindingSource.MoveNext()
