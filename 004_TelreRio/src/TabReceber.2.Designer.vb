@@ -1043,7 +1043,7 @@ Partial Class TabReceber
         'DataGridViewTextBoxColumn14
         '
         Me.DataGridViewTextBoxColumn14.DataPropertyName = "DescontoPercReceber"
-        DataGridViewCellStyle7.Format = "c2"
+        DataGridViewCellStyle7.Format = "N2"
         Me.DataGridViewTextBoxColumn14.DefaultCellStyle = DataGridViewCellStyle7
         Me.DataGridViewTextBoxColumn14.HeaderText = "Desconto%"
         Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
