@@ -62,16 +62,17 @@ Partial Public Class TabReceber
             End If
         End If
 
-        ' CInt throws on empty or non-numeric text, and nothing here catches it.
-        If RadioButton3.Checked = True Then
+        ' Control-number search runs only when the text parses as an integer.
+        Dim controle As Integer
+        If RadioButton3.Checked = True AndAlso Integer.TryParse(TextBox1.Text, controle) Then
             If ComboBox1.Text = "NÃO PAGO" Then
-                Me.TAB_RECEBERTableAdapter.FillControleNaoPago(Me._OBSATODataSet.TAB_RECEBER, CInt(TextBox1.Text))
+                Me.TAB_RECEBERTableAdapter.FillControleNaoPago(Me._OBSATODataSet.TAB_RECEBER, controle)
             End If
             If ComboBox1.Text = "RECEBIDA" Then
-                Me.TAB_RECEBERTableAdapter.FillControleRecebida(Me._OBSATODataSet.TAB_RECEBER, CInt(TextBox1.Text))
+                Me.TAB_RECEBERTableAdapter.FillControleRecebida(Me._OBSATODataSet.TAB_RECEBER, controle)
             End If
             If ComboBox1.Text = "TODAS" Then
-                Me.TAB_RECEBERTableAdapter.FillTodosControle(Me._OBSATODataSet.TAB_RECEBER, CInt(TextBox1.Text))
+                Me.TAB_RECEBERTableAdapter.FillTodosControle(Me._OBSATODataSet.TAB_RECEBER, controle)
             End If
         End If
 
@@ -94,6 +95,19 @@ Partial Public Class TabReceber
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
     End Sub
 
+    Private Sub TextBox1_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox1.KeyUp
+        ' KeyUp fires after the key has reached the text, so the lookup uses the current text.
+        If CheckBox1.Checked = True AndAlso e.KeyCode <> Keys.Enter Then
+            If TextBox1.Text = "" Or TextBox1.Text = " " Or TextBox1.Text = "  " Then
+                TAB_CLIENTEDataGridView.SendToBack()
+            Else
+                Me.TAB_CLIENTETableAdapter.FillNomeLikeCliente(Me._OBSATODataSet.TAB_CLIENTE, TextBox1.Text)
+                TAB_CLIENTEDataGridView.BringToFront()
+            End If
+            TextBox1.BringToFront()
+        End If
+    End Sub
+
     Private Sub TAB_CLIENTEDataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles TAB_CLIENTEDataGridView.MouseClick
         PesquisaContaCliente()
     End Sub
@@ -103,10 +117,9 @@ Partial Public Class TabReceber
         If TextBox1.Text = "" Or TextBox1.Text = " " Or TextBox1.Text = "  " Then
             TAB_CLIENTEDataGridView.SendToBack()
         Else
-            If CheckBox1.Checked = True Then
-
-                ' KeyDown fires before the pressed key reaches the text, so this lookup uses the
-                ' text as it was before this key.
+            ' With advanced search on, Enter (which changes no text) looks the customers up here;
+            ' the other keys do in TextBox1_KeyUp, on the text after the key.
+            If CheckBox1.Checked = True AndAlso e.KeyCode = Keys.Enter Then
                 Me.TAB_CLIENTETableAdapter.FillNomeLikeCliente(Me._OBSATODataSet.TAB_CLIENTE, TextBox1.Text)
                 TAB_CLIENTEDataGridView.BringToFront()
             End If
