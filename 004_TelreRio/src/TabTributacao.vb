@@ -16,6 +16,7 @@ Public Class TabTributacao
                                                       PDV.CodigoBarrasProdTextBox.Text)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
 
         End Try
