@@ -548,7 +548,7 @@ Partial Public Class PDV
 
                 ' Both date bounds are today's date without a time part. Only sales from this
                 ' computer's name are looked up.
-                Me.TAB_VENDATableAdapter.FillUltimaVendaConcluida(Me._OBSATODataSet.TAB_VENDA, CDate(Date.Now.ToString("dd/MM/yyyy")), CDate(Date.Now.ToString("dd/MM/yyyy")), My.Computer.Name)
+                Me.TAB_VENDATableAdapter.FillUltimaVendaConcluida(Me._OBSATODataSet.TAB_VENDA, Date.Today, Date.Today, My.Computer.Name)
 
                 Me.TAB_VENDA_PRODUTOSTableAdapter.FillPedidoVenda(Me._OBSATODataSet.TAB_VENDA_PRODUTOS, CInt(PedidoVendaTextBox.Text))
 

@@ -22,7 +22,7 @@ Partial Public Class PDV
             Foto.DataBindings("Image").NullValue = New Bitmap(1, 1)
         Next
         Me.TAB_EMPRESATableAdapter.Fill(Me._OBSATODataSet.TAB_EMPRESA)
-        Me.TAB_CAIXA1TableAdapter.FillDataComputador(Me._OBSATODataSet.TAB_CAIXA1, CDate(Date.Now.ToString("dd/MM/yyyy")), CDate(Date.Now.ToString("dd/MM/yyyy")), My.Computer.Name)
+        Me.TAB_CAIXA1TableAdapter.FillDataComputador(Me._OBSATODataSet.TAB_CAIXA1, Date.Today, Date.Today, My.Computer.Name)
 
         Verificabotaoatacado()
         ButtonFromaPag.Text = My.Settings.PagamentoSelecionado
@@ -393,7 +393,7 @@ Partial Public Class PDV
     End Sub
 
     Public Sub RecuperarVendaAnterior()
-        Me.TAB_VENDATableAdapter.FillUltimaAndamentoPorTerminal(Me._OBSATODataSet.TAB_VENDA, CDate(Date.Now.ToString("dd/MM/yyyy")), CDate(Date.Now.ToString("dd/MM/yyyy")), My.Computer.Name)
+        Me.TAB_VENDATableAdapter.FillUltimaAndamentoPorTerminal(Me._OBSATODataSet.TAB_VENDA, Date.Today, Date.Today, My.Computer.Name)
         If Me._OBSATODataSet.TAB_VENDA.Count = 0 Then
             Adicionar_NovaVenda()
             Exit Sub

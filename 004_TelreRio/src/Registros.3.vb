@@ -287,7 +287,7 @@ Partial Public Class Registros
         Try
             If Me.ComboBoxStatusVenda.Text = "TODAS" Then
                 ' This query uses today's date for both ends and ignores the pickers.
-                TAB_VENDATableAdapter.FillDataTodasVendasConcluidas(_OBSATODataSet.TAB_VENDA, CDate(Date.Now.ToString("dd/MM/yyyy")), CDate(Date.Now.ToString("dd/MM/yyyy")))
+                TAB_VENDATableAdapter.FillDataTodasVendasConcluidas(_OBSATODataSet.TAB_VENDA, Date.Today, Date.Today)
 
                 PINTARGRID()
             End If

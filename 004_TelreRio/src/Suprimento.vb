@@ -69,7 +69,7 @@ Public Class Suprimento
         LigarNoMono(Me)
         ' Both bounds are today's date with the time dropped, so only today's rows for this
         ' computer are loaded.
-        Me.TAB_CAIXA1TableAdapter.FillDataDiariaComputador(Me._OBSATODataSet.TAB_CAIXA1, CDate(Date.Now.ToString("dd/MM/yyyy")), CDate(Date.Now.ToString("dd/MM/yyyy")), My.Computer.Name)
+        Me.TAB_CAIXA1TableAdapter.FillDataDiariaComputador(Me._OBSATODataSet.TAB_CAIXA1, Date.Today, Date.Today, My.Computer.Name)
 
         Label2.Text = StatusCaixa1TextBox.Text
         ' With no record today, the opening number starts at 1.

@@ -47,7 +47,7 @@ Public Class TabFinalizaVendaPDV
         Pagamento("PedidoVendaPag") = CInt(PDV.PedidoVendaTextBox.Text)
         Pagamento("StatusVendaPag") = "CONCLUIDA"
         Pagamento("MaquinaPag") = My.Computer.Name
-        Pagamento("DataPag") = CDate(Date.Now.ToString("dd/MM/yyyy"))
+        Pagamento("DataPag") = Date.Today
         Pagamento("Historico") = "VENDA PEDIDO " & PDV.PedidoVendaTextBox.Text
         Pagamento("SituacaoPag") = "ABERTO"
         Pagamento("TipoOperacaoPag") = "VENDA"

@@ -11,7 +11,7 @@ Public Class TelaUsuario
         LigarNoMono(Me)
         ' Mono: a null photo (DBNull) throws and leaves the users' grid empty: an empty image stands for it.
         If Type.GetType("Mono.Runtime") IsNot Nothing Then ImagemPictureBox.DataBindings("Image").NullValue = New Bitmap(1, 1)
-        Me.TAB_CAIXA1TableAdapter.FillDataComputador(Me._OBSATODataSet.TAB_CAIXA1, CDate(Date.Now.ToString("dd/MM/yyyy")), CDate(Date.Now.ToString("dd/MM/yyyy")), My.Computer.Name)
+        Me.TAB_CAIXA1TableAdapter.FillDataComputador(Me._OBSATODataSet.TAB_CAIXA1, Date.Today, Date.Today, My.Computer.Name)
         Me.TAB_USUARIOSTableAdapter.Fill(Me._OBSATODataSet.TAB_USUARIOS)
     End Sub
 
@@ -30,7 +30,7 @@ Public Class TelaUsuario
     End Sub
 
     Private Sub TelaUsuario_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles Me.MouseDoubleClick
-        Me.TAB_CAIXA1TableAdapter.FillDATACAIXA(Me._OBSATODataSet.TAB_CAIXA1, CDate(Date.Now.ToString("dd/MM/yyyy")), CDate(Date.Now.ToString("dd/MM/yyyy")))
+        Me.TAB_CAIXA1TableAdapter.FillDATACAIXA(Me._OBSATODataSet.TAB_CAIXA1, Date.Today, Date.Today)
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
