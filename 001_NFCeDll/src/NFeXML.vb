@@ -18,7 +18,6 @@ Public Class NFeXml
             ByVal infoAdicinal As infAdic _
         ) As NFe
 
-        Dim tpAmb As String = String.Empty
         Dim cUF As String = String.Empty
         Dim AAMM As String = String.Empty
         Dim CNPJ As String = String.Empty
@@ -28,7 +27,6 @@ Public Class NFeXml
         Dim nNF As String = String.Empty
         Dim CodigoVerificador As String = String.Empty
         Dim cDV As Integer = 0
-        Dim chaveNFE As String = String.Empty
 
         Dim nfcEletr As New NFe
         nfcEletr.infNFe.versao = "4.00"
@@ -36,7 +34,6 @@ Public Class NFeXml
 
         nfcEletr.infNFe.ide = New ide
         nfcEletr.infNFe.ide = IdeNFe
-        tpAmb = nfcEletr.infNFe.ide.tpAmb
         cUF = nfcEletr.infNFe.ide.cUF
         ' The year and month come from the emission date in ide.dhEmi.
         AAMM = nfcEletr.infNFe.ide.dhEmi.Substring(2, 2) & nfcEletr.infNFe.ide.dhEmi.Substring(5, 2)
@@ -53,7 +50,6 @@ Public Class NFeXml
         cDV = FuncoesNFe.Modulo11(CodigoVerificador)
         nfcEletr.infNFe.ide.cDV = cDV.ToString
         nfcEletr.infNFe.Id = "NFe" & CodigoVerificador & cDV.ToString()
-        chaveNFE = nfcEletr.infNFe.Id
 
         ' nfRef is used only for finNFe 2, 3 or 4. Otherwise it is dropped without notice.
         If nfRef IsNot Nothing Then

@@ -2,7 +2,6 @@ Public Class XmlNFe
 
 	Public Shared Function GerarNFe(IdeNFe As ide, nfRef As NFref, Emitente As emit, Destinatario As dest, ListItemNF As List(Of det), Totais As total, Transp As transp, listPag As List(Of pag), infoAdicinal As infAdic) As NFe
 
-		Dim tpAmb As String = String.Empty '1 = Produção, 2 = Homologação
 		Dim cUF As String = String.Empty
 		Dim AAMM As String = String.Empty
 		Dim CNPJ As String = String.Empty
@@ -12,7 +11,6 @@ Public Class XmlNFe
 		Dim cNF As String = String.Empty
 		Dim Chave As String = String.Empty
 		Dim cDV As Integer = 0
-		Dim IdNfe As String = String.Empty
 		Dim NFe As New NFe()
 		' Copied in early because the access key below reads the CNPJ from infNFe.emit before
 		' Emitente replaces emit.
@@ -22,10 +20,6 @@ Public Class XmlNFe
 
 		NFe.infNFe.ide = New ide
 		NFe.infNFe.ide = IdeNFe
-
-		' Pegando o tipo de ambiente
-		tpAmb = NFe.infNFe.ide.tpAmb
-		'----------------------
 
 		' Pegando a UF
 		cUF = NFe.infNFe.ide.cUF
@@ -67,7 +61,6 @@ Public Class XmlNFe
 
 		'Preechendo a tag do Chave
 		NFe.infNFe.Id = "NFe" + Chave + cDV.ToString()
-		IdNfe = NFe.infNFe.Id
 
 		'Trecho para geração de NFe referente a notas de devolução
 		If nfRef IsNot Nothing Then
