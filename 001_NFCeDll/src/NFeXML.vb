@@ -25,7 +25,7 @@ Public Class NFeXml
         Dim serie As String = String.Empty
         Dim cNF As String = String.Empty
         Dim nNF As String = String.Empty
-        Dim CodigoVerificador As String = String.Empty
+        Dim chave As String = String.Empty
         Dim cDV As Integer = 0
 
         Dim nfcEletr As New NFe
@@ -46,10 +46,10 @@ Public Class NFeXml
         cNF = String.Format("{0:00000000}", Integer.Parse(nfcEletr.infNFe.ide.cNF))
         ' The parts are concatenated by position, so cUF, CNPJ, modelo and tpEmis must already
         ' have their exact widths. The check digit is appended after them.
-        CodigoVerificador = cUF & AAMM & CNPJ & modelo & serie & nNF & nfcEletr.infNFe.ide.tpEmis & cNF
-        cDV = FuncoesNFe.Modulo11(CodigoVerificador)
+        chave = cUF & AAMM & CNPJ & modelo & serie & nNF & nfcEletr.infNFe.ide.tpEmis & cNF
+        cDV = FuncoesNFe.Modulo11(chave)
         nfcEletr.infNFe.ide.cDV = cDV.ToString
-        nfcEletr.infNFe.Id = "NFe" & CodigoVerificador & cDV.ToString()
+        nfcEletr.infNFe.Id = "NFe" & chave & cDV.ToString()
 
         ' nfRef is used only for finNFe 2, 3 or 4. Otherwise it is dropped without notice.
         If nfRef IsNot Nothing Then

@@ -82,13 +82,13 @@ Public Class XmlNFe
 		If Destinatario IsNot Nothing Then
 
 			'preenchendo a tag ide da tag do destinatario
-			Dim indIEDestinatario As String = String.Empty
+			Dim IEDestinatario As String = String.Empty
 			If Not (Destinatario.IE <> "0" AndAlso Destinatario.IE <> String.Empty) OrElse Destinatario.IE = "ISENTO" Then
-				indIEDestinatario = Nothing
+				IEDestinatario = Nothing
 			Else
-				indIEDestinatario = Extension.ValuesNumeric(Destinatario.IE)
+				IEDestinatario = Extension.ValuesNumeric(Destinatario.IE)
 			End If
-			Destinatario.IE = indIEDestinatario
+			Destinatario.IE = IEDestinatario
 
 			If Destinatario.xNome = "" Then
 
