@@ -196,7 +196,6 @@ Public Class DAL
             ObjectCommand.Dispose()
             Return TableData
         Catch ex As ArgumentException
-            Dim msg As String = ex.Message
             Throw
         Finally
             conn.Close()

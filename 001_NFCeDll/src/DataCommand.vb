@@ -41,7 +41,6 @@ Public Class DataCommand
 
 					For i As Integer = 0 To rdr.FieldCount - 1
 
-						Dim Name As [String] = rdr.GetName(i)
 						Dim propInfo As Reflection.PropertyInfo = GetType(T).GetProperty(rdr.GetName(i))
 						' DBNull becomes Nothing. A non-null value must already have the
 						' property's type, or SetValue throws.
@@ -74,9 +73,6 @@ Public Class DataCommand
 				While rdr.Read
 
 					For i As Integer = 0 To rdr.FieldCount - 1
-
-						Dim Name As [String] = rdr.GetName(i)
-                        Dim Value As Object = rdr(i)
 
                         Dim propInfo As Reflection.PropertyInfo = GetType(T).GetProperty(rdr.GetName(i))
                         If propInfo IsNot Nothing Then
