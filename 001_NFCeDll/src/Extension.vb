@@ -547,13 +547,13 @@ Public Module Extension
 
     <Extension()>
     Public Function DigitoModule10(ByVal strText As String) As Integer
-        Dim flag As Integer = 2, sum As Integer = 0
+        Dim weight As Integer = 2, sum As Integer = 0
         ' Weights alternate 2,1 starting at the leftmost character. Subtracting 9 from a product
         ' above 9 equals adding its digits.
         For Each [char] In strText.ToCharArray()
-            Dim digit As Integer = Convert.ToInt32([char].ToString()) * flag
+            Dim digit As Integer = Convert.ToInt32([char].ToString()) * weight
             sum += If(digit > 9, digit - 9, digit)
-            flag = If(flag = 2, 1, 2)
+            weight = If(weight = 2, 1, 2)
         Next
         ' The result ranges from 1 to 10, and a sum that is a multiple of 10 returns 10.
         Return 10 - (sum Mod 10)
