@@ -95,6 +95,18 @@ Public Class ApiPixSicrediTests
     End Function
 
     <Fact>
+    Public Async Function ListarCobrancasPix_LeTodasAsPaginas() As Task
+        ' O substituto devolve 100 cobranças por página: a última criada fica além da primeira.
+        For i = 1 To 100
+            Await CriarCobranca("1")
+        Next
+        Await CriarCobranca("98,76")
+        Await ListarCobrancasPix(Today.AddDays(-1), Today.AddDays(1), Cert, "TODOS")
+        Assert.True(dt1.Rows.Count > 100)
+        Assert.Contains(dt1.Rows.Cast(Of DataRow)(), Function(r) r("Valor") = "98.76")
+    End Function
+
+    <Fact>
     Public Async Function ObterInformacoesWebhookPix_LeOWebhookDaChave() As Task
         Assert.NotNull(Await AcessarToken(ClienteId, ClienteSecret, Cert))
         Using client As New HttpClient()
@@ -118,7 +130,7 @@ Public Class ApiPixSicrediTests
 
     <Fact>
     Public Sub ConversaoValor_DaValorComPontoEDuasCasas()
-        Dim casos = {("10", "10.00"), ("25,9", "25.90"), ("1234,56", "1234.56"), ("100", "100.00"), ("0,5", "0.5")}
+        Dim casos = {("10", "10.00"), ("25,9", "25.90"), ("1234,56", "1234.56"), ("100", "100.00"), ("0,5", "0.5"), ("123456,78", "123456.78")}
         For Each caso In casos
             ConversaoValor.GerarConversoesValores(caso.Item1)
             Assert.Equal(caso.Item2, ConversaoValor.ValorCorreto)
