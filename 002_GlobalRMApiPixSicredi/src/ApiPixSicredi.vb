@@ -269,10 +269,8 @@ Public Module ApiPixSicredi
                     CType(obj("cobs"), JArray).Merge(JObject.Parse(Await client.GetStringAsync(query & "&paginacao.paginaAtual=" & pagina))("cobs"))
                 Next
 
-                Dim paginaAtualStr As String = obj("parametros")("paginacao")("paginaAtual").ToString()
-                Dim paginaAtual As Integer = CInt(paginaAtualStr)
-                Dim paginaTotalIstr As String = obj("parametros")("paginacao")("quantidadeTotalDeItens").ToString()
-                Dim paginaTotalI As Integer = CInt(paginaTotalIstr)
+                Dim paginaAtual As Integer = CInt(obj("parametros")("paginacao")("paginaAtual").ToString())
+                Dim quantidadeTotalDeItens As Integer = CInt(obj("parametros")("paginacao")("quantidadeTotalDeItens").ToString())
 
                 Dim dtx As New DataTable
                 dtx.Columns.Add("Status")
@@ -284,7 +282,7 @@ Public Module ApiPixSicredi
                 ' The loop bounds come from paginaAtual and the smaller of quantidadeTotalDeItens
                 ' and the returned cobs count; when that is not greater than paginaAtual, the body
                 ' never runs and dt1 keeps its previous table.
-                For contador = paginaAtual To Math.Min(paginaTotalI, CType(obj("cobs"), JArray).Count) - 1
+                For contador = paginaAtual To Math.Min(quantidadeTotalDeItens, CType(obj("cobs"), JArray).Count) - 1
 
 
                     Dim status As String = obj("cobs")(contador)("status").ToString
