@@ -221,9 +221,9 @@ Public Module ApiPixSicredi
             Dim response As HttpResponseMessage = Await client.GetAsync(txid)
 
             If response.IsSuccessStatusCode Then
-                Dim resposeContent As String = Await response.Content.ReadAsStringAsync()
+                Dim responseContent As String = Await response.Content.ReadAsStringAsync()
 
-                Dim obj As JObject = JObject.Parse(resposeContent)
+                Dim obj As JObject = JObject.Parse(responseContent)
 
                 Dim statusPix As String = obj("status").ToString()
 
@@ -260,9 +260,9 @@ Public Module ApiPixSicredi
             Dim response As HttpResponseMessage = Await client.GetAsync(query)
 
             If response.IsSuccessStatusCode Then
-                Dim resposeContent As String = Await response.Content.ReadAsStringAsync()
+                Dim responseContent As String = Await response.Content.ReadAsStringAsync()
 
-                Dim obj As JObject = JObject.Parse(resposeContent)
+                Dim obj As JObject = JObject.Parse(responseContent)
                 ' The reply holds one page of cobs; the cobs of the further pages join them, so the
                 ' loop below reads every charge of the range.
                 For pagina = 1 To CInt(obj("parametros")("paginacao")("quantidadeDePaginas").ToString()) - 1
