@@ -89,7 +89,6 @@ Public Module ApiPixSicredi
                 Dim response As HttpResponseMessage = Await client.PostAsync(url, content)
 
                 If Not response.IsSuccessStatusCode Then
-                    Dim errorContent As String = Await response.Content.ReadAsStringAsync()
                     Return Nothing
                 End If
 
