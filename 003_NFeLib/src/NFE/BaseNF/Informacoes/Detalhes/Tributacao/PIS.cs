@@ -24,6 +24,7 @@ namespace NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao
         /// <summary>
         /// informações para calcular o PIS por quantidade de produtos
         /// </summary>
+        [XmlElement("PISQtde")]
         public PISQtde PISQtd
         {
             get
