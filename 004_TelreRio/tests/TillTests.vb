@@ -293,6 +293,9 @@ Public Class TillTests
 
             Concluir(Lancar(pdv, "SuprimentoToolStripMenuItem", GetType(Suprimento), "50"))
             Assert.Equal(150.0, CDbl(Caixa(operador, "SuprimentoCaixa1")))
+            ' An amount with cents, written with the decimal comma, is added whole.
+            Concluir(Lancar(pdv, "SuprimentoToolStripMenuItem", GetType(Suprimento), "12,50"))
+            Assert.Equal(162.5, CDbl(Caixa(operador, "SuprimentoCaixa1")))
             Concluir(Lancar(pdv, "SANGRIAToolStripMenuItem", GetType(Sangria), "30"))
             Assert.Equal(30.0, CDbl(Caixa(operador, "SangriaCaixa1")))
 
@@ -355,6 +358,32 @@ Public Class TillTests
             fechamento.EndInvoke(refazer)
             Assert.Equal(40D, CDec(Pagamento(entrada, "ValorEntraPag")))
             Assert.Equal(15D, CDec(Pagamento(saida, "ValorSaiPag")))
+        Finally
+            Fechar(login, programa)
+        End Try
+    End Sub
+
+    ' Excluir (level 3) deletes the current payment; the totals leave it out at once.
+    <Fact>
+    Public Sub TelaDoCaixa_ExcluiLancamentoERefazOsTotais()
+        Dim saida = "ESTORNO " & Marca()
+        Dim login As Form = Nothing, programa As Thread = Nothing
+        Dim pdv = Abrir(login, programa, "OP" & Marca())
+        Try
+            Menu(pdv, "CAIXAToolStripMenuItem")
+            Dim caixa = Janela(Function(f) TypeOf f Is CaixaPDV)
+            Concluir(Lancar(caixa, "Button2", GetType(SangriaCx), "15", saida))
+            Clicar(caixa, "Button8")
+            Dim retiradas = Function() CDec(caixa.Invoke(Function() CDec(Controle(Of Label)(caixa, "LabelSaida").Text)))
+            Dim antes = retiradas()
+            caixa.Invoke(Sub()
+                             Dim grade = Controle(Of DataGridView)(caixa, "TAB_VENDA_PAGAMENTOSDataGridView")
+                             grade.CurrentCell = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = saida).Cells(2)
+                         End Sub)
+            caixa.BeginInvoke(Sub() Controle(Of Button)(caixa, "Button7").PerformClick())
+            Responder(Mensagem(), DialogResult.Yes)
+            Esperar(Function() Pagamento(saida, "ValorSaiPag") Is Nothing, "the payment was not deleted")
+            Assert.Equal(antes - 15D, retiradas())
         Finally
             Fechar(login, programa)
         End Try
