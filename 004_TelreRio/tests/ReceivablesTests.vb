@@ -120,6 +120,33 @@ Public Class ReceivablesTests
         End Try
     End Sub
 
+    ' Por Controle finds the receivables by the customer's control number; the customer's name, which
+    ' the search leaves in the box, finds nothing and the list stays.
+    <Fact>
+    Public Sub Pesquisa_PorControle_AchaPeloNumeroEComONomeMantemALista()
+        Dim cliente = "CLIENTE " & Marca()
+        Dim a = Conta(cliente, 100, 5)
+        Dim login As Form = Nothing, programa As Thread = Nothing
+        Dim pdv = Abrir(login, programa)
+        Try
+            Dim tela = Pesquisar(pdv, cliente)
+            Dim numero = CInt(Sql("SELECT ControleCliente FROM TAB_CLIENTE WHERE NomeCliente = @p0", cliente))
+            Sql("UPDATE TAB_RECEBER SET ControleClienteReceber = @p0 WHERE ControleReceber = @p1", numero, a)
+            Fazer(tela, Sub()
+                            Dim grade = Controle(Of DataGridView)(tela, "TAB_CLIENTEDataGridView")
+                            Controle(Of RadioButton)(tela, "RadioButton3").Checked = True
+                            Controle(Of TextBox)(tela, "TextBox1").Text = CStr(numero)
+                            Tecla(grade, Keys.Enter)
+                            Assert.Equal(a, CInt(Linhas(tela).Cast(Of DataGridViewRow)().Single().Cells(32).Value))
+                            Controle(Of TextBox)(tela, "TextBox1").Text = cliente
+                            Tecla(grade, Keys.Enter)
+                            Assert.Equal(a, CInt(Linhas(tela).Cast(Of DataGridViewRow)().Single().Cells(32).Value))
+                        End Sub)
+        Finally
+            Fechar(login, programa)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Quitar_DuasSelecionadas_FicamRecebidasEImprimeRecibo()
         Dim cliente = "CLIENTE " & Marca()
