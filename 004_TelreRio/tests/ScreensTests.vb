@@ -79,6 +79,32 @@ Public Class ScreensTests
         End Try
     End Sub
 
+    ' Enter on the consultation's list confirms the customer as Selecionar does: the sale takes the
+    ' state registration (for the invoice) of that customer, not of the one picked before.
+    <Fact>
+    Public Sub Clientes_EnterNaConsultaLevaAInscricaoEstadual()
+        Dim m = Marca()
+        Sql("INSERT INTO TAB_CLIENTE (NomeCliente, InscricaoEstadCliente) VALUES (@p0, '111111111'), (@p1, '222222222')", "PRIMEIRO " & m, "SEGUNDO " & m)
+        Dim login As Form = Nothing, programa As Thread = Nothing
+        Dim pdv = Abrir(login, programa)
+        Try
+            For Each nome In {"PRIMEIRO ", "SEGUNDO "}
+                Dim consulta = PeloMenu(Of TabConsultaClientes)(pdv, "ClientesToolStripMenuItem")
+                consulta.Invoke(Sub() Controle(Of TextBox)(consulta, "TextBox1").Text = nome & m)
+                Clicar(consulta, "Button1")
+                If nome = "PRIMEIRO " Then
+                    Clicar(consulta, "Button2")
+                Else
+                    consulta.BeginInvoke(Sub() Tecla(Controle(Of DataGridView)(consulta, "TAB_CLIENTEDataGridView"), Keys.Enter))
+                End If
+                Esperar(Function() consulta.IsDisposed)
+            Next
+            pdv.Invoke(Sub() Assert.Equal("222222222", Controle(Of TextBox)(pdv, "DocRGVendaTextBox").Text))
+        Finally
+            Fechar(login, programa)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub AlteracaoEstoque_MudaSaldoEPrecoNaGrade()
         Dim codigo = "E" & Marca()
