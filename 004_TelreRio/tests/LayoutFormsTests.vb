@@ -98,6 +98,8 @@ Public Class LayoutFormsTests
             Assert.True(Ate(Function() situacao("REFRIGERANTE") = "500/5405"), "the last listed product stays " & situacao("REFRIGERANTE"))
             Assert.Equal("500/5405", situacao("CERVEJA"))
             Assert.Equal("102/5102", situacao("ARROZ"))
+            ' At the last product the timer stops.
+            Assert.True(Ate(Function() Not CBool(tela.Invoke(Function() CType(Membro(tela, "Timer1"), System.Windows.Forms.Timer).Enabled))), "the timer goes on past the last product")
             ' Closed, and done with: PDV disposes it once its ShowDialog has returned (the program can end).
             Clicar(tela, "Button2")
             Assert.True(Ate(Function() tela.IsDisposed))
