@@ -6,7 +6,7 @@ Partial Public Class InformaValorFechamento
     ''' Order matters: Validate commits the focused control, EndEdit pushes the current row into the
     ''' table, and only then does Update write the changed rows.
     ''' </summary>
-    Public Sub SalvarPagamenbto()
+    Public Sub SalvarPagamento()
         Validate()
         Me.TAB_VENDA_PAGAMENTOSBindingSource.EndEdit()
         Me.TAB_VENDA_PAGAMENTOSTableAdapter.Update(Me._OBSATODataSet.TAB_VENDA_PAGAMENTOS)
@@ -27,7 +27,7 @@ Partial Public Class InformaValorFechamento
                 l.Cells(12).Value = "FECHADO"
             Next
 
-            SalvarPagamenbto()
+            SalvarPagamento()
         Catch ex As Exception
             falhaFechamento = True
             MessageBox.Show(ex.Message, "Aplica Fechamento")
@@ -38,7 +38,7 @@ Partial Public Class InformaValorFechamento
             For Each B As DataGridViewRow In TAB_VENDA_PAGAMENTOSDataGridView.Rows
                 B.Cells(12).Value = "ABERTO"
             Next
-            SalvarPagamenbto()
+            SalvarPagamento()
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "Aplica ABERTURA")
@@ -87,7 +87,7 @@ Partial Public Class InformaValorFechamento
             StatusCaixa1TextBox.Text = "FECHADO"
 
 
-            ' This uses the same Validate, EndEdit and Update order as SalvarPagamenbto, here
+            ' This uses the same Validate, EndEdit and Update order as SalvarPagamento, here
             ' saving the TAB_CAIXA1 row that was filled at load.
             Validate()
             TAB_CAIXA1BindingSource.EndEdit()
