@@ -81,10 +81,7 @@ Public Class Suprimento
         ' Sequencia.GerarSeq on the last one.
         If StatusCaixa1TextBox.Text = "FECHADO" Then
 
-            Dim gera As New Sequencia
-            Dim numero As Integer = Sequencia.GerarSeq(CInt(NrAberturaCaixa1TextBox.Text))
-
-            TextBoxnAbertura.Text = numero
+            TextBoxnAbertura.Text = Sequencia.GerarSeq(CInt(NrAberturaCaixa1TextBox.Text))
         End If
         ' Selecting all lets the cashier type over the default "0,00".
         TextBox1.Focus()
@@ -144,11 +141,9 @@ Public Class Suprimento
     End Sub
 
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim FontFiscal As New Font("Arial", 4, FontStyle.Bold)
         ' The body starts at a fixed 190, while the header moves with the LocalTextoCabecalho
         ' setting.
         Dim altura As Integer = 190
-        Dim distyespaco As Integer = My.Settings.DistanciaTextoY
 
 
         Dim localcabeca As Integer = My.Settings.LocalTextoCabecalho
