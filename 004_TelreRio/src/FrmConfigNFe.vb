@@ -220,9 +220,9 @@ Partial Public Class FrmConfigNFe
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Alterar o banco de dados
-        Dim X As New SqlServer2014
+        Dim dao As New SqlServer2014
         ' Runs the schema change on every click, with no confirmation.
-        X.AlterarTabela()
+        dao.AlterarTabela()
 
     End Sub
 
