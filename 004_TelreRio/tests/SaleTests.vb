@@ -377,4 +377,36 @@ Public Class SaleTests
                   UmItem(pedido, 2D)
                   End Sub)
     End Sub
+
+    ' A quote (ORCAMENTO) never lowered the stock: cancelling it in Registros gives none back, whatever
+    ' type the sale PDV holds (a VENDA here).
+    <Fact>
+    Public Sub Registros_CancelaOrcamentoComVendaNoPDV_NaoDevolveEstoque()
+        ComLimite(Sub()
+                  Dim id = Marca()
+                  Produto("O" & id, "ORCADO " & id, 4D, 10D)
+                  Dim pedido = CInt(Sql("INSERT INTO TAB_VENDA (ComputadorVenda, UsuarioVenda, DataVenda, StatusVendaOrcPreVenda, TipoVenda, FormasPagVenda, ItemVenda, SubTotalVenda, DescontoVenda, AcrescimoVenda, TotalComDescVenda, ValorPagoVenda, APrazoVenda, TrocoVenda) " &
+                                        "VALUES (@p0, 'CAIXA1', @p1, 'CONCLUIDA', 'ORCAMENTO', 'DINHEIRO', 1, 8, 0, 0, 8, 8, 0, 0); SELECT CAST(SCOPE_IDENTITY() AS INT)", Environment.MachineName, Date.Today))
+                  Sql("INSERT INTO TAB_VENDA_PRODUTOS (PedidoVendaProduto, nItemProd, CodigoBarrasProd, ProdutoProd, UNProd, QuantidadeProd, PrecoUntProd, PrecoTotalProd, DescontoProd, ImpostosProd, StatusProd, TIPOVENDAprod) " &
+                      "VALUES (@p0, 1, @p1, @p2, 'UN', 2, 4, 8, 0, 0, 'CONCLUIDA', 'ORCAMENTO')", pedido, "O" & id, "ORCADO " & id)
+                  Dim login As Form = Nothing
+                  Dim pdv = AbrirPDV(login)
+                  Assert.Equal("VENDA", CStr(pdv.Invoke(Function() Campo(pdv, "TipoVendaTextBox").Text)))
+
+                  Clicar(pdv, "BtnConsulVendas")
+                  Dim registros = Janela(Function(f) TypeOf f Is Registros)
+                  registros.Invoke(Sub()
+                                       Dim grade = CType(Campo(registros, "TAB_VENDADataGridView"), DataGridView)
+                                       Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(CType(r.DataBoundItem, DataRowView)("PedidoVenda")) = pedido)
+                                       grade.CurrentCell = linha.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+                                   End Sub)
+                  Clicar(registros, "Button9")
+                  Responder(Mensagem(), DialogResult.Yes)
+                  Dim feito = Mensagem()
+                  Assert.Equal("Venda Cancelada com sucesso!", TextoDaMensagem(feito))
+                  Responder(feito, DialogResult.OK)
+                  Assert.Equal("CANCELADA", Sql("SELECT StatusVendaOrcPreVenda FROM TAB_VENDA WHERE PedidoVenda = @p0", pedido))
+                  Assert.Equal(10D, Saldo("O" & id))
+                  End Sub)
+    End Sub
 End Class
