@@ -170,6 +170,30 @@ Public Class FiscalTests
         End Try
     End Sub
 
+    ' An NFC-e authorised last month (its XML in that month's folder) and cancelled now: the sale is
+    ' unmarked all the same, and the failed rename of the XML is shown.
+    <Fact>
+    Public Sub NFCe_CanceladaComXmlDeOutroMes_VendaDesmarcadaEErroMostrado()
+        Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
+        Try
+            Dim pdv = AbrirComVenda(login, programa, pedido)
+            EnviarNFCe(pdv, pedido)
+            Assert.True(Ate(Function() Venda(pedido, "TipoVenda") = "VENDA ELETRÔNICA", 60), "the sale was not authorised")
+            Dim chave = Venda(pedido, "ID_ChaveNFeVenda")
+            Dim autorizado = Directory.GetFiles(CNPJ, "RM_PDV_NFC-e_N°*__" & chave & ".Xml", SearchOption.AllDirectories).Single()
+            Dim mesPassado = Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(Path.GetDirectoryName(autorizado)), "Mês " & Date.Today.AddMonths(-1).ToString("MM-yyyy")))
+            File.Move(autorizado, Path.Combine(mesPassado.FullName, Path.GetFileName(autorizado)))
+
+            NoRegistros(pdv, pedido, "Button10")
+            Responder(Mensagem(), DialogResult.Yes)
+            Assert.True(Ate(Function() Venda(pedido, "TipoVenda") = "VENDA", 60), "the sale was not marked as cancelled")
+            Dim erro = Janela(Function(f) TypeOf f Is frmProcess AndAlso CBool(f.Invoke(Function() Controle(Of ListBox)(f, "listBoxMsg").Items.Cast(Of String)().Any(Function(m) m.StartsWith("Erro:")))), 10)
+            Assert.NotNull(erro)
+        Finally
+            If programa IsNot Nothing Then Fechar(login, programa)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub NFCe_RejeitadaPelaSefaz_MostraCStatEMotivoENaoMarcaAVenda()
         Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
