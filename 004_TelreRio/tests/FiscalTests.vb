@@ -194,6 +194,26 @@ Public Class FiscalTests
         End Try
     End Sub
 
+    ' A sale of this month a year ago, listed in Registros by its dates: its NFC-e is refused.
+    <Fact>
+    Public Sub NFCe_DaVendaDoMesmoMesNoAnoPassado_Recusada()
+        Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
+        Try
+            Dim pdv = AbrirComVenda(login, programa, pedido)
+            Dim anoPassado = Date.Today.AddYears(-1)
+            Sql("UPDATE TAB_VENDA SET DataVenda = @p0 WHERE PedidoVenda = @p1", anoPassado, pedido)
+            pdv.BeginInvoke(Sub() Controle(Of Button)(pdv, "BtnConsulVendas").PerformClick())
+            Dim reg = Janela(Function(f) TypeOf f Is Registros)
+            reg.Invoke(Sub() Controle(Of DateTimePicker)(reg, "DateTimePicker1").Value = anoPassado)
+            NoRegistros(pdv, pedido, "Button1")
+            Dim aviso = Mensagem()
+            Assert.NotNull(aviso)
+            Assert.Equal("Não é possivel emitir cupons de Venda de meses anteriores!", TextoDaMensagem(aviso))
+        Finally
+            If programa IsNot Nothing Then Fechar(login, programa)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub NFCe_RejeitadaPelaSefaz_MostraCStatEMotivoENaoMarcaAVenda()
         Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
