@@ -29,7 +29,6 @@ Partial Public Class PDV
     Private Sub PrintDocumentNFCe_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocumentNFCe.PrintPage
         ' Define a fonte que sera impressa
 
-        Dim font1 As New Drawing.Font("Arial", 4, FontStyle.Bold)
         Dim font As New Drawing.Font("Arial", 7, FontStyle.Regular)
         Dim font3 As New Drawing.Font("Arial", 6, FontStyle.Bold)
         Dim font4 As New Drawing.Font("Arial", 5, FontStyle.Bold)
@@ -230,7 +229,6 @@ Partial Public Class PDV
         ' EspacoLinas in settings sets the gap between the QR code and the closing rule.
         Y = Y + My.Settings.EspacoLinas
         e.Graphics.DrawString("___________________________________________________________", font3, Brushes.Black, 5 + 0, CType(Y + 70, Single))
-        font1.Dispose()
         font.Dispose()
         font3.Dispose()
         font4.Dispose()

@@ -6,7 +6,6 @@ Partial Public Class PDV
     Inherits System.Windows.Forms.Form
 
     Private Sub PrintDocument40ColDet_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument40ColDet.PrintPage
-        Dim Fonte As New Font("Arial", 4, FontStyle.Bold)
         Dim Fonte7N As New Font("Arial", 7, FontStyle.Bold)
         Dim Fonte7R As New Font("Arial", 7, FontStyle.Regular)
         Dim Fonte8N As New Font("Arial", 8, FontStyle.Bold)
@@ -126,7 +125,6 @@ Partial Public Class PDV
         Linha = Linha + 10
 
         Finally
-            Fonte.Dispose()
             Fonte7N.Dispose()
             Fonte7R.Dispose()
             Fonte8N.Dispose()

@@ -15,11 +15,9 @@ Partial Public Class PDV
     ''' everything below the header, and each printed line advances it by 10.
     ''' </summary>
     Private Sub PrintDocumentImpMod_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocumentImpMod.PrintPage
-        Dim Font As New Font("Arial", 4, FontStyle.Regular)
         Dim Font7 As New Font("Arial", 7, FontStyle.Regular)
         Dim Font7b As New Font("Arial", 7, FontStyle.Bold)
         Dim Font8b As New Font("Arial", 8, FontStyle.Bold)
-        Dim Font10 As New Font("Arial", 10, FontStyle.Bold)
         Dim Font6b As New Font("Arial", 6, FontStyle.Bold)
         Dim FontEmitente As System.Drawing.Font = My.Settings.FonteEmitenteImpressao
 
@@ -236,11 +234,9 @@ Partial Public Class PDV
             LocalTexto = LocalTexto + 10
         End If
 
-        Font.Dispose()
         Font7.Dispose()
         Font7b.Dispose()
         Font8b.Dispose()
-        Font10.Dispose()
         Font6b.Dispose()
     End Sub
 

@@ -196,11 +196,8 @@ Partial Public Class PDV
 
     Private Sub PrintPedido_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintPedido.PrintPage
 
-        Dim VendaTexto As New Font("Arial", 4, FontStyle.Regular)
         Dim VendaTexto8 As New Font("Arial", 7, FontStyle.Regular)
-        Dim VendaTextoB As New Font("Arial", 7, FontStyle.Bold)
         Dim VendaTextoGB As New Font("Arial", 8, FontStyle.Bold)
-        Dim VendaTexto10B As New Font("Arial", 10, FontStyle.Bold)
 
         Dim tamanhoLogotipo1 As Font = My.Settings.FonteEmitenteImpressao
 
@@ -238,11 +235,8 @@ Partial Public Class PDV
         e.Graphics.DrawString("PED: " + PedidoVendaTextBox.Text, tamanhoLogotipo1, Brushes.Black, 5, LOGOTIPO1 + 150)
         e.Graphics.DrawString("ASS:__________________________________________________" + (DateTime.Now).ToString, VendaTexto8, Brushes.Black, 5, LOGOTIPO1 + 200)
 
-        VendaTexto.Dispose()
         VendaTexto8.Dispose()
-        VendaTextoB.Dispose()
         VendaTextoGB.Dispose()
-        VendaTexto10B.Dispose()
 
     End Sub
 
