@@ -248,8 +248,8 @@ Partial Public Class PDV
             Dim meuqrcode As String = ("https://appnfc.sefa.pa.gov.br/portal/view/consultas/nfce/consultanfce.seam?chNFe=" + ID_ChaveNFeVendaTextBox.Text + "&nVersao=100&tpAmb=" + My.Settings.AmbienteNFCe + "&dhEmi=323031362d30372d30325431373a34303a35362d30333a3030&vNF=" + TotalComDescVendaTextBox.Text + "&vICMS=0&digVal=594f612b5262587645466b7279576a7466484861544231733644303d&cIdToken=000001&cHashQRCode=5657D9DDB7B255E57499FF5C69014D16B8500117")
             ' ZXing does not draw a QR code smaller than its module count needs, so a long text
             ' can give a bitmap larger than 50x50.
-            Dim width As Integer = Convert.ToInt32(50)
-            Dim height As Integer = Convert.ToInt32(50)
+            Dim width As Integer = 50
+            Dim height As Integer = 50
             Dim anterior As Drawing.Image = PictureBoxQrCodePDV.Image
             PictureBoxQrCodePDV.Image = GerarQRCodeXml(width, height, meuqrcode)
             If anterior IsNot Nothing Then anterior.Dispose()

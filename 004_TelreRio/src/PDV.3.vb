@@ -211,7 +211,7 @@ Partial Public Class PDV
         PrintDocumentNFCe.PrintController = New System.Drawing.Printing.StandardPrintController
         PrintDocumentNFCe.Print()
 
-        TAB_RECEBERTableAdapter.FillPedidoVenda(_OBSATODataSet.TAB_RECEBER, CInt("0"))
+        TAB_RECEBERTableAdapter.FillPedidoVenda(_OBSATODataSet.TAB_RECEBER, 0)
 
     End Sub
     Public Sub Imprime40ImpMod()
@@ -260,7 +260,7 @@ Partial Public Class PDV
 
         PrintPreviewDialogImpMod.ShowDialog()
 
-        TAB_RECEBERTableAdapter.FillPedidoVenda(_OBSATODataSet.TAB_RECEBER, CInt("0"))
+        TAB_RECEBERTableAdapter.FillPedidoVenda(_OBSATODataSet.TAB_RECEBER, 0)
 
     End Sub
     Public Sub TamanhoPapelNaoFiscal1()
