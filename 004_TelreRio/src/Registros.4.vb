@@ -289,10 +289,10 @@ Partial Public Class Registros
             Dim proc As New frmProcess
             proc.Show()
 
-            ' The Integer is set from a string by implicit conversion. Yes picks environment 1
-            ' (production); any other answer picks 2 (homologation). Model 65 is NFC-e.
-            Dim modoEmissao As Integer = "1"
-            Dim modoEmissao2 As Integer = "2"
+            ' Yes picks environment 1 (production); any other answer picks 2 (homologation). Model
+            ' 65 is NFC-e.
+            Dim ambienteProducao As Integer = 1
+            Dim ambienteHomologacao As Integer = 2
 
             Dim item As Integer
             item = MessageBox.Show("Cancelar NFCe em Produção?", "Mensagem", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -308,10 +308,10 @@ Partial Public Class Registros
             Select Case item
 
                 Case vbYes
-                    configServico = ConfigServWeb.ConfigServico(PDV.UFEmitenteTextBox.Text, modoEmissao, "65", TipoServico.RecepcaoEvento)
+                    configServico = ConfigServWeb.ConfigServico(PDV.UFEmitenteTextBox.Text, ambienteProducao, "65", TipoServico.RecepcaoEvento)
 
                 Case Else
-                    configServico = ConfigServWeb.ConfigServico(PDV.UFEmitenteTextBox.Text, modoEmissao2, "65", TipoServico.RecepcaoEvento)
+                    configServico = ConfigServWeb.ConfigServico(PDV.UFEmitenteTextBox.Text, ambienteHomologacao, "65", TipoServico.RecepcaoEvento)
 
             End Select
 
