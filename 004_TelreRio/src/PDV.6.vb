@@ -196,7 +196,7 @@ Partial Public Class PDV
 
     Private Sub PrintPedido_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintPedido.PrintPage
 
-        Dim VendaTexto8 As New Font("Arial", 7, FontStyle.Regular)
+        Dim VendaTexto7 As New Font("Arial", 7, FontStyle.Regular)
         Dim VendaTextoGB As New Font("Arial", 8, FontStyle.Bold)
 
         Dim tamanhoLogotipo1 As Font = My.Settings.FonteEmitenteImpressao
@@ -218,13 +218,13 @@ Partial Public Class PDV
         ' The header sits 10 above the base offset, so a setting below 10 gives a negative y and
         ' clips it at the top edge.
         e.Graphics.DrawString(FantasiaEmitenteTextBox.Text, tamanhoLogotipo1, System.Drawing.Brushes.Black, 5, LOGOTIPO1 - 10)
-        e.Graphics.DrawString(LogradouroEmitenteTextBox.Text, VendaTexto8, System.Drawing.Brushes.Black, 5, LOGOTIPO1 + 20)
-        e.Graphics.DrawString("BAIRRO: " + BairroEmitenteTextBox.Text + "Nº.: " + NumeroEmitenteTextBox.Text, VendaTexto8, System.Drawing.Brushes.Black, 5, LOGOTIPO1 + 30)
-        e.Graphics.DrawString(MunicipioEmitenteTextBox.Text + " FONE: " + Fone1EmitenteTextBox.Text, VendaTexto8, System.Drawing.Brushes.Black, 5, LOGOTIPO1 + 40)
+        e.Graphics.DrawString(LogradouroEmitenteTextBox.Text, VendaTexto7, System.Drawing.Brushes.Black, 5, LOGOTIPO1 + 20)
+        e.Graphics.DrawString("BAIRRO: " + BairroEmitenteTextBox.Text + "Nº.: " + NumeroEmitenteTextBox.Text, VendaTexto7, System.Drawing.Brushes.Black, 5, LOGOTIPO1 + 30)
+        e.Graphics.DrawString(MunicipioEmitenteTextBox.Text + " FONE: " + Fone1EmitenteTextBox.Text, VendaTexto7, System.Drawing.Brushes.Black, 5, LOGOTIPO1 + 40)
 
         ' The time printed is the moment of printing, not of the sale, and it follows the
         ' machine's culture format.
-        e.Graphics.DrawString("__________________________________________________" + (DateTime.Now).ToString, VendaTexto8, Brushes.Black, 5, LOGOTIPO1 + 55)
+        e.Graphics.DrawString("__________________________________________________" + (DateTime.Now).ToString, VendaTexto7, Brushes.Black, 5, LOGOTIPO1 + 55)
 
         e.Graphics.DrawString("CLIENTE: " + NomeCliVendaTextBox.Text, VendaTextoGB, System.Drawing.Brushes.Black, 5, LOGOTIPO1 + 75)
 
@@ -233,9 +233,9 @@ Partial Public Class PDV
         e.Graphics.DrawString("VALOR VENDA " + FormatNumber(SubTotalVendaTextBox.Text), tamanhoLogotipo1, System.Drawing.Brushes.Black, 5, LOGOTIPO1 + 110)
 
         e.Graphics.DrawString("PED: " + PedidoVendaTextBox.Text, tamanhoLogotipo1, Brushes.Black, 5, LOGOTIPO1 + 150)
-        e.Graphics.DrawString("ASS:__________________________________________________" + (DateTime.Now).ToString, VendaTexto8, Brushes.Black, 5, LOGOTIPO1 + 200)
+        e.Graphics.DrawString("ASS:__________________________________________________" + (DateTime.Now).ToString, VendaTexto7, Brushes.Black, 5, LOGOTIPO1 + 200)
 
-        VendaTexto8.Dispose()
+        VendaTexto7.Dispose()
         VendaTextoGB.Dispose()
 
     End Sub
