@@ -110,6 +110,8 @@ Partial Public Class PDV
         Dim fontComprovante As New Font("Arial", 4, FontStyle.Bold)
         Dim fontComprovanteMenor As New Font("Arial", 7, FontStyle.Bold)
         Dim fontComprovanteMedia As New Font("Arial", 10, FontStyle.Bold)
+        Dim fontItem As New Font("Verdana", 7)
+        Dim fontObs As New Font("Verdana", 6, FontStyle.Bold)
         'definir a posição de inicio do cupom, na vertical
         Dim pos_y As Integer = 10  'posição na vertical
         'definir uma variável numérica para controlar o incremento na vertical para cada linha do cupom
@@ -225,12 +227,12 @@ Partial Public Class PDV
 
                 ' Each item takes two lines: code and description, then quantity (column 4),
                 ' column 3, unit price (column 5) and total (column 7).
-                e.Graphics.DrawString(linha.Cells(1).Value & " " & linha.Cells(2).Value, New Font("Verdana", 7), Brushes.Black, 5, pos_y)
+                e.Graphics.DrawString(linha.Cells(1).Value & " " & linha.Cells(2).Value, fontItem, Brushes.Black, 5, pos_y)
 
                 pos_y += incremento
                 pos_y += 5
 
-                e.Graphics.DrawString("   " & FormatNumber(linha.Cells(4).Value) & "   " & linha.Cells(3).Value & "  x  " & FormatNumber(linha.Cells(5).Value) & "  =  " & FormatNumber(linha.Cells(7).Value), New Font("Verdana", 7), Brushes.Black, 5, pos_y)
+                e.Graphics.DrawString("   " & FormatNumber(linha.Cells(4).Value) & "   " & linha.Cells(3).Value & "  x  " & FormatNumber(linha.Cells(5).Value) & "  =  " & FormatNumber(linha.Cells(7).Value), fontItem, Brushes.Black, 5, pos_y)
 
 
                 pos_y += incremento
@@ -271,7 +273,7 @@ Partial Public Class PDV
 
                 pos_y += incremento
                 pos_y += 5
-                e.Graphics.DrawString("  Obs..:   " & ObsVendaTextBox.Text, New Font("Verdana", 6, FontStyle.Bold), Brushes.Black, 5, pos_y)
+                e.Graphics.DrawString("  Obs..:   " & ObsVendaTextBox.Text, fontObs, Brushes.Black, 5, pos_y)
 
 
                 pos_y += incremento
@@ -308,6 +310,11 @@ Partial Public Class PDV
 
         Next
 
+        fontComprovante.Dispose()
+        fontComprovanteMenor.Dispose()
+        fontComprovanteMedia.Dispose()
+        fontItem.Dispose()
+        fontObs.Dispose()
     End Sub
 
     ''' <summary>
@@ -603,6 +610,7 @@ Partial Public Class PDV
         Dim fontGaveta As New Font("Arial", 7, FontStyle.Bold)
 
         e.Graphics.DrawString("-", fontGaveta, Brushes.Black, 5, 5)
+        fontGaveta.Dispose()
 
         'formatar para disparar informações para dentro da GAVETA ABRIR
 
