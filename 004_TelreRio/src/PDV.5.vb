@@ -107,9 +107,7 @@ Partial Public Class PDV
     End Sub
     Private Sub PrintDocumentGererico_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentGererico.PrintPage
 
-        Dim fontComprovante As New Font("Arial", 4, FontStyle.Bold)
         Dim fontComprovanteMenor As New Font("Arial", 7, FontStyle.Bold)
-        Dim fontComprovanteMedia As New Font("Arial", 10, FontStyle.Bold)
         Dim fontItem As New Font("Verdana", 7)
         Dim fontObs As New Font("Verdana", 6, FontStyle.Bold)
         'definir a posição de inicio do cupom, na vertical
@@ -310,9 +308,7 @@ Partial Public Class PDV
 
         Next
 
-        fontComprovante.Dispose()
         fontComprovanteMenor.Dispose()
-        fontComprovanteMedia.Dispose()
         fontItem.Dispose()
         fontObs.Dispose()
     End Sub
