@@ -90,35 +90,40 @@ Public Class Sangria
     End Sub
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim c1 As New Font("Arial", 4, FontStyle.Bold)
+        Dim Fonte7N As New Font("Arial", 7, FontStyle.Bold)
+        Dim Fonte10N As New Font("Arial", 10, FontStyle.Bold)
         ' The body starts from its own fixed position at 190 and is not shifted by the settings
         ' offsets.
         Dim l As Integer = 190
         Dim dloc As Integer = My.Settings.DistanciaTextoY
         Dim local As Integer = My.Settings.LocalTextoCabecalho
-        e.Graphics.DrawString(PDV.NomeEmitenteTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, local) ' normal j! ao mudar tamanho refaca local ...
-        e.Graphics.DrawString(PDV.LogradouroEmitenteTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, local + 10)
-        e.Graphics.DrawString("BAIRRO: " & PDV.BairroEmitenteTextBox.Text & "Nº.: " & PDV.NumeroEmitenteTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, local + 20)
-        e.Graphics.DrawString(PDV.MunicipioEmitenteTextBox.Text & " FONE: " & PDV.Fone1EmitenteTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, local + 30)
-        e.Graphics.DrawString("------------------------------", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, local + 35)
+        e.Graphics.DrawString(PDV.NomeEmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, local) ' normal j! ao mudar tamanho refaca local ...
+        e.Graphics.DrawString(PDV.LogradouroEmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, local + 10)
+        e.Graphics.DrawString("BAIRRO: " & PDV.BairroEmitenteTextBox.Text & "Nº.: " & PDV.NumeroEmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, local + 20)
+        e.Graphics.DrawString(PDV.MunicipioEmitenteTextBox.Text & " FONE: " & PDV.Fone1EmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, local + 30)
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, 5, local + 35)
 
-        e.Graphics.DrawString("Operador: " & PDV.UsuarioVendaTextBox.Text, New Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, local + 45) ' normal j! ao mudar tamanho refaca local ...
-        e.Graphics.DrawString("COMPUTADOR: " & My.Computer.Name, New Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, local + 75) ' normal j! ao mudar tamanho refaca local ...
+        e.Graphics.DrawString("Operador: " & PDV.UsuarioVendaTextBox.Text, Fonte10N, Brushes.Black, 5, local + 45) ' normal j! ao mudar tamanho refaca local ...
+        e.Graphics.DrawString("COMPUTADOR: " & My.Computer.Name, Fonte10N, Brushes.Black, 5, local + 75) ' normal j! ao mudar tamanho refaca local ...
 
 
         l = l + 10
-        e.Graphics.DrawString("------------------------------", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, l)
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, 5, l)
 
         l += 10
-        e.Graphics.DrawString(" Comprovante " & Date.Now.ToString("dd/MM/yyyy"), New Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, l) ' normal j! ao mudar tamanho refaca local ...
+        e.Graphics.DrawString(" Comprovante " & Date.Now.ToString("dd/MM/yyyy"), Fonte10N, Brushes.Black, 5, l) ' normal j! ao mudar tamanho refaca local ...
 
 
 
         l += 15
-        e.Graphics.DrawString("SANGRIA:  " & FormatNumber(TextBox1.Text), New Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, l) ' normal j! ao mudar tamanho refaca local ...
+        e.Graphics.DrawString("SANGRIA:  " & FormatNumber(TextBox1.Text), Fonte10N, Brushes.Black, 5, l) ' normal j! ao mudar tamanho refaca local ...
 
         l += 15
 
 
 
+        c1.Dispose()
+        Fonte7N.Dispose()
+        Fonte10N.Dispose()
     End Sub
 End Class
