@@ -223,34 +223,40 @@ Partial Public Class TabReceber
     ''' The receipt: the selected rows for Quitar, or the amount of a partial payment.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim Fonte7N As New Font("Arial", 7, FontStyle.Bold)
+        Dim Fonte10N As New Font("Arial", 10, FontStyle.Bold)
+        Dim Fonte9N As New Font("Arial", 9, FontStyle.Bold)
         Dim l As Integer = 190
         Dim local As Integer = My.Settings.LocalTextoCabecalho
-        e.Graphics.DrawString(PDV.NomeEmitenteTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, local)
-        e.Graphics.DrawString(PDV.LogradouroEmitenteTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, local + 10)
-        e.Graphics.DrawString("BAIRRO: " & PDV.BairroEmitenteTextBox.Text & "Nº.: " & PDV.NumeroEmitenteTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, local + 20)
-        e.Graphics.DrawString(PDV.MunicipioEmitenteTextBox.Text & " FONE: " & PDV.Fone1EmitenteTextBox.Text, New Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, local + 30)
-        e.Graphics.DrawString("------------------------------", New Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, local + 35)
-        e.Graphics.DrawString("Operador: " & PDV.UsuarioVendaTextBox.Text, New Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, local + 45)
+        e.Graphics.DrawString(PDV.NomeEmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, local)
+        e.Graphics.DrawString(PDV.LogradouroEmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, local + 10)
+        e.Graphics.DrawString("BAIRRO: " & PDV.BairroEmitenteTextBox.Text & "Nº.: " & PDV.NumeroEmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, local + 20)
+        e.Graphics.DrawString(PDV.MunicipioEmitenteTextBox.Text & " FONE: " & PDV.Fone1EmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, local + 30)
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, 5, local + 35)
+        e.Graphics.DrawString("Operador: " & PDV.UsuarioVendaTextBox.Text, Fonte10N, Brushes.Black, 5, local + 45)
 
-        e.Graphics.DrawString(" Recibo " & Date.Now.ToString("dd/MM/yyyy"), New Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, l)
+        e.Graphics.DrawString(" Recibo " & Date.Now.ToString("dd/MM/yyyy"), Fonte10N, Brushes.Black, 5, l)
         l += 15
-        e.Graphics.DrawString("Cliente: " & ClienteReceberTextBox.Text, New Font("Arial", 9, FontStyle.Bold), Brushes.Black, 5, l)
+        e.Graphics.DrawString("Cliente: " & ClienteReceberTextBox.Text, Fonte9N, Brushes.Black, 5, l)
         l += 15
         If TextBoxHaver.Enabled Then
-            e.Graphics.DrawString("HAVER:  " & FormatNumber(TextBoxHaver.Text), New Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, l)
+            e.Graphics.DrawString("HAVER:  " & FormatNumber(TextBoxHaver.Text), Fonte10N, Brushes.Black, 5, l)
             l += 15
         Else
             For Each Linha As DataGridViewRow In TAB_RECEBERDataGridView.Rows
                 If Marcada(Linha) Then
-                    e.Graphics.DrawString(Linha.Cells(3).Value & "  " & Linha.Cells(4).Value & "  " & FormatNumber(Valor(Linha.Cells(14).Value)), New Font("Arial", 9, FontStyle.Bold), Brushes.Black, 5, l)
+                    e.Graphics.DrawString(Linha.Cells(3).Value & "  " & Linha.Cells(4).Value & "  " & FormatNumber(Valor(Linha.Cells(14).Value)), Fonte9N, Brushes.Black, 5, l)
                     l += 15
                 End If
             Next
-            e.Graphics.DrawString("TOTAL:  " & LabelValorReceberSelecionado.Text, New Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, l)
+            e.Graphics.DrawString("TOTAL:  " & LabelValorReceberSelecionado.Text, Fonte10N, Brushes.Black, 5, l)
             l += 15
         End If
         l += 25
-        e.Graphics.DrawString("Ass________________________________________", New Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, l)
+        e.Graphics.DrawString("Ass________________________________________", Fonte10N, Brushes.Black, 5, l)
+        Fonte7N.Dispose()
+        Fonte10N.Dispose()
+        Fonte9N.Dispose()
     End Sub
 
 End Class
