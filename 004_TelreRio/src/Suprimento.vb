@@ -141,6 +141,8 @@ Public Class Suprimento
     End Sub
 
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim Fonte7N As New System.Drawing.Font("Arial", 7, FontStyle.Bold)
+        Dim Fonte10N As New System.Drawing.Font("Arial", 10, FontStyle.Bold)
         ' The body starts at a fixed 190, while the header moves with the LocalTextoCabecalho
         ' setting.
         Dim altura As Integer = 190
@@ -150,30 +152,32 @@ Public Class Suprimento
 
 
 
-        e.Graphics.DrawString(PDV.NomeEmitenteTextBox.Text, New System.Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, localcabeca)
-        e.Graphics.DrawString(PDV.LogradouroEmitenteTextBox.Text, New System.Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, localcabeca + 10)
-        e.Graphics.DrawString("BAIRRO: " + PDV.BairroEmitenteTextBox.Text + "Nº.: " + PDV.NumeroEmitenteTextBox.Text, New System.Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, localcabeca + 20)
-        e.Graphics.DrawString(PDV.MunicipioEmitenteTextBox.Text + " FONE: " + PDV.Fone1EmitenteTextBox.Text, New System.Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, localcabeca + 30)
-        e.Graphics.DrawString("------------------------------", New System.Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, localcabeca + 35)
+        e.Graphics.DrawString(PDV.NomeEmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, localcabeca)
+        e.Graphics.DrawString(PDV.LogradouroEmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, localcabeca + 10)
+        e.Graphics.DrawString("BAIRRO: " + PDV.BairroEmitenteTextBox.Text + "Nº.: " + PDV.NumeroEmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, localcabeca + 20)
+        e.Graphics.DrawString(PDV.MunicipioEmitenteTextBox.Text + " FONE: " + PDV.Fone1EmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, localcabeca + 30)
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, 5, localcabeca + 35)
 
-        e.Graphics.DrawString("Operador: " + PDV.UsuarioVendaTextBox.Text, New System.Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, localcabeca + 45)
-        e.Graphics.DrawString("COMPUTADOR: " + My.Computer.Name, New System.Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, localcabeca + 75)
+        e.Graphics.DrawString("Operador: " + PDV.UsuarioVendaTextBox.Text, Fonte10N, Brushes.Black, 5, localcabeca + 45)
+        e.Graphics.DrawString("COMPUTADOR: " + My.Computer.Name, Fonte10N, Brushes.Black, 5, localcabeca + 75)
 
-
-        altura = altura + 10
-        e.Graphics.DrawString("------------------------------", New System.Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, altura)
 
         altura = altura + 10
-        e.Graphics.DrawString(" Comprovante ", New System.Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, altura)
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, 5, altura)
+
+        altura = altura + 10
+        e.Graphics.DrawString(" Comprovante ", Fonte10N, Brushes.Black, 5, altura)
         altura = altura + 15
 
-        e.Graphics.DrawString("SUPRIMENTO:  " + FormatNumber(TextBox1.Text), New System.Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, altura)
+        e.Graphics.DrawString("SUPRIMENTO:  " + FormatNumber(TextBox1.Text), Fonte10N, Brushes.Black, 5, altura)
         altura = altura + 15
-        e.Graphics.DrawString("Desc: " + TextBox2.Text, New System.Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, altura)
+        e.Graphics.DrawString("Desc: " + TextBox2.Text, Fonte10N, Brushes.Black, 5, altura)
 
         altura = altura + 25
-        e.Graphics.DrawString("Ass________________________________________", New System.Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, altura)
+        e.Graphics.DrawString("Ass________________________________________", Fonte10N, Brushes.Black, 5, altura)
         altura = altura + 15
+        Fonte7N.Dispose()
+        Fonte10N.Dispose()
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs)
