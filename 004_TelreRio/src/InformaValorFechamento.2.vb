@@ -163,18 +163,22 @@ Partial Public Class InformaValorFechamento
 
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim f As Font = New Font("Arial", 4, FontStyle.Bold)
+        Dim Fonte7N As New Drawing.Font("Arial", 7, FontStyle.Bold)
+        Dim Fonte10N As New Drawing.Font("Arial", 10, FontStyle.Bold)
+        Dim Fonte9N As New Drawing.Font("Arial", 9, FontStyle.Bold)
+        Dim Fonte13N As New Drawing.Font("Arial", 13, FontStyle.Bold)
         ' Method rows start at 190 and move down 17 per row. The footer lines follow from wherever
         ' the rows end.
         Dim posicao As Integer = 190
         Dim posicaoY As Integer = My.Settings.DistanciaTextoY
         Dim cabecalho As Integer = My.Settings.LocalTextoCabecalho
-        e.Graphics.DrawString(PDV.NomeEmitenteTextBox.Text, New Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, cabecalho)
-        e.Graphics.DrawString(PDV.LogradouroEmitenteTextBox.Text, New Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, cabecalho + 10)
-        e.Graphics.DrawString("BAIRRO: " + PDV.BairroEmitenteTextBox.Text + "Nº.: " + PDV.NumeroEmitenteTextBox.Text, New Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, cabecalho + 20)
-        e.Graphics.DrawString(PDV.MunicipioEmitenteTextBox.Text + " FONE: " + PDV.Fone1EmitenteTextBox.Text, New Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, cabecalho + 30)
-        e.Graphics.DrawString("------------------------------", New Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, cabecalho + 35)
-        e.Graphics.DrawString("Operador: " + ComboBoxUSUARIO.Text, New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, cabecalho + 45)
-        e.Graphics.DrawString("COMPUTADOR: " + ComboBox2.Text, New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, cabecalho + 75)
+        e.Graphics.DrawString(PDV.NomeEmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, cabecalho)
+        e.Graphics.DrawString(PDV.LogradouroEmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, cabecalho + 10)
+        e.Graphics.DrawString("BAIRRO: " + PDV.BairroEmitenteTextBox.Text + "Nº.: " + PDV.NumeroEmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, cabecalho + 20)
+        e.Graphics.DrawString(PDV.MunicipioEmitenteTextBox.Text + " FONE: " + PDV.Fone1EmitenteTextBox.Text, Fonte7N, Brushes.Black, 5, cabecalho + 30)
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, 5, cabecalho + 35)
+        e.Graphics.DrawString("Operador: " + ComboBoxUSUARIO.Text, Fonte10N, Brushes.Black, 5, cabecalho + 45)
+        e.Graphics.DrawString("COMPUTADOR: " + ComboBox2.Text, Fonte10N, Brushes.Black, 5, cabecalho + 75)
 
         Dim qntYs As Integer = TAB_FORMA_PAG_RECDataGridView.RowCount
 
@@ -184,7 +188,7 @@ Partial Public Class InformaValorFechamento
             ' are printed.
             If qntYs > 0 Then
 
-                e.Graphics.DrawString(row.Cells(0).Value & "  Valor.:" & FormatNumber(row.Cells(1).Value), New Drawing.Font("Arial", 9, FontStyle.Bold), Brushes.Black, 5, posicao)
+                e.Graphics.DrawString(row.Cells(0).Value & "  Valor.:" & FormatNumber(row.Cells(1).Value), Fonte9N, Brushes.Black, 5, posicao)
                 posicao = posicao + 17
                 qntYs = qntYs - 1
             Else
@@ -198,28 +202,28 @@ Partial Public Class InformaValorFechamento
         ' difference was calculated before printing.
         SomarDinheiro()
         posicao = posicao + 10
-        e.Graphics.DrawString("------------------------------", New Drawing.Font("Arial", 7, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("------------------------------", Fonte7N, Brushes.Black, 5, posicao)
         posicao = posicao + 18
-        e.Graphics.DrawString("TOTAL VENDAS:  " + FormatNumber(Label2.Text), New Drawing.Font("Arial", 13, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("TOTAL VENDAS:  " + FormatNumber(Label2.Text), Fonte13N, Brushes.Black, 5, posicao)
         posicao = posicao + 18
-        e.Graphics.DrawString("TOTAL Dinheiro:  " + FormatNumber(LabelDinheiro.Text), New Drawing.Font("Arial", 13, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("TOTAL Dinheiro:  " + FormatNumber(LabelDinheiro.Text), Fonte13N, Brushes.Black, 5, posicao)
 
         posicao = posicao + 20
         Try
-            e.Graphics.DrawString("SUPRIMENTO:      " + FormatNumber(SuprimentoCaixa1TextBox.Text), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+            e.Graphics.DrawString("SUPRIMENTO:      " + FormatNumber(SuprimentoCaixa1TextBox.Text), Fonte10N, Brushes.Black, 5, posicao)
             posicao = posicao + 15
         Catch ex As Exception
 
-            e.Graphics.DrawString("SUPRIMENTO:      " + FormatNumber(0), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+            e.Graphics.DrawString("SUPRIMENTO:      " + FormatNumber(0), Fonte10N, Brushes.Black, 5, posicao)
             posicao = posicao + 20
 
         End Try
         Try
 
-            e.Graphics.DrawString("SANGRIAS:         " + FormatNumber(SangriaCaixa1TextBox.Text), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+            e.Graphics.DrawString("SANGRIAS:         " + FormatNumber(SangriaCaixa1TextBox.Text), Fonte10N, Brushes.Black, 5, posicao)
             posicao = posicao + 15
         Catch ex As Exception
-            e.Graphics.DrawString("SANGRIAS:         " + FormatNumber(0), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+            e.Graphics.DrawString("SANGRIAS:         " + FormatNumber(0), Fonte10N, Brushes.Black, 5, posicao)
             posicao = posicao + 15
         End Try
 
@@ -234,21 +238,26 @@ Partial Public Class InformaValorFechamento
 
         ' Net cash is cash sales plus supply minus withdrawals, so 450 + 100 - 50 prints 350.
         Dim DINHEIROCOMSUPRIMENTO As Double = CType(LabelDinheiro.Text, Double) + Val(SuprimentoCaixa1TextBox.Text) - CType(SangriaCaixa1TextBox.Text, Double)
-        e.Graphics.DrawString("Liquido Dinheiro:  " + FormatNumber(DINHEIROCOMSUPRIMENTO), New Drawing.Font("Arial", 13, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("Liquido Dinheiro:  " + FormatNumber(DINHEIROCOMSUPRIMENTO), Fonte13N, Brushes.Black, 5, posicao)
 
 
         posicao = posicao + 25
-        e.Graphics.DrawString("Valor Informado  " + FormatNumber(TextBox1.Text), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("Valor Informado  " + FormatNumber(TextBox1.Text), Fonte10N, Brushes.Black, 5, posicao)
         posicao = posicao + 20
-        e.Graphics.DrawString("Valor Diferença  " + FormatNumber(Label5.Text), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("Valor Diferença  " + FormatNumber(Label5.Text), Fonte10N, Brushes.Black, 5, posicao)
 
         posicao = posicao + 25
-        e.Graphics.DrawString("Data Impresso " + Date.Now.ToString("dd/MM/yyyy"), New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("Data Impresso " + Date.Now.ToString("dd/MM/yyyy"), Fonte10N, Brushes.Black, 5, posicao)
         posicao = posicao + 25
-        e.Graphics.DrawString("Data Movimento " + DateTimePicker1.Text + " a " + DateTimePicker2.Text, New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("Data Movimento " + DateTimePicker1.Text + " a " + DateTimePicker2.Text, Fonte10N, Brushes.Black, 5, posicao)
         posicao = posicao + 40
-        e.Graphics.DrawString("Ass:_____________________________________ ", New Drawing.Font("Arial", 10, FontStyle.Bold), Brushes.Black, 5, posicao)
+        e.Graphics.DrawString("Ass:_____________________________________ ", Fonte10N, Brushes.Black, 5, posicao)
         posicao = posicao + 25
+        f.Dispose()
+        Fonte7N.Dispose()
+        Fonte10N.Dispose()
+        Fonte9N.Dispose()
+        Fonte13N.Dispose()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
