@@ -103,9 +103,9 @@ Partial Public Class InformaValorFechamento
                 SomarDinheiro()
                 ' Cash-only difference is counted minus cash sales plus supply minus withdrawals.
                 ' Counted 500, cash 450, supply 100 and withdrawals 50 give 100. An empty supply
-                ' reads as 0 through Val, but empty withdrawal text fails conversion, and the
-                ' general difference from above stays shown.
-                Label5.Text = CType(TextBox1.Text, Double) - CType(LabelDinheiro.Text, Double) + Val(SuprimentoCaixa1TextBox.Text) - CType(SangriaCaixa1TextBox.Text, Double)
+                ' counts as 0, but empty withdrawal text fails conversion, and the general
+                ' difference from above stays shown.
+                Label5.Text = CType(TextBox1.Text, Double) - CType(LabelDinheiro.Text, Double) + If(SuprimentoCaixa1TextBox.Text = "", 0, CDbl(SuprimentoCaixa1TextBox.Text)) - CType(SangriaCaixa1TextBox.Text, Double)
                 Label5.Text = FormatNumber(Label5.Text)
             End If
         Catch ex As Exception
@@ -237,7 +237,7 @@ Partial Public Class InformaValorFechamento
         End If
 
         ' Net cash is cash sales plus supply minus withdrawals, so 450 + 100 - 50 prints 350.
-        Dim DINHEIROCOMSUPRIMENTO As Double = CType(LabelDinheiro.Text, Double) + Val(SuprimentoCaixa1TextBox.Text) - CType(SangriaCaixa1TextBox.Text, Double)
+        Dim DINHEIROCOMSUPRIMENTO As Double = CType(LabelDinheiro.Text, Double) + CType(SuprimentoCaixa1TextBox.Text, Double) - CType(SangriaCaixa1TextBox.Text, Double)
         e.Graphics.DrawString("Liquido Dinheiro:  " + FormatNumber(DINHEIROCOMSUPRIMENTO), Fonte13N, Brushes.Black, 5, posicao)
 
 

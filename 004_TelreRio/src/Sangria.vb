@@ -53,9 +53,9 @@ Public Class Sangria
             ' works.
             SangriaCaixa1TextBox.Text = 0
         End If
-        ' Val stops at the first comma, so "12,50" adds 12. The string plus Double gives a numeric
-        ' sum.
-        SangriaCaixa1TextBox.Text = SangriaCaixa1TextBox.Text + Val(TextBox1.Text)
+        ' CDbl reads the amount in the current culture, so "12,50" adds 12.5. The string plus Double
+        ' gives a numeric sum.
+        SangriaCaixa1TextBox.Text = SangriaCaixa1TextBox.Text + CDbl(TextBox1.Text)
 
     End Sub
 
