@@ -131,9 +131,9 @@ Partial Public Class InformaValorFechamento
 
         TAB_USUARIOSTableAdapter.FillUsuario(Me._OBSATODataSet.TAB_USUARIOS, PDV.UsuarioVendaTextBox.Text)
         ComboBox2.Text = My.Computer.Name
-        ' Start and end are both today, passed as dd/MM/yyyy text, so only today's register row
-        ' for this user is loaded.
-        TAB_CAIXA1TableAdapter.FillDataCaixaMaisUsuario(Me._OBSATODataSet.TAB_CAIXA1, DateTime.Now.ToString("dd/MM/yyyy"), DateTime.Now.ToString("dd/MM/yyyy"), PDV.UsuarioVendaTextBox.Text)
+        ' Start and end are both today's date, so only today's register row for this user is
+        ' loaded.
+        TAB_CAIXA1TableAdapter.FillDataCaixaMaisUsuario(Me._OBSATODataSet.TAB_CAIXA1, Date.Today, Date.Today, PDV.UsuarioVendaTextBox.Text)
         Me.TAB_FORMA_PAG_RECTableAdapter.Fill(Me._OBSATODataSet.TAB_FORMA_PAG_REC)
         TAB_FORMA_PAG_RECDataGridView.Columns(1).DefaultCellStyle.Format = "N2"
         CalculaFormas()

@@ -61,9 +61,9 @@ Public Class Sangria
 
     Private Sub Sangria_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LigarNoMono(Me)
-        ' Loads only the row for today's date and this machine's name. Both date bounds are the
-        ' same dd/MM/yyyy string.
-        TAB_CAIXA1TableAdapter.FillDataComputador(Me._OBSATODataSet.TAB_CAIXA1, Date.Now.ToString("dd/MM/yyyy"), Date.Now.ToString("dd/MM/yyyy"), My.Computer.Name)
+        ' Loads only the row for today's date and this machine's name. Both date bounds are
+        ' today's date.
+        TAB_CAIXA1TableAdapter.FillDataComputador(Me._OBSATODataSet.TAB_CAIXA1, Date.Today, Date.Today, My.Computer.Name)
 
         Label2.Text = StatusCaixa1TextBox.Text
         TextBox1.Focus()
