@@ -299,13 +299,16 @@ Public Class TillTests
             Concluir(Lancar(pdv, "SANGRIAToolStripMenuItem", GetType(Sangria), "30"))
             Assert.Equal(30.0, CDbl(Caixa(operador, "SangriaCaixa1")))
 
-            ' An empty amount cannot be printed on the slip: the withdrawal stops there, unsaved.
+            ' An empty amount is not a number: the withdrawal stops there, unsaved.
             Dim sangria = Lancar(pdv, "SANGRIAToolStripMenuItem", GetType(Sangria), "")
             Assert.IsType(Of InvalidCastException)(Assert.Throws(Of Reflection.TargetInvocationException)(Sub() sangria.EndInvoke(Clique)).InnerException)
             Assert.True(sangria.Visible)
             Assert.Equal(30.0, CDbl(Caixa(operador, "SangriaCaixa1")))
             sangria.Invoke(Sub() sangria.Close())
             Esperar(Function() sangria.IsDisposed, "the withdrawal did not close")
+            ' A withdrawal with cents is added whole too.
+            Concluir(Lancar(pdv, "SANGRIAToolStripMenuItem", GetType(Sangria), "12,50"))
+            Assert.Equal(42.5, CDbl(Caixa(operador, "SangriaCaixa1")))
 
             ' Usuário Abertura (PDV) lists the users and hands the open till to the user named in its screen.
             Dim outro = "OP" & Marca(), linha = CInt(Caixa(operador, "ControleCaixa1"))
