@@ -64,28 +64,8 @@ Public Module ConversaoValor
         Dim ValorString As Double
         ValorString = Valort
 
-        ' Garantir que o valor seja tratado como decimal, substituindo vírgula por ponto
-        Dim ValorString2 As Double
-        ValorString2 = ValorString.ToString.Replace(",", ".")
-
-        ' Multiplicar para garantir precisão decimal
-        ValorString2 = ValorString2 * 1000
-
-        ' Converter para inteiro para remover todas as casas decimais
-        ValorString2 = Math.Floor(ValorString2)
-
-        ' Verificar o tamanho da string gerada
-        Dim TextoPerimetro As String
-        ' Plain ToString has no group separators, so the length counts digits only.
-        TextoPerimetro = ValorString2.ToString
-
-        ' Verificar o tamanho da string e definir o comportamento com base nele
-        If TextoPerimetro.Length >= 3 Then
-            ValorCorreto = ValorString.ToString.Replace(",", ".")
-        Else
-            ' Small amounts pass through with a dot decimal, as in GerarConversoesValores.
-            ValorCorreto = ValorString.ToString.Replace(",", ".")
-        End If
+        ' Any amount passes through with a dot decimal, as in GerarConversoesValores.
+        ValorCorreto = ValorString.ToString.Replace(",", ".")
     End Sub
 
 
