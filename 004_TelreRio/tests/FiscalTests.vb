@@ -120,15 +120,19 @@ Public Class FiscalTests
         Return envio
     End Function
 
+    ' Sends the sale's NFC-e and waits until the sale is marked authorised; its access key.
+    Private Shared Function Autorizar(pdv As Form, pedido As Integer) As String
+        EnviarNFCe(pdv, pedido)
+        Assert.True(Ate(Function() Venda(pedido, "TipoVenda") = "VENDA ELETRÔNICA", 60), "the sale was not authorised")
+        Return Venda(pedido, "ID_ChaveNFeVenda")
+    End Function
+
     <Fact>
     Public Sub NFCe_DaVendaConcluida_AutorizadaComProtocoloNaVendaEXmlNaPasta()
         Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
         Try
             Dim pdv = AbrirComVenda(login, programa, pedido)
-            EnviarNFCe(pdv, pedido)
-            Assert.True(Ate(Function() Venda(pedido, "TipoVenda") = "VENDA ELETRÔNICA", 60), "the sale was not marked as authorised")
-
-            Dim chave = Venda(pedido, "ID_ChaveNFeVenda")
+            Dim chave = Autorizar(pdv, pedido)
             Assert.Matches("^15\d{4}" & CNPJ & "65001\d{19}$", chave)
             Assert.Matches("^\d{15}$", Venda(pedido, "nProtNFeVenda"))
             Assert.Equal(CStr(numero), Venda(pedido, "NumNFeVenda"))
@@ -149,9 +153,7 @@ Public Class FiscalTests
         Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
         Try
             Dim pdv = AbrirComVenda(login, programa, pedido)
-            EnviarNFCe(pdv, pedido)
-            Assert.True(Ate(Function() Venda(pedido, "TipoVenda") = "VENDA ELETRÔNICA", 60), "the sale was not authorised")
-            Dim chave = Venda(pedido, "ID_ChaveNFeVenda")
+            Dim chave = Autorizar(pdv, pedido)
 
             ' Registros' "Cancelar Envio Cupom (NFCe)" asks for the environment: production, as issued.
             NoRegistros(pdv, pedido, "Button10")
@@ -177,9 +179,7 @@ Public Class FiscalTests
         Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
         Try
             Dim pdv = AbrirComVenda(login, programa, pedido)
-            EnviarNFCe(pdv, pedido)
-            Assert.True(Ate(Function() Venda(pedido, "TipoVenda") = "VENDA ELETRÔNICA", 60), "the sale was not authorised")
-            Dim chave = Venda(pedido, "ID_ChaveNFeVenda")
+            Dim chave = Autorizar(pdv, pedido)
             Dim autorizado = Directory.GetFiles(CNPJ, "RM_PDV_NFC-e_N°*__" & chave & ".Xml", SearchOption.AllDirectories).Single()
             Dim mesPassado = Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(Path.GetDirectoryName(autorizado)), "Mês " & Date.Today.AddMonths(-1).ToString("MM-yyyy")))
             File.Move(autorizado, Path.Combine(mesPassado.FullName, Path.GetFileName(autorizado)))
