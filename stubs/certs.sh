@@ -17,9 +17,15 @@ CN="EMPRESA TESTE LTDA:11222333000181"
 DIR=${CERT_DIR:-${TELRERIO_RUN:-/tmp/telrerio-run}/cert}
 mkdir -p "$DIR"
 
-openssl req -x509 -newkey rsa:2048 -sha256 -nodes -days 730 -set_serial 0x54524F0000000001 \
-  -subj "/C=BR/O=ICP-Brasil/OU=Certificado de teste/CN=$CN" \
-  -keyout "$DIR/key.pem" -out "$DIR/cert.pem" 2>/dev/null
+# Mono 6.8's store lists the certificate without its private key (HasPrivateKey False) when the key's D,
+# DP, DQ or InverseQ begins with a zero byte (a few keys in a hundred): such a key is drawn again.
+until openssl genrsa -out "$DIR/key.pem" 2048 2>/dev/null &&
+  openssl rsa -in "$DIR/key.pem" -noout -text | awk '/^[a-zA-Z]/ { n = $1; next } { gsub(/[ :]/, ""); h[n] = h[n] $0 }
+    END { for (k in h) sub(/^00/, "", h[k])
+          exit !(length(h["privateExponent:"]) == 512 && length(h["exponent1:"]) == 256 && length(h["exponent2:"]) == 256 && length(h["coefficient:"]) == 256) }'
+do :; done
+openssl req -x509 -key "$DIR/key.pem" -sha256 -days 730 -set_serial 0x54524F0000000001 \
+  -subj "/C=BR/O=ICP-Brasil/OU=Certificado de teste/CN=$CN" -out "$DIR/cert.pem" 2>/dev/null
 # Mono 6.8 reads PKCS#12 with 3DES/SHA1 only (not OpenSSL 3's AES/PBKDF2 default).
 openssl pkcs12 -export -in "$DIR/cert.pem" -inkey "$DIR/key.pem" -out "$DIR/Certificado.pfx" -passout "pass:$SENHA" \
   -name "EMPRESA TESTE LTDA" -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1
