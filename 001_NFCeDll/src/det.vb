@@ -5,6 +5,14 @@ Imports System.Xml.Serialization
 ''' as an attribute.
 ''' </summary>
 Public Class det
+	''' <summary>
+	''' Both objects are created up front, so prod and imposto always serialize.
+	''' </summary>
+	Public Sub New()
+		Me.prod = New prod
+		Me.imposto = New imposto
+	End Sub
+
 	Private _prod As prod
 	Public Property prod() As prod
 		Get
@@ -39,7 +47,7 @@ Public Class det
 	''' nItem goes out as an attribute on det, not a child element, and is kept as text.
 	''' </summary>
 	<XmlAttribute(AttributeName:="nItem")>
-	Public Property nItemAttribute() As String
+	Public Property nItem() As String
 		Get
 			Return _nItem
 		End Get
