@@ -33,4 +33,11 @@ Public Class ConfigDatTests
         Assert.Equal("51", WsAmbientesSefaz.InicializaURL("MT", "PRODUCAO", "", "").CodigoUF)
         Assert.StartsWith("https://homologacao.", WsAmbientesSefaz.InicializaURL("PR", "HOMOLOGACAO", "", "").UrlNfeRecepcaoEvento)
     End Sub
+
+    <Fact>
+    Public Sub InicializaURL_PEEmHomologacaoNaSefazDePE()
+        Dim urls = WsAmbientesSefaz.InicializaURL("PE", "HOMOLOGACAO", "", "")
+        Assert.Equal("nfehomolog.sefaz.pe.gov.br", New Uri(urls.UrlNfeAutorizacao).Host)
+        Assert.Equal("nfehomolog.sefaz.pe.gov.br", New Uri(urls.UrlNfeRecepcaoEvento).Host)
+    End Sub
 End Class
