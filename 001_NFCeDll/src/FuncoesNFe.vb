@@ -285,6 +285,7 @@ Public Class FuncoesNFe
                 Throw New Exception("Chave inválida, não é possível calcular o digito verificador")
             Catch ex As Exception
                 MessageBox.Show("Chave inválida, não é possível calcular o digito verificador", "Calculo Chave!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Throw
             End Try
         End If
 

@@ -38,4 +38,18 @@ Public Class XmlNFeTests
         Dim nfe = XmlNFe.GerarNFe(IdeDeTeste(), Nothing, emit, New dest With {.xNome = "CLIENTE", .IE = ie}, New List(Of det), New total, New transp, New List(Of pag), New infAdic)
         Assert.Equal(esperado, nfe.infNFe.dest.IE)
     End Sub
+
+    <Fact>
+    Public Sub Modulo11_ChaveSem43DigitosNaoDaDigito()
+        Dim calculo = Threading.Tasks.Task.Run(Function() FuncoesNFe.Modulo11("1234"))
+        ' The message box (under Mono a form of its own) is closed as the user would.
+        Dim caixa As Windows.Forms.Form = Nothing
+        For i = 1 To 100
+            caixa = Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.InvokeRequired AndAlso f.Text = "Calculo Chave!")
+            If caixa IsNot Nothing OrElse calculo.IsCompleted Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        caixa?.Invoke(Sub() caixa.Close())
+        Assert.ThrowsAny(Of Exception)(Function() calculo.Result)
+    End Sub
 End Class
