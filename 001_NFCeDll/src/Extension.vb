@@ -620,9 +620,9 @@ Public Module Extension
         fator = 2 '1° dígito será multiplicado por esse numero
         A = strNumero.Length - 1
 
-        ' The loop stops before index 0, so the first character is not part of the sum. The
-        ' rightmost character gets weight 2.
-        Do While A >= 1
+        ' The loop runs down to index 0, so every character is part of the sum. The rightmost
+        ' character gets weight 2.
+        Do While A >= 0
 
             b = ToInt32(strNumero.Substring(A, 1)) * fator
 

@@ -52,4 +52,11 @@ Public Class XmlNFeTests
         caixa?.Invoke(Sub() caixa.Close())
         Assert.ThrowsAny(Of Exception)(Function() calculo.Result)
     End Sub
+
+    ' Modulo 10: weights 2,1 from the right, the digits of a product summed, 10 - total Mod 10 (0 for a multiple of ten).
+    <Theory>
+    <InlineData("261533", "4")>
+    Public Sub CalculoDV10_DigitoModulo10(numero As String, dv As String)
+        Assert.Equal(dv, numero.CalculoDV10())
+    End Sub
 End Class
