@@ -642,12 +642,12 @@ Public Module Extension
 
         Dim produtoResult As Integer = 0
 
-        ' Rounds the total up to the next ten using its leading digit. Example: total 23 gives 30
-        ' - 23 = 7. A total under 10 gives 10 - total.
-        If total < 10 Then
-            produtoResult = 10
+        ' Rounds the total up to the next ten. Example: total 23 gives 30 - 23 = 7. A multiple of
+        ' ten stays as it is, so its digit is 0.
+        If total Mod 10 = 0 Then
+            produtoResult = total
         Else
-            produtoResult = (10 * (ToInt32(Left(total.ToString, 1)) + 1))
+            produtoResult = (10 * (total \ 10 + 1))
         End If
 
         produto = produtoResult - total

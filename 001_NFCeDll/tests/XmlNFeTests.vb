@@ -56,6 +56,8 @@ Public Class XmlNFeTests
     ' Modulo 10: weights 2,1 from the right, the digits of a product summed, 10 - total Mod 10 (0 for a multiple of ten).
     <Theory>
     <InlineData("261533", "4")>
+    <InlineData("123", "0")>
+    <InlineData("999999999999999999999", "1")>
     Public Sub CalculoDV10_DigitoModulo10(numero As String, dv As String)
         Assert.Equal(dv, numero.CalculoDV10())
     End Sub
