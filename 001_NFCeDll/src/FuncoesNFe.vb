@@ -74,7 +74,7 @@ Public Class FuncoesNFe
 #End Region
 
     Public Shared Function DeserializeStringListT(Of T)(ByVal strTexto As String) As List(Of T)
-        Dim arr() As Byte = System.Text.Encoding.ASCII.GetBytes(strTexto)
+        Dim arr() As Byte = System.Text.Encoding.UTF8.GetBytes(strTexto)
         Dim xp As XmlSerializer
         Dim dados As List(Of T)
         Using ms As New MemoryStream(arr)

@@ -53,6 +53,11 @@ Public Class XmlNFeTests
         Assert.ThrowsAny(Of Exception)(Function() calculo.Result)
     End Sub
 
+    <Fact>
+    Public Sub DeserializeStringListT_TextoComAcentos()
+        Assert.Equal("Conceição", FuncoesNFe.DeserializeStringListT(Of String)("<ArrayOfString><string>Conceição</string></ArrayOfString>").Single())
+    End Sub
+
     ' Modulo 10: weights 2,1 from the right, the digits of a product summed, 10 - total Mod 10 (0 for a multiple of ten).
     <Theory>
     <InlineData("261533", "4")>
