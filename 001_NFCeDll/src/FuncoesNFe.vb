@@ -93,7 +93,6 @@ Public Class FuncoesNFe
 
 #Region "Geração Xml eventos de cancelamento e correção"
     Public Shared Function GeraXMLEventoNFe(eventoRef As evento) As XmlDocument
-        Dim XmlDocLote As XmlDocument
         Try
             Dim xmlsettings As New XmlWriterSettings()
             xmlsettings.Indent = True
@@ -162,7 +161,7 @@ Public Class FuncoesNFe
             Return XmlDocEvento
 
         Catch ex As Exception
-            XmlDocLote = Nothing
+            Throw
         End Try
     End Function
 

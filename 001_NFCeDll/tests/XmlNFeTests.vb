@@ -54,6 +54,11 @@ Public Class XmlNFeTests
     End Sub
 
     <Fact>
+    Public Sub GeraXMLEventoNFe_EventoSemInfEventoLancaErro()
+        Assert.ThrowsAny(Of Exception)(Function() FuncoesNFe.GeraXMLEventoNFe(New evento))
+    End Sub
+
+    <Fact>
     Public Sub DeserializeStringListT_TextoComAcentos()
         Assert.Equal("Conceição", FuncoesNFe.DeserializeStringListT(Of String)("<ArrayOfString><string>Conceição</string></ArrayOfString>").Single())
     End Sub
