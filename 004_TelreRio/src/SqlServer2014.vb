@@ -27,7 +27,7 @@ Public Class SqlServer2014
 
 
         Catch err As SqlException
-
+            MessageBox.Show(err.Message)
         End Try
         conn.Close()
 
@@ -51,7 +51,7 @@ Public Class SqlServer2014
 
 
         Catch err As SqlException
-
+            MessageBox.Show(err.Message)
         End Try
         conn.Close()
 

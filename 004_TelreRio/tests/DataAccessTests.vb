@@ -98,4 +98,17 @@ Public Class DataAccessTests
         Assert.Equal("VENDA", ds.TAB_VENDA.Single().TipoVenda)
     End Sub
 
+    ' A statement that fails is shown, as BaixaEstoque's are: Alterar Tabela on a database that has the column.
+    <Fact>
+    Public Sub AlterarTabela_ComAColunaJaCriada_MostraOErro()
+        Dim t As New Threading.Thread(Sub() Call New SqlServer2014().AlterarTabela())
+        t.SetApartmentState(Threading.ApartmentState.STA)
+        t.Start()
+        Dim caixa = Mensagem()
+        Assert.NotNull(caixa)
+        Assert.Contains("ComplVenda", TextoDaMensagem(caixa))
+        Responder(caixa, DialogResult.OK)
+        Assert.True(t.Join(30000))
+    End Sub
+
 End Class
