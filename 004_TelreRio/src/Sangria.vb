@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
 Imports System.Data.OleDb
 ''' <summary>
-''' Withdrawal screen: adds the typed amount to today's SangriaCaixa1 for this computer, prints a
-''' receipt, then saves.
+''' Withdrawal screen: prints a receipt, then adds the typed amount to today's SangriaCaixa1 for
+''' this computer and saves.
 ''' </summary>
 Public Class Sangria
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -15,12 +15,12 @@ Public Class Sangria
             MessageBox.Show("Operador de abertura não é o mesmo de lançamento!")
             Exit Sub
         End If
-        lancarsangria()
         ' StandardPrintController prints without showing the progress dialog.
         PrintDocument1.PrintController = New Printing.StandardPrintController()
         PrintDocument1.Print()
-        ' Saving comes after printing, so an exception while printing leaves the new total
-        ' unsaved.
+        ' Adding comes after printing, so an exception while printing leaves the total as it was
+        ' and Ok again adds the amount once.
+        lancarsangria()
         SALVATAB_CAIXA1()
         Me.Close()
     End Sub

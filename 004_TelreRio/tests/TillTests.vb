@@ -309,6 +309,21 @@ Public Class TillTests
             ' A withdrawal with cents is added whole too.
             Concluir(Lancar(pdv, "SANGRIAToolStripMenuItem", GetType(Sangria), "12,50"))
             Assert.Equal(42.5, CDbl(Caixa(operador, "SangriaCaixa1")))
+            ' A receipt that fails to print (printer offline) adds nothing: Ok again adds the amount once.
+            sangria = Lancar(pdv, "SANGRIAToolStripMenuItem", GetType(Sangria), "")
+            Assert.Throws(Of Reflection.TargetInvocationException)(Sub() sangria.EndInvoke(Clique))
+            Dim documento = CType(Membro(sangria, "PrintDocument1"), PrintDocument), offline = True
+            AddHandler documento.PrintPage, Sub()
+                                                If offline Then offline = False : Throw New InvalidOperationException("offline")
+                                            End Sub
+            Clique = sangria.BeginInvoke(Sub()
+                                             Controle(Of TextBox)(sangria, "TextBox1").Text = "10"
+                                             Controle(Of Button)(sangria, "Button1").PerformClick()
+                                         End Sub)
+            Assert.Throws(Of Reflection.TargetInvocationException)(Sub() sangria.EndInvoke(Clique))
+            Clique = sangria.BeginInvoke(Sub() Controle(Of Button)(sangria, "Button1").PerformClick())
+            Concluir(sangria)
+            Assert.Equal(52.5, CDbl(Caixa(operador, "SangriaCaixa1")))
 
             ' Usuário Abertura (PDV) lists the users and hands the open till to the user named in its screen.
             Dim outro = "OP" & Marca(), linha = CInt(Caixa(operador, "ControleCaixa1"))
