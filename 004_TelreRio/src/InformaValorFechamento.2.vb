@@ -6,15 +6,14 @@ Partial Public Class InformaValorFechamento
             Dim soma As Double
             If My.Settings.SomarDaTabelaPag = True Then
                 For Each row As DataGridViewRow In TAB_VENDA_PAGAMENTOSDataGridView.Rows
-                    ' Cell values are converted at run time. A blank or non-numeric cell throws,
-                    ' and the empty Catch leaves the label with the sum reached so far. An empty
-                    ' grid leaves the label unchanged.
-                    soma += row.Cells(1).Value
+                    ' Cell values are converted at run time. A blank cell counts 0, as an empty fill
+                    ' does in the callers. An empty grid leaves the label unchanged.
+                    soma += If(IsDBNull(row.Cells(1).Value), 0, row.Cells(1).Value)
                     LabelValorPorForma.Text = soma
                 Next
             Else
                 For Each row As DataGridViewRow In TAB_VENDADataGridView.Rows
-                    soma += row.Cells(1).Value
+                    soma += If(IsDBNull(row.Cells(1).Value), 0, row.Cells(1).Value)
                     LabelValorPorForma.Text = soma
                 Next
             End If

@@ -437,6 +437,10 @@ Public Class TillTests
                                   Controle(Of Button)(pagar, "ButtonLancar").PerformClick()
                               End Sub)
             Esperar(Function() Equals(Sql("SELECT StatusVendaOrcPreVenda FROM TAB_VENDA WHERE PedidoVenda = @p0", pedido), "CONCLUIDA"), "the sale did not end")
+            ' A payment of the form with no amount (blank) counts 0: the one after it still counts.
+            For Each valor In {Nothing, CObj(10)}
+                Sql("INSERT INTO TAB_VENDA_PAGAMENTOS (DescricaoPag, ValorEntraPag, MaquinaPag, DataPag) VALUES (@p0, @p1, @p2, @p3)", forma, If(valor, DBNull.Value), Environment.MachineName, Date.Today)
+            Next
 
             ' The closing form lists every payment form with its total; the counted amount gives the difference.
             Menu(pdv, "EncerrarCaixaToolStripMenuItem")
@@ -444,12 +448,12 @@ Public Class TillTests
             fechamento.Invoke(Sub()
                                   Dim formas = Controle(Of DataGridView)(fechamento, "TAB_FORMA_PAG_RECDataGridView").Rows.Cast(Of DataGridViewRow)()
                                   Assert.Equal(CInt(Sql("SELECT COUNT(*) FROM TAB_FORMA_PAG_REC")), formas.Count(Function(r) Not r.IsNewRow))
-                                  Assert.Equal(25D, CDec(formas.First(Function(r) Equals(r.Cells(0).Value, forma)).Cells(1).Value))
+                                  Assert.Equal(35D, CDec(formas.First(Function(r) Equals(r.Cells(0).Value, forma)).Cells(1).Value))
                                   Controle(Of TextBox)(fechamento, "TextBox1").Text = "20"
                                   Controle(Of Button)(fechamento, "Button2").PerformClick()
                                   Assert.Equal(FormatNumber(20 - CDbl(Controle(Of Label)(fechamento, "Label2").Text)), Controle(Of Label)(fechamento, "Label5").Text)
                               End Sub)
-            Assert.Equal(25D, CDec(Sql("SELECT EntradasResumoCx FROM TAB_FORMA_PAG_REC WHERE DescricaoFormaPag = @p0", forma)))
+            Assert.Equal(35D, CDec(Sql("SELECT EntradasResumoCx FROM TAB_FORMA_PAG_REC WHERE DescricaoFormaPag = @p0", forma)))
 
             ' Fechar Caixa marks the day's payments and the till closed, prints the slip and hands back to Login.
             Dim slip = Paginas(fechamento, "PrintDocument1")
@@ -474,6 +478,8 @@ Public Class TillTests
             usuario.Invoke(Sub() Controle(Of Button)(usuario, "Button3").PerformClick())
             Assert.Equal("ABERTO", Caixa(operador, "StatusCaixa1"))
         Finally
+            ' CaixaPDV's day totals stop at the blank payment: it is not left for the tests after this one.
+            Sql("DELETE FROM TAB_VENDA_PAGAMENTOS WHERE DescricaoPag = @p0 AND ValorEntraPag IS NULL", forma)
             Fechar(login, programa)
         End Try
     End Sub
