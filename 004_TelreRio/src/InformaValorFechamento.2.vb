@@ -102,9 +102,8 @@ Partial Public Class InformaValorFechamento
                 SomarDinheiro()
                 ' Cash-only difference is counted minus cash sales plus supply minus withdrawals.
                 ' Counted 500, cash 450, supply 100 and withdrawals 50 give 100. An empty supply
-                ' counts as 0, but empty withdrawal text fails conversion, and the general
-                ' difference from above stays shown.
-                Label5.Text = CType(TextBox1.Text, Double) - CType(LabelDinheiro.Text, Double) + If(SuprimentoCaixa1TextBox.Text = "", 0, CDbl(SuprimentoCaixa1TextBox.Text)) - CType(SangriaCaixa1TextBox.Text, Double)
+                ' or withdrawal counts as 0.
+                Label5.Text = CType(TextBox1.Text, Double) - CType(LabelDinheiro.Text, Double) + If(SuprimentoCaixa1TextBox.Text = "", 0, CDbl(SuprimentoCaixa1TextBox.Text)) - If(SangriaCaixa1TextBox.Text = "", 0, CDbl(SangriaCaixa1TextBox.Text))
                 Label5.Text = FormatNumber(Label5.Text)
             End If
         Catch ex As Exception

@@ -442,7 +442,8 @@ Public Class TillTests
                 Sql("INSERT INTO TAB_VENDA_PAGAMENTOS (DescricaoPag, ValorEntraPag, MaquinaPag, DataPag) VALUES (@p0, @p1, @p2, @p3)", forma, If(valor, DBNull.Value), Environment.MachineName, Date.Today)
             Next
 
-            ' The closing form lists every payment form with its total; the counted amount gives the difference.
+            ' The closing form lists every payment form with its total; the counted amount gives the cash
+            ' difference (Diferença só do dinheiro, on by default): no withdrawal counts 0.
             Menu(pdv, "EncerrarCaixaToolStripMenuItem")
             Dim fechamento = Janela(Function(f) TypeOf f Is InformaValorFechamento)
             fechamento.Invoke(Sub()
@@ -451,7 +452,7 @@ Public Class TillTests
                                   Assert.Equal(35D, CDec(formas.First(Function(r) Equals(r.Cells(0).Value, forma)).Cells(1).Value))
                                   Controle(Of TextBox)(fechamento, "TextBox1").Text = "20"
                                   Controle(Of Button)(fechamento, "Button2").PerformClick()
-                                  Assert.Equal(FormatNumber(20 - CDbl(Controle(Of Label)(fechamento, "Label2").Text)), Controle(Of Label)(fechamento, "Label5").Text)
+                                  Assert.Equal(FormatNumber(20 - CDbl(Controle(Of Label)(fechamento, "LabelDinheiro").Text) + 100), Controle(Of Label)(fechamento, "Label5").Text)
                               End Sub)
             Assert.Equal(35D, CDec(Sql("SELECT EntradasResumoCx FROM TAB_FORMA_PAG_REC WHERE DescricaoFormaPag = @p0", forma)))
 
