@@ -311,9 +311,9 @@ FROM TAB_CLIENTE C
 INNER JOIN (
     SELECT CONTROLECLIENTERECEBER ,STATUSRECEBER, SUM(VALORDIVIDARECEBER) AS SOMA
     FROM TAB_RECEBER GROUP BY ControleClienteReceber, STATUSRECEBER) as R ON R.CONTROLECLIENTERECEBER = C.ControleCliente
-	WHERE R.StatusReceber = 'NÃO PAGO' and R." & ContClienteReceber & "c." & ContCliente
+	WHERE R.StatusReceber = 'NÃO PAGO' and R.CONTROLECLIENTERECEBER = @ContClienteReceber and C.ControleCliente = @ContCliente"
 
-        ExecuteSQLStmt(sql)
+        ExecuteSQLStmt(sql, New SqlParameter("@ContClienteReceber", ContClienteReceber), New SqlParameter("@ContCliente", ContCliente))
 
         sql = "UPDATE tab_cliente
 SET RECEBIDASCLIENTE = R.SOMA
@@ -321,9 +321,9 @@ FROM TAB_CLIENTE C
 INNER JOIN (
     SELECT CONTROLECLIENTERECEBER ,STATUSRECEBER, SUM(VALORDIVIDARECEBER) AS SOMA
     FROM TAB_RECEBER GROUP BY ControleClienteReceber, STATUSRECEBER) as R ON R.CONTROLECLIENTERECEBER = C.ControleCliente
-	WHERE R.StatusReceber <> 'NÃO PAGO'  and R." & ContClienteReceber & "c." & ContCliente
+	WHERE R.StatusReceber <> 'NÃO PAGO'  and R.CONTROLECLIENTERECEBER = @ContClienteReceber and C.ControleCliente = @ContCliente"
 
-        ExecuteSQLStmt(sql)
+        ExecuteSQLStmt(sql, New SqlParameter("@ContClienteReceber", ContClienteReceber), New SqlParameter("@ContCliente", ContCliente))
 
         sql = "UPDATE tab_cliente
 SET SALDOLIMITE = LIMITECLIENTE - R.SOMA
@@ -331,9 +331,9 @@ From TAB_CLIENTE C
 INNER Join(
     SELECT CONTROLECLIENTERECEBER , STATUSRECEBER, SUM(VALORDIVIDARECEBER) AS SOMA
     From TAB_RECEBER Group By ControleClienteReceber, STATUSRECEBER) as R ON R.CONTROLECLIENTERECEBER = C.ControleCliente
-	Where R.StatusReceber = 'NÃO PAGO'  and R." & ContClienteReceber & "c." & ContCliente
+	Where R.StatusReceber = 'NÃO PAGO'  and R.CONTROLECLIENTERECEBER = @ContClienteReceber and C.ControleCliente = @ContCliente"
 
-        ExecuteSQLStmt(sql)
+        ExecuteSQLStmt(sql, New SqlParameter("@ContClienteReceber", ContClienteReceber), New SqlParameter("@ContCliente", ContCliente))
 
     End Sub
     Public Sub DeletaNulosReceber()

@@ -98,6 +98,23 @@ Public Class DataAccessTests
         Assert.Equal("VENDA", ds.TAB_VENDA.Single().TipoVenda)
     End Sub
 
+    ' One customer's totals from its receivables: open, received, and the limit left; another customer's stay.
+    <Fact>
+    Public Sub AtualizaLimitePorClienteReceber_SomaAsContasDoCliente()
+        Dim cliente = Function() CInt(Sql("INSERT INTO TAB_CLIENTE (NomeCliente, LimiteCliente) VALUES (@p0, 500); SELECT CAST(SCOPE_IDENTITY() AS INT)", "CLIENTE " & Marca()))
+        Dim este = cliente(), outro = cliente()
+        For Each conta In {(este, 100, "NÃO PAGO"), (este, 70, "RECEBIDA"), (outro, 40, "NÃO PAGO")}
+            Sql("INSERT INTO TAB_RECEBER (ControleClienteReceber, ValorDividaReceber, StatusReceber) VALUES (@p0, @p1, @p2)", conta.Item1, conta.Item2, conta.Item3)
+        Next
+
+        Call New SqlServer2014().AtualizaLimitePorClienteReceber(este, CStr(este))
+        Dim valor = Function(coluna As String, c As Integer) Sql("SELECT " & coluna & " FROM TAB_CLIENTE WHERE ControleCliente = @p0", c)
+        Assert.Equal(100D, CDec(valor("ReceberCliente", este)))
+        Assert.Equal(70D, CDec(valor("RecebidasCliente", este)))
+        Assert.Equal(400D, CDec(valor("SaldoLimite", este)))
+        Assert.IsType(Of DBNull)(valor("ReceberCliente", outro))
+    End Sub
+
     ' A statement that fails is shown, as BaixaEstoque's are: Alterar Tabela on a database that has the column.
     <Fact>
     Public Sub AlterarTabela_ComAColunaJaCriada_MostraOErro()
