@@ -120,7 +120,7 @@ Public Class SqlServer2014
 
         Try
 
-            LeitorDadosSQL = cmd.ExecuteReader()
+            LeitorDadosSQL = cmd.ExecuteReader(CommandBehavior.CloseConnection)
 
             LeitorDadosSQL.Read()
 
