@@ -528,12 +528,12 @@ Public Class FrmNotaFiscal
                     frmproc.listBoxMsg.Items.Add("Status.........: Sem Retorno ")
                 End Try
                 ' cStat 105 is checked on the lot answer, while 204 and 100 are checked on the
-                ' first protocol, protNFe(0). Every branch below reads protNFe(0), so it must hold
-                ' at least one entry.
+                ' first protocol, protNFe(0). Every branch below but 105 reads protNFe(0), so it
+                ' must hold at least one entry.
                 If Not retReci Is Nothing Then
-                    ' Reaching here means the poll still had status 105 after its five tries. The
-                    ' branch still files the XML with the prefix PridaNixAutoSemRet_ and records
-                    ' the sale as approved.
+                    ' Reaching here means the poll still had status 105 after its five tries: the lot
+                    ' carries no protocol yet, so the user is told to try again and nothing is filed,
+                    ' recorded or numbered.
                     If retReci.cStat = "105" Then
                         frmproc.listBoxMsg.Items.Add("Status.........: " & retReci.cStat)
                         frmproc.listBoxMsg.Items.Add("Nº Recido......: " & retReci.nRec)
@@ -542,6 +542,7 @@ Public Class FrmNotaFiscal
                         frmproc.listBoxMsg.Items.Add("Observação.....:   Falha no retorno do webservice, problema temporário tente novamente")
                         frmproc.Close()
                         MessageBox.Show("Falha no retorno do webservice 105, problema temporário tente novamente")
+                        Exit Sub
                         PDV.ID_ChaveNFeVendaTextBox.Text = NFe.infNFe.Id.Replace("Id", "")
                         '------------------------------------------------------------
                         ' 8 - resgistrar Dados No Banco 
@@ -658,7 +659,7 @@ Public Class FrmNotaFiscal
                         PDV.TipoAmbNFeVendaTextBox.Text = My.Settings.AmbienteNFCe
                         PDV.NumNFeVendaTextBox.Text = TextBox1NumeroNFe.Text
                         ' In the 204 and 100 branches the reason goes to this form's Label2. In
-                        ' the 105 and rejection branches it goes to PDV.Label2.
+                        ' the rejection branch it goes to PDV.Label2.
                         Label2.Text = retReci.protNFe(0).infProt.xMotivo
                         PDV.NProtNFeVendaTextBox.Text = retReci.protNFe(0).infProt.nProt
                         PDV.ModNFeVendaTextBox.Text = "55"
@@ -760,7 +761,7 @@ Public Class FrmNotaFiscal
                         Dim pastaMes As String = PDV.CnpjEmitenteTextBox.Text & "\Xml\4 - Enviados\Mês " & MesAno
                         Dim pastaMesNFerejeitas As String = PDV.CnpjEmitenteTextBox.Text & "\Xml\6 - Rejeitadas\Mês " & MesAno
                         ' In this branch xmlNFe is still the unsigned document serialized at 686,
-                        ' because only the 105, 204 and 100 branches rebuild it as an nfeProc. So
+                        ' because only the 204 and 100 branches rebuild it as an nfeProc. So
                         ' the files saved here hold the NFe without signature or protocol.
                         xmlNFe.Save(pastaMes & "\" & retReci.protNFe(0).infProt.chNFe & ".Xml")
                         xmlNFe.Save(pastaMesNFerejeitas & "\" & retReci.protNFe(0).infProt.chNFe & ".Xml")
@@ -904,7 +905,7 @@ Public Class FrmNotaFiscal
             ' a note read in a later month than it was saved is looked for in the wrong folder.
             CaminhoXmlAutorizados = PDV.CnpjEmitenteTextBox.Text & "\Xml\5 - Autorizadas\NFe\Mês " & MesAno
 
-            ' The key box must hold the chNFe written at 820, 889 or 958, otherwise the file name
+            ' The key box must hold the chNFe written by the 204 or 100 branch, otherwise the file name
             ' does not match.
             Dim arq As IO.StreamReader = New IO.StreamReader(CaminhoXmlAutorizados & "\" & PDV.ID_ChaveNFeVendaTextBox.Text + ".Xml", Encoding.GetEncoding("UTF-8"))
 

@@ -127,6 +127,37 @@ Public Class FiscalTests
         Return Venda(pedido, "ID_ChaveNFeVenda")
     End Function
 
+    ' FrmNotaFiscal's fields for a sale in the state (indIEDest 9, idDest 1), then its "emitir" picture,
+    ' whose Click starts GerarEnviarNFe40.
+    Private Shared Sub Emitir(nota As Form)
+        nota.Invoke(Sub()
+                        Controle(Of ComboBox)(nota, "IndIeDestCmboBox").Text = "9"
+                        Controle(Of ComboBox)(nota, "ComboBoxTipoEstado").Text = "1"
+                    End Sub)
+        ClicarControle(nota, "PictureBox1")
+    End Sub
+
+    ' The NF-e lot and its receipt (AutorizaNotaFiscal, RetAutorizaNotaFiscal) sent to the port given; with a
+    ' delay, to a tax-authority stand-in of its own there, whose lots take that many milliseconds to be processed.
+    Private Shared Function Sefaz(porta As Integer, Optional demora As Integer = -1) As Diagnostics.Process
+        For Each s In {"AutorizaNotaFiscal", "RetAutorizaNotaFiscal"}
+            Padrao(s, Text.RegularExpressions.Regex.Replace(CStr(Ajustes()(s)), ":\d+/", ":" & porta & "/"))
+        Next
+        If demora < 0 Then Return Nothing
+        Dim dll = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "SefazServer", "bin", "Debug", "SefazServer.dll")
+        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("dotnet", $"{Path.GetFullPath(dll)} {porta} {demora}") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        p.BeginOutputReadLine()
+        Assert.True(Ate(Function()
+                            Try
+                                Call New Net.Sockets.TcpClient("127.0.0.1", porta).Close()
+                                Return True
+                            Catch ex As Net.Sockets.SocketException
+                                Return False
+                            End Try
+                        End Function), "the stand-in did not start")
+        Return p
+    End Function
+
     <Fact>
     Public Sub NFCe_DaVendaConcluida_AutorizadaComProtocoloNaVendaEXmlNaPasta()
         Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
@@ -243,13 +274,7 @@ Public Class FiscalTests
     Public Sub NFe_DeFrmNotaFiscal_AutorizadaEDanfeEmPdf()
         Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
         Try
-            Dim nota = NotaFiscal(login, programa, pedido)
-            nota.Invoke(Sub()
-                            Controle(Of ComboBox)(nota, "IndIeDestCmboBox").Text = "9"
-                            Controle(Of ComboBox)(nota, "ComboBoxTipoEstado").Text = "1"
-                        End Sub)
-            ' The "emitir" picture: its Click starts GerarEnviarNFe40.
-            ClicarControle(nota, "PictureBox1")
+            Emitir(NotaFiscal(login, programa, pedido))
 
             ' Authorised: the DANFE window opens; its "Salvar PDF do Sistema na Pasta" renders the PDF.
             Dim danfe = Janela(Function(f) TypeOf f Is TabDanfeNFe)
@@ -264,6 +289,26 @@ Public Class FiscalTests
             Assert.StartsWith("%PDF", File.ReadAllText(pdf))
         Finally
             If programa IsNot Nothing Then Fechar(login, programa)
+        End Try
+    End Sub
+
+    ' A lot still in processing after the receipt's five queries: the user is told to try again, and the sale
+    ' is not recorded.
+    <Fact>
+    Public Sub NFe_LoteAindaEmProcessamento_PedeNovaTentativaSemRegistrarAVenda()
+        Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer, lento As Diagnostics.Process = Nothing
+        Try
+            lento = Sefaz(5090, 120000)
+            Emitir(NotaFiscal(login, programa, pedido))
+            Dim aviso = Mensagem(90)
+            Assert.Equal("Falha no retorno do webservice 105, problema temporário tente novamente", TextoDaMensagem(aviso))
+            Responder(aviso, DialogResult.OK)
+            Assert.Null(Janela(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f IsNot aviso, 5))
+            Assert.Equal("", Venda(pedido, "ID_ChaveNFeVenda"))
+        Finally
+            If programa IsNot Nothing Then Fechar(login, programa)
+            Sefaz(5080)
+            lento?.Kill()
         End Try
     End Sub
 
