@@ -617,11 +617,12 @@ Public Class FrmNotaFiscal
                         frmproc.listBoxMsg.Items.Add("Chave NFe......: " & NFe.infNFe.Id.Replace("Id", ""))
                         frmproc.listBoxMsg.Items.Add("Motivo.........: " & retReci.xMotivo)
                         frmproc.listBoxMsg.Items.Add("Observação.....:   Nota Fiscal Autorizada...")
-                        ' The 204 branch files the XML with the prefix PridaNixAutoDup_ and records
-                        ' the sale exactly as an approval.
+                        ' A duplicate is a rejection: the user is told to check the note of that
+                        ' number or change the number, and nothing is filed, recorded or numbered.
                         PDV.ID_ChaveNFeVendaTextBox.Text = NFe.infNFe.Id.Replace("Id", "")
                         frmproc.Close()
-                        MessageBox.Show("204 Duplicidade nRec, Tentando corrigir NFe Verifique se a nota visualizada é a nota original caso não seja ja foi feita uma nfe com essa numeração!")
+                        MessageBox.Show("204 Duplicidade de NF-e, já foi autorizada uma NF-e com essa numeração: verifique se é a nota desta venda, caso não seja modifique o Número da Nota e tente novamente!")
+                        Exit Sub
                         '------------------------------------------------------------
                         ' 8 - resgistrar Dados No Banco 
                         ' Serie Versao Numero 
@@ -658,8 +659,8 @@ Public Class FrmNotaFiscal
                         PDV.SerieNFeVendaTextBox.Text = My.Settings.SerieNFCe
                         PDV.TipoAmbNFeVendaTextBox.Text = My.Settings.AmbienteNFCe
                         PDV.NumNFeVendaTextBox.Text = TextBox1NumeroNFe.Text
-                        ' In the 204 and 100 branches the reason goes to this form's Label2. In
-                        ' the rejection branch it goes to PDV.Label2.
+                        ' In the 100 branch the reason goes to this form's Label2. In the
+                        ' rejection branch it goes to PDV.Label2.
                         Label2.Text = retReci.protNFe(0).infProt.xMotivo
                         PDV.NProtNFeVendaTextBox.Text = retReci.protNFe(0).infProt.nProt
                         PDV.ModNFeVendaTextBox.Text = "55"
@@ -761,7 +762,7 @@ Public Class FrmNotaFiscal
                         Dim pastaMes As String = PDV.CnpjEmitenteTextBox.Text & "\Xml\4 - Enviados\Mês " & MesAno
                         Dim pastaMesNFerejeitas As String = PDV.CnpjEmitenteTextBox.Text & "\Xml\6 - Rejeitadas\Mês " & MesAno
                         ' In this branch xmlNFe is still the unsigned document serialized at 686,
-                        ' because only the 204 and 100 branches rebuild it as an nfeProc. So
+                        ' because only the 100 branch rebuilds it as an nfeProc. So
                         ' the files saved here hold the NFe without signature or protocol.
                         xmlNFe.Save(pastaMes & "\" & retReci.protNFe(0).infProt.chNFe & ".Xml")
                         xmlNFe.Save(pastaMesNFerejeitas & "\" & retReci.protNFe(0).infProt.chNFe & ".Xml")
@@ -900,12 +901,12 @@ Public Class FrmNotaFiscal
             Dim MesAno As String = MesNfe & "-" & AnoNfe
 
             Dim CaminhoXmlAutorizados As String
-            ' This folder and name must match where the approval branches saved the file: "5 -
+            ' This folder and name must match where the approval branch saved the file: "5 -
             ' Autorizadas\NFe\Mês MM-yyyy\<chNFe>.Xml". The month comes from the current date, so
             ' a note read in a later month than it was saved is looked for in the wrong folder.
             CaminhoXmlAutorizados = PDV.CnpjEmitenteTextBox.Text & "\Xml\5 - Autorizadas\NFe\Mês " & MesAno
 
-            ' The key box must hold the chNFe written by the 204 or 100 branch, otherwise the file name
+            ' The key box must hold the chNFe written by the 100 branch, otherwise the file name
             ' does not match.
             Dim arq As IO.StreamReader = New IO.StreamReader(CaminhoXmlAutorizados & "\" & PDV.ID_ChaveNFeVendaTextBox.Text + ".Xml", Encoding.GetEncoding("UTF-8"))
 

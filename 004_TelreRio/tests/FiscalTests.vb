@@ -292,6 +292,41 @@ Public Class FiscalTests
         End Try
     End Sub
 
+    ' A second sale's NF-e with the number of one authorised (typed back in the number box): the authority
+    ' refuses it as a duplicate; the sale is not recorded, and the authorised XML of that number stays.
+    <Fact>
+    Public Sub NFe_ComNumeroJaAutorizado_DuplicidadeNaoRegistrada()
+        Dim login As Form = Nothing, programa As Thread = Nothing
+        Try
+            Dim usuario = "FISCAL" & Marca().Substring(0, 4)
+            Dim primeiro = NovaVenda(usuario), pedido = NovaVenda(usuario)
+            Dim pdv = Abrir(login, programa, usuario)
+            NoRegistros(pdv, primeiro, "Button8")
+            Dim nota = Janela(Function(f) TypeOf f Is FrmNotaFiscal)
+            Emitir(nota)
+            Dim danfe = Janela(Function(f) TypeOf f Is TabDanfeNFe)
+            Dim chave = Venda(primeiro, "ID_ChaveNFeVenda")
+            danfe.Invoke(Sub() danfe.DialogResult = DialogResult.Cancel)
+            nota.Invoke(Sub() nota.DialogResult = DialogResult.Cancel)
+            Assert.True(Ate(Function() Not nota.Visible))
+
+            NoRegistros(pdv, pedido, "Button8")
+            nota = Janela(Function(f) TypeOf f Is FrmNotaFiscal)
+            nota.Invoke(Sub() Controle(Of TextBox)(nota, "TextBox1NumeroNFe").Text = Venda(primeiro, "NumNFeVenda"))
+            Emitir(nota)
+            Dim aviso = Mensagem(60)
+            Assert.StartsWith("204 Duplicidade", TextoDaMensagem(aviso))
+            Responder(aviso, DialogResult.OK)
+            Assert.Null(Janela(Function(f) TypeOf f Is TabDanfeNFe, 5))
+            Assert.Equal("", Venda(pedido, "NumNFeVenda"))
+            Dim xml As New Xml.XmlDocument
+            xml.Load(Path.Combine(CNPJ, "Xml", "5 - Autorizadas", "NFe", "Mês " & Date.Now.ToString("MM-yyyy"), chave & ".Xml"))
+            Assert.Equal("100", xml.GetElementsByTagName("cStat")(0).InnerText)
+        Finally
+            If programa IsNot Nothing Then Fechar(login, programa)
+        End Try
+    End Sub
+
     ' A lot still in processing after the receipt's five queries: the user is told to try again, and the sale
     ' is not recorded.
     <Fact>
