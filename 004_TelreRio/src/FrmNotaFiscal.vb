@@ -486,8 +486,8 @@ Public Class FrmNotaFiscal
             Dim retEnv As retEnviNFe
             retEnv = AutorizacaoLoteNFe400(xmlLoteEnvio, certificado)
 
-            ' retEnv is read here before the Nothing check below.
-            frmproc.listBoxMsg.Items.Add(retEnv.cStat & " " & retEnv.xMotivo)
+            ' retEnv is read here before the Nothing check below, so each read allows Nothing.
+            frmproc.listBoxMsg.Items.Add(retEnv?.cStat & " " & retEnv?.xMotivo)
             '------------------------------------------------------------
             ' 5 - Resgistar Retorno 
             '------------------------------------------------------------
@@ -791,7 +791,7 @@ Public Class FrmNotaFiscal
     End Sub
     ''' <summary>
     ''' Sends the lot up to five times and stops at the first non-Nothing reply. If all five come
-    ''' back Nothing, it returns the New retEnviNFe created below, not Nothing.
+    ''' back Nothing, it returns Nothing.
     ''' </summary>
     Private Function AutorizacaoLoteNFe400(ByVal xmlEnvLote As XmlDocument, ByVal certDig As X509Certificate2) As retEnviNFe
 
@@ -801,7 +801,7 @@ Public Class FrmNotaFiscal
         Dim Tentativas As Integer
         Dim Intervalo As Integer
         Dim retNode As XmlNode = Nothing
-        Dim retLoteNFe As New retEnviNFe
+        Dim retLoteNFe As retEnviNFe = Nothing
 
         Tentativas = Convert.ToInt32("5")
         Intervalo = Convert.ToInt32("5")

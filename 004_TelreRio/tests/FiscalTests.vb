@@ -327,6 +327,20 @@ Public Class FiscalTests
         End Try
     End Sub
 
+    ' No reply to the lot's five sends (nothing listens at its address): the failed send is shown.
+    <Fact>
+    Public Sub NFe_LoteSemResposta_FalhaNoEnvioMostrada()
+        Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
+        Try
+            Sefaz(5091)
+            Emitir(NotaFiscal(login, programa, pedido))
+            Assert.NotNull(Janela(Function(f) TypeOf f Is frmProcess AndAlso CBool(f.Invoke(Function() Controle(Of ListBox)(f, "listBoxMsg").Items.Contains("Falha No Envio do Lote da NFe"))), 30))
+        Finally
+            If programa IsNot Nothing Then Fechar(login, programa)
+            Sefaz(5080)
+        End Try
+    End Sub
+
     ' A lot still in processing after the receipt's five queries: the user is told to try again, and the sale
     ' is not recorded.
     <Fact>
