@@ -825,7 +825,7 @@ Public Class FrmNotaFiscal
     End Function
 
     ''' <summary>
-    ''' Polls the receipt up to five times. It waits once before the first query, and it retries
+    ''' Polls the receipt up to five times, 5 s apart. It waits once before the first query, and it retries
     ''' when the call returns Nothing or the lot status is 105. After five tries it returns the last
     ''' deserialized answer, which may still be 105, or the empty retConsReciNFe created below. That
     ''' is why the caller has a separate 105 branch.
@@ -841,7 +841,7 @@ Public Class FrmNotaFiscal
         Dim Intervalo As Integer
 
         Tentativas = Convert.ToInt32("5")
-        Intervalo = Convert.ToInt32("5")
+        Intervalo = Convert.ToInt32("5") * 1000 ' 5 seconds, in the milliseconds Thread.Sleep takes
 
         frmMsg.listBoxMsg.Items.Add("PROCESSO CONSULTA RECEBIMENTO LOTE NFE ")
         Refresh()

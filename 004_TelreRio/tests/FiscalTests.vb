@@ -327,6 +327,22 @@ Public Class FiscalTests
         End Try
     End Sub
 
+    ' Lots that take three seconds to be processed: the receipt's queries wait for them, and the NF-e is authorised.
+    <Fact>
+    Public Sub NFe_LoteProcessadoEmSegundos_Autorizada()
+        Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer, lento As Diagnostics.Process = Nothing
+        Try
+            lento = Sefaz(5092, 3000)
+            Emitir(NotaFiscal(login, programa, pedido))
+            Assert.NotNull(Janela(Function(f) TypeOf f Is TabDanfeNFe))
+            Assert.Matches("^\d{15}$", Venda(pedido, "nProtNFeVenda"))
+        Finally
+            If programa IsNot Nothing Then Fechar(login, programa)
+            Sefaz(5080)
+            lento?.Kill()
+        End Try
+    End Sub
+
     ' No reply to the lot's five sends (nothing listens at its address): the failed send is shown.
     <Fact>
     Public Sub NFe_LoteSemResposta_FalhaNoEnvioMostrada()
