@@ -117,7 +117,7 @@ Public Class FrmNotaFiscal
             .cMun = If(PDV.CodMunCliVendaTextBox.Text = "", PDV.CodMunEmitenteTextBox.Text, PDV.CodMunCliVendaTextBox.Text),
             .xMun = PDV.CidadeVendaTextBox.Text.ToUpper.Left(60).Trim().LimparTexto,
             .UF = PDV.UFVendaTextBox.Text.ToUpper(),
-            .CEP = If(PDV.CepEmitenteTextBox.Text = "", PDV.CepEmitenteTextBox.Text.ToString, PDV.CepEmitenteTextBox.Text),
+            .CEP = If(PDV.CEPVendaTextBox.Text = "", PDV.CepEmitenteTextBox.Text.ToString, PDV.CEPVendaTextBox.Text),
             .cPais = "1058",
             .xPais = "BRASIL".ToString(),
             .fone = If(PDV.TelefoneVendaTextBox.Text.Length > 8, PDV.TelefoneVendaTextBox.Text.LimparTexto.ValuesNumeric, Nothing)

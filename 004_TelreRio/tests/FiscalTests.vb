@@ -274,7 +274,11 @@ Public Class FiscalTests
     Public Sub NFe_DeFrmNotaFiscal_AutorizadaEDanfeEmPdf()
         Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
         Try
-            Emitir(NotaFiscal(login, programa, pedido))
+            ' A sale to a customer of another postal code.
+            Dim pdv = AbrirComVenda(login, programa, pedido)
+            Sql("UPDATE TAB_VENDA SET NomeCliVenda = @p0, CPFCNPJVenda = @p1, CEPVenda = @p2 WHERE PedidoVenda = @p3", "CLIENTE TESTE", "52998224725", "68005000", pedido)
+            NoRegistros(pdv, pedido, "Button8")
+            Emitir(Janela(Function(f) TypeOf f Is FrmNotaFiscal))
 
             ' Authorised: the DANFE window opens; its "Salvar PDF do Sistema na Pasta" renders the PDF.
             Dim danfe = Janela(Function(f) TypeOf f Is TabDanfeNFe)
@@ -283,6 +287,10 @@ Public Class FiscalTests
             Assert.Matches("^15\d{4}" & CNPJ & "55001\d{19}$", chave)
             Assert.Matches("^\d{15}$", Venda(pedido, "nProtNFeVenda"))
             Assert.Equal("55", Venda(pedido, "ModNFeVenda"))
+            ' The customer's address carries the sale's postal code.
+            Dim xml As New Xml.XmlDocument
+            xml.Load(Path.Combine(CNPJ, "Xml", "5 - Autorizadas", "NFe", "Mês " & Date.Now.ToString("MM-yyyy"), chave & ".Xml"))
+            Assert.Equal("68005000", xml.GetElementsByTagName("enderDest")(0)("CEP").InnerText)
             danfe.BeginInvoke(Sub() Controle(Of Button)(danfe, "Button3").PerformClick())
             Dim pdf = Path.Combine(CNPJ, "PDF", "NFe", "Mês " & Date.Now.ToString("MM-yyyy"), chave & ".Pdf")
             Assert.True(Ate(Function() File.Exists(pdf) AndAlso New FileInfo(pdf).Length > 0, 60), "no DANFE PDF")
