@@ -961,8 +961,11 @@ Public Class FrmNotaFiscal
                 Dim fs2 As System.IO.FileStream
                 fs2 = New System.IO.FileStream(FolderPdf & "\" & PDV.ID_ChaveNFeVendaTextBox.Text + ".Pdf", IO.FileMode.Create, IO.FileAccess.Write)
 
-                ReadWriteStream(reader.BaseStream, fs)
-                ReadWriteStream(reader.BaseStream, fs2)
+                ' The response is read once (ReadWriteStream closes it) and its bytes go to both files.
+                Dim pdf As New MemoryStream()
+                ReadWriteStream(reader.BaseStream, pdf)
+                ReadWriteStream(New MemoryStream(pdf.ToArray()), fs)
+                ReadWriteStream(New MemoryStream(pdf.ToArray()), fs2)
 
             End If
         Catch ex As Exception
