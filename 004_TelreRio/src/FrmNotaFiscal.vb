@@ -938,7 +938,7 @@ Public Class FrmNotaFiscal
             FolderPdf = pastaEmpresa & "PDF\NFe\Mês " & MesAno
             Dim request As HttpWebRequest = WebRequest.Create("http://www.webdanfe.com.br/danfe/GeraDanfe.php")
             Dim conteudoXml As String = GetXml()
-            Dim postData As String = "arquivoXml=" + conteudoXml
+            Dim postData As String = "arquivoXml=" + WebUtility.UrlEncode(conteudoXml)
 
             Dim byteArray As Byte() = Encoding.UTF8.GetBytes(postData)
             request.Method = "POST"
