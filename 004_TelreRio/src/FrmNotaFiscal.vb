@@ -509,7 +509,7 @@ Public Class FrmNotaFiscal
                 Dim xmlRetRec As XmlDocument = FuncoesNFe.Serializar(consReci, Nothing)
                 Dim retReci As retConsReciNFe
                 retReci = RetAutorizacaoLoteNFe400(xmlRetRec, certificado)
-                frmproc.listBoxMsg.Items.Add("Consulta Recibo " & retReci.cStat & " " & retReci.xMotivo)
+                frmproc.listBoxMsg.Items.Add("Consulta Recibo " & retReci?.cStat & " " & retReci?.xMotivo)
                 PDV.Refresh()
                 frmproc.ProgressBar1.Value = 88
                 frmproc.Label1.Text = frmproc.ProgressBar1.Value & "%"
@@ -827,13 +827,13 @@ Public Class FrmNotaFiscal
     ''' <summary>
     ''' Polls the receipt up to five times, 5 s apart. It waits once before the first query, and it retries
     ''' when the call returns Nothing or the lot status is 105. After five tries it returns the last
-    ''' deserialized answer, which may still be 105, or the empty retConsReciNFe created below. That
+    ''' deserialized answer, which may still be 105, or Nothing when no query got a reply. That
     ''' is why the caller has a separate 105 branch.
     ''' </summary>
     Public Function RetAutorizacaoLoteNFe400(ByVal xmlEnvRecLote As XmlDocument, ByVal certDig As X509Certificate2) As retConsReciNFe
         Dim frmMsg As New frmProcess()
         Dim wsRetEnvLote As New WebServiceAutorizaNFe4(urlWs)
-        Dim retLoteNFe As New retConsReciNFe
+        Dim retLoteNFe As retConsReciNFe = Nothing
         Dim retNode As XmlNode = Nothing
 
         Dim Contador As Integer

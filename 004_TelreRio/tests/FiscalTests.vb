@@ -365,6 +365,21 @@ Public Class FiscalTests
         End Try
     End Sub
 
+    ' The lot taken, then no reply to its receipt's five queries (nothing listens at that address): "Sem Retorno".
+    <Fact>
+    Public Sub NFe_ReciboSemResposta_SemRetornoMostrado()
+        Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
+        Try
+            Padrao("RetAutorizaNotaFiscal", "http://127.0.0.1:5091/ws/NFeRetAutorizacao4.asmx")
+            Emitir(NotaFiscal(login, programa, pedido))
+            Assert.NotNull(Janela(Function(f) TypeOf f Is frmProcess AndAlso CBool(f.Invoke(Function() Controle(Of ListBox)(f, "listBoxMsg").Items.Contains("Status.........: Sem Retorno "))), 60))
+            Assert.Null(Mensagem(0))
+        Finally
+            If programa IsNot Nothing Then Fechar(login, programa)
+            Sefaz(5080)
+        End Try
+    End Sub
+
     ' A lot still in processing after the receipt's five queries: the user is told to try again, and the sale
     ' is not recorded.
     <Fact>
