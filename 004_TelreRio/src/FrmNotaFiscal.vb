@@ -424,7 +424,9 @@ Public Class FrmNotaFiscal
         xmlNFe = FuncoesNFe.Serializar(NFe, Nothing)
         ' The step folders under "<CNPJ>\Xml" are created when missing. At this point the key box
         ' still holds the sale's previous value; it is replaced only after a response.
-        CriarPastasEmpresa(PDV.CnpjEmitenteTextBox.Text)
+        ' Mono: MONO_IOMAP maps no relative path given to CreateDirectory (it makes one folder whose name holds the
+        ' backslashes), so the folders are made from the full path, which is the same folder on .NET.
+        CriarPastasEmpresa(IO.Directory.GetCurrentDirectory() & "\" & PDV.CnpjEmitenteTextBox.Text)
         xmlNFe.Save(PDV.CnpjEmitenteTextBox.Text & "\Xml\1 - Gerados\" & PDV.ID_ChaveNFeVendaTextBox.Text & "DranoTec.Xml")
         frmproc.Hide()
         ' Assinando o Xml da NFe

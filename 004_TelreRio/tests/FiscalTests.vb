@@ -274,7 +274,8 @@ Public Class FiscalTests
     Public Sub NFe_DeFrmNotaFiscal_AutorizadaEDanfeEmPdf()
         Dim login As Form = Nothing, programa As Thread = Nothing, pedido As Integer
         Try
-            ' A sale to a customer of another postal code.
+            ' The company's first NF-e (no folder of it yet), of a sale to a customer of another postal code.
+            If Directory.Exists(CNPJ) Then Directory.Delete(CNPJ, True)
             Dim pdv = AbrirComVenda(login, programa, pedido)
             Sql("UPDATE TAB_VENDA SET NomeCliVenda = @p0, CPFCNPJVenda = @p1, CEPVenda = @p2 WHERE PedidoVenda = @p3", "CLIENTE TESTE", "52998224725", "68005000", pedido)
             NoRegistros(pdv, pedido, "Button8")
